@@ -1,0 +1,57 @@
+Partial Class F_candidats
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ModelDataSet As Zalsatec.Net.modelDataSet
+    Friend WithEvents CandidatBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CandidatTableAdapter As Zalsatec.Net.modelDataSetTableAdapters.candidatTableAdapter
+    Friend WithEvents CandidatBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CandidatBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CentreComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents N_inscritTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PrenomTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NomTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LieuTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SexeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents N_etablissementComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents AutreComboBox_simple As System.Windows.Forms.ComboBox
+    Friend WithEvents EpsComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents CandidatureComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents EtablissementDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents CandidatDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents CandidatureBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CandidatureTableAdapter As Zalsatec.Net.modelDataSetTableAdapters.candidatureTableAdapter
+    Friend WithEvents CentreBindingSource As BindingSource
+    Friend WithEvents CentreTableAdapter As modelDataSetTableAdapters.centreTableAdapter
+    Friend WithEvents JuryTableAdapter As modelDataSetTableAdapters.juryTableAdapter
+    Friend WithEvents EtatComboBox As ComboBox
+    Friend WithEvents NomTextBox1 As TextBox
+    Friend WithEvents N_etablissementTextBox As TextBox
+    Friend WithEvents ContextMenuStrip_candidat As ContextMenuStrip
+    Friend WithEvents SuivantToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PrécédentToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As ToolStripSeparator
+    Friend WithEvents AjouterToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents EnregistrerToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RechercherToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ChargerToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripLabel1 As ToolStripLabel
+    Friend WithEvents ToolStripButton1 As ToolStripButton
+    Friend WithEvents ComboBox1 As ComboBox
+    Friend WithEvents EoComboBox As ComboBox
+    Friend WithEvents EfComboBox As ComboBox
+    Friend WithEvents Ep2ComboBox As ComboBox
+    Friend WithEvents ep1ComboBox As ComboBox
+    Friend WithEvents Lv1ComboBox As ComboBox
+    Friend WithEvents etat_ComboBox As ComboBox
+    Friend WithEvents AutreBindingSource As BindingSource
+End Class

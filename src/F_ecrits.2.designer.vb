@@ -1,0 +1,49 @@
+Partial Class F_ecrits
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ModelDataSet As Global.Zalsatec.Net.modelDataSet
+    Friend WithEvents CandidatBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CandidatTableAdapter As Global.Zalsatec.Net.modelDataSetTableAdapters.candidatTableAdapter
+    Friend WithEvents CandidatDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents oral_BindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents EnregistrerToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toolStripSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents N1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents N2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents N3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents N4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents N5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents N6TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents N7TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents N8TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents N9TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents N10TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents N11TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents N12TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents N13TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Total1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Total2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Entete_noteBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Entete_noteTableAdapter As Global.Zalsatec.Net.modelDataSetTableAdapters.entete_noteTableAdapter
+    Friend WithEvents E1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents E2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents E3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents E4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents E5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents E6TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents E7TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents E8TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents E9TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents E10TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents E11TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents E12TextBox As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,4 @@
+Partial Class F_orales
+    Inherits System.Windows.Forms.Form
+
+End Class
