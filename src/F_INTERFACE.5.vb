@@ -198,7 +198,7 @@ Partial Public Class F_interface
                 Panel_notes.Enabled = True
                 Panel_preparation.Enabled = True
 
-                declaration.x_etape = "DEV"
+                x_etape = "DEV"
                 grille_menu.Refresh()
             Case "1"
                 e1.Visible = False
@@ -215,7 +215,7 @@ Partial Public Class F_interface
                 Panel_centre.Enabled = True
                 Panel_candidats.Enabled = True
                 Panel_notes.Enabled = True
-                declaration.x_etape = "SAISIE"
+                x_etape = "SAISIE"
                 m_transfert.Enabled = True
 
                 grille_menu.Refresh()
@@ -233,7 +233,7 @@ Partial Public Class F_interface
 
                 Panel_centre.Enabled = False
                 Panel_candidats.Enabled = False
-                declaration.x_etape = "CREER N°TABLE"
+                x_etape = "CREER N°TABLE"
                 m_transfert.Enabled = True
 
                 grille_menu.Refresh()
@@ -253,7 +253,7 @@ Partial Public Class F_interface
                 Panel_candidats.Enabled = True
                 m_trouver_doublon.Enabled = False
                 m_creer_inscrit.Enabled = False
-                declaration.x_etape = "ABSENCES"
+                x_etape = "ABSENCES"
                 m_transfert.Enabled = True
 
                 grille_menu.Refresh()
@@ -276,11 +276,11 @@ Partial Public Class F_interface
                 ' x_etape as the previous call set it.
                 Select Case type_examen
                     Case 1
-                        declaration.x_etape = "SAISIE NOTES BILAN"
+                        x_etape = "SAISIE NOTES BILAN"
                     Case 2
-                        declaration.x_etape = "SAISIE NOTES 2EME GROUPE"
+                        x_etape = "SAISIE NOTES 2EME GROUPE"
                     Case 3
-                        declaration.x_etape = "SAISIE NOTES ORALES"
+                        x_etape = "SAISIE NOTES ORALES"
                 End Select
 
                 m_transfert.Enabled = True
@@ -302,7 +302,7 @@ Partial Public Class F_interface
                 Panel_candidats.Enabled = False
                 m_creer_inscrit.Enabled = False
                 m_notes_orales.Enabled = False
-                declaration.x_etape = "CREER N°CORRECTION"
+                x_etape = "CREER N°CORRECTION"
                 m_transfert.Enabled = True
 
                 m_transfert.Enabled = True
@@ -329,11 +329,11 @@ Partial Public Class F_interface
                 ' label.
                 Select Case type_examen
                     Case 1
-                        declaration.x_etape = "SAISIE NOTES EXAMEN"
+                        x_etape = "SAISIE NOTES EXAMEN"
                     Case 2
-                        declaration.x_etape = "SAISIE NOTES 1ER GROUPE"
+                        x_etape = "SAISIE NOTES 1ER GROUPE"
                     Case Else
-                        declaration.x_etape = "SAISIE NOTES ECRITES"
+                        x_etape = "SAISIE NOTES ECRITES"
                 End Select
                 m_transfert.Enabled = True
                 grille_menu.Refresh()
@@ -352,7 +352,7 @@ Partial Public Class F_interface
                 Panel_candidats.Enabled = False
                 Panel_notes.Enabled = False
                 m_transfert.Enabled = True
-                declaration.x_etape = "PUBLIER LES RESULTATS"
+                x_etape = "PUBLIER LES RESULTATS"
                 grille_menu.Refresh()
             Case "8"  '  regularisations 8
                 e1.Visible = False
@@ -373,7 +373,7 @@ Partial Public Class F_interface
                 m_creer_correction.Enabled = False
                 m_imprime_spéciaux.Enabled = False
                 m_transfert.Enabled = True
-                declaration.x_etape = "REGULARISATIONS"
+                x_etape = "REGULARISATIONS"
                 grille_menu.Refresh()
             Case "9"
                 e1.Visible = False
@@ -392,7 +392,7 @@ Partial Public Class F_interface
                 Panel_notes.Enabled = False
                 m_transfert.Enabled = True
                 m_publier.Enabled = False
-                declaration.x_etape = "ORIENTER LES ADMIS"
+                x_etape = "ORIENTER LES ADMIS"
                 grille_menu.Refresh()
             ' The archived stage hides every stage button and turns the entry panels and menus
             ' back on, while m_transfert is turned off.
@@ -418,7 +418,7 @@ Partial Public Class F_interface
                 m_imprime_spéciaux.Enabled = True
                 m_transfert.Enabled = False
                 m_publier.Enabled = True
-                declaration.x_etape = "ARCHIVE"
+                x_etape = "ARCHIVE"
                 grille_menu.Refresh()
         End Select
         ' profils runs after all the stage settings, so anything it sets on the same controls

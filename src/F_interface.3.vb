@@ -356,6 +356,16 @@ Partial Public Class F_interface
             Catch ex As Exception
             End Try
 
+            ' Under Mono a BindingSource chained through a relation keeps the parent's list when the
+            ' parent was empty at start-up: naming the relations again, once there are centres,
+            ' binds the IEF and the centres.
+            If R_iaBindingSource.Count > 0 Then
+                R_idenBindingSource.DataMember = Nothing
+                R_idenBindingSource.DataMember = "r_ia_r_iden"
+                R_centreBindingSource.DataMember = Nothing
+                R_centreBindingSource.DataMember = "r_iden_r_centre"
+            End If
+
             CentreTableAdapter.Connection.ConnectionString = declaration.cnn
             CentreTableAdapter.FillBy1(ModelDataSet.centre, declaration.ia_choisi)
             CentreBindingSource.MoveFirst()
@@ -423,8 +433,4 @@ Partial Public Class F_interface
         Me.CentreBindingSource.Filter = "c1 like '" & txt_rechercher_ia.Text.Replace("'", "''") & "%' and c2 like '" & txt_rechercher_iden.Text.Replace("'", "''") & "%' and c4 like '" & txt_rechercher_centre.Text.Replace("'", "''") & "%'"
     End Sub
 
-    Private Sub m_a_propos_Click(sender As Object, e As EventArgs) Handles m_a_propos.Click
-        afficher_formulaire(About)
-
-    End Sub
 End Class

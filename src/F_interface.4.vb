@@ -18,19 +18,6 @@ Partial Public Class F_interface
         etat_barre.Text = "Prêt"
     End Sub
 
-    Private Sub m_administrer_Click(sender As Object, e As EventArgs) Handles m_administrer.Click
-        afficher_formulaire(F_administrer)
-    End Sub
-
-    Private Sub m_base_etablissement_Click(sender As Object, e As EventArgs) Handles m_base_etablissement.Click
-        afficher_formulaire(F_base_etablissements)
-        etat_barre.Text = "Prêt"
-    End Sub
-
-    Private Sub m_candidats_Click(sender As Object, e As EventArgs) Handles m_candidats.Click
-        afficher_formulaire(F_candidats)
-    End Sub
-
     ''' <summary>
     ''' Validate and EndEdit commit edits still pending in the bound controls before Update writes
     ''' the user table to cnn. Errors are ignored so the caller carries on either way.
@@ -55,34 +42,6 @@ Partial Public Class F_interface
         Application.Restart()
     End Sub
 
-    Private Sub m_commissions_Click(sender As Object, e As EventArgs) Handles m_commissions.Click
-        afficher_formulaire(F_commissions)
-    End Sub
-
-    Private Sub m_creer_correction_Click(sender As Object, e As EventArgs) Handles m_creer_correction.Click
-        afficher_formulaire(F_numero_correction)
-    End Sub
-
-    Private Sub m_creer_inscrit_Click(sender As Object, e As EventArgs) Handles m_creer_inscrit.Click
-        afficher_formulaire(F_numero_inscrit)
-    End Sub
-
-    Private Sub m_diplomes_Click(sender As Object, e As EventArgs) Handles m_diplomes.Click
-        afficher_formulaire(F_diplomes)
-    End Sub
-
-    Private Sub m_explorateur_centre_Click(sender As Object, e As EventArgs) Handles m_explorateur_centre.Click
-        afficher_formulaire(F_Explorer)
-    End Sub
-
-    Private Sub m_imprime_spéciaux_Click(sender As Object, e As EventArgs) Handles m_imprime_spéciaux.Click
-        afficher_formulaire(F_imprimer_speciaux)
-    End Sub
-
-    Private Sub m_instance_diplomes_Click(sender As Object, e As EventArgs) Handles m_instance_diplomes.Click
-        afficher_formulaire(F_diplome_instance)
-    End Sub
-
     Private Sub m_izi_Click(sender As Object, e As EventArgs) Handles m_izi.Click
         Dim orthographe As ProcessStartInfo
         etat_barre.Text = "Ouverture en cours..."
@@ -94,14 +53,6 @@ Partial Public Class F_interface
             My.Computer.Audio.PlaySystemSound(Media.SystemSounds.Beep)
         End Try
         etat_barre.Text = "Prêt"
-    End Sub
-
-    Private Sub m_liste_centres_Click(sender As Object, e As EventArgs) Handles m_liste_centres.Click
-        afficher_formulaire(F_centre)
-    End Sub
-
-    Private Sub m_liste_etablissement_Click(sender As Object, e As EventArgs) Handles m_liste_etablissement.Click
-        afficher_formulaire(F_Etablissements)
     End Sub
 
     Private Sub m_mes_messages_Click(sender As Object, e As EventArgs) Handles m_mes_messages.Click
@@ -139,45 +90,6 @@ Partial Public Class F_interface
     End Sub
 
     ''' <summary>
-    ''' num_correction is cleared before the entry form opens.
-    ''' </summary>
-    Private Sub m_notes_ecrites_Click(sender As Object, e As EventArgs) Handles m_notes_ecrites.Click
-        num_correction = 0
-        ' For "BFEM" the written and oral entries open each other's form; m_notes_orales_Click
-        ' applies the same swap, so change both together.
-        If _db = "BFEM" Then
-            afficher_formulaire(F_orales)
-        Else
-            afficher_formulaire(F_ecrits)
-        End If
-    End Sub
-
-    ''' <summary>
-    ''' Unlike the written entry, num_correction is not cleared here.
-    ''' </summary>
-    Private Sub m_notes_orales_Click(sender As Object, e As EventArgs) Handles m_notes_orales.Click
-        If _db = "BFEM" Then
-            afficher_formulaire(F_ecrits)
-        Else
-            afficher_formulaire(F_orales)
-        End If
-    End Sub
-
-    Private Sub m_orienter_Click(sender As Object, e As EventArgs) Handles m_orienter.Click
-        afficher_formulaire(F_orientations)
-    End Sub
-
-    Private Sub m_parametre_examen_Click(sender As Object, e As EventArgs) Handles m_parametre_examen.Click
-        ' Pending user edits are saved before the settings screen opens.
-        eng_log()
-        afficher_formulaire(F_parametres)
-    End Sub
-
-    Private Sub m_publier_Click(sender As Object, e As EventArgs) Handles m_publier.Click
-        afficher_formulaire(F_admis)
-    End Sub
-
-    ''' <summary>
     ''' The order is: save the user table, record QUITTER, close FileOpen files, then exit.
     ''' </summary>
     Private Sub m_quitter_Click(sender As Object, e As EventArgs) Handles m_quitter.Click
@@ -185,14 +97,6 @@ Partial Public Class F_interface
         suivi("QUITTER")
         Reset()
         Application.Exit()
-    End Sub
-
-    Private Sub m_rechercher_candidat_Click(sender As Object, e As EventArgs) Handles m_rechercher_candidat.Click
-        afficher_formulaire(F_recherches)
-    End Sub
-
-    Private Sub m_rechercher_centre_Click(sender As Object, e As EventArgs) Handles m_rechercher_centre.Click
-        afficher_formulaire(F_rechercher_centre)
     End Sub
 
     Private Sub m_restaurer_Click(sender As Object, e As EventArgs) Handles m_restaurer.Click
@@ -203,22 +107,6 @@ Partial Public Class F_interface
         etat_barre.Text = "Ouverture en cours.."
         sauvegarder()
         etat_barre.Text = "Prêt"
-    End Sub
-
-    Private Sub m_statistiques_Click(sender As Object, e As EventArgs) Handles m_statistiques.Click
-        afficher_formulaire(F_statistiques)
-    End Sub
-
-    Private Sub m_transfert_Click(sender As Object, e As EventArgs) Handles m_transfert.Click
-        afficher_formulaire(F_transfert)
-    End Sub
-
-    Private Sub m_trouver_doublon_Click(sender As Object, e As EventArgs) Handles m_trouver_doublon.Click
-        afficher_formulaire(F_homonimies)
-    End Sub
-
-    Private Sub m_imprimer_Click(sender As Object, e As EventArgs) Handles m_imprimer.Click
-        afficher_formulaire(F_imprimer_etat)
     End Sub
 
     Private Sub fermer_messages_Click(sender As Object, e As EventArgs)
@@ -561,10 +449,6 @@ Partial Public Class F_interface
         ' The default password and name shown here must stay in step with the values passed to
         ' creer_utilisateur above.
         MessageBox.Show("USER" + Convert.ToString(nb) + " est créé son mot de passe par défaut est 123 et peut accéder à " + _db, "Synemex XP.NET" + String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Information)
-    End Sub
-
-    Private Sub m_contacts_Click(sender As Object, e As EventArgs) Handles m_contacts.Click
-        afficher_formulaire(F_contacts)
     End Sub
 
     Private Sub F_interface_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize

@@ -30,6 +30,12 @@ Public Class F_loginForm
             UtilisateurTableAdapter.Fill(Me.ModelDataSet.utilisateur)
 
             ExamenTableAdapter.Fill(Me.ModelDataSet.examen)
+            ' Under Mono a BindingSource chained through a relation keeps the parent's list when the
+            ' parent was empty at start-up: naming the relation again binds the user's exams.
+            If UtilisateurBindingSource.Count > 0 Then
+                ExamenBindingSource.DataMember = Nothing
+                ExamenBindingSource.DataMember = "utilisateur_examen"
+            End If
 
             x_mode.Text = "STANDARD"
 
@@ -112,7 +118,7 @@ Public Class F_loginForm
 
 
                 NblienceBindingSource.AddNew()
-                _licence.Text = id_user
+                LicenceTextBox.Text = id_user
 
                 If chemin_image_login.Text <> Nothing Then
                     chemin_login = chemin_image_login.Text

@@ -1,0 +1,2 @@
+-- model\data.ana: the transfer template, copied to transfert\data.ana before each transfer.
+-- Its tables (lcentre, ljury, letablissement, lcandidat, lresultat) come with the transfer.

@@ -1,0 +1,27 @@
+#!/usr/bin/env bash
+# Lays out the program's data folder in DIR (default: the current folder), as an installer would:
+# DIR/c:/zalsatec silver/ with licence.lic, model/ (model.ana, route.ana, log.ana, data.ana),
+# archives/ (for each exam of route.ana, its archive for the current year, a copy of model.ana),
+# sauvegardes/, transfert/ and stats/. Nothing that is already there is overwritten.
+set -euo pipefail
+here=$(cd "$(dirname "$0")" && pwd)
+root="${1:-.}/c:/zalsatec silver"
+mkdir -p "$root/model" "$root/archives" "$root/sauvegardes" "$root/transfert" "$root/stats"
+
+make_db() { # make_db FILE SQL: creates FILE from SQL unless FILE exists
+  if [ ! -e "$1" ]; then
+    sqlite3 "$1.tmp" < "$2"
+    sqlite3 "$1.tmp" "VACUUM;"
+    mv "$1.tmp" "$1"
+  fi
+}
+make_db "$root/licence.lic" "$here/licence.sql"
+make_db "$root/model/route.ana" "$here/route.sql"
+make_db "$root/model/log.ana" "$here/log.sql"
+make_db "$root/model/model.ana" "$here/model.sql"
+make_db "$root/model/data.ana" "$here/data.sql"
+
+year=$(date +%Y)
+sqlite3 "$root/model/route.ana" "SELECT DISTINCT examen FROM examen;" | while read -r exam; do
+  [ -e "$root/archives/$exam$year.ana" ] || cp "$root/model/model.ana" "$root/archives/$exam$year.ana"
+done
