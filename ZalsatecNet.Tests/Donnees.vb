@@ -24,28 +24,6 @@ Public Class Donnees
         Environment.CurrentDirectory = Dossier
     End Sub
 
-    ''' <summary>A file of the data folder, named as the program names it.</summary>
-    Public Function Fichier(nom As String) As String
-        Return Path.Combine(Dossier, "c:", "zalsatec silver", nom.Replace("\", "/"))
-    End Function
-
-    ''' <summary>Runs a query on one of the data files and returns the first column of each row.</summary>
-    Public Function Lire(nom As String, sql As String) As List(Of Object)
-        Dim lignes As New List(Of Object)
-        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Fichier(nom))
-            c.Open()
-            Using cmd = c.CreateCommand()
-                cmd.CommandText = sql
-                Using r = cmd.ExecuteReader()
-                    Do While r.Read()
-                        lignes.Add(r.GetValue(0))
-                    Loop
-                End Using
-            End Using
-        End Using
-        Return lignes
-    End Function
-
     Public Shared Function Controle(Of T)(forme As Object, nom As String) As T
         Return CType(forme.GetType().GetProperty(nom, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(forme, Nothing), T)
     End Function
