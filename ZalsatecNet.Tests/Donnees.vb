@@ -1,3 +1,4 @@
+Imports System.Collections
 Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -29,8 +30,63 @@ Public Class Donnees
     End Function
 
     Public Shared Sub Appeler(forme As Object, methode As String, ParamArray arguments() As Object)
-        forme.GetType().GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(forme, arguments)
+        Try
+            forme.GetType().GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(forme, arguments)
+        Catch ex As TargetInvocationException
+            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+        End Try
     End Sub
+
+    ''' <summary>A file of the data folder, by its path under "c:/zalsatec silver".</summary>
+    Public Function Fichier(nom As String) As String
+        Return Path.Combine(Dossier, "c:", "zalsatec silver", nom)
+    End Function
+
+    ''' <summary>Runs SQL on a database file of the data folder and returns what sqlite3 prints.</summary>
+    Public Function Sql(nom As String, requete As String) As String
+        Dim p = Process.Start(New ProcessStartInfo("sqlite3", """" & Fichier(nom) & """ """ & requete & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim sortie = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Return sortie.Trim()
+    End Function
+
+    ''' <summary>Logs in as the seeded administrator on an exam of this year, behind the licence check, and returns the main window.</summary>
+    Public Shared Function Principale(Optional examen As String = "CFEE") As F_interface
+        Dim login As New F_loginForm()
+        login.Show()
+        Dim utilisateurs = Controle(Of ComboBox)(login, "UtilisateurComboBox")
+        utilisateurs.SelectedIndex = utilisateurs.FindStringExact("ADMIN")
+        Dim examens = Controle(Of ComboBox)(login, "comboBox_examen")
+        examens.SelectedIndex = examens.FindStringExact(examen)
+        Controle(Of TextBox)(login, "Mot_passeTextBox").Text = "admin"
+        Appeler(login, "connecter")
+        Application.DoEvents()
+        Return Application.OpenForms.OfType(Of F_interface)().Single()
+    End Function
+
+    ''' <summary>Answers the next message box with the button given, as the user would; the function returned gives its text.</summary>
+    Public Shared Function Repondre(reponse As DialogResult) As Func(Of String)
+        Dim texte As String = Nothing
+        Dim guetteur As New Threading.Thread(
+            Sub()
+                For i = 1 To 500
+                    Threading.Thread.Sleep(20)
+                    ' The list itself, not Application.OpenForms: closing the program holds that while it asks.
+                    Dim boite As Form = Nothing
+                    Try
+                        boite = CType(GetType(Application).GetField("forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), ReadOnlyCollectionBase).Cast(Of Form)().ToArray().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+                    Catch ex As InvalidOperationException
+                    End Try
+                    If boite IsNot Nothing Then
+                        texte = CStr(boite.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(boite))
+                        boite.BeginInvoke(Sub() boite.DialogResult = reponse)
+                        Return
+                    End If
+                Next
+            End Sub) With {.IsBackground = True}
+        guetteur.Start()
+        Return Function() texte
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()

@@ -143,7 +143,7 @@ Partial Public Class F_interface
         End Select
         ' Convert.ToInt16 throws on text that is not a whole number within the Int16 range, and
         ' this handler does not catch it.
-        EtapeTableAdapter.modifier(Convert.ToInt16(etat_ComboBox.Text), declaration.id_user)
+        EtapeTableAdapter.modifier_examen(Convert.ToInt16(etat_ComboBox.Text), declaration.id_user, declaration._db, declaration.an)
         ' menu_etape rereads the stored stage, so the menus follow what was just written, not the
         ' combo text.
         menu_etape()
@@ -485,7 +485,6 @@ Partial Public Class F_interface
                 Case Else
                     EtapeTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=\\" & declaration._route & "\zalsatec silver\model\route.ana;Persist Security Info=True;Jet OLEDB:Database Password=<ROUTE_DB_PASSWORD>"
             End Select
-            EtapeTableAdapter.Connection.ConnectionString = cnn
             EtapeTableAdapter.modifier_examen(5, declaration.id_user, declaration._db, declaration.an)
             menu_etape()
 

@@ -223,9 +223,31 @@ Partial Public Class F_interface
         Label_etat.Text = x_etape
     End Sub
 
+    ''' <summary>
+    ''' After a Yes, copies the backup of the current base, _db plus an, from the local backups folder
+    ''' back over its archive, then starts the program again on it. Without a backup the archive
+    ''' is left as it is.
+    ''' </summary>
     Private Sub restaurer()
-
-
+        Dim handle = MsgBox("Voulez vous restaurer la base " & _db & " " & an & " ?", MsgBoxStyle.YesNo, My.Application.Info.Title)
+        If handle = MsgBoxResult.Yes Then
+            Try
+                FileSystem.Reset()
+                etat_barre.Text = "Restauration en cours.."
+                Select Case declaration._route.ToUpper
+                    Case "C:"
+                        My.Computer.FileSystem.CopyFile("c:\zalsatec silver\sauvegardes\" & _db & an & ".ana", declaration._route & "\zalsatec silver\archives\" & _db & an & ".ana", True)
+                    Case Else
+                        My.Computer.FileSystem.CopyFile("c:\zalsatec silver\sauvegardes\" & _db & an & ".ana", "\\" & declaration._route & "\zalsatec silver\archives\" & _db & an & ".ana", True)
+                End Select
+            Catch ex As Exception
+                etat_barre.Text = "Aucune sauvegarde de " & UCase(_db & " " & an)
+                Exit Sub
+            End Try
+            ' FormClosing skips its prompt and backup while the restore restarts the program.
+            action_restaurer = True
+            Application.Restart()
+        End If
     End Sub
     ''' <summary>
     ''' Copies the current base, _db plus an, from the archives folder to the local backups folder.
@@ -356,15 +378,14 @@ Partial Public Class F_interface
             Catch ex As Exception
             End Try
 
-            ' Under Mono a BindingSource chained through a relation keeps the parent's list when the
-            ' parent was empty at start-up: naming the relations again, once there are centres,
-            ' binds the IEF and the centres.
+            ' Under Mono a drop-down list shows no row until one is chosen: the lists open on their
+            ' first IA, and its IEF and centres follow.
             If R_iaBindingSource.Count > 0 Then
-                R_idenBindingSource.DataMember = Nothing
-                R_idenBindingSource.DataMember = "r_ia_r_iden"
-                R_centreBindingSource.DataMember = Nothing
-                R_centreBindingSource.DataMember = "r_iden_r_centre"
+                ia_ComboBox.SelectedIndex = 0
+                R_iaBindingSource_CurrentChanged(Nothing, Nothing)
             End If
+            ' Under Mono a path bound as an image throws, where Windows shows no image.
+            image_log.DataBindings("Image").ControlUpdateMode = ControlUpdateMode.Never
 
             CentreTableAdapter.Connection.ConnectionString = declaration.cnn
             CentreTableAdapter.FillBy1(ModelDataSet.centre, declaration.ia_choisi)
@@ -387,8 +408,8 @@ Partial Public Class F_interface
 
     Private Sub envoyer_message()
 
-        ' id_collegue must be positive, but the recipient written is taken from id_destinataire.
-        If id_collegue > 0 Then
+        ' A recipient must be chosen in id_destinataire.
+        If id_destinataire.SelectedIndex >= 0 Then
 
             Select Case declaration._route.ToUpper
                 Case "C:"
@@ -433,4 +454,8 @@ Partial Public Class F_interface
         Me.CentreBindingSource.Filter = "c1 like '" & txt_rechercher_ia.Text.Replace("'", "''") & "%' and c2 like '" & txt_rechercher_iden.Text.Replace("'", "''") & "%' and c4 like '" & txt_rechercher_centre.Text.Replace("'", "''") & "%'"
     End Sub
 
+    Private Sub m_a_propos_Click(sender As Object, e As EventArgs) Handles m_a_propos.Click
+        afficher_formulaire(About)
+
+    End Sub
 End Class

@@ -421,7 +421,7 @@ Partial Public Class F_interface
             Case Else
                 UtilisateurTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=\\" + _route + "\zalsatec silver\model\route.ana;Persist Security Info=True;Jet OLEDB:Database Password=<route_db_password>"
         End Select
-        ExamenTableAdapter.Connection.ConnectionString = cnn
+        ExamenTableAdapter.Connection.ConnectionString = UtilisateurTableAdapter.Connection.ConnectionString
 
         ' The new id is one above the current maximum. If max_id returns 41, the user is USER42
         ' and the examen row also gets 42.
@@ -449,6 +449,10 @@ Partial Public Class F_interface
         ' The default password and name shown here must stay in step with the values passed to
         ' creer_utilisateur above.
         MessageBox.Show("USER" + Convert.ToString(nb) + " est créé son mot de passe par défaut est 123 et peut accéder à " + _db, "Synemex XP.NET" + String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub m_contacts_Click(sender As Object, e As EventArgs) Handles m_contacts.Click
+        afficher_formulaire(F_contacts)
     End Sub
 
     Private Sub F_interface_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize

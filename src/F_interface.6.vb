@@ -33,8 +33,9 @@ Partial Public Class F_interface
         an = x
         charger_donnees()
         Me.CentreTableAdapter.Fill(Me.ModelDataSet.centre)
-        ' Value runs from 0 to Count - 1 below, so the maximum is one less than the row count.
-        x_ProgressBar.Maximum = Me.CentreBindingSource.Count - 1
+        ' Value runs from 0 to Count - 1 below, so the maximum is one less than the row count (0
+        ' for an archive with no centre yet).
+        x_ProgressBar.Maximum = Math.Max(0, Me.CentreBindingSource.Count - 1)
         ' The lookups are indexed by centre number, so centre numbers must stay below 999999.
         ' Clearing every slot keeps names from the previous archive from showing for centres
         ' missing in this one.
@@ -185,6 +186,12 @@ Partial Public Class F_interface
         ' _db must be set before the connection string is built, because it is part of the archive
         ' file name.
         _db = exam
+        ' The exam's type, as the login sets it, gives the note labels that profils shows.
+        Select Case CType(ExamenBindingSource.Current, DataRowView)("type_examen")
+            Case "SIMPLE" : type_examen = 1
+            Case "A JURY" : type_examen = 2
+            Case "PROFESSIONNEL" : type_examen = 3
+        End Select
         Me.panel_changer.Visible = False
         Me.Refresh()
         'On reconfigure la connexion pour rechager les données de centres
@@ -204,7 +211,7 @@ Partial Public Class F_interface
         an = x
         charger_donnees()
         Me.CentreTableAdapter.Fill(Me.ModelDataSet.centre)
-        x_ProgressBar.Maximum = Me.CentreBindingSource.Count - 1
+        x_ProgressBar.Maximum = Math.Max(0, Me.CentreBindingSource.Count - 1)
         For j = 0 To 999998
             nomCentre(j) = 0
             nomIa(j) = ""
@@ -281,6 +288,32 @@ Partial Public Class F_interface
     Private Sub grille_menu_MouseMove(sender As Object, e As MouseEventArgs) Handles grille_menu.MouseMove
         etat_barre.Text = nomCentre(centre_ComboBox.SelectedValue)
     End Sub
+    ''' <summary>
+    ''' Under Mono a BindingSource chained through a relation does not follow its parent's current
+    ''' row, and a drop-down list shows no row until one is chosen: naming the relation again lists
+    ''' the IEF of the IA chosen, then the centres of the IEF chosen, each from its first row. The
+    ''' centre's bound boxes wait for the final list.
+    ''' </summary>
+    Private Sub R_iaBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles R_iaBindingSource.CurrentChanged
+        If R_iaBindingSource.Count > 0 Then
+            R_centreBindingSource.SuspendBinding()
+            R_idenBindingSource.DataMember = Nothing
+            R_idenBindingSource.DataMember = "r_ia_r_iden"
+            If iden_ComboBox.Items.Count > 0 Then iden_ComboBox.SelectedIndex = 0
+            R_centreBindingSource.ResumeBinding()
+        End If
+    End Sub
+
+    Private Sub R_idenBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles R_idenBindingSource.CurrentChanged
+        If R_idenBindingSource.Count > 0 AndAlso R_idenBindingSource.DataMember = "r_ia_r_iden" Then
+            R_centreBindingSource.SuspendBinding()
+            R_centreBindingSource.DataMember = Nothing
+            R_centreBindingSource.DataMember = "r_iden_r_centre"
+            If centre_ComboBox.Items.Count > 0 Then centre_ComboBox.SelectedIndex = 0
+            R_centreBindingSource.ResumeBinding()
+        End If
+    End Sub
+
     Private Sub F_interface_MinimumSizeChanged(sender As Object, e As EventArgs) Handles MyBase.MinimumSizeChanged
 
     End Sub

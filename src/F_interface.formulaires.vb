@@ -112,10 +112,6 @@ Partial Public Class F_interface
         afficher_formulaire(F_imprimer_etat)
     End Sub
 
-    Private Sub m_contacts_Click(sender As Object, e As EventArgs) Handles m_contacts.Click
-        afficher_formulaire(F_contacts)
-    End Sub
-
     Private Sub x_aller_SelectedIndexChanged(sender As Object, e As EventArgs) Handles x_aller.SelectedIndexChanged
         ' Index 0 triggers nothing; only indexes 1 to 9 open a screen.
         Select Case x_aller.SelectedIndex
@@ -141,11 +137,6 @@ Partial Public Class F_interface
         ' Putting the caption back lets the same entry be chosen again and still raise
         ' SelectedIndexChanged.
         x_aller.Text = "ALLER A"
-
-    End Sub
-
-    Private Sub m_a_propos_Click(sender As Object, e As EventArgs) Handles m_a_propos.Click
-        afficher_formulaire(About)
 
     End Sub
 

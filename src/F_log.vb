@@ -6,11 +6,9 @@ Public Class F_log
         Refresh()
         Log_utilisateurBindingSource.RemoveFilter()
         If Panel_periode.Visible = True Then
-            Log_utilisateurTableAdapter.Connection.ConnectionString = cnn
             ' .Date drops the time of day, so both bounds are passed as midnight.
             Log_utilisateurTableAdapter.FillBy(Me.ModelDataSet.log_utilisateur, date_du.Value.Date, date_au.Value.Date)
         Else
-            Log_utilisateurTableAdapter.Connection.ConnectionString = cnn
             Log_utilisateurTableAdapter.Fill(Me.ModelDataSet.log_utilisateur)
         End If
         ToolStripLabel1.Text = "Prêt"
@@ -35,7 +33,6 @@ Public Class F_log
     End Sub
 
     Private Sub bnt_supprimer_Click(sender As Object, e As EventArgs) Handles bnt_supprimer.Click
-        Log_utilisateurTableAdapter.Connection.ConnectionString = cnn
         Dim choix As String = MsgBox("Vous êtes sur la point de supprimer définitivement le log" & vbCr & "Attention..! cette opération est irréversible." & vbCr & "Voulez vous réellement le faire ?", MsgBoxStyle.YesNo)
         If choix = vbYes Then
             ToolStripLabel1.Text = "Suppression en cours..."
@@ -49,6 +46,13 @@ Public Class F_log
     End Sub
 
     Private Sub F_log_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The log is the one every screen writes, in log.ana under the route.
+        Select Case _route.ToUpper
+            Case "C:"
+                Log_utilisateurTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _route & "\zalsatec silver\model\log.ana;Persist Security Info=True;Jet OLEDB:Database Password=<LOG_DB_PASSWORD>"
+            Case Else
+                Log_utilisateurTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=\\" & _route & "\zalsatec silver\model\log.ana;Persist Security Info=True;Jet OLEDB:Database Password=<LOG_DB_PASSWORD>"
+        End Select
     End Sub
 
     Private Sub F_log_Resize(sender As Object, e As EventArgs) Handles Me.Resize

@@ -30,12 +30,12 @@ Public Class F_loginForm
             UtilisateurTableAdapter.Fill(Me.ModelDataSet.utilisateur)
 
             ExamenTableAdapter.Fill(Me.ModelDataSet.examen)
-            ' Under Mono a BindingSource chained through a relation keeps the parent's list when the
-            ' parent was empty at start-up: naming the relation again binds the user's exams.
-            If UtilisateurBindingSource.Count > 0 Then
-                ExamenBindingSource.DataMember = Nothing
-                ExamenBindingSource.DataMember = "utilisateur_examen"
-            End If
+            ' Under Mono a BindingSource chained through a relation neither binds when its parent was
+            ' empty at start-up nor follows the parent's current row: the exam list is chained again
+            ' to the user chosen.
+            Dim chainer As EventHandler = Sub(o, ev) If UtilisateurBindingSource.Count > 0 Then comboBox_examen.DataSource = New BindingSource(UtilisateurBindingSource, "utilisateur_examen")
+            AddHandler UtilisateurBindingSource.CurrentChanged, chainer
+            chainer(Nothing, Nothing)
 
             x_mode.Text = "STANDARD"
 

@@ -30,3 +30,13 @@ CREATE VIEW r_iden AS SELECT DISTINCT c1, c2 FROM centre ORDER BY c1, c2;
 CREATE VIEW r_centre AS SELECT N_centre, c1, c2, c4 FROM centre ORDER BY c2, c4;
 
 INSERT INTO annee (annee) VALUES (2020), (2021), (2022), (2023), (2024), (2025), (2026), (2027), (2028), (2029), (2030);
+
+-- The teachers' base of the IA: committees take their members from it; GERER CONTACTS keeps their contacts.
+CREATE TABLE liste_enseignants (
+  N_ordre INTEGER PRIMARY KEY AUTOINCREMENT,
+  prenom TEXT COLLATE NOCASE, nom TEXT COLLATE NOCASE, nele TEXT COLLATE NOCASE, a TEXT COLLATE NOCASE,
+  sexe TEXT COLLATE NOCASE, matricule TEXT COLLATE NOCASE, service TEXT COLLATE NOCASE,
+  poste TEXT COLLATE NOCASE, corps TEXT COLLATE NOCASE, grade TEXT COLLATE NOCASE,
+  fonction TEXT COLLATE NOCASE, diplome TEXT COLLATE NOCASE, contact TEXT COLLATE NOCASE,
+  localite TEXT COLLATE NOCASE, ia TEXT COLLATE NOCASE
+);

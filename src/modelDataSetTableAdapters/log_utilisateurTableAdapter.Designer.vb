@@ -138,7 +138,7 @@ Namespace modelDataSetTableAdapters
             Me._commandCollection(2) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT id, interface, action, date_action, utilisateur, examen FROM log_utilisat"&
-                "eur WHERE (date_action BETWEEN ? AND ?) ORDER BY date_action"
+                "eur WHERE (DateValue(date_action) BETWEEN ? AND ?) ORDER BY date_action"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("date_du", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "date_action", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("date_au", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "date_action", Global.System.Data.DataRowVersion.Current, false, Nothing))

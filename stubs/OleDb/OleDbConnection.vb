@@ -78,6 +78,7 @@ Namespace Global.System.Data.OleDb
             Dim builder As New SqliteConnectionStringBuilder()
             builder.DataSource = path
             builder.FailIfMissing = True
+            AccessFunctions.Register()
             Dim c As New SqliteConnection(builder.ConnectionString)
             c.Open()
             Inner = c

@@ -1,0 +1,31 @@
+' Stand-in for the Access (Jet) functions that the program's SQL calls and SQLite lacks: each one is a
+' SQLite function of the same name, registered once for every connection of the Jet stand-in.
+Option Strict On
+
+Imports Mono.Data.Sqlite
+
+Namespace Global.System.Data.OleDb
+
+    Friend NotInheritable Class AccessFunctions
+
+        Private Shared registered As Boolean
+
+        Friend Shared Sub Register()
+            If registered Then Return
+            SqliteFunction.RegisterFunction(GetType(DateValueFunction))
+            registered = True
+        End Sub
+
+        ' DateValue(date): the date with no time of day; dates are kept as "yyyy-MM-dd HH:mm:ss" text.
+        <SqliteFunction(Name:="DateValue", Arguments:=1, FuncType:=FunctionType.Scalar)>
+        Private Class DateValueFunction
+            Inherits SqliteFunction
+
+            Public Overrides Function Invoke(args() As Object) As Object
+                If TypeOf args(0) Is DBNull Then Return DBNull.Value
+                Return Convert.ToString(args(0), Globalization.CultureInfo.InvariantCulture).Substring(0, 10) & " 00:00:00"
+            End Function
+        End Class
+    End Class
+
+End Namespace
