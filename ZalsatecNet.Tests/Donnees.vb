@@ -23,6 +23,8 @@ Public Class Donnees
         p.WaitForExit()
         Assert.Equal(0, p.ExitCode)
         Environment.CurrentDirectory = Dossier
+        Dim surveillant As New Threading.Thread(AddressOf Surveiller) With {.IsBackground = True}
+        surveillant.Start()
     End Sub
 
     Public Shared Function Controle(Of T)(forme As Object, nom As String) As T
@@ -71,15 +73,9 @@ Public Class Donnees
             Sub()
                 For i = 1 To 500
                     Threading.Thread.Sleep(20)
-                    ' The list itself, not Application.OpenForms: closing the program holds that while it asks.
-                    Dim boite As Form = Nothing
-                    Try
-                        boite = CType(GetType(Application).GetField("forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), ReadOnlyCollectionBase).Cast(Of Form)().ToArray().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
-                    Catch ex As InvalidOperationException
-                    End Try
+                    Dim boite = Boite_ouverte()
                     If boite IsNot Nothing Then
-                        texte = CStr(boite.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(boite))
-                        boite.BeginInvoke(Sub() boite.DialogResult = reponse)
+                        texte = Fermer(boite, reponse)
                         Return
                     End If
                 Next
@@ -88,11 +84,46 @@ Public Class Donnees
         Return Function() texte
     End Function
 
+    ''' <summary>The message box on screen, if any, read from the list itself: closing the program holds Application.OpenForms while it asks.</summary>
+    Private Shared Function Boite_ouverte() As Form
+        Try
+            Return CType(GetType(Application).GetField("forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), ReadOnlyCollectionBase).Cast(Of Form)().ToArray().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+        Catch ex As InvalidOperationException
+            Return Nothing
+        End Try
+    End Function
+
+    Private Shared Function Fermer(boite As Form, reponse As DialogResult) As String
+        boite.BeginInvoke(Sub() boite.DialogResult = reponse)
+        Return CStr(boite.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(boite))
+    End Function
+
+    ''' <summary>A message box that no test answers is closed after a while, and fails the test.</summary>
+    Private Sub Surveiller()
+        Dim vue As Form = Nothing, depuis = Date.Now
+        Do Until fini
+            Threading.Thread.Sleep(100)
+            Dim boite = Boite_ouverte()
+            If boite IsNot vue Then
+                vue = boite
+                depuis = Date.Now
+            ElseIf boite IsNot Nothing AndAlso Date.Now > depuis.AddSeconds(3) Then
+                inattendus.Add(Fermer(boite, DialogResult.Cancel))
+                vue = Nothing
+            End If
+        Loop
+    End Sub
+
+    Private fini As Boolean
+    Private ReadOnly inattendus As New List(Of String)
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        fini = True
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
         Environment.CurrentDirectory = ancien
         Directory.Delete(Dossier, True)
+        Assert.True(inattendus.Count = 0, "Message inattendu : " & String.Join(" / ", inattendus))
     End Sub
 End Class

@@ -71,6 +71,9 @@ Public Class F_imprimer_etat
             EtablissementTableAdapter.Fill(Me.ModelDataSet.etablissement)
             JuryTableAdapter.Connection.ConnectionString = cnn
             JuryTableAdapter.Fill(Me.ModelDataSet.jury)
+            suivre(RiaBindingSource, RiaridenBindingSource, "r_ia_r_iden")
+            suivre(RiaridenBindingSource, RidenrcentreBindingSource, "r_iden_r_centre")
+            suivre(RidenrcentreBindingSource, RcentreetablissementBindingSource, "r_centre_etablissement")
 
             ' ComboBox_imprimer is sorted, so the order of these Add calls does not set the
             ' display order.

@@ -92,7 +92,8 @@ Public Class F_imprimer_speciaux
     ''' closes without writing edits to the database.
     ''' </summary>
     Private Sub fermer_entete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fermer_entete.Click
-        Me.bnt_enr.PerformClick()
+        ' Under Mono PerformClick runs a disabled button too.
+        If Me.bnt_enr.Enabled Then Me.bnt_enr.PerformClick()
         Me.Panel_parametres.Visible = False
     End Sub
 
@@ -169,6 +170,7 @@ Public Class F_imprimer_speciaux
     Private Sub F_imprimer_speciaux_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Saving is allowed only at exam stages 5 and 0.
         If etape_exam = 5 Or etape_exam = 0 Then Me.bnt_enr.Enabled = True
+        ecrire_saisie(Me)
         Me.Refresh()
     End Sub
 

@@ -42,6 +42,10 @@ Partial Public Class F_interface
         Application.Restart()
     End Sub
 
+    Private Sub m_imprime_spéciaux_Click(sender As Object, e As EventArgs) Handles m_imprime_spéciaux.Click
+        afficher_formulaire(F_imprimer_speciaux)
+    End Sub
+
     Private Sub m_izi_Click(sender As Object, e As EventArgs) Handles m_izi.Click
         Dim orthographe As ProcessStartInfo
         etat_barre.Text = "Ouverture en cours..."
@@ -107,6 +111,10 @@ Partial Public Class F_interface
         etat_barre.Text = "Ouverture en cours.."
         sauvegarder()
         etat_barre.Text = "Prêt"
+    End Sub
+
+    Private Sub m_imprimer_Click(sender As Object, e As EventArgs) Handles m_imprimer.Click
+        afficher_formulaire(F_imprimer_etat)
     End Sub
 
     Private Sub fermer_messages_Click(sender As Object, e As EventArgs)

@@ -33,10 +33,6 @@ Partial Public Class F_interface
         afficher_formulaire(F_Explorer)
     End Sub
 
-    Private Sub m_imprime_spéciaux_Click(sender As Object, e As EventArgs) Handles m_imprime_spéciaux.Click
-        afficher_formulaire(F_imprimer_speciaux)
-    End Sub
-
     Private Sub m_instance_diplomes_Click(sender As Object, e As EventArgs) Handles m_instance_diplomes.Click
         afficher_formulaire(F_diplome_instance)
     End Sub
@@ -106,10 +102,6 @@ Partial Public Class F_interface
 
     Private Sub m_trouver_doublon_Click(sender As Object, e As EventArgs) Handles m_trouver_doublon.Click
         afficher_formulaire(F_homonimies)
-    End Sub
-
-    Private Sub m_imprimer_Click(sender As Object, e As EventArgs) Handles m_imprimer.Click
-        afficher_formulaire(F_imprimer_etat)
     End Sub
 
     Private Sub x_aller_SelectedIndexChanged(sender As Object, e As EventArgs) Handles x_aller.SelectedIndexChanged

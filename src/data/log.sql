@@ -14,3 +14,5 @@ CREATE TABLE messages (
   message TEXT COLLATE NOCASE,
   date_message DATETIME
 );
+-- The subjects (épreuves) the mark sheets and committees choose from.
+CREATE TABLE langues (epreuve TEXT COLLATE NOCASE);

@@ -190,6 +190,12 @@ Namespace Global.System.Data.OleDb
             count = n
             ' DELETE * FROM t  ->  DELETE FROM t
             s = Regex.Replace(s, "\bDELETE\s+\*\s*FROM\b", "DELETE FROM", RegexOptions.IgnoreCase)
+            ' UPDATE t SET t.a = 1, t.b = 2 WHERE ...  ->  UPDATE t SET a = 1, b = 2 WHERE ...
+            If Regex.IsMatch(s, "^\s*UPDATE\b", RegexOptions.IgnoreCase) Then
+                s = Regex.Replace(s, "(\bSET\b)(.*?)(\bWHERE\b|$)",
+                                  Function(m) m.Groups(1).Value & Regex.Replace(m.Groups(2).Value, "(^|,)(\s*)\w+\.(\w+)(\s*=)", "$1$2$3$4") & m.Groups(3).Value,
+                                  RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+            End If
             Return Regex.Replace(s, ChrW(1) & "(\d+)" & ChrW(2), Function(m) kept(Integer.Parse(m.Groups(1).Value)))
         End Function
     End Class
