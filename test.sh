@@ -9,7 +9,13 @@ runner="$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 results=$(mktemp -d)
 cd "$here/ZalsatecNet.Tests/bin/Debug"
 status=0
-MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" ZalsatecNet.Tests.dll -noshadow -xml "$results/resultats.xml" || status=$?
+for essai in 1 2; do
+  status=0
+  MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" ZalsatecNet.Tests.dll -noshadow -xml "$results/resultats.xml" || status=$?
+  # A virtual display that could not be opened fails every test: try once more.
+  grep -q "Could not open display" "$results/resultats.xml" 2>/dev/null || break
+  sleep 2
+done
 count() { grep -o "<assembly [^>]* $1=\"[0-9]*\"" "$results/resultats.xml" | grep -o "$1=\"[0-9]*\"" | grep -o '[0-9]*' || echo 0; }
 if [ -f "$results/resultats.xml" ]; then
   echo "$(count passed) passed, $(( $(count failed) + $(count errors) )) failed"
