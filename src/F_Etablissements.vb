@@ -43,6 +43,7 @@ Public Class F_Etablissements
                 AutreTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=\\" & declaration._route & "\zalsatec silver\model\log.ana;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_PASSWORD"
         End Select
         AutreTableAdapter.Fill(Me.ModelDataSet.autre)
+        suivre_grille(EtablissementDataGridView)
 
         Select Case declaration.type_examen
             Case Is = 1
@@ -136,8 +137,10 @@ Public Class F_Etablissements
         Me.Refresh()
         ' Label_etablissement is bound to N_etablissement, so this is the code of the current row.
         declaration.numEtab = Label_etablissement.Text
-        F_candidats.Location = F_interface.grille_menu.Location
-        F_candidats.Show()
+        ' The candidates' screen is reached by its name through My.Forms.
+        Dim candidats As Form = CallByName(My.Forms, "F_candidats", CallType.Get)
+        candidats.Location = F_interface.grille_menu.Location
+        candidats.Show()
     End Sub
 
     ''' <summary>

@@ -45,6 +45,9 @@ Public Class F_base_etablissements
         ' ClearBeforeFill is on, so this replaces the full list loaded above with system 2,
         ' matching the "PRIMAIRE" set in Load.
         Me.Liste_etablissementsTableAdapter.FillBy1(Me.ModelDataSet.liste_etablissements, 2)
+        suivre(Me.R_idenBindingSource, Me.Liste_etablissementsBindingSource, "r_iden_liste_etablissements")
+        suivre(Me.R_idenBindingSource, Me.R_centreBindingSource, "r_iden_r_centre")
+        suivre(Me.R_centreBindingSource, Me.EtablissementBindingSource, "r_centre_etablissement")
 
         Me.etat.Text = "Prêt"
         Me.etat.Owner.Refresh()
@@ -221,8 +224,12 @@ Public Class F_base_etablissements
         Me.R_iaTableAdapter.Fill(Me.ModelDataSet.r_ia)
         Me.R_idenTableAdapter.Connection.ConnectionString = declaration.cnn
         Me.R_idenTableAdapter.Fill(Me.ModelDataSet.r_iden)
+        suivre(Me.R_iaBindingSource, Me.R_idenBindingSource, "r_ia_r_iden")
         Me.EtablissementDataGridView.Visible = True
         Me.cemDataGridView.Visible = False
+        suivre_grille(Me.EtablissementDataGridView)
+        suivre_grille(Me.cemDataGridView)
+        suivre_grille(Me.Liste_etablissementsDataGridView)
 
         Me.BindingNavigator_etab_cem.BindingSource = Me.EtablissementBindingSource
         Me.ComboBox_systeme.Text = "PRIMAIRE"

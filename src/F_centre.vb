@@ -13,8 +13,9 @@ Public Class F_centre
 
         Me.Validate()
         Me.CentreBindingSource.EndEdit()
-        ' Only the centre table is sent to the database here. Établissement rows are not.
+        Me.CentreetablissementBindingSource.EndEdit()
         Me.CentreTableAdapter.Update(Me.ModelDataSet.centre)
+        Me.EtablissementTableAdapter.Update(Me.ModelDataSet.etablissement)
         suivi("ENREGISTRER LES MODIFICATIONS")
         ToolStripLabel1.Text = "Prêt"
         Me.Refresh()
@@ -32,13 +33,14 @@ Public Class F_centre
             Me.CentreTableAdapter.Fill(Me.ModelDataSet.centre)
             Me.EtablissementTableAdapter.Connection.ConnectionString = declaration.cnn
             Me.EtablissementTableAdapter.Fill(Me.ModelDataSet.etablissement)
+            suivre(Me.CentreBindingSource, Me.CentreetablissementBindingSource, "centreetablissement")
             mon_iden.Text = Nothing
             mon_centre.Text = Nothing
             ' This selects the current centre again in F_interface after the reload.
             If N_centreTextBox.Text <> "" Then afficher_centre(Convert.ToInt32(N_centreTextBox.Text))
 
             ToolStripLabel1.Text = "Prêt"
-            suivi("AFFICHER" & System.DateTime.UtcNow & " " & declaration.user & " " & declaration._db & " " & declaration.an)
+            suivi("AFFICHER " & System.DateTime.UtcNow & " " & declaration.user & " " & declaration._db & " " & declaration.an)
             Me.Refresh()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -77,6 +79,8 @@ Public Class F_centre
         End Select
 
         Me.AutreTableAdapter.Fill(Me.ModelDataSet.autre)
+        ecrire_saisie(Me)
+        suivre_grille(EtablissementDataGridView)
         afficher()
         Me.Refresh()
     End Sub
@@ -255,10 +259,11 @@ Public Class F_centre
     Private Sub fermer_centre_Click(sender As Object, e As EventArgs) Handles fermer_centre.Click
 
         Me.Validate()
-        ' The centre table is written before the panel is hidden. Height 551 lets the grid use the
-        ' space the panel leaves.
+        ' The centre and its établissements are written before the panel is hidden. Height 551
+        ' lets the grid use the space the panel leaves.
         Me.CentreetablissementBindingSource.EndEdit()
         Me.CentreTableAdapter.Update(Me.ModelDataSet.centre)
+        Me.EtablissementTableAdapter.Update(Me.ModelDataSet.etablissement)
         Panel_centre.Visible = False
         CentreDataGridView.Height = 551
 

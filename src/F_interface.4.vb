@@ -18,6 +18,11 @@ Partial Public Class F_interface
         etat_barre.Text = "Prêt"
     End Sub
 
+    Private Sub m_base_etablissement_Click(sender As Object, e As EventArgs) Handles m_base_etablissement.Click
+        afficher_formulaire(F_base_etablissements)
+        etat_barre.Text = "Prêt"
+    End Sub
+
     ''' <summary>
     ''' Validate and EndEdit commit edits still pending in the bound controls before Update writes
     ''' the user table to cnn. Errors are ignored so the caller carries on either way.
@@ -42,6 +47,10 @@ Partial Public Class F_interface
         Application.Restart()
     End Sub
 
+    Private Sub m_explorateur_centre_Click(sender As Object, e As EventArgs) Handles m_explorateur_centre.Click
+        afficher_formulaire(F_Explorer)
+    End Sub
+
     Private Sub m_imprime_spéciaux_Click(sender As Object, e As EventArgs) Handles m_imprime_spéciaux.Click
         afficher_formulaire(F_imprimer_speciaux)
     End Sub
@@ -57,6 +66,14 @@ Partial Public Class F_interface
             My.Computer.Audio.PlaySystemSound(Media.SystemSounds.Beep)
         End Try
         etat_barre.Text = "Prêt"
+    End Sub
+
+    Private Sub m_liste_centres_Click(sender As Object, e As EventArgs) Handles m_liste_centres.Click
+        afficher_formulaire(F_centre)
+    End Sub
+
+    Private Sub m_liste_etablissement_Click(sender As Object, e As EventArgs) Handles m_liste_etablissement.Click
+        afficher_formulaire(F_Etablissements)
     End Sub
 
     Private Sub m_mes_messages_Click(sender As Object, e As EventArgs) Handles m_mes_messages.Click
@@ -101,6 +118,10 @@ Partial Public Class F_interface
         suivi("QUITTER")
         Reset()
         Application.Exit()
+    End Sub
+
+    Private Sub m_rechercher_centre_Click(sender As Object, e As EventArgs) Handles m_rechercher_centre.Click
+        afficher_formulaire(F_rechercher_centre)
     End Sub
 
     Private Sub m_restaurer_Click(sender As Object, e As EventArgs) Handles m_restaurer.Click

@@ -4,11 +4,6 @@ Partial Public Class F_interface
         afficher_formulaire(F_administrer)
     End Sub
 
-    Private Sub m_base_etablissement_Click(sender As Object, e As EventArgs) Handles m_base_etablissement.Click
-        afficher_formulaire(F_base_etablissements)
-        etat_barre.Text = "Prêt"
-    End Sub
-
     Private Sub m_candidats_Click(sender As Object, e As EventArgs) Handles m_candidats.Click
         afficher_formulaire(F_candidats)
     End Sub
@@ -29,20 +24,8 @@ Partial Public Class F_interface
         afficher_formulaire(F_diplomes)
     End Sub
 
-    Private Sub m_explorateur_centre_Click(sender As Object, e As EventArgs) Handles m_explorateur_centre.Click
-        afficher_formulaire(F_Explorer)
-    End Sub
-
     Private Sub m_instance_diplomes_Click(sender As Object, e As EventArgs) Handles m_instance_diplomes.Click
         afficher_formulaire(F_diplome_instance)
-    End Sub
-
-    Private Sub m_liste_centres_Click(sender As Object, e As EventArgs) Handles m_liste_centres.Click
-        afficher_formulaire(F_centre)
-    End Sub
-
-    Private Sub m_liste_etablissement_Click(sender As Object, e As EventArgs) Handles m_liste_etablissement.Click
-        afficher_formulaire(F_Etablissements)
     End Sub
 
     ''' <summary>
@@ -86,10 +69,6 @@ Partial Public Class F_interface
 
     Private Sub m_rechercher_candidat_Click(sender As Object, e As EventArgs) Handles m_rechercher_candidat.Click
         afficher_formulaire(F_recherches)
-    End Sub
-
-    Private Sub m_rechercher_centre_Click(sender As Object, e As EventArgs) Handles m_rechercher_centre.Click
-        afficher_formulaire(F_rechercher_centre)
     End Sub
 
     Private Sub m_statistiques_Click(sender As Object, e As EventArgs) Handles m_statistiques.Click

@@ -67,8 +67,10 @@ Public Class F_rechercher_centre
 
         ' Column 0 is the bnt_afficher image column, and only it opens the candidate list.
         If e.ColumnIndex = 0 Then
-            F_candidats.Location = F_interface.grille_menu.Location
-            F_candidats.Show()
+            ' The candidates' screen is reached by its name through My.Forms.
+            Dim candidats As Form = CallByName(My.Forms, "F_candidats", CallType.Get)
+            candidats.Location = F_interface.grille_menu.Location
+            candidats.Show()
         End If
 
     End Sub

@@ -8,7 +8,7 @@ Module liaisons
     ''' DataMember the relation) forgets the relation when its parent is empty at start-up, does not
     ''' follow its parent's current row and does not reach a third level. The child list is given
     ''' instead, whenever the parent moves and once now, the rows of the relation for the parent's
-    ''' current row.
+    ''' current row. A row added to the child list takes the parent's key, as the relation gives it.
     ''' </summary>
     Public Sub suivre(parent As BindingSource, enfant As BindingSource, relation As String)
         Dim relier As EventHandler =
@@ -17,10 +17,20 @@ Module liaisons
                 If courant Is Nothing Then Exit Sub
                 Dim r = courant.Row.Table.DataSet.Relations(relation)
                 Dim vue As New DataView(r.ChildTable)
-                vue.RowFilter = String.Join(" AND ", r.ChildColumns.Select(Function(c, k) "[" & c.ColumnName & "] = " & litteral(courant.Row(r.ParentColumns(k)))))
+                Dim filtre = String.Join(" AND ", r.ChildColumns.Select(Function(c, k) "[" & c.ColumnName & "] = " & litteral(courant.Row(r.ParentColumns(k)))))
+                AddHandler vue.ListChanged,
+                    Sub(o2, a)
+                        If a.ListChangedType <> ComponentModel.ListChangedType.ItemAdded OrElse a.NewIndex < 0 OrElse a.NewIndex >= vue.Count OrElse Not vue(a.NewIndex).IsNew Then Exit Sub
+                        For k = 0 To r.ChildColumns.Length - 1
+                            vue(a.NewIndex)(r.ChildColumns(k).ColumnName) = courant.Row(r.ParentColumns(k))
+                        Next
+                    End Sub
                 enfant.RaiseListChangedEvents = False
                 enfant.DataMember = ""
                 enfant.DataSource = vue
+                ' The filter is the BindingSource's own: giving it a list, or binding a control to it,
+                ' applies that filter to the list again.
+                enfant.Filter = filtre
                 enfant.RaiseListChangedEvents = True
                 enfant.ResetBindings(True)
             End Sub
@@ -33,6 +43,47 @@ Module liaisons
         If TypeOf valeur Is DBNull Then Return "NULL"
         Return Convert.ToString(valeur, Globalization.CultureInfo.InvariantCulture)
     End Function
+
+    ''' <summary>
+    ''' Under Mono a row added by AddNew does not become the current row of its BindingSource, and a
+    ''' grid does not follow its BindingSource's position, nor write a value given to a cell of a new
+    ''' row into that row, nor read its columns again when its BindingSource is given another list:
+    ''' the new row is made current, the grid's current cell is moved with the position, each value
+    ''' given to a bound cell is written into its row, and the grid is bound again to a new list.
+    ''' </summary>
+    Public Sub suivre_grille(grille As DataGridView)
+        Dim source = CType(grille.DataSource, BindingSource)
+        AddHandler source.DataSourceChanged,
+            Sub(o, e)
+                grille.DataSource = Nothing
+                grille.DataSource = source
+            End Sub
+        Dim placer As EventHandler =
+            Sub(o, e)
+                Dim colonne = grille.Columns.Cast(Of DataGridViewColumn)().FirstOrDefault(Function(c) c.Visible)
+                If colonne Is Nothing OrElse source.Position < 0 OrElse source.Position >= grille.Rows.Count Then Exit Sub
+                If grille.CurrentCell Is Nothing OrElse grille.CurrentCell.RowIndex <> source.Position Then grille.CurrentCell = grille.Rows(source.Position).Cells(colonne.Index)
+            End Sub
+        AddHandler source.ListChanged,
+            Sub(o, a)
+                If a.ListChangedType <> ComponentModel.ListChangedType.ItemAdded OrElse a.NewIndex < 0 OrElse a.NewIndex >= source.Count Then Exit Sub
+                Dim nouvelle = TryCast(source(a.NewIndex), DataRowView)
+                If nouvelle Is Nothing OrElse Not nouvelle.IsNew Then Exit Sub
+                source.Position = a.NewIndex
+                placer(Nothing, Nothing)
+            End Sub
+        AddHandler source.PositionChanged, placer
+        AddHandler grille.RowsAdded, Sub(o, a) placer(o, a)
+        AddHandler grille.CellValueChanged,
+            Sub(o, a)
+                If a.RowIndex < 0 OrElse a.ColumnIndex < 0 Then Exit Sub
+                Dim ligne = TryCast(grille.Rows(a.RowIndex).DataBoundItem, DataRowView)
+                Dim nom = grille.Columns(a.ColumnIndex).DataPropertyName
+                If ligne Is Nothing OrElse String.IsNullOrEmpty(nom) Then Exit Sub
+                Dim valeur = If(grille.Rows(a.RowIndex).Cells(a.ColumnIndex).Value, DBNull.Value)
+                If Not Equals(ligne(nom), valeur) Then ligne(nom) = valeur
+            End Sub
+    End Sub
 
     ''' <summary>
     ''' Under Mono, Validate does not write the value being typed into its row: each bound value of

@@ -16,3 +16,6 @@ CREATE TABLE messages (
 );
 -- The subjects (épreuves) the mark sheets and committees choose from.
 CREATE TABLE langues (epreuve TEXT COLLATE NOCASE);
+-- The statuses of the establishments (public, private, confessional, community).
+CREATE TABLE autre (autre TEXT COLLATE NOCASE);
+INSERT INTO autre (autre) VALUES ('PU'), ('PR'), ('CA'), ('CL');

@@ -119,3 +119,15 @@ CREATE TABLE selection (
 CREATE VIEW etab_centre AS
   SELECT etablissement.N_etablissement, etablissement.nom, etablissement.autre, etablissement.N_centre
   FROM etablissement INNER JOIN centre ON etablissement.N_centre = centre.N_centre;
+
+-- BASE ETABLISSEMENTS: the establishments of each IEF by teaching system (1 PRESCOLAIRE, 2 PRIMAIRE,
+-- 3 MOYEN, 4 SECONDAIRE), the receiving CEMs or lycées with their places, and the systems.
+CREATE TABLE liste_etablissements (
+  Iden TEXT COLLATE NOCASE,
+  "Code Administratif" NUMERIC,
+  "Nom Etablissement" TEXT COLLATE NOCASE,
+  statut TEXT COLLATE NOCASE,
+  SYSTEME_ENSEIGNEMENT INT
+);
+CREATE TABLE base_cem (N_ordre INT PRIMARY KEY, cem TEXT COLLATE NOCASE, nb_place INT);
+CREATE TABLE systeme (num INT, system_educatif TEXT COLLATE NOCASE);
