@@ -23,6 +23,8 @@ Public Class Donnees
         p.WaitForExit()
         Assert.Equal(0, p.ExitCode)
         Environment.CurrentDirectory = Dossier
+        ' As in a program just started, no stage is read yet.
+        etape_exam = 0
         Dim surveillant As New Threading.Thread(AddressOf Surveiller) With {.IsBackground = True}
         surveillant.Start()
     End Sub
