@@ -27,6 +27,8 @@ Public Class F_administrer
             Me.UserlevelTableAdapter.Update(Me.ModelDataSet.userlevel)
             Me.ExamenTableAdapter.Update(Me.ModelDataSet.examen)
             Me.UtilisateurTableAdapter.Update(Me.ModelDataSet.utilisateur)
+            ' The exams are read again with the keys the file gave the new ones.
+            Me.ExamenTableAdapter.Fill(Me.ModelDataSet.examen)
             suivi("ENREGISTRER")
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString()), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -93,6 +95,14 @@ Public Class F_administrer
             combo_annee.Items.Add(annee_Label.Text)
         Next
 
+        ' Under Mono a path bound as an image throws, where Windows shows no image.
+        image_login.DataBindings("Image").ControlUpdateMode = ControlUpdateMode.Never
+        ' Under Mono a grid that may add rows adds an empty row to its list as soon as the list
+        ' fills, and the level list beside the user shares that list: rows are added to the levels
+        ' only while their grid is shown.
+        level_DataGridView.AllowUserToAddRows = False
+        ' Under Mono Validate does nothing, so a box filled by code reaches its row as it changes.
+        limitationTextBox.DataBindings("Text").DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
         Me.ToolStripLabel1.Text = "Prêt"
         Me.ToolStripLabel1.Owner.Refresh()
         Me.Refresh()
@@ -219,11 +229,14 @@ Public Class F_administrer
 
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
 
-        Me.UtilisateurBindingSource.AddNew()
+        ' The key is not generated: the new user takes the next id, as CREER UTILISATEUR gives it.
+        Me.UtilisateurBindingSource.AddNew()("id") = Me.ModelDataSet.utilisateur.Compute("MAX(id)", "") + 1
+        ' Under Mono AddNew leaves the current row where it was: the new user is made current.
+        Me.UtilisateurBindingSource.MoveLast()
         suivi("AJOUTER UN UTILISATEUR")
         Panel_user.Visible = True
         If ia_choisi = "%" Then
-            Me.limitation_ComboBox.Text = "NATIONAL"
+            Me.limitation_ComboBox.Text = "*"
         Else
             Me.limitation_ComboBox.Text = ia_choisi
         End If
@@ -332,7 +345,8 @@ Public Class F_administrer
         x = MsgBox("Voulez vous réellement créer " & exam_Label.Text & " ?", MsgBoxStyle.YesNo, My.Application.Info.Title)
         If x = MsgBoxResult.Yes Then
             Try
-                If My.Computer.FileSystem.FileExists("c:\zalsatec silver\archives\" & exam_Label.Text & combo_annee.Text & ".ana") = False Then
+                ' Under Mono File.Exists answers False on a path written with backslashes.
+                If My.Computer.FileSystem.FileExists(("c:\zalsatec silver\archives\" & exam_Label.Text & combo_annee.Text & ".ana").Replace("\", "/")) = False Then
                     My.Computer.FileSystem.CopyFile("c:\zalsatec silver\model\model.ana", "c:\zalsatec silver\archives\" & exam_Label.Text & combo_annee.Text & ".ana", False)
                     Me.ToolStripLabel1.Text = exam_Label.Text & " est créé avec succés"
                     Me.ToolStripLabel1.Owner.Refresh()
@@ -425,12 +439,14 @@ Public Class F_administrer
         Select Case Me.level_DataGridView.Visible
             Case False
                 Me._level.Visible = True
+                Me.level_DataGridView.AllowUserToAddRows = True
                 Me.bnt_level.BackgroundImage = My.Resources.enregistrer
 
             Case _on
                 Me.Validate()
                 Me.UserlevelBindingSource.EndEdit()
                 Me.UserlevelTableAdapter.Update(Me.ModelDataSet.userlevel)
+                Me.level_DataGridView.AllowUserToAddRows = False
                 Me._level.Visible = False
                 Me.bnt_level.BackgroundImage = My.Resources.parametres1
         End Select
@@ -465,6 +481,18 @@ Public Class F_administrer
         Me.EtapeTableAdapter.modifier(Convert.ToInt16(etat_ComboBox.Text), Convert.ToInt16(id_Label.Text))
         Me.ToolStripLabel1.Text = "Prêt"
         Me.ToolStripLabel1.Owner.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono a BindingSource chained through a relation does not bind when its parent was empty
+    ''' at start-up and does not follow the parent's current row: the user's exams are chained again
+    ''' to the user chosen.
+    ''' </summary>
+    Private Sub UtilisateurBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles UtilisateurBindingSource.CurrentChanged
+        If Me.UtilisateurBindingSource.Count > 0 Then
+            Me.ExamenBindingSource.DataMember = Nothing
+            Me.ExamenBindingSource.DataMember = "utilisateur_examen"
+        End If
     End Sub
 
     Private Sub bnt_etape_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnt_etape.Click

@@ -18,6 +18,10 @@ Partial Public Class F_interface
         etat_barre.Text = "Prêt"
     End Sub
 
+    Private Sub m_administrer_Click(sender As Object, e As EventArgs) Handles m_administrer.Click
+        afficher_formulaire(F_administrer)
+    End Sub
+
     ''' <summary>
     ''' Validate and EndEdit commit edits still pending in the bound controls before Update writes
     ''' the user table to cnn. Errors are ignored so the caller carries on either way.
@@ -87,6 +91,12 @@ Partial Public Class F_interface
             My.Computer.Audio.PlaySystemSound(Media.SystemSounds.Beep)
         End Try
         etat_barre.Text = "Prêt"
+    End Sub
+
+    Private Sub m_parametre_examen_Click(sender As Object, e As EventArgs) Handles m_parametre_examen.Click
+        ' Pending user edits are saved before the settings screen opens.
+        eng_log()
+        afficher_formulaire(F_parametres)
     End Sub
 
     ''' <summary>

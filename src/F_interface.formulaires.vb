@@ -1,9 +1,5 @@
 Partial Public Class F_interface
 
-    Private Sub m_administrer_Click(sender As Object, e As EventArgs) Handles m_administrer.Click
-        afficher_formulaire(F_administrer)
-    End Sub
-
     Private Sub m_base_etablissement_Click(sender As Object, e As EventArgs) Handles m_base_etablissement.Click
         afficher_formulaire(F_base_etablissements)
         etat_barre.Text = "Prêt"
@@ -76,12 +72,6 @@ Partial Public Class F_interface
 
     Private Sub m_orienter_Click(sender As Object, e As EventArgs) Handles m_orienter.Click
         afficher_formulaire(F_orientations)
-    End Sub
-
-    Private Sub m_parametre_examen_Click(sender As Object, e As EventArgs) Handles m_parametre_examen.Click
-        ' Pending user edits are saved before the settings screen opens.
-        eng_log()
-        afficher_formulaire(F_parametres)
     End Sub
 
     Private Sub m_publier_Click(sender As Object, e As EventArgs) Handles m_publier.Click

@@ -481,6 +481,7 @@ Partial Class F_parametres
         Me.saisie.DataPropertyName = "saisie"
         Me.saisie.HeaderText = "S"
         Me.saisie.Name = "saisie"
+        Me.saisie.ReadOnly = True
         Me.saisie.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.saisie.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
         Me.saisie.ToolTipText = "Saisir avec N°Inscrit"

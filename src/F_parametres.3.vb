@@ -60,6 +60,8 @@ Partial Public Class F_parametres
                 Autre_par_epTableAdapter.Fill(ModelDataSet.autre_par_ep)
 
                 Autre_par_epBindingSource.AddNew()
+                ' Under Mono the grid does not move to the row AddNew makes: it is put on it.
+                Autre_par_epDataGridView.CurrentCell = Autre_par_epDataGridView.Rows(Autre_par_epDataGridView.Rows.Count - 1).Cells(0)
 
                 ' After AddNew the grid's current row is the new row. These values stay in the
                 ' dataset until Autre_par_epTableAdapter.Update runs in mjour.
@@ -92,7 +94,6 @@ Partial Public Class F_parametres
             Catch ex As Exception
             End Try
 
-            UtilisateurTableAdapter.Connection.ConnectionString = cnn
             UtilisateurTableAdapter.FillBy(ModelDataSet.utilisateur,
                                            id_user)
 
@@ -179,6 +180,14 @@ Partial Public Class F_parametres
 
         End If
 
+        ' Under Mono a path bound as an image throws, where Windows shows no image.
+        image_login.DataBindings("Image").ControlUpdateMode = ControlUpdateMode.Never
+        ' Under Mono Validate does nothing, so the header boxes and the colour, filled by code, reach
+        ' their rows as they change.
+        For Each b As Binding In Entete_noteBindingSource.CurrencyManager.Bindings
+            b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+        Next
+        CouleurTextBox.DataBindings("Text").DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
         Me.Refresh()
 
     End Sub
@@ -196,6 +205,8 @@ Partial Public Class F_parametres
         ' Each row is read through the text boxes after moving Position. The values follow the
         ' current row only while those boxes stay bound to this source.
         EcritBindingSource.MoveFirst()
+        ' Under Mono a bound box shows a change made in the grid only once the row moves: it is read again.
+        EcritBindingSource.ResetBindings(False)
         For id = 0 To EcritBindingSource.Count - 1 Step 1
             EcritBindingSource.Position = id
             entete(id) = MatiereTextBox_ecrit.Text
@@ -205,6 +216,8 @@ Partial Public Class F_parametres
         ' Oral subjects start at slot 15 and written ones at slot 0. For example, the third oral
         ' subject goes to entete(17) and appears in E18TextBox.
         OralBindingSource.MoveFirst()
+        ' Under Mono a bound box shows a change made in the grid only once the row moves: it is read again.
+        OralBindingSource.ResetBindings(False)
         For id = 0 To OralBindingSource.Count - 1 Step 1
             OralBindingSource.Position = id
             entete(id + 15) = MatiereTextBox_oral.Text
@@ -470,7 +483,7 @@ Partial Public Class F_parametres
 
     Private Sub EcritDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles EcritDataGridView.CellContentClick
 
-        If e.ColumnIndex = 2 Then
+        If e.ColumnIndex = 2 And Not EcritDataGridView.Columns(2).ReadOnly Then
 
             ' An empty flag or "N" becomes "O", and "O" becomes "N". Any other value is left
             ' unchanged but is still saved right away below.
@@ -491,6 +504,8 @@ Partial Public Class F_parametres
         ' A new written subject always starts with its flag set to "N".
         If e.ColumnIndex = 3 Then
             EcritBindingSource.AddNew()
+            ' Under Mono the grid does not move to the row AddNew makes: it is put on it.
+            EcritDataGridView.CurrentCell = EcritDataGridView.Rows(EcritDataGridView.Rows.Count - 1).Cells(0)
             EcritDataGridView.CurrentRow.Cells(2).Value = "N"
         End If
 

@@ -14,3 +14,20 @@ CREATE TABLE messages (
   message TEXT COLLATE NOCASE,
   date_message DATETIME
 );
+
+-- The exam catalogue and the reference lists every exam and year shares (PARAMETRER EXAMEN).
+CREATE TABLE liste_examen (
+  Examen TEXT COLLATE NOCASE PRIMARY KEY,
+  type TEXT COLLATE NOCASE,
+  total_points DOUBLE,
+  bilan DOUBLE
+);
+CREATE TABLE autre (autre TEXT COLLATE NOCASE PRIMARY KEY);
+CREATE TABLE candidature (N_ordre INTEGER PRIMARY KEY AUTOINCREMENT, candidature TEXT COLLATE NOCASE);
+CREATE TABLE langues (N_ordre INTEGER PRIMARY KEY AUTOINCREMENT, epreuve TEXT COLLATE NOCASE, coef DOUBLE);
+CREATE TABLE txt_sql (N_ordre INTEGER PRIMARY KEY AUTOINCREMENT, nom TEXT COLLATE NOCASE, code TEXT COLLATE NOCASE);
+CREATE TABLE section (section TEXT COLLATE NOCASE, "N°" INT PRIMARY KEY);
+
+INSERT INTO liste_examen (Examen, type) VALUES
+  ('CFEE', 'SIMPLE'), ('BFEM', 'SIMPLE'), ('BAC', 'A JURY'),
+  ('CAP', 'PROFESSIONNEL'), ('CEAP', 'PROFESSIONNEL'), ('BSC', 'PROFESSIONNEL');

@@ -21,6 +21,7 @@ CREATE TABLE examen (
   examen TEXT COLLATE NOCASE,
   type_examen TEXT COLLATE NOCASE
 );
+CREATE TABLE userlevel (niveau INT PRIMARY KEY, designation TEXT COLLATE NOCASE);
 CREATE TABLE etape (
   id INTEGER PRIMARY KEY AUTOINCREMENT,
   id_user INT,
@@ -36,3 +37,5 @@ INSERT INTO utilisateur (id, utilisateur, mot_passe, code_admin, userLevel, limi
 INSERT INTO examen (id_user, examen, type_examen) VALUES
   (1, 'CFEE', 'SIMPLE'), (1, 'BFEM', 'SIMPLE'), (1, 'BAC', 'A JURY'),
   (1, 'CAP', 'PROFESSIONNEL'), (1, 'CEAP', 'PROFESSIONNEL'), (1, 'BSC', 'PROFESSIONNEL');
+-- The levels the first administrator (0) and new users (1) start with; ADMINISTRER keeps the list.
+INSERT INTO userlevel (niveau, designation) VALUES (0, 'ADMINISTRATEUR'), (1, 'UTILISATEUR');
