@@ -18,6 +18,10 @@ Partial Public Class F_interface
         etat_barre.Text = "Prêt"
     End Sub
 
+    Private Sub m_administrer_Click(sender As Object, e As EventArgs) Handles m_administrer.Click
+        afficher_formulaire(F_administrer)
+    End Sub
+
     Private Sub m_base_etablissement_Click(sender As Object, e As EventArgs) Handles m_base_etablissement.Click
         afficher_formulaire(F_base_etablissements)
         etat_barre.Text = "Prêt"
@@ -108,6 +112,12 @@ Partial Public Class F_interface
             My.Computer.Audio.PlaySystemSound(Media.SystemSounds.Beep)
         End Try
         etat_barre.Text = "Prêt"
+    End Sub
+
+    Private Sub m_parametre_examen_Click(sender As Object, e As EventArgs) Handles m_parametre_examen.Click
+        ' Pending user edits are saved before the settings screen opens.
+        eng_log()
+        afficher_formulaire(F_parametres)
     End Sub
 
     ''' <summary>
