@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # Lays out the program's data folder in DIR (default: the current folder), as an installer would:
-# DIR/c:/zalsatec silver/ with licence.lic, model/ (model.ana, route.ana, log.ana, data.ana),
+# DIR/c:/zalsatec silver/ with licence.lic, model/ (model.ana, route.ana, log.ana, data.ana and the
+# transfer workbooks etab_candidats.xls, candidat.xls, jury_candidats.xls),
 # archives/ (for each exam of route.ana, its archive for the current year, a copy of model.ana),
 # sauvegardes/, transfert/ and stats/. Nothing that is already there is overwritten.
 set -euo pipefail
@@ -20,6 +21,9 @@ make_db "$root/model/route.ana" "$here/route.sql"
 make_db "$root/model/log.ana" "$here/log.sql"
 make_db "$root/model/model.ana" "$here/model.sql"
 make_db "$root/model/data.ana" "$here/data.sql"
+for x in etab_candidats:etab_candidats candidat:etab_candidats jury_candidats:jury_candidats; do
+  [ -e "$root/model/${x%%:*}.xls" ] || cp "$here/${x#*:}.xls" "$root/model/${x%%:*}.xls"
+done
 
 year=$(date +%Y)
 sqlite3 "$root/model/route.ana" "SELECT DISTINCT examen FROM examen;" | while read -r exam; do

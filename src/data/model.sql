@@ -154,3 +154,24 @@ CREATE TABLE autre_par_ep (
   examen TEXT COLLATE NOCASE, annee INT, examen_date TEXT COLLATE NOCASE, examen_heure TEXT COLLATE NOCASE,
   lieu TEXT COLLATE NOCASE, coordonnateur TEXT COLLATE NOCASE, Adjoint TEXT COLLATE NOCASE
 );
+
+-- The linked tables, as Jet keeps them: the linked table's name, the linked file and the table or
+-- sheet there (see stubs/OleDb/LinkedTables.vb).
+CREATE TABLE linked_tables (name TEXT COLLATE NOCASE PRIMARY KEY, file TEXT COLLATE NOCASE, source TEXT COLLATE NOCASE);
+INSERT INTO linked_tables VALUES
+  ('lcentre', 'c:\zalsatec silver\transfert\data.ana', 'lcentre'),
+  ('ljury', 'c:\zalsatec silver\transfert\data.ana', 'ljury'),
+  ('letablissement', 'c:\zalsatec silver\transfert\data.ana', 'letablissement'),
+  ('lcandidat', 'c:\zalsatec silver\transfert\data.ana', 'lcandidat'),
+  ('lresultat', 'c:\zalsatec silver\transfert\data.ana', 'lresultat'),
+  ('etab_candidats', 'c:\zalsatec silver\transfert\etab_candidats.xls', 'etab_candidats'),
+  ('jury_candidats', 'c:\zalsatec silver\transfert\jury_candidats.xls', 'jury_candidats');
+
+-- The module sheet of an establishment, staged before its rows go into candidat.
+CREATE TABLE _etab_candidats (
+  N_ordre INTEGER PRIMARY KEY AUTOINCREMENT,
+  nom TEXT COLLATE NOCASE, prenom TEXT COLLATE NOCASE, ne TEXT COLLATE NOCASE, lieu TEXT COLLATE NOCASE,
+  eps TEXT COLLATE NOCASE, lv1 TEXT COLLATE NOCASE, lv2 TEXT COLLATE NOCASE, Eo TEXT COLLATE NOCASE,
+  Ep TEXT COLLATE NOCASE, Ef TEXT COLLATE NOCASE, resultat TEXT COLLATE NOCASE, sexe TEXT COLLATE NOCASE,
+  etat TEXT COLLATE NOCASE, Candidature TEXT COLLATE NOCASE
+);

@@ -76,22 +76,33 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Overrides Function ExecuteNonQuery() As Integer
-            Using c = Build("ExecuteNonQuery")
-                Return c.ExecuteNonQuery()
-            End Using
+            Return Linked("ExecuteNonQuery", Function(c) c.ExecuteNonQuery())
         End Function
 
         Public Overrides Function ExecuteScalar() As Object
-            Using c = Build("ExecuteScalar")
-                Return c.ExecuteScalar()
-            End Using
+            Return Linked("ExecuteScalar", Function(c) c.ExecuteScalar())
         End Function
 
         Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As DbDataReader
-            Dim r As SqliteDataReader
-            Using c = Build("ExecuteReader")
-                r = c.ExecuteReader()
+            Dim result = Linked("ExecuteReader", Function(c) Read(c.ExecuteReader()))
+            If (behavior And CommandBehavior.CloseConnection) <> 0 AndAlso TypeOf result Is DataTableReader Then _connection.Close()
+            Return result
+        End Function
+
+        ' Runs the statement with the linked tables it names reached (LinkedTables.vb).
+        Private Function Linked(Of T)(method As String, run As Func(Of SqliteCommand, T)) As T
+            Using c = Build(method)
+                Dim sheets = LinkedTables.Reach(_connection, CommandText)
+                Try
+                    Linked = run(c)
+                    LinkedTables.Save(_connection, CommandText, sheets)
+                Finally
+                    LinkedTables.Release(_connection, sheets)
+                End Try
             End Using
+        End Function
+
+        Private Function Read(r As SqliteDataReader) As DbDataReader
             If r.FieldCount = 0 Then
                 ' An action query, already run: its reader only tells RecordsAffected (which DbDataAdapter.Update reads).
                 ' The connection closes it on Close, if the caller does not.
@@ -105,7 +116,6 @@ Namespace Global.System.Data.OleDb
                     tables.Add(ReadTable(r))
                 Loop While r.NextResult()
             End Using
-            If (behavior And CommandBehavior.CloseConnection) <> 0 Then _connection.Close()
             Return New DataTableReader(tables.ToArray())
         End Function
 
@@ -190,6 +200,8 @@ Namespace Global.System.Data.OleDb
             count = n
             ' DELETE * FROM t  ->  DELETE FROM t
             s = Regex.Replace(s, "\bDELETE\s+\*\s*FROM\b", "DELETE FROM", RegexOptions.IgnoreCase)
+            ' 2n1 (a name that starts with a digit)  ->  [2n1]
+            s = Regex.Replace(s, "\b\d+[A-Za-z_]\w*", "[$0]")
             ' UPDATE t SET t.a = 1, t.b = 2 WHERE ...  ->  UPDATE t SET a = 1, b = 2 WHERE ...
             If Regex.IsMatch(s, "^\s*UPDATE\b", RegexOptions.IgnoreCase) Then
                 s = Regex.Replace(s, "(\bSET\b)(.*?)(\bWHERE\b|$)",
