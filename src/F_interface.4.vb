@@ -144,6 +144,10 @@ Partial Public Class F_interface
         etat_barre.Text = "Prêt"
     End Sub
 
+    Private Sub m_transfert_Click(sender As Object, e As EventArgs) Handles m_transfert.Click
+        afficher_formulaire(F_transfert)
+    End Sub
+
     Private Sub m_imprimer_Click(sender As Object, e As EventArgs) Handles m_imprimer.Click
         afficher_formulaire(F_imprimer_etat)
     End Sub

@@ -65,10 +65,6 @@ Partial Public Class F_interface
         afficher_formulaire(F_statistiques)
     End Sub
 
-    Private Sub m_transfert_Click(sender As Object, e As EventArgs) Handles m_transfert.Click
-        afficher_formulaire(F_transfert)
-    End Sub
-
     Private Sub m_trouver_doublon_Click(sender As Object, e As EventArgs) Handles m_trouver_doublon.Click
         afficher_formulaire(F_homonimies)
     End Sub

@@ -118,9 +118,8 @@ Public Class F_transfert
                     ' chained through r_ia_r_iden and r_iden_r_centre. Each inner Count is
                     ' therefore the number of children of the current parent.
                     ' editcentre.SelectedValue, read inside supprimer_donnees, follows
-                    ' RidenrcentreBindingSource. The loop visits every centre under the IAs loaded
-                    ' at form load.
-                    For i = 0 To Me.RiaBindingSource.Count - 1
+                    ' RidenrcentreBindingSource. The loop visits every centre under the chosen IA.
+                    For i = Me.RiaBindingSource.Position To Me.RiaBindingSource.Position
                         RiaBindingSource.Position = i
                         For j = 0 To Me.RiaridenBindingSource.Count - 1
                             RiaridenBindingSource.Position = j
@@ -304,6 +303,10 @@ Public Class F_transfert
 
             Me.EtablissementTableAdapter.Connection.ConnectionString = declaration.cnn
             Me.EtablissementTableAdapter.Fill(Me.ModelDataSet.etablissement)
+            suivre(RiaBindingSource, RiaridenBindingSource, "r_ia_r_iden")
+            suivre(RiaridenBindingSource, RidenrcentreBindingSource, "r_iden_r_centre")
+            suivre(RidenrcentreBindingSource, RcentreetablissementBindingSource, "r_centre_etablissement")
+            suivre(RiaBindingSource, RiaridenBindingSource, "r_ia_r_iden")
             ' These labels feed the Select Case in transferer. "Modules" is added and removed by
             ' _action_SelectedIndexChanged.
             _fichier.Items.Add("Centres")
