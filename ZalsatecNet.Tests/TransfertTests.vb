@@ -13,8 +13,8 @@ Public Class TransfertTests
         d.Sql(archive, "INSERT INTO centre (N_centre, c1, c2, c4, examen, Tel, adresse, localite) VALUES (101, 'DAKAR', 'DAKAR PLATEAU', 'CENTRE A', 'CFEE', '33 800', 'RUE 1', 'PLATEAU'), (102, 'DAKAR', 'PIKINE', 'CENTRE B', 'CFEE', NULL, NULL, NULL), (201, 'THIES', 'MBOUR', 'CENTRE C', 'CFEE', NULL, NULL, NULL);" &
               "INSERT INTO etablissement (N_etablissement, nom, N_centre, autre) VALUES (5001, 'ECOLE X', 101, 'PU'), (5002, 'ECOLE Y', 201, 'PR');" &
               "INSERT INTO jury (N_centre, nom_jury) VALUES (101, 'J1');" &
-              "INSERT INTO candidat (N_ordre, N_inscrit, N_correction, centre, jury, nom, prenom, ne, N_etablissement, etablissement, Eo, sexe, n1, [2n1], total1, date_heure) VALUES " &
-              "(1001, 1, 11, 101, 'J1', 'DIOP', 'AWA', '2012-01-05', 5001, 'ECOLE X', 'FRANCAIS', 'F', 12.5, 9, 120.5, '2025-06-01 10:00:00'), (1002, 2, 12, 101, 'J1', 'FALL', 'MOUSSA', NULL, 5001, 'ECOLE X', 'FRANCO-ARABE', 'M', 8, NULL, 80, NULL), (2001, 1, 21, 201, '-', 'SY', 'ABDOU', NULL, 5002, 'ECOLE Y', 'FRANCAIS', 'M', NULL, NULL, NULL, NULL);" &
+              "INSERT INTO candidat (N_ordre, N_inscrit, N_correction, centre, jury, nom, prenom, ne, N_etablissement, etablissement, Eo, sexe, resultat, n1, [2n1], total1, date_heure) VALUES " &
+              "(1001, 1, 11, 101, 'J1', 'DIOP', 'AWA', '2012-01-05', 5001, 'ECOLE X', 'FRANCAIS', 'F', 'A1', 12.5, 9, 120.5, '2025-06-01 10:00:00'), (1002, 2, 12, 101, 'J1', 'FALL', 'MOUSSA', NULL, 5001, 'ECOLE X', 'FRANCO-ARABE', 'M', NULL, 8, NULL, 80, NULL), (2001, 1, 21, 201, '-', 'SY', 'ABDOU', NULL, 5002, 'ECOLE Y', 'FRANCAIS', 'M', NULL, NULL, NULL, NULL, NULL);" &
               "INSERT INTO resultat (N_ordre, centre, nom, resultat) VALUES (1001, 101, 'DIOP', 'A1')")
     End Sub
 
@@ -23,6 +23,7 @@ Public Class TransfertTests
         Remplir(d, Cfee)
         d.Sql(Bfem, "INSERT INTO centre (N_centre, c1, c2, c4) VALUES (101, 'DAKAR', 'DAKAR PLATEAU', 'ANCIEN'), (301, 'THIES', 'TIVAOUANE', 'CENTRE D');" &
               "INSERT INTO etablissement (N_etablissement, nom, N_centre) VALUES (5001, 'ECOLE X', 101), (5003, 'ECOLE W', 301);" &
+              "INSERT INTO jury (N_centre, nom_jury) VALUES (101, 'J1');" &
               "INSERT INTO candidat (N_ordre, centre, nom, N_etablissement, Eo) VALUES (1009, 101, 'ANCIEN', 5001, 'FRANCAIS'), (3001, 301, 'NDIAYE', 5003, 'FRANCAIS')")
         Donnees.Principale()
     End Sub
@@ -112,6 +113,116 @@ Public Class TransfertTests
             Agir(t)
             Dim q = "SELECT N_ordre, centre, jury, nom, prenom, ne, lieu, N_etablissement, etablissement, localite, Eo, sexe FROM candidat WHERE N_etablissement = 5001 ORDER BY 1"
             Assert.Equal("1001|101|-|DIOP|AWA|2012-01-05||5001|ECOLE X|DAKAR PLATEAU|FRANCAIS|F" & vbLf & "1002|101|-|FALL|MOUSSA|||5001|ECOLE X|DAKAR PLATEAU|FRANCO-ARABE|M", d.Sql(Bfem, q))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub T4_Candidats_d_un_jury_copies_en_classeur_puis_recuperes()
+        Using d As New Donnees()
+            Ouvrir(d)
+            For Each texte In {"textes juridiques/Arrêté BFEM JUIN 2022.pdf", "textes juridiques/Arrêté BFEM MAI 2021.pdf", "textes juridiques/Décret n°2018-1102 BFEM.pdf", "aides/Manuel module jury 2022.pdf"}
+                Directory.CreateDirectory(Path.GetDirectoryName(d.Fichier(texte)))
+                File.WriteAllText(d.Fichier(texte), "")
+            Next
+            Dim t = Transfert(d, "Copier", "Candidats")
+            Cocher(t, "choix_jury")
+            Choisir(t, "editjury", "J1")
+            Agir(t)
+            Assert.True(File.Exists(d.Fichier("cle/Manuel module jury 2022.pdf")))
+            Vers_BFEM()
+            t = Transfert(d, "Récupérer", "Candidats")
+            Cocher(t, "choix_jury")
+            Choisir(t, "editjury", "J1")
+            Agir(t)
+            Dim q = "SELECT * FROM candidat WHERE jury = 'J1'"
+            Assert.Equal(d.Sql(Cfee, q), d.Sql(Bfem, q))
+            Assert.Equal("1001|DIOP|A1", d.Sql(Bfem, "SELECT N_ordre, nom, resultat FROM resultat"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub T5_Feuille_module_d_un_etablissement_recuperee()
+        Using d As New Donnees()
+            Ouvrir(d)
+            Dim t = Transfert(d, "Copier", "Candidats")
+            Cocher(t, "choix_etab")
+            Agir(t)
+            Vers_BFEM()
+            t = Transfert(d, "Récupérer", "Modules")
+            Donnees.Controle(Of TextBox)(t, "chemin_TextBox").Text = d.Fichier("cle/ECOLE X.xls")
+            Agir(t)
+            Dim q = "SELECT centre, jury, nom, prenom, ne, N_etablissement, etablissement, localite, Eo, sexe FROM candidat WHERE N_etablissement = 5001 ORDER BY nom"
+            Assert.Equal("101|-|DIOP|AWA|2012-01-05|5001|ECOLE X|DAKAR PLATEAU|FRANCAIS|F" & vbLf & "101|-|FALL|MOUSSA||5001|ECOLE X|DAKAR PLATEAU|FRANCO-ARABE|M", d.Sql(Bfem, q))
+            Assert.Equal("", d.Sql(Bfem, "SELECT * FROM _etab_candidats"))
+        End Using
+    End Sub
+    ''' <summary>A bulk level chosen from the Action menu, then its code typed: the admin code and the minute.</summary>
+    Private Shared Sub Niveau(t As F_transfert, menu As String, code As String)
+        Cliquer(t, menu)
+        Donnees.Controle(Of TextBox)(t, "txt_code").Text = code
+    End Sub
+
+    <Fact>
+    Public Sub T6_Transfert_national_derriere_son_code()
+        Using d As New Donnees()
+            Ouvrir(d)
+            Dim t = Transfert(d, "Copier", "Candidats")
+            Niveau(t, "IaToolStripMenuItem_Click", code_admin & Date.Now.Minute)
+            Assert.Equal("3/3/1", Donnees.Controle(Of ToolStripLabel)(t, "ToolStripLabel1").Text)
+            Vers_BFEM()
+            t = Transfert(d, "Récupérer", "Candidats")
+            Niveau(t, "IaToolStripMenuItem_Click", code_admin & Date.Now.Minute)
+            Dim q = "SELECT * FROM candidat WHERE centre = 101"
+            Assert.Equal(d.Sql(Cfee, q), d.Sql(Bfem, q))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub T7_Serie_de_numeros_de_correction_copiee_puis_recuperee()
+        Using d As New Donnees()
+            Ouvrir(d)
+            Dim t = Transfert(d, "Copier", "Candidats")
+            Cliquer(t, "BornesToolStripMenuItem_Click")
+            Donnees.Controle(Of TextBox)(t, "debut_TextBox").Text = "11"
+            Donnees.Controle(Of TextBox)(t, "fin_TextBox").Text = "21"
+            Agir(t)
+            Assert.Equal("2 candidat(s)", Donnees.Controle(Of ToolStripLabel)(t, "ToolStripLabel1").Text)
+            Vers_BFEM()
+            t = Transfert(d, "Récupérer", "Candidats")
+            Cliquer(t, "BornesToolStripMenuItem_Click")
+            Donnees.Controle(Of TextBox)(t, "debut_TextBox").Text = "11"
+            Donnees.Controle(Of TextBox)(t, "fin_TextBox").Text = "21"
+            Agir(t)
+            Dim q = "SELECT * FROM candidat WHERE N_correction BETWEEN 11 AND 21 ORDER BY 1"
+            Assert.Equal(d.Sql(Cfee, q.Replace("ORDER", "AND Eo = 'FRANCAIS' ORDER")), d.Sql(Bfem, q))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub T8_Fichier_de_transfert_absent_rien_n_est_remplace()
+        Using d As New Donnees()
+            Ouvrir(d)
+            Vers_BFEM()
+            Dim t = Transfert(d, "Récupérer", "Candidats")
+            Cocher(t, "choix_centre")
+            Dim message = Donnees.Repondre(DialogResult.OK)
+            Agir(t)
+            Assert.Contains("CAND_101.ana", message())
+            Assert.Equal("1009|3001", d.Sql(Bfem, "SELECT group_concat(N_ordre, '|') FROM candidat"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub T9_Transfert_national_refuse_sans_le_bon_code_ou_sans_dossier()
+        Using d As New Donnees()
+            Ouvrir(d)
+            Dim t = Transfert(d, "Copier", "Candidats")
+            Niveau(t, "IaToolStripMenuItem_Click", code_admin & (Date.Now.Minute + 1) Mod 60)
+            Assert.True(Donnees.Controle(Of Panel)(t, "Panel_code").Visible)
+            Assert.False(File.Exists(d.Fichier("cle/NATIONAL.ana")))
+            Donnees.Controle(Of TextBox)(t, "chemin_TextBox").Text = ""
+            Cliquer(t, "IefToolStripMenuItem_Click")
+            Assert.Equal("Il faut un lecteur", Donnees.Controle(Of ToolStripLabel)(t, "ToolStripLabel1").Text)
         End Using
     End Sub
 End Class

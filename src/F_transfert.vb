@@ -948,7 +948,7 @@ Public Class F_transfert
             Dim jury As Object = "-"
             Dim IEF As Object = Me.C2ComboBox.Text
             Dim etablissement As Object = editetab.SelectedValue
-            Dim nom_etablissement As Object = editetab.SelectedText
+            Dim nom_etablissement As Object = editetab.Text
 
             Dim acc_rowAffected As Integer = 0
             Dim acc_rowAffected1 As Integer = 0
