@@ -67,6 +67,7 @@ Public Class TransfertTests
             Vers_BFEM()
             t = Transfert(d, "Récupérer", "Centres")
             Choisir(t, "C1ComboBox", "DAKAR")
+            Cocher(t, "choix_etab")
             Agir(t)
             Assert.Equal("2 centres", Donnees.Controle(Of ToolStripLabel)(t, "ToolStripLabel1").Text)
             Assert.Equal("101|DAKAR|CENTRE A|33 800|RUE 1|PLATEAU" & vbLf & "102|DAKAR|CENTRE B|||" & vbLf & "301|THIES|CENTRE D|||", d.Sql(Bfem, "SELECT N_centre, c1, c4, Tel, adresse, localite FROM centre ORDER BY 1"))

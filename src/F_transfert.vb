@@ -250,7 +250,7 @@ Public Class F_transfert
     End Sub
     ''' <summary>
     ''' Clears the current centre's data before its centre rows are replaced. Candidates are removed
-    ''' by jury, by establishment (column code_etablissement) or all of them. Jury rows are removed
+    ''' by jury, by establishment (column N_etablissement) or all of them. Jury rows are removed
     ''' only in jury mode, and establishments in every mode.
     ''' </summary>
     Private Sub supprimer_donnees()
@@ -260,7 +260,7 @@ Public Class F_transfert
             Me.transfert_command.CommandText = "delete from candidat where centre=? and jury like '" & sql_texte(Me.editjury.Text) & "'"
             acc_rowAffected = executer(A)
         ElseIf choix_etab.Checked Then
-            Me.transfert_command.CommandText = "delete from candidat where centre=? and code_etablissement=?"
+            Me.transfert_command.CommandText = "delete from candidat where centre=? and N_etablissement=?"
             acc_rowAffected = executer(A, Me.editetab.SelectedValue)
         Else
             Me.transfert_command.CommandText = "delete from candidat where candidat.centre=?"
