@@ -23,7 +23,7 @@ Namespace Global.System.Data.OleDb
             If connection.Links IsNot Nothing Then Return connection.Links
             connection.Links = New Dictionary(Of String, String())(StringComparer.OrdinalIgnoreCase)
             Using c = connection.Inner.CreateCommand()
-                c.CommandText = "SELECT name, file, source FROM linked_tables WHERE EXISTS (SELECT 1 FROM sqlite_master WHERE name = 'linked_tables')"
+                c.CommandText = "SELECT name, file, source FROM linked_tables"
                 Try
                     Using r = c.ExecuteReader()
                         While r.Read()
