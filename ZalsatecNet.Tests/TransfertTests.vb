@@ -29,7 +29,7 @@ Public Class TransfertTests
     End Sub
 
     ''' <summary>TRANSFERER opened from the main window on the archive in use, the action and file chosen, the folder picked.</summary>
-    Private Shared Function Transfert(d As Donnees, action As String, fichier As String, Optional dossier As String = "cle") As F_transfert
+    Private Shared Function Transfert(d As Donnees, action As String, fichier As String) As F_transfert
         For Each f In Application.OpenForms.OfType(Of F_transfert)().ToList()
             f.Close()
         Next
@@ -37,8 +37,8 @@ Public Class TransfertTests
         Dim t = Application.OpenForms.OfType(Of F_transfert)().Single()
         Donnees.Controle(Of ComboBox)(t, "_action").SelectedItem = action
         Donnees.Controle(Of ComboBox)(t, "_fichier").SelectedItem = fichier
-        Directory.CreateDirectory(d.Fichier(dossier))
-        Donnees.Controle(Of TextBox)(t, "chemin_TextBox").Text = d.Fichier(dossier)
+        Directory.CreateDirectory(d.Fichier("cle"))
+        Donnees.Controle(Of TextBox)(t, "chemin_TextBox").Text = d.Fichier("cle")
         Return t
     End Function
 

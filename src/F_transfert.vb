@@ -306,6 +306,7 @@ Public Class F_transfert
             suivre(RiaBindingSource, RiaridenBindingSource, "r_ia_r_iden")
             suivre(RiaridenBindingSource, RidenrcentreBindingSource, "r_iden_r_centre")
             suivre(RidenrcentreBindingSource, RcentreetablissementBindingSource, "r_centre_etablissement")
+            ' Once more: under Mono the IEF list loses its filter while the centre list is still chained to it.
             suivre(RiaBindingSource, RiaridenBindingSource, "r_ia_r_iden")
             ' These labels feed the Select Case in transferer. "Modules" is added and removed by
             ' _action_SelectedIndexChanged.
