@@ -118,9 +118,8 @@ Public Class F_transfert
                     ' chained through r_ia_r_iden and r_iden_r_centre. Each inner Count is
                     ' therefore the number of children of the current parent.
                     ' editcentre.SelectedValue, read inside supprimer_donnees, follows
-                    ' RidenrcentreBindingSource. The loop visits every centre under the IAs loaded
-                    ' at form load.
-                    For i = 0 To Me.RiaBindingSource.Count - 1
+                    ' RidenrcentreBindingSource. The loop visits every centre under the chosen IA.
+                    For i = Me.RiaBindingSource.Position To Me.RiaBindingSource.Position
                         RiaBindingSource.Position = i
                         For j = 0 To Me.RiaridenBindingSource.Count - 1
                             RiaridenBindingSource.Position = j
@@ -251,7 +250,7 @@ Public Class F_transfert
     End Sub
     ''' <summary>
     ''' Clears the current centre's data before its centre rows are replaced. Candidates are removed
-    ''' by jury, by establishment (column code_etablissement) or all of them. Jury rows are removed
+    ''' by jury, by establishment (column N_etablissement) or all of them. Jury rows are removed
     ''' only in jury mode, and establishments in every mode.
     ''' </summary>
     Private Sub supprimer_donnees()
@@ -261,7 +260,7 @@ Public Class F_transfert
             Me.transfert_command.CommandText = "delete from candidat where centre=? and jury like '" & sql_texte(Me.editjury.Text) & "'"
             acc_rowAffected = executer(A)
         ElseIf choix_etab.Checked Then
-            Me.transfert_command.CommandText = "delete from candidat where centre=? and code_etablissement=?"
+            Me.transfert_command.CommandText = "delete from candidat where centre=? and N_etablissement=?"
             acc_rowAffected = executer(A, Me.editetab.SelectedValue)
         Else
             Me.transfert_command.CommandText = "delete from candidat where candidat.centre=?"
@@ -304,6 +303,11 @@ Public Class F_transfert
 
             Me.EtablissementTableAdapter.Connection.ConnectionString = declaration.cnn
             Me.EtablissementTableAdapter.Fill(Me.ModelDataSet.etablissement)
+            suivre(RiaBindingSource, RiaridenBindingSource, "r_ia_r_iden")
+            suivre(RiaridenBindingSource, RidenrcentreBindingSource, "r_iden_r_centre")
+            suivre(RidenrcentreBindingSource, RcentreetablissementBindingSource, "r_centre_etablissement")
+            ' Once more: under Mono the IEF list loses its filter while the centre list is still chained to it.
+            suivre(RiaBindingSource, RiaridenBindingSource, "r_ia_r_iden")
             ' These labels feed the Select Case in transferer. "Modules" is added and removed by
             ' _action_SelectedIndexChanged.
             _fichier.Items.Add("Centres")
@@ -945,7 +949,7 @@ Public Class F_transfert
             Dim jury As Object = "-"
             Dim IEF As Object = Me.C2ComboBox.Text
             Dim etablissement As Object = editetab.SelectedValue
-            Dim nom_etablissement As Object = editetab.SelectedText
+            Dim nom_etablissement As Object = editetab.Text
 
             Dim acc_rowAffected As Integer = 0
             Dim acc_rowAffected1 As Integer = 0
