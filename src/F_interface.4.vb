@@ -114,6 +114,10 @@ Partial Public Class F_interface
         etat_barre.Text = "Prêt"
     End Sub
 
+    Private Sub m_orienter_Click(sender As Object, e As EventArgs) Handles m_orienter.Click
+        afficher_formulaire(F_orientations)
+    End Sub
+
     Private Sub m_parametre_examen_Click(sender As Object, e As EventArgs) Handles m_parametre_examen.Click
         ' Pending user edits are saved before the settings screen opens.
         eng_log()

@@ -49,10 +49,6 @@ Partial Public Class F_interface
         End If
     End Sub
 
-    Private Sub m_orienter_Click(sender As Object, e As EventArgs) Handles m_orienter.Click
-        afficher_formulaire(F_orientations)
-    End Sub
-
     Private Sub m_publier_Click(sender As Object, e As EventArgs) Handles m_publier.Click
         afficher_formulaire(F_admis)
     End Sub

@@ -39,6 +39,7 @@ Public Class F_orientations
             CentreTableAdapter.FillBy3(ModelDataSet.centre, declaration.nomIden(declaration.numCentre))
             EtablissementTableAdapter.Connection.ConnectionString = declaration.cnn
             EtablissementTableAdapter.Fill(ModelDataSet.etablissement)
+            suivre(CentreBindingSource, EtablissementBindingSource, "centreetablissement")
             ToolStripLabel1.Text = declaration.nomIden(mon_centre.Text) & " / " & declaration.nomCentre((mon_centre.Text))
             ToolStripLabel1.Text = "Prêt"
             If declaration.etape_exam = 9 Or declaration.etape_exam = 0 Then
