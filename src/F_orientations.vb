@@ -40,6 +40,9 @@ Public Class F_orientations
             EtablissementTableAdapter.Connection.ConnectionString = declaration.cnn
             EtablissementTableAdapter.Fill(ModelDataSet.etablissement)
             suivre(CentreBindingSource, EtablissementBindingSource, "centreetablissement")
+            suivre_grille(CemDataGridView)
+            ecrire_saisie(code_cem)
+            ecrire_saisie(orienter_cem_label)
             ToolStripLabel1.Text = declaration.nomIden(mon_centre.Text) & " / " & declaration.nomCentre((mon_centre.Text))
             ToolStripLabel1.Text = "Prêt"
             If declaration.etape_exam = 9 Or declaration.etape_exam = 0 Then
@@ -178,7 +181,7 @@ Public Class F_orientations
     End Sub
 
     Private Sub RechercherToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RechercherToolStripMenuItem.Click
-        ToolStripButton1.PerformClick()
+        TabControl_orientation.SelectedTab = TabPage_rechercher
     End Sub
 
     Private Sub OrrienterToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OrrienterToolStripMenuItem.Click
@@ -186,6 +189,8 @@ Public Class F_orientations
     End Sub
 
     Private Sub bnt_enregistrer_Click(sender As System.Object, e As System.EventArgs) Handles bnt_enregistrer.Click
+        ' Mono's PerformClick runs a disabled button: the stage gate is kept here.
+        If Not bnt_enregistrer.Enabled Then Exit Sub
         Try
             ToolStripLabel1.Text = "Enregistrement en cours..."
             ToolStripLabel1.Owner.Refresh()
@@ -256,7 +261,7 @@ Public Class F_orientations
 
                     declaration.monEtat = New Etat_avis
                     declaration.titre_etat = "Avis d'orientation"
-                    declaration.selection_repport = "{base_cem.N_ordre}=" & code_cem.Text & "and {resultat.n_ordre} like'" & id_label.Text & "'"
+                    declaration.selection_repport = "{base_cem.N_ordre}=" & orienter_cem_label.Text & "and {resultat.n_ordre} like'" & id_label.Text & "'"
                     Me.afficher_formulaire(F_imprimer)
                 Else
                     MessageBox.Show("Le candidat n'est pas orienté.", "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -383,7 +388,7 @@ Public Class F_orientations
             Next
 
             bnt_enregistrer.PerformClick()
-            ResultatTableAdapter.FillBy12(ModelDataSet.resultat, CInt(x_etablissement.SelectedValue), CDec(0))
+            ResultatTableAdapter.FillBy12(ModelDataSet.resultat, CInt(x_centre.SelectedValue), CDec(x_etablissement.SelectedValue))
             ToolStripLabel1.Text = declaration.nomIden(mon_centre.Text) & " / " & declaration.nomCentre((mon_centre.Text))
             ToolStripLabel1.Owner.Refresh()
             suivi("ORIENTER " & n & " DANS LE CEM/LYCEE " & afficher_ComboBox.Text)
@@ -514,8 +519,8 @@ Public Class F_orientations
         Try
 
             ResultatTableAdapter.Connection.ConnectionString = declaration.cnn
-            ' Loads the whole centre with school 0. Errors are ignored.
-            ResultatTableAdapter.FillBy12(ModelDataSet.resultat, CInt(CDec(x_centre.SelectedValue)), CDec(0))
+            ' Loads the whole centre. Errors are ignored.
+            ResultatTableAdapter.FillBy(ModelDataSet.resultat, CInt(CDec(x_centre.SelectedValue)))
             filtre_option()
 
             suivi("AFFICHER")
