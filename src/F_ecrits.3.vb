@@ -106,6 +106,7 @@ Partial Public Class F_ecrits
         ' The candidate connection is set here, but candidates are loaded on opening only in the
         ' correction branch below.
         Me.CandidatTableAdapter.Connection.ConnectionString = cnn
+        ecrire_saisie(Me)
         afficher()
 
         ' A positive num_correction means the form was opened to load one correction batch
@@ -123,7 +124,7 @@ Partial Public Class F_ecrits
                 If CandidatBindingSource.Count > 0 Then
                     calcul()
                 End If
-                If CandidatBindingSource.Count < 0 Then
+                If CandidatBindingSource.Count < 1 Then
                     ToolStripLabel1.Text = ("Pas d'enregistrement...")
                 End If
                 Me.Refresh()
@@ -176,5 +177,109 @@ Partial Public Class F_ecrits
         If E13TextBox.Text <> Nothing Then N13TextBox.Visible = True : t13TextBox.Visible = True : Me.DataGridViewTextBoxColumn34.Visible = True : Me.DataGridViewTextBoxColumn34.HeaderText = E13TextBox.Text
         If E14TextBox.Text <> Nothing Then N14TextBox.Visible = True : t14TextBox.Visible = True : Me.DataGridViewTextBoxColumn35.Visible = True : Me.DataGridViewTextBoxColumn35.HeaderText = E14TextBox.Text
         If E15TextBox.Text <> Nothing Then N15TextBox.Visible = True : t15TextBox.Visible = True : Me.DataGridViewTextBoxColumn36.Visible = True : Me.DataGridViewTextBoxColumn36.HeaderText = E15TextBox.Text
+    End Sub
+
+    ''' <summary>
+    ''' Each written mark N1 to N15 times its coefficient c1 to c15 gives its points t1 to t15; a
+    ''' blank mark or coefficient gives 0. The written total is the sum of the points, the total adds
+    ''' the oral, and the average is the written total over the coefficients of the subjects the
+    ''' header names. A mark that is not a number leaves every box as it was.
+    ''' </summary>
+    Private Sub calcul()
+        Dim notes() As TextBox = {N1TextBox, N2TextBox, N3TextBox, N4TextBox, N5TextBox, N6TextBox, N7TextBox, N8TextBox, N9TextBox, N10TextBox, N11TextBox, N12TextBox, N13TextBox, N14TextBox, N15TextBox}
+        Dim coefs() As TextBox = {coef1TextBox, coef2TextBox, coef3TextBox, coef4TextBox, coef5TextBox, coef6TextBox, coef7TextBox, coef8TextBox, coef9TextBox, coef10TextBox, coef11TextBox, coef12TextBox, coef13TextBox, coef14TextBox, coef15TextBox}
+        Dim points() As TextBox = {t1TextBox, t2TextBox, t3TextBox, t4TextBox, t5TextBox, t6TextBox, t7TextBox, t8TextBox, t9TextBox, t10TextBox, t11TextBox, t12TextBox, t13TextBox, t14TextBox, t15TextBox}
+        Dim entetes() As TextBox = {E1TextBox, E2TextBox, E3TextBox, E4TextBox, E5TextBox, E6TextBox, E7TextBox, E8TextBox, E9TextBox, E10TextBox, E11TextBox, E12TextBox, E13TextBox, E14TextBox, E15TextBox}
+        Dim a(14) As Object
+        Dim total As Double = 0
+        Dim somme_coef As Double = 0
+        Try
+            For k As Integer = 0 To 14
+                a(k) = 0
+                If coefs(k).Text <> Nothing And notes(k).Text <> Nothing Then a(k) = notes(k).Text * coefs(k).Text
+                total += a(k)
+                If entetes(k).Text <> Nothing And coefs(k).Text <> Nothing Then somme_coef += coefs(k).Text
+            Next
+            Dim oral As Double = 0
+            If oralTextBox.Text <> Nothing Then oral = oralTextBox.Text
+            For k As Integer = 0 To 14
+                points(k).Text = a(k)
+            Next
+            Total1TextBox.Text = total
+            Total2TextBox.Text = total + oral
+            If somme_coef > 0 Then moy_txt.Text = Math.Round(total / somme_coef, 2)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Recalculates the marks, then stamps the user and, for a change of marks, the time and the
+    ''' totals as the modified state of the candidate.
+    ''' </summary>
+    Private Sub tracer()
+        calcul()
+        LoginTextBox.Text = user
+        Select Case etat_utilisateur
+            Case "modification"
+                etat_modifie_Label.Text = Total1TextBox.Text & "/" & Total2TextBox.Text & "/" & moy_txt.Text
+                date_modification_Label.Text = Date.UtcNow
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Recalculates the totals and averages of every candidate loaded, then saves them through the
+    ''' save button, so the stage and level that allow saving apply.
+    ''' </summary>
+    Private Sub traiter()
+        For i As Integer = 0 To CandidatBindingSource.Count - 1
+            CandidatBindingSource.Position = i
+            calcul()
+        Next
+        EnregistrerToolStripButton.PerformClick()
+        suivi("RECALCULER")
+    End Sub
+
+    ''' <summary>
+    ''' In curriculum mode, opens the detail of mark x_p for the current candidate: its questions
+    ''' (r1 to r15) and criteria (c1 to c5) in detail_notes, under the candidate, its school and the
+    ''' subject's header; a new detail when there is none yet. Otherwise Enter moves on.
+    ''' </summary>
+    Private Sub afficher_curriculum()
+        If Not mode_curriculum Then
+            SelectNextControl(ActiveControl, True, True, True, True)
+            Exit Sub
+        End If
+        Dim activite As String = ecrit_Panel.Controls("E" & x_p & "TextBox").Text
+        Detail_notesTableAdapter.Connection.ConnectionString = cnn
+        Detail_notesTableAdapter.FillBy(ModelDataSet.detail_notes, CDec(Val(id_Label.Text)), activite, CDec(Val(n_etablissement_Label.Text)))
+        If Detail_notesBindingSource.Count < 1 Then
+            Dim r As modelDataSet.detail_notesRow = ModelDataSet.detail_notes.Newdetail_notesRow()
+            r.id = CDec(Val(id_Label.Text)) : r.activite = activite : r.n_etablissement = CDec(Val(n_etablissement_Label.Text))
+            ModelDataSet.detail_notes.Adddetail_notesRow(r)
+        End If
+        curriculum_Panel.Visible = True
+        curriculum_Panel.BringToFront()
+        R1TextBox.Select()
+    End Sub
+
+    ''' <summary>
+    ''' Closes the detail: its total becomes mark x_p, the detail is saved where saving is allowed,
+    ''' and the cursor goes back to the mark.
+    ''' </summary>
+    Private Sub positionnner()
+        curriculum_Panel.Visible = False
+        If Detail_notesBindingSource.Count < 1 Then Exit Sub
+        Detail_notesBindingSource.EndEdit()
+        If EnregistrerToolStripButton.Enabled Then Detail_notesTableAdapter.Update(ModelDataSet.detail_notes)
+        ecrit_Panel.Controls("N" & x_p & "TextBox").Text = TtTextBox.Text
+        ecrit_Panel.Controls("N" & x_p & "TextBox").Select()
+    End Sub
+
+    Private Sub Label4_Click(sender As Object, e As EventArgs)
+        fin.Select()
+    End Sub
+
+    Private Sub Label5_Click(sender As Object, e As EventArgs)
+        debut.Select()
     End Sub
 End Class

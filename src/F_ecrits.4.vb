@@ -94,7 +94,7 @@ Partial Public Class F_ecrits
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub N14TextBox_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub N14TextBox_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles N14TextBox.LostFocus
         Try
             'Vérifier le nombre de points demandé, s'il est dépasse le barème, retourner le curseur sur la zone
             Dim vb As Double = Microsoft.VisualBasic.Right(E14TextBox.Text, 3)
@@ -108,7 +108,7 @@ Partial Public Class F_ecrits
     End Sub
 
 
-    Private Sub N15TextBox_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub N15TextBox_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles N15TextBox.LostFocus
         Try
             'Vérifier le nombre de points demandé, s'il est dépasse le barème, retourner le curseur sur la zone
             Dim vb As Double = Microsoft.VisualBasic.Right(E15TextBox.Text, 3)
@@ -216,5 +216,201 @@ Partial Public Class F_ecrits
 
     Private Sub fermer_curriculum_Click(sender As Object, e As EventArgs) Handles fermer_curriculum.Click
         positionnner()
+    End Sub
+
+    ''' <summary>
+    ''' The marks 1 to 8 are checked against the maximum that ends their header, as the others are.
+    ''' </summary>
+    Private Sub N1TextBox_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles N1TextBox.LostFocus, N2TextBox.LostFocus, N3TextBox.LostFocus, N4TextBox.LostFocus, N5TextBox.LostFocus, N6TextBox.LostFocus, N7TextBox.LostFocus, N8TextBox.LostFocus
+        Dim note As TextBox = sender
+        Try
+            'Vérifier le nombre de points demandé, s'il est dépasse le barème, retourner le curseur sur la zone
+            Dim vb As Double = Microsoft.VisualBasic.Right(ecrit_Panel.Controls("E" & note.Name.Substring(1, note.Name.Length - 8)).Text, 3)
+            Dim zb As Double = note.Text
+            If zb > vb Then note.Select()
+            'Lancer le calcul
+            etat_utilisateur = "modification"
+            tracer()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub N1TextBox_KeyDown(sender As Object, e As KeyEventArgs) Handles N1TextBox.KeyDown, N2TextBox.KeyDown, N3TextBox.KeyDown, N4TextBox.KeyDown, N5TextBox.KeyDown, N6TextBox.KeyDown, N7TextBox.KeyDown, N8TextBox.KeyDown, N14TextBox.KeyDown, N15TextBox.KeyDown
+        ' Enter moves to the next mark, as Tab does.
+        If e.KeyCode = Keys.Enter Then SelectNextControl(sender, True, True, True, True)
+    End Sub
+
+    Private Sub N1TextBox_TextChanged(sender As Object, e As EventArgs) Handles N1TextBox.TextChanged, N2TextBox.TextChanged, N3TextBox.TextChanged, N4TextBox.TextChanged, N5TextBox.TextChanged, N6TextBox.TextChanged, N7TextBox.TextChanged, N8TextBox.TextChanged, N9TextBox.TextChanged, N10TextBox.TextChanged, N11TextBox.TextChanged, N12TextBox.TextChanged, N13TextBox.TextChanged, N14TextBox.TextChanged, N15TextBox.TextChanged
+        calcul()
+    End Sub
+
+    Private Sub N1TextBox_DoubleClick(sender As Object, e As EventArgs) Handles N1TextBox.DoubleClick, N2TextBox.DoubleClick, N3TextBox.DoubleClick, N4TextBox.DoubleClick, N5TextBox.DoubleClick, N6TextBox.DoubleClick, N7TextBox.DoubleClick, N8TextBox.DoubleClick, N9TextBox.DoubleClick, N10TextBox.DoubleClick, N11TextBox.DoubleClick, N12TextBox.DoubleClick, N13TextBox.DoubleClick, N14TextBox.DoubleClick, N15TextBox.DoubleClick
+        CType(sender, TextBox).SelectAll()
+    End Sub
+
+    Private Sub E1TextBox_Click(sender As Object, e As EventArgs) Handles E1TextBox.Click
+        N1TextBox.Select()
+    End Sub
+
+    ''' <summary>
+    ''' The detail's sums: Tr of the questions, Tc of the criteria, and their total Tt.
+    ''' </summary>
+    Private Sub R1TextBox_TextChanged(sender As Object, e As EventArgs) Handles R1TextBox.TextChanged, R2TextBox.TextChanged, R3TextBox.TextChanged, R4TextBox.TextChanged, R5TextBox.TextChanged, R6TextBox.TextChanged, R7TextBox.TextChanged, R8TextBox.TextChanged, R9TextBox.TextChanged, R10TextBox.TextChanged, R11TextBox.TextChanged, R12TextBox.TextChanged, R13TextBox.TextChanged, R14TextBox.TextChanged, R15TextBox.TextChanged, C1TextBox.TextChanged, C2TextBox.TextChanged, C3TextBox.TextChanged
+        Tr = 0 : Tc = 0
+        For Each r As TextBox In {R1TextBox, R2TextBox, R3TextBox, R4TextBox, R5TextBox, R6TextBox, R7TextBox, R8TextBox, R9TextBox, R10TextBox, R11TextBox, R12TextBox, R13TextBox, R14TextBox, R15TextBox}
+            If IsNumeric(r.Text) Then Tr += r.Text
+        Next
+        For Each c As TextBox In {C1TextBox, C2TextBox, C3TextBox, C4TextBox, C5TextBox}
+            If IsNumeric(c.Text) Then Tc += c.Text
+        Next
+        Tt = Tr + Tc
+        TrTextBox.Text = Tr : TcTextBox.Text = Tc : TtTextBox.Text = Tt
+    End Sub
+
+    Private Sub C3TextBox_KeyDown(sender As Object, e As KeyEventArgs) Handles C3TextBox.KeyDown
+        ' C3 is the last criterion typed: Enter closes the detail.
+        If e.KeyCode = Keys.Enter Then positionnner()
+    End Sub
+
+    Private Sub C3TextBox_LostFocus(sender As Object, e As EventArgs) Handles C3TextBox.LostFocus
+        If curriculum_Panel.Visible Then positionnner()
+    End Sub
+
+    Private Sub BindingNavigatorPositionItem_TextChanged(sender As Object, e As EventArgs) Handles BindingNavigatorPositionItem.TextChanged
+        calcul()
+    End Sub
+
+    Private Sub Total1TextBox_GotFocus(sender As Object, e As EventArgs) Handles Total1TextBox.GotFocus, Total1TextBox.LostFocus, moy_txt.GotFocus
+        calcul()
+    End Sub
+
+    Private Sub Total1TextBox_KeyDown(sender As Object, e As KeyEventArgs) Handles Total1TextBox.KeyDown
+        If e.KeyCode = Keys.Enter Then Total2TextBox.Select()
+    End Sub
+
+    ''' <summary>
+    ''' Entering the last total saves the current candidate, as in F_orales.
+    ''' </summary>
+    Private Sub Total2TextBox_Enter(sender As Object, e As EventArgs) Handles Total2TextBox.Enter
+        EnregistrerToolStripButton.PerformClick()
+    End Sub
+
+    Private Sub Total2TextBox_KeyDown(sender As Object, e As KeyEventArgs) Handles Total2TextBox.KeyDown
+        ' Leaving the last total moves on to the next candidate (LostFocus).
+        If e.KeyCode = Keys.Escape Or e.KeyCode = Keys.Enter Then N1TextBox.Select()
+    End Sub
+
+    Private Sub Total2TextBox_LostFocus(sender As Object, e As EventArgs) Handles Total2TextBox.LostFocus
+        BindingNavigatorMoveNextItem.PerformClick()
+        N1TextBox.Select()
+    End Sub
+
+    Private Sub EnregistrerToolStripButton_Click(sender As Object, e As EventArgs) Handles EnregistrerToolStripButton.Click
+        ' The button is enabled at the stages of the written marks, never for level 4.
+        If Not EnregistrerToolStripButton.Enabled Then Exit Sub
+        ToolStripLabel1.Text = "Enregistrement en cours..."
+        ToolStripLabel1.Owner.Refresh()
+        LoginTextBox.Text = user
+        Date_heureTextBox.Text = Date.UtcNow
+        Try
+            Validate()
+            CandidatBindingSource.EndEdit()
+            CandidatTableAdapter.Update(ModelDataSet.candidat)
+            ToolStripLabel1.Text = "Prêt"
+            suivi("ENREGISTRER")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub EnregistrerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EnregistrerToolStripMenuItem.Click
+        EnregistrerToolStripButton.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Loads the candidates whose correction numbers run from debut to fin, of the IEF chosen when
+    ''' IEF is ticked, and of the option chosen.
+    ''' </summary>
+    Private Sub bnt_charger_Click(sender As Object, e As EventArgs) Handles bnt_charger.Click
+        If Not bnt_charger.Enabled Then Exit Sub
+        ToolStripLabel1.Text = "Chargement en cours..."
+        ToolStripLabel1.Owner.Refresh()
+        Try
+            Dim iden As String = "%"
+            If mon_iden.Checked Then iden = ComboBox_iden.Text
+            CandidatBindingSource.RemoveFilter()
+            CandidatTableAdapter.FillBy2(ModelDataSet.candidat, CInt(debut.Text), CInt(fin.Text), iden)
+            If choix_option.Text <> "-" Then CandidatBindingSource.Filter = "Eo = '" & choix_option.Text & "'"
+            ToolStripLabel1.Text = "Prêt"
+            If CandidatBindingSource.Count > 0 Then calcul()
+            If CandidatBindingSource.Count < 1 Then ToolStripLabel1.Text = "Pas d'enregistrement..."
+            suivi("AFFICHER LA SERIE " & debut.Text & " A " & fin.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub ChargerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChargerToolStripMenuItem.Click
+        bnt_charger.PerformClick()
+    End Sub
+
+    Private Sub debut_TextChanged(sender As Object, e As EventArgs) Handles debut.TextChanged, fin.TextChanged
+        ToolStripLabel1.Text = "Prêt"
+    End Sub
+
+    Private Sub SuivantToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SuivantToolStripMenuItem.Click
+        BindingNavigatorMoveNextItem.PerformClick()
+    End Sub
+
+    Private Sub PrécédentToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrécédentToolStripMenuItem.Click
+        BindingNavigatorMovePreviousItem.PerformClick()
+    End Sub
+
+    Private Sub CandidatDataGridView_Click(sender As Object, e As EventArgs) Handles CandidatDataGridView.Click
+        d = CandidatDataGridView.GetClipboardContent
+    End Sub
+
+    Private Sub CopierToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopierToolStripMenuItem.Click
+        copy()
+    End Sub
+
+    Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles ToolStripButton2.Click
+        traiter()
+    End Sub
+
+    Private Sub bnt_interoger_Click(sender As Object, e As EventArgs) Handles bnt_interoger.Click
+        borne_Panel.Visible = True
+        borne_Panel.BringToFront()
+        b1.Select()
+    End Sub
+
+    Private Sub fermer_borne_Click(sender As Object, e As EventArgs) Handles fermer_borne.Click
+        borne_Panel.Visible = False
+    End Sub
+
+    Private Sub choix_SelectedIndexChanged(sender As Object, e As EventArgs) Handles choix.SelectedIndexChanged, choix.LostFocus, b1.TextChanged
+        ' The upper bound is typed only for "entre".
+        b2.Enabled = choix.Text = "entre"
+    End Sub
+
+    ''' <summary>
+    ''' Loads the candidates of the option chosen whose average is at least b1, or between b1 and b2.
+    ''' </summary>
+    Private Sub bnt_bornes_Click(sender As Object, e As EventArgs) Handles bnt_bornes.Click
+        Dim code As String = choix_option.Text
+        If code = "-" Then code = "%"
+        Try
+            CandidatBindingSource.RemoveFilter()
+            If choix.Text = "entre" Then
+                CandidatTableAdapter.FillBy29(ModelDataSet.candidat, CDbl(b1.Text), CDbl(b2.Text), code)
+            Else
+                CandidatTableAdapter.FillBy24(ModelDataSet.candidat, code, CDbl(b1.Text))
+            End If
+            ToolStripLabel1.Text = CStr(CandidatBindingSource.Count) & " candidat(s)"
+            If CandidatBindingSource.Count > 0 Then calcul()
+            suivi("INTERROGER " & choix.Text & " " & b1.Text & " " & b2.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
     End Sub
 End Class

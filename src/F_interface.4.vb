@@ -114,6 +114,25 @@ Partial Public Class F_interface
         etat_barre.Text = "Prêt"
     End Sub
 
+    Private Sub m_notes_ecrites_Click(sender As Object, e As EventArgs) Handles m_notes_ecrites.Click
+        num_correction = 0
+        ' For "BFEM" the written and oral entries open each other's form; m_notes_orales_Click
+        ' applies the same swap, so change both together.
+        If _db = "BFEM" Then
+            afficher_formulaire(F_orales)
+        Else
+            afficher_formulaire(F_ecrits)
+        End If
+    End Sub
+
+    Private Sub m_notes_orales_Click(sender As Object, e As EventArgs) Handles m_notes_orales.Click
+        If _db = "BFEM" Then
+            afficher_formulaire(F_ecrits)
+        Else
+            afficher_formulaire(F_orales)
+        End If
+    End Sub
+
     Private Sub m_parametre_examen_Click(sender As Object, e As EventArgs) Handles m_parametre_examen.Click
         ' Pending user edits are saved before the settings screen opens.
         eng_log()

@@ -245,10 +245,9 @@ Partial Public Class F_orales
         suivi("NOTES ORALES : " + n_Label.Text + "-" + t1TextBox.Text + "/" + t2TextBox.Text + "/" + t3TextBox.Text + "/" + t4TextBox.Text + "/" + t5TextBox.Text + "/" + t6TextBox.Text + "/" + t7TextBox.Text + "/" + t8TextBox.Text + "/" + t9TextBox.Text + "/" + t10TextBox.Text + "/" + t11TextBox.Text + "/" + t12TextBox.Text + "/" + t13TextBox.Text + "/" + t14TextBox.Text + "/" + t15TextBox.Text + "/" + moyEtape_TextBox.Text)
     End Sub
     Private Sub Total2TextBox_KeyDown(sender As Object, e As KeyEventArgs) Handles Total2TextBox.KeyDown
-        ' Either Escape or Enter in the last total moves on to the next candidate, and entry
-        ' restarts at the first oral mark.
+        ' Either Escape or Enter in the last total moves on to the next candidate (LostFocus), and
+        ' entry restarts at the first oral mark.
         If e.KeyCode = Keys.Escape Or e.KeyCode = Keys.Enter Then
-            CandidatBindingSource.MoveNext()
             _2n1TextBox.Select()
         End If
     End Sub

@@ -42,6 +42,7 @@ Partial Public Class F_orales
     End Sub
 
     Private Sub bnt_charger_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnt_charger.Click
+        If Not bnt_charger.Enabled Then Exit Sub
         ToolStripLabel1.Text = "Chargement en cours..."
         CandidatTableAdapter.Connection.ConnectionString = cnn
 
@@ -83,7 +84,7 @@ Partial Public Class F_orales
             ' and jury.
             If numEtab > 0 Then
                 Me.CandidatTableAdapter.FillBy3(Me.ModelDataSet.candidat, CDec(numEtab))
-                nomEtab = Nothing
+                numEtab = Nothing
 
             Else
                 Dim code As String

@@ -13,7 +13,7 @@ Partial Public Class F_orales
 
 
     Private Sub CandidatBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CandidatBindingNavigatorSaveItem.Click
-
+        If Not CandidatBindingNavigatorSaveItem.Enabled Then Exit Sub
         ToolStripLabel1.Text = "Enregisrement cours..."
         ' Update and the fills run on the UI thread, so the strip is repainted now; otherwise the
         ' label would not change until the work ends.
@@ -62,7 +62,7 @@ Partial Public Class F_orales
         ToolStripLabel1.Text = "Chargement en cours..."
         ' The candidat adapter takes the shared connection here, before any save can call Update.
         Me.CandidatTableAdapter.Connection.ConnectionString = cnn
-
+        ecrire_saisie(Me)
 
         If mode_curriculum Then
             bilan_Panel.Visible = True

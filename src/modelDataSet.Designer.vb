@@ -4538,12 +4538,18 @@ Partial Public Class modelDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function Adddetail_notesRow(ByVal id As Integer, ByVal n_etablissement As Decimal, ByVal activite As String, ByVal c1 As Double, ByVal c2 As Double, ByVal c3 As Double, ByVal c4 As Double, ByVal c5 As Double, ByVal r1 As Double, ByVal r2 As Double, ByVal r3 As Double, ByVal r4 As Double, ByVal r5 As Double, ByVal r6 As Double, ByVal r7 As Double, ByVal r8 As Double, ByVal r9 As Double, ByVal r10 As Double, ByVal r11 As Double, ByVal r12 As Double, ByVal r13 As Double, ByVal r14 As Double, ByVal r15 As Double, ByVal T_comp As Double, ByVal T_res As Double, ByVal Total As Double) As detail_notesRow
+        Public Overloads Function Adddetail_notesRow(ByVal id As Decimal, ByVal n_etablissement As Decimal, ByVal activite As String, ByVal c1 As Double, ByVal c2 As Double, ByVal c3 As Double, ByVal c4 As Double, ByVal c5 As Double, ByVal r1 As Double, ByVal r2 As Double, ByVal r3 As Double, ByVal r4 As Double, ByVal r5 As Double, ByVal r6 As Double, ByVal r7 As Double, ByVal r8 As Double, ByVal r9 As Double, ByVal r10 As Double, ByVal r11 As Double, ByVal r12 As Double, ByVal r13 As Double, ByVal r14 As Double, ByVal r15 As Double, ByVal T_comp As Double, ByVal T_res As Double, ByVal Total As Double) As detail_notesRow
             Dim rowdetail_notesRow As detail_notesRow = CType(Me.NewRow,detail_notesRow)
             Dim columnValuesArray() As Object = New Object() {id, n_etablissement, activite, c1, c2, c3, c4, c5, r1, r2, r3, r4, r5, r6, r7, r8, r9, r10, r11, r12, r13, r14, r15, T_comp, T_res, Total}
             rowdetail_notesRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowdetail_notesRow)
             Return rowdetail_notesRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function FindByidactiviten_etablissement(ByVal id As Decimal, ByVal activite As String, ByVal n_etablissement As Decimal) As detail_notesRow
+            Return CType(Me.Rows.Find(New Object() {id, activite, n_etablissement}),detail_notesRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -4594,7 +4600,7 @@ Partial Public Class modelDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnid = New Global.System.Data.DataColumn("id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnid = New Global.System.Data.DataColumn("id", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnid)
             Me.columnn_etablissement = New Global.System.Data.DataColumn("n_etablissement", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnn_etablissement)
@@ -4646,6 +4652,10 @@ Partial Public Class modelDataSet
             MyBase.Columns.Add(Me.columnT_res)
             Me.columnTotal = New Global.System.Data.DataColumn("Total", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotal)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid, Me.columnactivite, Me.columnn_etablissement}, true))
+            Me.columnid.AllowDBNull = false
+            Me.columnn_etablissement.AllowDBNull = false
+            Me.columnactivite.AllowDBNull = false
             Me.columnactivite.MaxLength = 255
         End Sub
         
@@ -16229,13 +16239,9 @@ Partial Public Class modelDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property id() As Integer
+        Public Property id() As Decimal
             Get
-                Try 
-                    Return CType(Me(Me.tabledetail_notes.idColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'id' dans la table 'detail_notes' est DBNull.", e)
-                End Try
+                Return CType(Me(Me.tabledetail_notes.idColumn),Decimal)
             End Get
             Set
                 Me(Me.tabledetail_notes.idColumn) = value
@@ -16246,11 +16252,7 @@ Partial Public Class modelDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property n_etablissement() As Decimal
             Get
-                Try 
-                    Return CType(Me(Me.tabledetail_notes.n_etablissementColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'n_etablissement' dans la table 'detail_notes' est DBNull.", e)
-                End Try
+                Return CType(Me(Me.tabledetail_notes.n_etablissementColumn),Decimal)
             End Get
             Set
                 Me(Me.tabledetail_notes.n_etablissementColumn) = value
@@ -16261,11 +16263,7 @@ Partial Public Class modelDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property activite() As String
             Get
-                Try 
-                    Return CType(Me(Me.tabledetail_notes.activiteColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'activite' dans la table 'detail_notes' est DBNull.", e)
-                End Try
+                Return CType(Me(Me.tabledetail_notes.activiteColumn),String)
             End Get
             Set
                 Me(Me.tabledetail_notes.activiteColumn) = value
@@ -16616,42 +16614,6 @@ Partial Public Class modelDataSet
                 Me(Me.tabledetail_notes.TotalColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function IsidNull() As Boolean
-            Return Me.IsNull(Me.tabledetail_notes.idColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub SetidNull()
-            Me(Me.tabledetail_notes.idColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function Isn_etablissementNull() As Boolean
-            Return Me.IsNull(Me.tabledetail_notes.n_etablissementColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub Setn_etablissementNull()
-            Me(Me.tabledetail_notes.n_etablissementColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function IsactiviteNull() As Boolean
-            Return Me.IsNull(Me.tabledetail_notes.activiteColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub SetactiviteNull()
-            Me(Me.tabledetail_notes.activiteColumn) = Global.System.Convert.DBNull
-        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _

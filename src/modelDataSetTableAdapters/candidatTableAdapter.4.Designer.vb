@@ -793,6 +793,57 @@ Namespace modelDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function FillBy24(ByVal dataTable As modelDataSet.candidatDataTable, ByVal Eo As String, ByVal moy As Global.System.Nullable(Of Double)) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(24)
+            If (Eo Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(Eo,String)
+            End If
+            If (moy.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(moy.Value,Double)
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function FillBy29(ByVal dataTable As modelDataSet.candidatDataTable, ByVal moy As Global.System.Nullable(Of Double), ByVal moy1 As Global.System.Nullable(Of Double), ByVal Eo As String) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(29)
+            If (moy.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(moy.Value,Double)
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            End If
+            If (moy1.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(moy1.Value,Double)
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            End If
+            If (Eo Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(Eo,String)
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
         Public Overloads Overridable Function FillBy3(ByVal dataTable As modelDataSet.candidatDataTable, ByVal N_etablissement As Decimal) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(30)
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(N_etablissement,Decimal)

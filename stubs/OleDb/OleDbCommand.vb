@@ -196,6 +196,12 @@ Namespace Global.System.Data.OleDb
                                   Function(m) m.Groups(1).Value & Regex.Replace(m.Groups(2).Value, "(^|,)(\s*)\w+\.(\w+)(\s*=)", "$1$2$3$4") & m.Groups(3).Value,
                                   RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             End If
+            ' UPDATE t SET t.[2n1] = 0 WHERE ...  ->  UPDATE t SET [2n1] = 0 WHERE ...
+            If Regex.IsMatch(s, "^\s*UPDATE\b", RegexOptions.IgnoreCase) Then
+                s = Regex.Replace(s, "(\bSET\b)(.*?)(\bWHERE\b|$)",
+                                  Function(m) m.Groups(1).Value & Regex.Replace(m.Groups(2).Value, "(^|,)(\s*)\w+\.(" & ChrW(1) & "\d+" & ChrW(2) & ")(\s*=)", "$1$2$3$4") & m.Groups(3).Value,
+                                  RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+            End If
             Return Regex.Replace(s, ChrW(1) & "(\d+)" & ChrW(2), Function(m) kept(Integer.Parse(m.Groups(1).Value)))
         End Function
     End Class
