@@ -149,6 +149,7 @@ Partial Public Class F_ecrits
 
 
     Private Sub CandidatBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles CandidatBindingSource.CurrentChanged
+        lire(Me, CandidatBindingSource)
         calcul()
         ' An INAPTE candidate always gets 0 in N6, and the field is locked against edits.
         If eps_Label.Text = "INAPTE" Then
@@ -225,7 +226,7 @@ Partial Public Class F_ecrits
         Dim note As TextBox = sender
         Try
             'Vérifier le nombre de points demandé, s'il est dépasse le barème, retourner le curseur sur la zone
-            Dim vb As Double = Microsoft.VisualBasic.Right(ecrit_Panel.Controls("E" & note.Name.Substring(1, note.Name.Length - 8)).Text, 3)
+            Dim vb As Double = Microsoft.VisualBasic.Right(ecrit_Panel.Controls("E" & note.Name.Substring(1)).Text, 3)
             Dim zb As Double = note.Text
             If zb > vb Then note.Select()
             'Lancer le calcul

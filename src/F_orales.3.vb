@@ -112,6 +112,7 @@ Partial Public Class F_orales
     ''' puts focus on Total2TextBox, whose Enter handler saves the row.
     ''' </summary>
     Private Sub CandidatBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CandidatBindingSource.CurrentChanged
+        lire(Me, CandidatBindingSource)
         calcul()
         If etat_Label.Text Like "ABSENT(E)" Then Beep() : oral_Panel.Enabled = False : Total2TextBox.Select() Else oral_Panel.Enabled = True
         etat_menu()

@@ -133,6 +133,7 @@ Partial Public Class F_orales
             Me.JuryTableAdapter.FillBy(Me.ModelDataSet.jury, numCentre)
             Me.EtablissementTableAdapter.Connection.ConnectionString = cnn
             Me.EtablissementTableAdapter.Fill(Me.ModelDataSet.etablissement)
+            suivre(Me.CentreBindingSource, Me.CentreetablissementBindingSource, "centreetablissement")
             Me.AutreTableAdapter.Fill(Me.ModelDataSet.autre)
 
             ' If any fill above throws, afficher is skipped and the status label keeps its loading

@@ -87,14 +87,28 @@ Module liaisons
 
     ''' <summary>
     ''' Under Mono, Validate does not write the value being typed into its row: each bound value of
-    ''' the form is written as soon as it changes.
+    ''' the form is written as soon as it changes; a blank one holds no number or date (a null).
     ''' </summary>
     Public Sub ecrire_saisie(c As Control)
         For Each b As Binding In c.DataBindings
             b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+            AddHandler b.Parse, Sub(o, a) If "".Equals(a.Value) AndAlso a.DesiredType IsNot GetType(String) Then a.Value = DBNull.Value
         Next
         For Each enfant As Control In c.Controls
             ecrire_saisie(enfant)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono a BindingSource tells of its new current row before the controls bound to it show
+    ''' that row: the controls of the form read it first.
+    ''' </summary>
+    Public Sub lire(c As Control, source As BindingSource)
+        For Each b As Binding In c.DataBindings
+            If b.DataSource Is source Then b.ReadValue()
+        Next
+        For Each enfant As Control In c.Controls
+            lire(enfant, source)
         Next
     End Sub
 End Module
