@@ -260,4 +260,66 @@ Public Class NotesTests
             Assert.Equal("8.0|ADMIN", d.Sql(Archive, "SELECT [2n1], login FROM candidat WHERE N_ordre = 2"))
         End Using
     End Sub
+    Private Shared Function Orales(p As F_interface) As F_orales
+        Cliquer(p, "m_notes_orales_Click")
+        Dim f = Application.OpenForms.OfType(Of F_orales)().Single()
+        Cliquer(f, "ChargementToolStripMenuItem_Click")
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub O2_Changer_de_centre_puis_d_etablissement()
+        Using d As New Donnees()
+            Dim p = Principale(d)
+            d.Sql(Archive, "INSERT INTO etablissement (N_etablissement, nom, N_centre) VALUES (5001, 'ECOLE X', 101); UPDATE candidat SET N_etablissement = 5001 WHERE N_ordre = 2")
+            Dim f = Orales(p)
+            Dim centres = Donnees.Controle(Of ComboBox)(f, "CentreComboBox")
+            centres.SelectedValue = 101
+            Donnees.Appeler(f, "CentreComboBox_DropDownClosed", centres, EventArgs.Empty)
+            Assert.Equal(3, Candidats(f).Count)
+            Dim ecoles = Donnees.Controle(Of ComboBox)(f, "ComboBox1")
+            ecoles.SelectedValue = 5001D
+            Donnees.Appeler(f, "ComboBox1_DropDownClosed", ecoles, EventArgs.Empty)
+            Assert.Equal(1, Candidats(f).Count)
+            Assert.Equal("FALL", Ligne(f)("nom"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub O5_O7_O8_Absent_recalcul_des_totaux_et_copie()
+        Using d As New Donnees()
+            Dim p = Principale(d)
+            d.Sql(Archive, "UPDATE candidat SET n1 = 10, n2 = 5, [2n1] = 4")
+            Dim f = Orales(p)
+            Cliquer(f, "AbsenteToolStripMenuItem_Click")
+            Assert.Equal("ABSENT(E)", d.Sql(Archive, "SELECT etat FROM candidat WHERE N_ordre = 1"))
+            Donnees.Controle(Of ToolStripButton)(f, "ToolStripButton2").PerformClick()
+            Assert.Equal("3 candidats traités", Donnees.Controle(Of ToolStripLabel)(f, "ToolStripLabel1").Text)
+            Assert.Equal("15.0|4.0|19.0|15.0|0.0", d.Sql(Archive, "SELECT DISTINCT total1, oral, total2, total_6eme, n7 FROM candidat"))
+            Donnees.Controle(Of DataGridView)(f, "CandidatDataGridView").SelectAll()
+            Cliquer(f, "CandidatDataGridView_Click")
+            Cliquer(f, "CopierToolStripMenuItem_Click")
+            Assert.Contains("FALL", Clipboard.GetText())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Regle_les_notes_orales_s_enregistrent_a_l_etape_4_seulement()
+        Using d As New Donnees()
+            Dim f = Orales(Principale(d, 6))
+            Assert.False(Donnees.Controle(Of ToolStripButton)(f, "CandidatBindingNavigatorSaveItem").Enabled)
+            Candidats(f).Position = 0
+            Saisir(f, "_2n1TextBox", "8")
+            Cliquer(f, "EnregistrerToolStripMenuItem_Click")
+            Assert.Equal("", d.Sql(Archive, "SELECT [2n1] FROM candidat WHERE N_ordre = 1"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BFEM_notes_orales_ouvre_les_notes_du_premier_groupe()
+        Using d As New Donnees()
+            Cliquer(Donnees.Principale("BFEM"), "m_notes_orales_Click")
+            Assert.Equal("NOTES 1ER GROUPE", Application.OpenForms.OfType(Of F_ecrits)().Single().Text)
+        End Using
+    End Sub
 End Class
