@@ -76,6 +76,14 @@ Public Class NotesTests
             Cliquer(f, "ChargerToolStripMenuItem_Click")
             Assert.Equal(0, Candidats(f).Count)
             Assert.Equal("Pas d'enregistrement...", Donnees.Controle(Of ToolStripLabel)(f, "ToolStripLabel1").Text)
+            ' As the candidates' N° correction entry opens it: that one number, at once.
+            f.Close()
+            num_correction = 2
+            f = New F_ecrits()
+            f.Show()
+            Assert.Equal("FALL", Ligne(f)("nom"))
+            Assert.Equal(1, Candidats(f).Count)
+            Assert.Equal(0, num_correction)
         End Using
     End Sub
 
@@ -286,13 +294,16 @@ Public Class NotesTests
     End Sub
 
     <Fact>
-    Public Sub O5_O7_O8_Absent_recalcul_des_totaux_et_copie()
+    Public Sub O4_O5_O7_O8_Candidat_suivant_absent_recalcul_des_totaux_et_copie()
         Using d As New Donnees()
             Dim p = Principale(d)
             d.Sql(Archive, "UPDATE candidat SET n1 = 10, n2 = 5, [2n1] = 4")
             Dim f = Orales(p)
+            Boite(f, "Total2TextBox").Focus()
+            Touche(f, "Total2TextBox_KeyDown", "Total2TextBox", Keys.Enter)
+            Assert.Equal(1, Candidats(f).Position)
             Cliquer(f, "AbsenteToolStripMenuItem_Click")
-            Assert.Equal("ABSENT(E)", d.Sql(Archive, "SELECT etat FROM candidat WHERE N_ordre = 1"))
+            Assert.Equal("ABSENT(E)", d.Sql(Archive, "SELECT etat FROM candidat WHERE N_ordre = 2"))
             Donnees.Controle(Of ToolStripButton)(f, "ToolStripButton2").PerformClick()
             Assert.Equal("3 candidats traités", Donnees.Controle(Of ToolStripLabel)(f, "ToolStripLabel1").Text)
             Assert.Equal("15.0|4.0|19.0|15.0|0.0", d.Sql(Archive, "SELECT DISTINCT total1, oral, total2, total_6eme, n7 FROM candidat"))
