@@ -290,6 +290,12 @@ Public Class NotesTests
             Donnees.Appeler(f, "ComboBox1_DropDownClosed", ecoles, EventArgs.Empty)
             Assert.Equal(1, Candidats(f).Count)
             Assert.Equal("FALL", Ligne(f)("nom"))
+            ' A load by the school chosen elsewhere is made once.
+            numEtab = 5001D
+            Cliquer(f, "ChargementToolStripMenuItem_Click")
+            Assert.Equal(1, Candidats(f).Count)
+            Cliquer(f, "ChargementToolStripMenuItem_Click")
+            Assert.Equal(3, Candidats(f).Count)
         End Using
     End Sub
 

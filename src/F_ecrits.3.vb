@@ -124,7 +124,7 @@ Partial Public Class F_ecrits
                 If CandidatBindingSource.Count > 0 Then
                     calcul()
                 End If
-                If CandidatBindingSource.Count < 1 Then
+                If CandidatBindingSource.Count < 0 Then
                     ToolStripLabel1.Text = ("Pas d'enregistrement...")
                 End If
                 Me.Refresh()
