@@ -121,10 +121,6 @@ Public Class TransfertTests
     Public Sub T4_Candidats_d_un_jury_copies_en_classeur_puis_recuperes()
         Using d As New Donnees()
             Ouvrir(d)
-            For Each texte In {"textes juridiques/Arrêté BFEM JUIN 2022.pdf", "textes juridiques/Arrêté BFEM MAI 2021.pdf", "textes juridiques/Décret n°2018-1102 BFEM.pdf", "aides/Manuel module jury 2022.pdf"}
-                Directory.CreateDirectory(Path.GetDirectoryName(d.Fichier(texte)))
-                File.WriteAllText(d.Fichier(texte), "")
-            Next
             Dim t = Transfert(d, "Copier", "Candidats")
             Cocher(t, "choix_jury")
             Choisir(t, "editjury", "J1")
