@@ -1,7 +1,7 @@
 Partial Public Class F_admis
     Inherits System.Windows.Forms.Form
 
-    Private Sub mes_admis_Load(sender As Object, e As EventArgs)
+    Private Sub mes_admis_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' ToUpper lets "c:" match too. A local route is used as a drive path. Any other value
         ' becomes a UNC share, so a route of "PC2" reads "\\PC2\zalsatec silver\model\log.ana".
         Select Case _route.ToUpper
@@ -33,6 +33,9 @@ Partial Public Class F_admis
             Me.R_centreTableAdapter.Fill(Me.ModelDataSet.r_centre)
         Catch ex As Exception
         End Try
+        ' Under Mono the centres do not follow the IEF chosen, and a code typed reaches its row only as it changes.
+        suivre(RidenBindingSource, RidenrcentreBindingSource, "r_iden_r_centre")
+        ecrire_saisie(Me)
         ' The selection and result adapters and OleDbConnection1 are only pointed at cnn here, not
         ' filled. Later queries depend on this step having run.
         SelectionTableAdapter.Connection.ConnectionString = cnn

@@ -138,9 +138,6 @@ Partial Public Class F_admis
         Me.Refresh()
         OleDbConnection1.ConnectionString = cnn
         OleDbConnection1.Open()
-        OleDbCommand1.CommandText = "DELETE FROM SELECTION"
-        x = OleDbCommand1.ExecuteNonQuery()
-        OleDbCommand1.CommandText = txt_code.Text
         x = OleDbCommand1.ExecuteNonQuery()
         OleDbConnection1.Close()
         ToolStripLabel4.Text = CStr(x) & " candidats traités"
@@ -190,6 +187,10 @@ Partial Public Class F_admis
                 OleDbCommand1.CommandText = txt_code.Text
                 run_sql()
                 suivi("TRAITER LES CANDIDATS DE LA LISTE D'ATTENTE")
+            Case "2éme groupe"
+                OleDbCommand1.CommandText = txt_code.Text
+                run_sql()
+                suivi("TRAITER LES CANDIDATS DU 2EME GROUPE")
             Case "Sélection"
                 OleDbCommand1.CommandText = "DELETE FROM selection"
                 run_sql()
@@ -233,7 +234,7 @@ Partial Public Class F_admis
         Me.Refresh()
     End Sub
 
-    Private Sub F_admis_Resize(sender As Object, e As EventArgs)
+    Private Sub F_admis_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         F_interface.WindowState = FormWindowState.Maximized
     End Sub
 

@@ -23,6 +23,7 @@ Partial Class F_admis
         Dim DataGridViewCellStyle14 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(F_admis))
         Me.resultatDataGridView = New System.Windows.Forms.DataGridView()
+        Me.CemDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.NordreDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.NinscritDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.NcorrectionDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -222,7 +223,7 @@ Partial Class F_admis
         DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.resultatDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
-        Me.resultatDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NordreDataGridViewTextBoxColumn, Me.NinscritDataGridViewTextBoxColumn, Me.NcorrectionDataGridViewTextBoxColumn, Me.CentreDataGridViewTextBoxColumn, Me.PrenomDataGridViewTextBoxColumn, Me.NomDataGridViewTextBoxColumn, Me.NeDataGridViewTextBoxColumn, Me.LieuDataGridViewTextBoxColumn, Me.NetablissementDataGridViewTextBoxColumn, Me.EtablissementDataGridViewTextBoxColumn, Me.autre, Me.SexeDataGridViewTextBoxColumn, Me.matricule, Me.diplome, Me.CandidatureDataGridViewTextBoxColumn, Me.EpsDataGridViewTextBoxColumn, Me.EoDataGridViewTextBoxColumn, Me.Lv1DataGridViewTextBoxColumn, Me.Lv2DataGridViewTextBoxColumn, Me.EpDataGridViewTextBoxColumn, Me.EfDataGridViewTextBoxColumn, Me.LocaliteDataGridViewTextBoxColumn, Me.ResultatDataGridViewTextBoxColumn, Me.N1DataGridViewTextBoxColumn, Me.N2DataGridViewTextBoxColumn, Me.N3DataGridViewTextBoxColumn, Me.N4DataGridViewTextBoxColumn, Me.N5DataGridViewTextBoxColumn, Me.N6DataGridViewTextBoxColumn, Me.N7DataGridViewTextBoxColumn, Me.N8DataGridViewTextBoxColumn, Me.N9DataGridViewTextBoxColumn, Me.N10DataGridViewTextBoxColumn, Me.N11DataGridViewTextBoxColumn, Me.N12DataGridViewTextBoxColumn, Me.N13DataGridViewTextBoxColumn, Me.N14DataGridViewTextBoxColumn, Me.N15DataGridViewTextBoxColumn, Me.Total1DataGridViewTextBoxColumn, Me.N1DataGridViewTextBoxColumn1, Me.N2DataGridViewTextBoxColumn1, Me.N3DataGridViewTextBoxColumn1, Me.N4DataGridViewTextBoxColumn1, Me.N5DataGridViewTextBoxColumn1, Me.N6DataGridViewTextBoxColumn1, Me.N7DataGridViewTextBoxColumn1, Me.N8DataGridViewTextBoxColumn1, Me.N9DataGridViewTextBoxColumn1, Me.N10DataGridViewTextBoxColumn1, Me.N11DataGridViewTextBoxColumn1, Me.N12DataGridViewTextBoxColumn1, Me.N13DataGridViewTextBoxColumn1, Me.N14DataGridViewTextBoxColumn1, Me.N15DataGridViewTextBoxColumn1, Me.Total2DataGridViewTextBoxColumn, Me.LoginDataGridViewTextBoxColumn, Me.etat})
+        Me.resultatDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CemDataGridViewTextBoxColumn, Me.NordreDataGridViewTextBoxColumn, Me.NinscritDataGridViewTextBoxColumn, Me.NcorrectionDataGridViewTextBoxColumn, Me.CentreDataGridViewTextBoxColumn, Me.PrenomDataGridViewTextBoxColumn, Me.NomDataGridViewTextBoxColumn, Me.NeDataGridViewTextBoxColumn, Me.LieuDataGridViewTextBoxColumn, Me.NetablissementDataGridViewTextBoxColumn, Me.EtablissementDataGridViewTextBoxColumn, Me.autre, Me.SexeDataGridViewTextBoxColumn, Me.matricule, Me.diplome, Me.CandidatureDataGridViewTextBoxColumn, Me.EpsDataGridViewTextBoxColumn, Me.EoDataGridViewTextBoxColumn, Me.Lv1DataGridViewTextBoxColumn, Me.Lv2DataGridViewTextBoxColumn, Me.EpDataGridViewTextBoxColumn, Me.EfDataGridViewTextBoxColumn, Me.LocaliteDataGridViewTextBoxColumn, Me.ResultatDataGridViewTextBoxColumn, Me.N1DataGridViewTextBoxColumn, Me.N2DataGridViewTextBoxColumn, Me.N3DataGridViewTextBoxColumn, Me.N4DataGridViewTextBoxColumn, Me.N5DataGridViewTextBoxColumn, Me.N6DataGridViewTextBoxColumn, Me.N7DataGridViewTextBoxColumn, Me.N8DataGridViewTextBoxColumn, Me.N9DataGridViewTextBoxColumn, Me.N10DataGridViewTextBoxColumn, Me.N11DataGridViewTextBoxColumn, Me.N12DataGridViewTextBoxColumn, Me.N13DataGridViewTextBoxColumn, Me.N14DataGridViewTextBoxColumn, Me.N15DataGridViewTextBoxColumn, Me.Total1DataGridViewTextBoxColumn, Me.N1DataGridViewTextBoxColumn1, Me.N2DataGridViewTextBoxColumn1, Me.N3DataGridViewTextBoxColumn1, Me.N4DataGridViewTextBoxColumn1, Me.N5DataGridViewTextBoxColumn1, Me.N6DataGridViewTextBoxColumn1, Me.N7DataGridViewTextBoxColumn1, Me.N8DataGridViewTextBoxColumn1, Me.N9DataGridViewTextBoxColumn1, Me.N10DataGridViewTextBoxColumn1, Me.N11DataGridViewTextBoxColumn1, Me.N12DataGridViewTextBoxColumn1, Me.N13DataGridViewTextBoxColumn1, Me.N14DataGridViewTextBoxColumn1, Me.N15DataGridViewTextBoxColumn1, Me.Total2DataGridViewTextBoxColumn, Me.LoginDataGridViewTextBoxColumn, Me.etat})
         Me.resultatDataGridView.DataSource = Me.ResultatBindingSource
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
@@ -247,6 +248,13 @@ Partial Class F_admis
         Me.resultatDataGridView.Size = New System.Drawing.Size(808, 561)
         Me.resultatDataGridView.TabIndex = 3
         Me.resultatDataGridView.TabStop = False
+        '
+        'CemDataGridViewTextBoxColumn
+        '
+        Me.CemDataGridViewTextBoxColumn.DataPropertyName = "cem"
+        Me.CemDataGridViewTextBoxColumn.HeaderText = "Cem"
+        Me.CemDataGridViewTextBoxColumn.Name = "CemDataGridViewTextBoxColumn"
+        Me.CemDataGridViewTextBoxColumn.Visible = False
         '
         'NordreDataGridViewTextBoxColumn
         '

@@ -120,6 +120,10 @@ Partial Public Class F_interface
         afficher_formulaire(F_parametres)
     End Sub
 
+    Private Sub m_publier_Click(sender As Object, e As EventArgs) Handles m_publier.Click
+        afficher_formulaire(F_admis)
+    End Sub
+
     ''' <summary>
     ''' The order is: save the user table, record QUITTER, close FileOpen files, then exit.
     ''' </summary>

@@ -53,10 +53,6 @@ Partial Public Class F_interface
         afficher_formulaire(F_orientations)
     End Sub
 
-    Private Sub m_publier_Click(sender As Object, e As EventArgs) Handles m_publier.Click
-        afficher_formulaire(F_admis)
-    End Sub
-
     Private Sub m_rechercher_candidat_Click(sender As Object, e As EventArgs) Handles m_rechercher_candidat.Click
         afficher_formulaire(F_recherches)
     End Sub

@@ -87,6 +87,8 @@ Partial Public Class modelDataSet
     
     Private tablecachet As cachetDataTable
     
+    Private tableimpressions As impressionsDataTable
+    
     Private relationutilisateur_examen As Global.System.Data.DataRelation
     
     Private relationr_ia_r_iden As Global.System.Data.DataRelation
@@ -465,6 +467,15 @@ Partial Public Class modelDataSet
     End Property
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property impressions() As impressionsDataTable
+        Get
+            Return Me.tableimpressions
+        End Get
+    End Property
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
     Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
         Get
@@ -762,6 +773,12 @@ Partial Public Class modelDataSet
                 Me.tablecachet.InitVars
             End If
         End If
+        Me.tableimpressions = CType(MyBase.Tables("impressions"),impressionsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableimpressions) Is Nothing) Then
+                Me.tableimpressions.InitVars
+            End If
+        End If
         Me.relationutilisateur_examen = Me.Relations("utilisateur_examen")
         Me.relationr_ia_r_iden = Me.Relations("r_ia_r_iden")
         Me.relationr_iden_r_centre = Me.Relations("r_iden_r_centre")
@@ -856,6 +873,8 @@ Partial Public Class modelDataSet
         MyBase.Tables.Add(Me.tableentete_note)
         Me.tablecachet = New cachetDataTable()
         MyBase.Tables.Add(Me.tablecachet)
+        Me.tableimpressions = New impressionsDataTable()
+        MyBase.Tables.Add(Me.tableimpressions)
         Me.relationutilisateur_examen = New Global.System.Data.DataRelation("utilisateur_examen", New Global.System.Data.DataColumn() {Me.tableutilisateur.idColumn}, New Global.System.Data.DataColumn() {Me.tableexamen.id_userColumn}, false)
         Me.Relations.Add(Me.relationutilisateur_examen)
         Me.relationr_ia_r_iden = New Global.System.Data.DataRelation("r_ia_r_iden", New Global.System.Data.DataColumn() {Me.tabler_ia.c1Column}, New Global.System.Data.DataColumn() {Me.tabler_iden.c1Column}, false)
@@ -1007,6 +1026,9 @@ Partial Public Class modelDataSet
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Public Delegate Sub cachetRowChangeEventHandler(ByVal sender As Object, ByVal e As cachetRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public Delegate Sub impressionsRowChangeEventHandler(ByVal sender As Object, ByVal e As impressionsRowChangeEvent)
     
     '''<summary>
     '''Represents the strongly named DataTable class.
@@ -5937,6 +5959,40 @@ Partial Public Class modelDataSet
         
         Private columnannee As Global.System.Data.DataColumn
         
+        Private columnm_option As Global.System.Data.DataColumn
+        
+        Private columnN_arrete As Global.System.Data.DataColumn
+        
+        Private columnDate_arrete As Global.System.Data.DataColumn
+        
+        Private columnDate_pv As Global.System.Data.DataColumn
+        
+        Private columndte_session As Global.System.Data.DataColumn
+        
+        Private columnetat As Global.System.Data.DataColumn
+        
+        Private columndate_ed As Global.System.Data.DataColumn
+        
+        Private columnnom_centre As Global.System.Data.DataColumn
+        
+        Private columnaut_valider As Global.System.Data.DataColumn
+        
+        Private columnfait_a As Global.System.Data.DataColumn
+        
+        Private columnia As Global.System.Data.DataColumn
+        
+        Private columniden As Global.System.Data.DataColumn
+        
+        Private columntype_diplome As Global.System.Data.DataColumn
+        
+        Private columnN_etablissement As Global.System.Data.DataColumn
+        
+        Private columnvalide As Global.System.Data.DataColumn
+        
+        Private columnetablissement As Global.System.Data.DataColumn
+        
+        Private columnjury As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -5998,6 +6054,142 @@ Partial Public Class modelDataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property m_optionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_option
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property N_arreteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnN_arrete
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Date_arreteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDate_arrete
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Date_pvColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDate_pv
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property dte_sessionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndte_session
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property etatColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnetat
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property date_edColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndate_ed
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property nom_centreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnom_centre
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property aut_validerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaut_valider
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property fait_aColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfait_a
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property iaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnia
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property idenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columniden
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property type_diplomeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntype_diplome
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property N_etablissementColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnN_etablissement
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property valideColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnvalide
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property etablissementColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnetablissement
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property juryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnjury
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -6034,9 +6226,9 @@ Partial Public Class modelDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AdddiplomeRow(ByVal N_centre As Integer, ByVal examen As String, ByVal annee As Integer) As diplomeRow
+        Public Overloads Function AdddiplomeRow(ByVal N_centre As Integer, ByVal examen As String, ByVal annee As Integer, ByVal m_option As String, ByVal N_arrete As String, ByVal Date_arrete As Date, ByVal Date_pv As Date, ByVal dte_session As Date, ByVal etat As String, ByVal date_ed As Date, ByVal nom_centre As String, ByVal aut_valider As String, ByVal fait_a As String, ByVal ia As String, ByVal iden As String, ByVal type_diplome As String, ByVal N_etablissement As Decimal, ByVal valide As String, ByVal etablissement As String, ByVal jury As String) As diplomeRow
             Dim rowdiplomeRow As diplomeRow = CType(Me.NewRow,diplomeRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, N_centre, examen, annee}
+            Dim columnValuesArray() As Object = New Object() {Nothing, N_centre, examen, annee, m_option, N_arrete, Date_arrete, Date_pv, dte_session, etat, date_ed, nom_centre, aut_valider, fait_a, ia, iden, type_diplome, N_etablissement, valide, etablissement, jury}
             rowdiplomeRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowdiplomeRow)
             Return rowdiplomeRow
@@ -6069,6 +6261,23 @@ Partial Public Class modelDataSet
             Me.columnN_centre = MyBase.Columns("N_centre")
             Me.columnexamen = MyBase.Columns("examen")
             Me.columnannee = MyBase.Columns("annee")
+            Me.columnm_option = MyBase.Columns("m_option")
+            Me.columnN_arrete = MyBase.Columns("N_arrete")
+            Me.columnDate_arrete = MyBase.Columns("Date_arrete")
+            Me.columnDate_pv = MyBase.Columns("Date_pv")
+            Me.columndte_session = MyBase.Columns("dte_session")
+            Me.columnetat = MyBase.Columns("etat")
+            Me.columndate_ed = MyBase.Columns("date_ed")
+            Me.columnnom_centre = MyBase.Columns("nom_centre")
+            Me.columnaut_valider = MyBase.Columns("aut_valider")
+            Me.columnfait_a = MyBase.Columns("fait_a")
+            Me.columnia = MyBase.Columns("ia")
+            Me.columniden = MyBase.Columns("iden")
+            Me.columntype_diplome = MyBase.Columns("type_diplome")
+            Me.columnN_etablissement = MyBase.Columns("N_etablissement")
+            Me.columnvalide = MyBase.Columns("valide")
+            Me.columnetablissement = MyBase.Columns("etablissement")
+            Me.columnjury = MyBase.Columns("jury")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -6082,6 +6291,40 @@ Partial Public Class modelDataSet
             MyBase.Columns.Add(Me.columnexamen)
             Me.columnannee = New Global.System.Data.DataColumn("annee", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnannee)
+            Me.columnm_option = New Global.System.Data.DataColumn("m_option", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_option)
+            Me.columnN_arrete = New Global.System.Data.DataColumn("N_arrete", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnN_arrete)
+            Me.columnDate_arrete = New Global.System.Data.DataColumn("Date_arrete", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDate_arrete)
+            Me.columnDate_pv = New Global.System.Data.DataColumn("Date_pv", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDate_pv)
+            Me.columndte_session = New Global.System.Data.DataColumn("dte_session", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndte_session)
+            Me.columnetat = New Global.System.Data.DataColumn("etat", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnetat)
+            Me.columndate_ed = New Global.System.Data.DataColumn("date_ed", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndate_ed)
+            Me.columnnom_centre = New Global.System.Data.DataColumn("nom_centre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnom_centre)
+            Me.columnaut_valider = New Global.System.Data.DataColumn("aut_valider", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaut_valider)
+            Me.columnfait_a = New Global.System.Data.DataColumn("fait_a", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfait_a)
+            Me.columnia = New Global.System.Data.DataColumn("ia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnia)
+            Me.columniden = New Global.System.Data.DataColumn("iden", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniden)
+            Me.columntype_diplome = New Global.System.Data.DataColumn("type_diplome", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntype_diplome)
+            Me.columnN_etablissement = New Global.System.Data.DataColumn("N_etablissement", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnN_etablissement)
+            Me.columnvalide = New Global.System.Data.DataColumn("valide", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvalide)
+            Me.columnetablissement = New Global.System.Data.DataColumn("etablissement", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnetablissement)
+            Me.columnjury = New Global.System.Data.DataColumn("jury", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnjury)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid}, true))
             Me.columnid.AutoIncrement = true
             Me.columnid.AutoIncrementSeed = -1
@@ -6089,6 +6332,18 @@ Partial Public Class modelDataSet
             Me.columnid.AllowDBNull = false
             Me.columnid.Unique = true
             Me.columnexamen.MaxLength = 255
+            Me.columnm_option.MaxLength = 255
+            Me.columnN_arrete.MaxLength = 255
+            Me.columnetat.MaxLength = 255
+            Me.columnnom_centre.MaxLength = 255
+            Me.columnaut_valider.MaxLength = 255
+            Me.columnfait_a.MaxLength = 255
+            Me.columnia.MaxLength = 255
+            Me.columniden.MaxLength = 255
+            Me.columntype_diplome.MaxLength = 255
+            Me.columnvalide.MaxLength = 255
+            Me.columnetablissement.MaxLength = 255
+            Me.columnjury.MaxLength = 255
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -12938,6 +13193,8 @@ Partial Public Class modelDataSet
         
         Private columncode As Global.System.Data.DataColumn
         
+        Private columnexamen As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -12991,6 +13248,14 @@ Partial Public Class modelDataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property examenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnexamen
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -13027,9 +13292,9 @@ Partial Public Class modelDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function Addtxt_sqlRow(ByVal nom As String, ByVal code As String) As txt_sqlRow
+        Public Overloads Function Addtxt_sqlRow(ByVal nom As String, ByVal code As String, ByVal examen As String) As txt_sqlRow
             Dim rowtxt_sqlRow As txt_sqlRow = CType(Me.NewRow,txt_sqlRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, nom, code}
+            Dim columnValuesArray() As Object = New Object() {Nothing, nom, code, examen}
             rowtxt_sqlRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowtxt_sqlRow)
             Return rowtxt_sqlRow
@@ -13061,6 +13326,7 @@ Partial Public Class modelDataSet
             Me.columnN_ordre = MyBase.Columns("N_ordre")
             Me.columnnom = MyBase.Columns("nom")
             Me.columncode = MyBase.Columns("code")
+            Me.columnexamen = MyBase.Columns("examen")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -13072,6 +13338,8 @@ Partial Public Class modelDataSet
             MyBase.Columns.Add(Me.columnnom)
             Me.columncode = New Global.System.Data.DataColumn("code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncode)
+            Me.columnexamen = New Global.System.Data.DataColumn("examen", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnexamen)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnN_ordre}, true))
             Me.columnN_ordre.AutoIncrement = true
             Me.columnN_ordre.AutoIncrementSeed = -1
@@ -13079,7 +13347,8 @@ Partial Public Class modelDataSet
             Me.columnN_ordre.AllowDBNull = false
             Me.columnN_ordre.Unique = true
             Me.columnnom.MaxLength = 255
-            Me.columncode.MaxLength = 255
+            Me.columncode.MaxLength = 536870910
+            Me.columnexamen.MaxLength = 255
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -14444,6 +14713,8 @@ Partial Public Class modelDataSet
         
         Private columncachet As Global.System.Data.DataColumn
         
+        Private columnid As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -14477,6 +14748,14 @@ Partial Public Class modelDataSet
         Public ReadOnly Property cachetColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncachet
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnid
             End Get
         End Property
         
@@ -14519,10 +14798,16 @@ Partial Public Class modelDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overloads Function AddcachetRow(ByVal cachet As Byte()) As cachetRow
             Dim rowcachetRow As cachetRow = CType(Me.NewRow,cachetRow)
-            Dim columnValuesArray() As Object = New Object() {cachet}
+            Dim columnValuesArray() As Object = New Object() {cachet, Nothing}
             rowcachetRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowcachetRow)
             Return rowcachetRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function FindByid(ByVal id As Integer) As cachetRow
+            Return CType(Me.Rows.Find(New Object() {id}),cachetRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -14543,6 +14828,7 @@ Partial Public Class modelDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitVars()
             Me.columncachet = MyBase.Columns("cachet")
+            Me.columnid = MyBase.Columns("id")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -14550,6 +14836,14 @@ Partial Public Class modelDataSet
         Private Sub InitClass()
             Me.columncachet = New Global.System.Data.DataColumn("cachet", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncachet)
+            Me.columnid = New Global.System.Data.DataColumn("id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid}, true))
+            Me.columnid.AutoIncrement = true
+            Me.columnid.AutoIncrementSeed = -1
+            Me.columnid.AutoIncrementStep = -1
+            Me.columnid.AllowDBNull = false
+            Me.columnid.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -14627,6 +14921,376 @@ Partial Public Class modelDataSet
             Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
             attribute2.Name = "tableTypeName"
             attribute2.FixedValue = "cachetDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class impressionsDataTable
+        Inherits Global.System.Data.TypedTableBase(Of impressionsRow)
+        
+        Private columnn_dossier As Global.System.Data.DataColumn
+        
+        Private columndate_impression As Global.System.Data.DataColumn
+        
+        Private columnobjet As Global.System.Data.DataColumn
+        
+        Private columnetat As Global.System.Data.DataColumn
+        
+        Private columndecideur As Global.System.Data.DataColumn
+        
+        Private columnid_decideur As Global.System.Data.DataColumn
+        
+        Private columnutilisateur As Global.System.Data.DataColumn
+        
+        Private columnannee As Global.System.Data.DataColumn
+        
+        Private columnexamen As Global.System.Data.DataColumn
+        
+        Private columnn_centre As Global.System.Data.DataColumn
+        
+        Private columnid_candidat As Global.System.Data.DataColumn
+        
+        Private columntype_etat As Global.System.Data.DataColumn
+        
+        Private columndate_validation As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "impressions"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property n_dossierColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnn_dossier
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property date_impressionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndate_impression
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property objetColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnobjet
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property etatColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnetat
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property decideurColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndecideur
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property id_decideurColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnid_decideur
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property utilisateurColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnutilisateur
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property anneeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnannee
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property examenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnexamen
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property n_centreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnn_centre
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property id_candidatColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnid_candidat
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property type_etatColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntype_etat
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property date_validationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndate_validation
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Default Public ReadOnly Property Item(ByVal index As Integer) As impressionsRow
+            Get
+                Return CType(Me.Rows(index),impressionsRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event impressionsRowChanging As impressionsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event impressionsRowChanged As impressionsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event impressionsRowDeleting As impressionsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event impressionsRowDeleted As impressionsRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Overloads Sub AddimpressionsRow(ByVal row As impressionsRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Overloads Function AddimpressionsRow(ByVal n_dossier As Integer, ByVal date_impression As Date, ByVal objet As String, ByVal etat As String, ByVal decideur As String, ByVal id_decideur As Integer, ByVal utilisateur As String, ByVal annee As Integer, ByVal examen As String, ByVal n_centre As Integer, ByVal id_candidat As Decimal, ByVal type_etat As String, ByVal date_validation As Date) As impressionsRow
+            Dim rowimpressionsRow As impressionsRow = CType(Me.NewRow,impressionsRow)
+            Dim columnValuesArray() As Object = New Object() {n_dossier, date_impression, objet, etat, decideur, id_decideur, utilisateur, annee, examen, n_centre, id_candidat, type_etat, date_validation}
+            rowimpressionsRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowimpressionsRow)
+            Return rowimpressionsRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function FindByn_dossier(ByVal n_dossier As Integer) As impressionsRow
+            Return CType(Me.Rows.Find(New Object() {n_dossier}),impressionsRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As impressionsDataTable = CType(MyBase.Clone,impressionsDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New impressionsDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnn_dossier = MyBase.Columns("n_dossier")
+            Me.columndate_impression = MyBase.Columns("date_impression")
+            Me.columnobjet = MyBase.Columns("objet")
+            Me.columnetat = MyBase.Columns("etat")
+            Me.columndecideur = MyBase.Columns("decideur")
+            Me.columnid_decideur = MyBase.Columns("id_decideur")
+            Me.columnutilisateur = MyBase.Columns("utilisateur")
+            Me.columnannee = MyBase.Columns("annee")
+            Me.columnexamen = MyBase.Columns("examen")
+            Me.columnn_centre = MyBase.Columns("n_centre")
+            Me.columnid_candidat = MyBase.Columns("id_candidat")
+            Me.columntype_etat = MyBase.Columns("type_etat")
+            Me.columndate_validation = MyBase.Columns("date_validation")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnn_dossier = New Global.System.Data.DataColumn("n_dossier", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnn_dossier)
+            Me.columndate_impression = New Global.System.Data.DataColumn("date_impression", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndate_impression)
+            Me.columnobjet = New Global.System.Data.DataColumn("objet", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnobjet)
+            Me.columnetat = New Global.System.Data.DataColumn("etat", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnetat)
+            Me.columndecideur = New Global.System.Data.DataColumn("decideur", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndecideur)
+            Me.columnid_decideur = New Global.System.Data.DataColumn("id_decideur", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid_decideur)
+            Me.columnutilisateur = New Global.System.Data.DataColumn("utilisateur", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnutilisateur)
+            Me.columnannee = New Global.System.Data.DataColumn("annee", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnannee)
+            Me.columnexamen = New Global.System.Data.DataColumn("examen", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnexamen)
+            Me.columnn_centre = New Global.System.Data.DataColumn("n_centre", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnn_centre)
+            Me.columnid_candidat = New Global.System.Data.DataColumn("id_candidat", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid_candidat)
+            Me.columntype_etat = New Global.System.Data.DataColumn("type_etat", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntype_etat)
+            Me.columndate_validation = New Global.System.Data.DataColumn("date_validation", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndate_validation)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnn_dossier}, true))
+            Me.columnn_dossier.AllowDBNull = false
+            Me.columnn_dossier.Unique = true
+            Me.columnobjet.MaxLength = 255
+            Me.columnetat.MaxLength = 255
+            Me.columndecideur.MaxLength = 255
+            Me.columnutilisateur.MaxLength = 255
+            Me.columnexamen.MaxLength = 255
+            Me.columntype_etat.MaxLength = 255
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function NewimpressionsRow() As impressionsRow
+            Return CType(Me.NewRow,impressionsRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New impressionsRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(impressionsRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.impressionsRowChangedEvent) Is Nothing) Then
+                RaiseEvent impressionsRowChanged(Me, New impressionsRowChangeEvent(CType(e.Row,impressionsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.impressionsRowChangingEvent) Is Nothing) Then
+                RaiseEvent impressionsRowChanging(Me, New impressionsRowChangeEvent(CType(e.Row,impressionsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.impressionsRowDeletedEvent) Is Nothing) Then
+                RaiseEvent impressionsRowDeleted(Me, New impressionsRowChangeEvent(CType(e.Row,impressionsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.impressionsRowDeletingEvent) Is Nothing) Then
+                RaiseEvent impressionsRowDeleting(Me, New impressionsRowChangeEvent(CType(e.Row,impressionsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub RemoveimpressionsRow(ByVal row As impressionsRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As modelDataSet = New modelDataSet()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "impressionsDataTable"
             type.Attributes.Add(attribute2)
             type.Particle = sequence
             Return type
@@ -17813,6 +18477,261 @@ Partial Public Class modelDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property m_option() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablediplome.m_optionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'm_option' dans la table 'diplome' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablediplome.m_optionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property N_arrete() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablediplome.N_arreteColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'N_arrete' dans la table 'diplome' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablediplome.N_arreteColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Date_arrete() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablediplome.Date_arreteColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Date_arrete' dans la table 'diplome' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablediplome.Date_arreteColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Date_pv() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablediplome.Date_pvColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Date_pv' dans la table 'diplome' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablediplome.Date_pvColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property dte_session() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablediplome.dte_sessionColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'dte_session' dans la table 'diplome' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablediplome.dte_sessionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property etat() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablediplome.etatColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'etat' dans la table 'diplome' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablediplome.etatColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property date_ed() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablediplome.date_edColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'date_ed' dans la table 'diplome' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablediplome.date_edColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property nom_centre() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablediplome.nom_centreColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'nom_centre' dans la table 'diplome' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablediplome.nom_centreColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property aut_valider() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablediplome.aut_validerColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'aut_valider' dans la table 'diplome' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablediplome.aut_validerColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property fait_a() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablediplome.fait_aColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'fait_a' dans la table 'diplome' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablediplome.fait_aColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property ia() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablediplome.iaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'ia' dans la table 'diplome' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablediplome.iaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property iden() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablediplome.idenColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'iden' dans la table 'diplome' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablediplome.idenColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property type_diplome() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablediplome.type_diplomeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'type_diplome' dans la table 'diplome' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablediplome.type_diplomeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property N_etablissement() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablediplome.N_etablissementColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'N_etablissement' dans la table 'diplome' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablediplome.N_etablissementColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property valide() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablediplome.valideColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'valide' dans la table 'diplome' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablediplome.valideColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property etablissement() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablediplome.etablissementColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'etablissement' dans la table 'diplome' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablediplome.etablissementColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property jury() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablediplome.juryColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'jury' dans la table 'diplome' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablediplome.juryColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Function IsN_centreNull() As Boolean
             Return Me.IsNull(Me.tablediplome.N_centreColumn)
         End Function
@@ -17845,6 +18764,210 @@ Partial Public Class modelDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub SetanneeNull()
             Me(Me.tablediplome.anneeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Ism_optionNull() As Boolean
+            Return Me.IsNull(Me.tablediplome.m_optionColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Setm_optionNull()
+            Me(Me.tablediplome.m_optionColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsN_arreteNull() As Boolean
+            Return Me.IsNull(Me.tablediplome.N_arreteColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetN_arreteNull()
+            Me(Me.tablediplome.N_arreteColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsDate_arreteNull() As Boolean
+            Return Me.IsNull(Me.tablediplome.Date_arreteColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetDate_arreteNull()
+            Me(Me.tablediplome.Date_arreteColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsDate_pvNull() As Boolean
+            Return Me.IsNull(Me.tablediplome.Date_pvColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetDate_pvNull()
+            Me(Me.tablediplome.Date_pvColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Isdte_sessionNull() As Boolean
+            Return Me.IsNull(Me.tablediplome.dte_sessionColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Setdte_sessionNull()
+            Me(Me.tablediplome.dte_sessionColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsetatNull() As Boolean
+            Return Me.IsNull(Me.tablediplome.etatColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetetatNull()
+            Me(Me.tablediplome.etatColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Isdate_edNull() As Boolean
+            Return Me.IsNull(Me.tablediplome.date_edColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Setdate_edNull()
+            Me(Me.tablediplome.date_edColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Isnom_centreNull() As Boolean
+            Return Me.IsNull(Me.tablediplome.nom_centreColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Setnom_centreNull()
+            Me(Me.tablediplome.nom_centreColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Isaut_validerNull() As Boolean
+            Return Me.IsNull(Me.tablediplome.aut_validerColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Setaut_validerNull()
+            Me(Me.tablediplome.aut_validerColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Isfait_aNull() As Boolean
+            Return Me.IsNull(Me.tablediplome.fait_aColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Setfait_aNull()
+            Me(Me.tablediplome.fait_aColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsiaNull() As Boolean
+            Return Me.IsNull(Me.tablediplome.iaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetiaNull()
+            Me(Me.tablediplome.iaColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsidenNull() As Boolean
+            Return Me.IsNull(Me.tablediplome.idenColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetidenNull()
+            Me(Me.tablediplome.idenColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Istype_diplomeNull() As Boolean
+            Return Me.IsNull(Me.tablediplome.type_diplomeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Settype_diplomeNull()
+            Me(Me.tablediplome.type_diplomeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsN_etablissementNull() As Boolean
+            Return Me.IsNull(Me.tablediplome.N_etablissementColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetN_etablissementNull()
+            Me(Me.tablediplome.N_etablissementColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsvalideNull() As Boolean
+            Return Me.IsNull(Me.tablediplome.valideColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetvalideNull()
+            Me(Me.tablediplome.valideColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsetablissementNull() As Boolean
+            Return Me.IsNull(Me.tablediplome.etablissementColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetetablissementNull()
+            Me(Me.tablediplome.etablissementColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsjuryNull() As Boolean
+            Return Me.IsNull(Me.tablediplome.juryColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetjuryNull()
+            Me(Me.tablediplome.juryColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class
@@ -25251,6 +26374,21 @@ Partial Public Class modelDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property examen() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletxt_sql.examenColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'examen' dans la table 'txt_sql' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletxt_sql.examenColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Function IsnomNull() As Boolean
             Return Me.IsNull(Me.tabletxt_sql.nomColumn)
         End Function
@@ -25271,6 +26409,18 @@ Partial Public Class modelDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub SetcodeNull()
             Me(Me.tabletxt_sql.codeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsexamenNull() As Boolean
+            Return Me.IsNull(Me.tabletxt_sql.examenColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetexamenNull()
+            Me(Me.tabletxt_sql.examenColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class
@@ -27010,6 +28160,17 @@ Partial Public Class modelDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property id() As Integer
+            Get
+                Return CType(Me(Me.tablecachet.idColumn),Integer)
+            End Get
+            Set
+                Me(Me.tablecachet.idColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Function IscachetNull() As Boolean
             Return Me.IsNull(Me.tablecachet.cachetColumn)
         End Function
@@ -27018,6 +28179,358 @@ Partial Public Class modelDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub SetcachetNull()
             Me(Me.tablecachet.cachetColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class impressionsRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableimpressions As impressionsDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableimpressions = CType(Me.Table,impressionsDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property n_dossier() As Integer
+            Get
+                Return CType(Me(Me.tableimpressions.n_dossierColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableimpressions.n_dossierColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property date_impression() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableimpressions.date_impressionColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'date_impression' dans la table 'impressions' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableimpressions.date_impressionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property objet() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableimpressions.objetColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'objet' dans la table 'impressions' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableimpressions.objetColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property etat() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableimpressions.etatColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'etat' dans la table 'impressions' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableimpressions.etatColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property decideur() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableimpressions.decideurColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'decideur' dans la table 'impressions' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableimpressions.decideurColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property id_decideur() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableimpressions.id_decideurColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'id_decideur' dans la table 'impressions' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableimpressions.id_decideurColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property utilisateur() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableimpressions.utilisateurColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'utilisateur' dans la table 'impressions' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableimpressions.utilisateurColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property annee() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableimpressions.anneeColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'annee' dans la table 'impressions' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableimpressions.anneeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property examen() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableimpressions.examenColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'examen' dans la table 'impressions' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableimpressions.examenColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property n_centre() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableimpressions.n_centreColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'n_centre' dans la table 'impressions' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableimpressions.n_centreColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property id_candidat() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableimpressions.id_candidatColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'id_candidat' dans la table 'impressions' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableimpressions.id_candidatColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property type_etat() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableimpressions.type_etatColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'type_etat' dans la table 'impressions' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableimpressions.type_etatColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property date_validation() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableimpressions.date_validationColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'date_validation' dans la table 'impressions' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableimpressions.date_validationColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Isdate_impressionNull() As Boolean
+            Return Me.IsNull(Me.tableimpressions.date_impressionColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Setdate_impressionNull()
+            Me(Me.tableimpressions.date_impressionColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsobjetNull() As Boolean
+            Return Me.IsNull(Me.tableimpressions.objetColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetobjetNull()
+            Me(Me.tableimpressions.objetColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsetatNull() As Boolean
+            Return Me.IsNull(Me.tableimpressions.etatColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetetatNull()
+            Me(Me.tableimpressions.etatColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsdecideurNull() As Boolean
+            Return Me.IsNull(Me.tableimpressions.decideurColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetdecideurNull()
+            Me(Me.tableimpressions.decideurColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Isid_decideurNull() As Boolean
+            Return Me.IsNull(Me.tableimpressions.id_decideurColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Setid_decideurNull()
+            Me(Me.tableimpressions.id_decideurColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsutilisateurNull() As Boolean
+            Return Me.IsNull(Me.tableimpressions.utilisateurColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetutilisateurNull()
+            Me(Me.tableimpressions.utilisateurColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsanneeNull() As Boolean
+            Return Me.IsNull(Me.tableimpressions.anneeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetanneeNull()
+            Me(Me.tableimpressions.anneeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsexamenNull() As Boolean
+            Return Me.IsNull(Me.tableimpressions.examenColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetexamenNull()
+            Me(Me.tableimpressions.examenColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Isn_centreNull() As Boolean
+            Return Me.IsNull(Me.tableimpressions.n_centreColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Setn_centreNull()
+            Me(Me.tableimpressions.n_centreColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Isid_candidatNull() As Boolean
+            Return Me.IsNull(Me.tableimpressions.id_candidatColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Setid_candidatNull()
+            Me(Me.tableimpressions.id_candidatColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Istype_etatNull() As Boolean
+            Return Me.IsNull(Me.tableimpressions.type_etatColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Settype_etatNull()
+            Me(Me.tableimpressions.type_etatColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Isdate_validationNull() As Boolean
+            Return Me.IsNull(Me.tableimpressions.date_validationColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Setdate_validationNull()
+            Me(Me.tableimpressions.date_validationColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class
@@ -28412,6 +29925,42 @@ Partial Public Class modelDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public ReadOnly Property Row() As cachetRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Public Class impressionsRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As impressionsRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New(ByVal row As impressionsRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Row() As impressionsRow
             Get
                 Return Me.eventRow
             End Get

@@ -13,6 +13,7 @@ Namespace Global.System.Data.OleDb
         Friend Shared Sub Register()
             If registered Then Return
             SqliteFunction.RegisterFunction(GetType(DateValueFunction))
+            SqliteFunction.RegisterFunction(GetType(LeftFunction))
             registered = True
         End Sub
 
@@ -24,6 +25,18 @@ Namespace Global.System.Data.OleDb
             Public Overrides Function Invoke(args() As Object) As Object
                 If TypeOf args(0) Is DBNull Then Return DBNull.Value
                 Return Convert.ToString(args(0), Globalization.CultureInfo.InvariantCulture).Substring(0, 10) & " 00:00:00"
+            End Function
+        End Class
+
+        ' Left$(text, n): the first n characters of the text.
+        <SqliteFunction(Name:="Left$", Arguments:=2, FuncType:=FunctionType.Scalar)>
+        Private Class LeftFunction
+            Inherits SqliteFunction
+
+            Public Overrides Function Invoke(args() As Object) As Object
+                If TypeOf args(0) Is DBNull Then Return DBNull.Value
+                Dim texte = Convert.ToString(args(0), Globalization.CultureInfo.InvariantCulture)
+                Return texte.Substring(0, Math.Min(texte.Length, Convert.ToInt32(args(1))))
             End Function
         End Class
     End Class

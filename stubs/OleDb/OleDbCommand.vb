@@ -196,6 +196,11 @@ Namespace Global.System.Data.OleDb
                                   Function(m) m.Groups(1).Value & Regex.Replace(m.Groups(2).Value, "(^|,)(\s*)\w+\.(\w+)(\s*=)", "$1$2$3$4") & m.Groups(3).Value,
                                   RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             End If
+            ' 2n1, 2n2 ... (names that start with a digit)  ->  [2n1], [2n2] ...
+            s = Regex.Replace(s, "(?<![\w.])(\d+[A-Za-z_]\w*)", "[$1]")
+            ' SELECT TOP n ...  ->  SELECT ... LIMIT n
+            Dim top = Regex.Match(s, "\bSELECT\s+TOP\s+(\d+)\s+", RegexOptions.IgnoreCase)
+            If top.Success Then s = s.Remove(top.Index + 7, top.Length - 7).TrimEnd().TrimEnd(";"c) & " LIMIT " & top.Groups(1).Value
             Return Regex.Replace(s, ChrW(1) & "(\d+)" & ChrW(2), Function(m) kept(Integer.Parse(m.Groups(1).Value)))
         End Function
     End Class
