@@ -1,5 +1,13 @@
 ''' <summary>Deliberation and diplomas: DELIBERER (F_admis), IMPRIMER DIPLOMES (F_diplomes) and DIPLOMES EN INSTANCES (F_diplome_instance).</summary>
 Public Class DeliberationTests
+    Implements IDisposable
+
+    ' The diploma screen reads its dates as a French user's machine writes them (day/month/year).
+    Private ReadOnly culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Threading.Thread.CurrentThread.CurrentCulture = culture
+    End Sub
 
     Private Shared ReadOnly Archive As String = "archives/CFEE" & Date.Now.Year & ".ana"
 
@@ -196,6 +204,148 @@ Public Class DeliberationTests
             Dim g = Donnees.Controle(Of DataGridView)(f, "resultatDataGridView")
             Assert.True(g.Columns(0).Visible)
             Assert.Equal("Cem", g.Columns(0).HeaderText)
+        End Using
+    End Sub
+
+    ''' <summary>A click on a cell of a grid: the cell becomes current, then the grid's handler runs.</summary>
+    Private Shared Sub Cellule(f As Form, grille As String, gestionnaire As String, colonne As Integer, ligne As Integer)
+        Dim g = Donnees.Controle(Of DataGridView)(f, grille)
+        g.CurrentCell = g.Rows(ligne).Cells(colonne)
+        Donnees.Appeler(f, gestionnaire, g, New DataGridViewCellEventArgs(colonne, ligne))
+    End Sub
+
+    ''' <summary>IMPRIMER DIPLOMES on the admitted of the centre (1 and 2 in French, 3 in Franco-Arabic), the Franco-Arabic list loaded.</summary>
+    Private Shared Function Diplomes(d As Donnees) As F_diplomes
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
+        Dim f = Ouvrir(Of F_diplomes)(d, "m_diplomes_Click")
+        d.Sql(Archive, "INSERT INTO resultat (N_ordre, centre, nom, prenom, Eo, N_etablissement, jury, resultat) " &
+              "SELECT N_ordre, centre, nom, prenom, Eo, 5001, 'J1', 'Admis' FROM candidat WHERE total2 >= 95")
+        Cliquer(f, "OptionArabbeToolStripMenuItem_Click")
+        Return f
+    End Function
+
+    Private Shared Function Resultats(f As Form) As BindingSource
+        Return Donnees.Controle(Of BindingSource)(f, "ResultatBindingSource")
+    End Function
+
+    <Fact>
+    Public Sub D1_Les_admis_du_centre_se_chargent_par_option_avec_la_fiche_du_diplome()
+        Using d As New Donnees()
+            Dim f = Diplomes(d)
+            Assert.Equal(1, Resultats(f).Count)
+            Assert.Equal("SECK", CType(Resultats(f).Current, DataRowView)("nom"))
+            Assert.Equal("101|CENTRE A|CFEE|" & Date.Now.Year, d.Sql(Archive, "SELECT N_centre, nom_centre, examen, annee FROM diplome"))
+            Cliquer(f, "ARABEToolStripMenuItem_Click")
+            Assert.Equal(0, Resultats(f).Count)
+            Assert.Equal("1", d.Sql(Archive, "SELECT COUNT(*) FROM diplome"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub D2_Filtrer_par_etablissement_et_rechercher_par_nom()
+        Using d As New Donnees()
+            Dim f = Diplomes(d)
+            Cliquer(f, "bnt_filtrer_Click")
+            Assert.Equal(3, Resultats(f).Count)
+            Donnees.Controle(Of TextBox)(f, "mon_nom").Text = "FA"
+            Assert.Equal(1, Resultats(f).Count)
+            Assert.Equal("FALL", CType(Resultats(f).Current, DataRowView)("nom"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub D3_La_fiche_du_diplome_et_les_resultats_s_enregistrent()
+        Using d As New Donnees()
+            Dim f = Diplomes(d)
+            Donnees.Controle(Of TextBox)(f, "N_arreteTextBox").Text = "A-2024-17"
+            Donnees.Controle(Of TextBox)(f, "Fait_aTextBox").Text = "DAKAR"
+            CType(Resultats(f).Current, DataRowView)("prenom") = "FATOUMATA"
+            Cliquer(f, "ResultatBindingNavigatorSaveItem_Click")
+            Assert.Equal("A-2024-17|DAKAR", d.Sql(Archive, "SELECT N_arrete, fait_a FROM diplome"))
+            Assert.Equal("FATOUMATA", d.Sql(Archive, "SELECT prenom FROM resultat WHERE N_ordre = 3"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub D4_Le_code_du_moment_imprime_les_diplomes_du_centre()
+        Using d As New Donnees()
+            Dim f = Diplomes(d)
+            Choisir(f, "x_niveau", "CENTRE")
+            Donnees.Controle(Of ToolStripButton)(f, "imprimer").PerformClick()
+            Donnees.Controle(Of TextBox)(f, "TextBox_code").Text = code_admin & Date.Now.Minute
+            Dim v = Application.OpenForms.OfType(Of F_imprimer)().Single()
+            Assert.IsType(Of diplome_cfee)(monEtat)
+            Assert.Equal("{resultat.centre} =101", monEtat.RecordSelectionFormula)
+            Assert.EndsWith("\zalsatec silver\archives\CFEE" & Date.Now.Year & ".ana", monEtat.ServerName)
+            Assert.Equal("ok|FRANCO-ARABE|CENTRE A", d.Sql(Archive, "SELECT etat, m_option, nom_centre FROM diplome"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub D4_Un_mauvais_code_n_imprime_rien()
+        Using d As New Donnees()
+            Dim f = Diplomes(d)
+            Donnees.Controle(Of ToolStripButton)(f, "imprimer").PerformClick()
+            Dim code = Donnees.Controle(Of TextBox)(f, "TextBox_code")
+            code.Text = code_admin & ((Date.Now.Minute + 30) Mod 60 + 100)
+            Assert.Empty(Application.OpenForms.OfType(Of F_imprimer)())
+            Assert.Equal("", code.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub D5_Une_demande_d_impression_prend_le_numero_suivant_et_previent_le_decideur()
+        Using d As New Donnees()
+            d.Sql("model/log.ana", "INSERT INTO impressions (n_dossier, etat) VALUES (41, 'I')")
+            Dim f = Diplomes(d)
+            id_user = 2
+            Cellule(f, "ResultatDataGridView", "ResultatDataGridView_CellContentClick", 1, 0)
+            Assert.Equal("42|EDITION|E|ADMIN|1|CFEE|101|3|DIPLOME", d.Sql("model/log.ana", "SELECT n_dossier, objet, etat, decideur, id_decideur, examen, n_centre, id_candidat, type_etat FROM impressions WHERE n_dossier > 41"))
+            Assert.Equal("1|2|Demande d'impression CFEE N° 42 initié par ADMIN", d.Sql("model/log.ana", "SELECT id_destinataire, id_contact, message FROM messages"))
+            Assert.Equal(1, Donnees.Controle(Of BindingSource)(f, "ImpressionsBindingSource").Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub D6_Le_decideur_imprime_la_demande_choisie_dans_l_historique()
+        Using d As New Donnees()
+            d.Sql("model/log.ana", "INSERT INTO impressions (n_dossier, etat, id_candidat, examen) VALUES (41, 'E', 3, 'CFEE'), (42, 'I', 3, 'CFEE')")
+            Dim f = Diplomes(d)
+            Donnees.Controle(Of ToolStripButton)(f, "bnt_impression").PerformClick()
+            Assert.True(Donnees.Controle(Of Panel)(f, "Panel_impression").Visible)
+            Assert.Equal(2, Donnees.Controle(Of BindingSource)(f, "ImpressionsBindingSource").Count)
+            mon_level = 2
+            Cellule(f, "ImpressionsDataGridView", "ImpressionsDataGridView_CellContentClick", 8, 0)
+            Assert.Equal("41|I", d.Sql("model/log.ana", "SELECT n_dossier, etat FROM impressions WHERE n_dossier = 41"))
+            Application.OpenForms.OfType(Of F_imprimer)().Single()
+            Assert.Equal("{resultat.N_ordre} like '3'", monEtat.RecordSelectionFormula)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub D8_Reinitialiser_supprime_les_resultats_du_centre()
+        Using d As New Donnees()
+            Dim f = Diplomes(d)
+            Donnees.Controle(Of ToolStripButton)(f, "bnt_reinitialiser").PerformClick()
+            Assert.Equal("0", d.Sql(Archive, "SELECT COUNT(*) FROM resultat"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub D9_D10_La_colonne_etablissement_s_affiche_la_grille_se_copie_et_se_parcourt()
+        Using d As New Donnees()
+            Dim f = Diplomes(d)
+            Cliquer(f, "bnt_filtrer_Click")
+            Dim g = Donnees.Controle(Of DataGridView)(f, "ResultatDataGridView")
+            Cliquer(f, "bnt_changer_etab_Click")
+            Assert.True(g.Columns(12).Visible)
+            Cliquer(f, "SuivantToolStripMenuItem_Click")
+            Assert.Equal(1, Resultats(f).Position)
+            g.ClearSelection()
+            g.Rows(1).Cells(12).Selected = True
+            Cliquer(f, "ResultatDataGridView_Click")
+            Cliquer(f, "CopierToolStripMenuItem_Click")
+            Assert.Equal("5001", Clipboard.GetText().Trim())
         End Using
     End Sub
 

@@ -98,6 +98,7 @@ Partial Public Class F_diplomes
         ' valider_centre runs before Fill, so the grid shows the row after it is updated.
         DiplomeTableAdapter.valider_centre(numCentre, ComboBox_centre.Text, _db, an, ComboBox_option.Text)
         DiplomeTableAdapter.Fill(ModelDataSet.diplome)
+        DiplomeBindingSource.ResetCurrentItem()
         x_imprimer.Text = "DIPLOME"
         Date_edition.Value = Date.UtcNow.Date
 
@@ -130,7 +131,7 @@ Partial Public Class F_diplomes
 
     Private Sub affiche_centre()
         F_interface.CentreBindingSource.MoveFirst()
-        F_interface.CentreBindingSource.Find("N_centre", numCentre)
+        F_interface.CentreBindingSource.Position = F_interface.CentreBindingSource.Find("N_centre", numCentre)
     End Sub
 
     Private Sub CentreToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CentreToolStripMenuItem.Click

@@ -193,11 +193,11 @@ Partial Class F_diplomes
                 Case "C:"
                     MessagesTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _route & "\zalsatec silver\model\log.ana;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_LOG_DB_PASSWORD"
                 Case Else
-                    Log_utilisateurTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=\\" & _route & "\zalsatec silver\model\log.ana;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_LOG_DB_PASSWORD"
+                    MessagesTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=\\" & _route & "\zalsatec silver\model\log.ana;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_LOG_DB_PASSWORD"
             End Select
             ' The message is dated with today's UTC date, and the refill on the next line reads
             ' the current user's messages for that same date.
-            Me.MessagesTableAdapter.ecrire(id_decideur, "Demande d'impression " & _db & " N° " & x_num & " initié par " & user, Date.UtcNow.Date, id_decideur)
+            Me.MessagesTableAdapter.ecrire(id_decideur, "Demande d'impression " & _db & " N° " & x_num & " initié par " & user, Date.UtcNow.Date, id_user)
             Me.MessagesTableAdapter.FillBy(Me.ModelDataSet.messages, id_user, Date.UtcNow.Date)
             etat.Text = "Demande n°" & x_num & " envoyé à " & mon_decideur
             ' This reset must come before valider_diplome, which saves Date_edition as the edition
@@ -237,10 +237,10 @@ Partial Class F_diplomes
 
     End Sub
 
-    Private Sub F_diplomes_Resize(sender As Object, e As System.EventArgs)
+    Private Sub F_diplomes_Resize(sender As Object, e As System.EventArgs) Handles Me.Resize
         F_interface.WindowState = FormWindowState.Maximized
     End Sub
-    Private Sub F_diplomes_Load(sender As Object, e As System.EventArgs)
+    Private Sub F_diplomes_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         Select Case _route.ToUpper
             Case "C:"
@@ -266,6 +266,16 @@ Partial Class F_diplomes
         Me.JuryTableAdapter.Connection.ConnectionString = cnn
         Me.JuryTableAdapter.Fill(Me.ModelDataSet.jury)
         Me.Text = "DIPLOMES" & " - " & nomCentre(numCentre)
+        ' Under Mono the IEF, centres and schools do not follow the IA and centre chosen, and the
+        ' settings typed reach their row only as they change.
+        suivre(RiaBindingSource, RiaridenBindingSource, "r_ia_r_iden")
+        suivre(RiaridenBindingSource, RidenrcentreBindingSource, "r_iden_r_centre")
+        suivre(RidenrcentreBindingSource, RcentreetablissementBindingSource, "r_centre_etablissement")
+        ecrire_saisie(Me)
+        ' Under Mono a date bound to an empty value throws, where Windows leaves the date shown.
+        For Each p As DateTimePicker In {Date_arreteDateTimePicker, Date_pvDateTimePicker, Dte_sessionDateTimePicker, Date_edition}
+            p.DataBindings("Value").NullValue = p.Value
+        Next
         Me.Refresh()
 
     End Sub
@@ -407,7 +417,7 @@ Partial Class F_diplomes
 
 
     End Sub
-    Private Sub ImpressionsDataGridView_Click(sender As Object, e As EventArgs)
+    Private Sub ImpressionsDataGridView_Click(sender As Object, e As EventArgs) Handles ImpressionsDataGridView.Click
         d = ImpressionsDataGridView.GetClipboardContent()
 
 
@@ -486,10 +496,10 @@ Partial Class F_diplomes
                                 Exit Select
                         End Select
 
-                        ' The request x_num is marked "I" with a UTC timestamp before the print
+                        ' The request clicked is marked "I" with a UTC timestamp before the print
                         ' form opens. The list is then reloaded with state "E" for the current
                         ' user.
-                        ImpressionsTableAdapter.enregistrer("I", Date.UtcNow, x_num)
+                        ImpressionsTableAdapter.enregistrer("I", Date.UtcNow, n_dossier.Text)
                         ImpressionsTableAdapter.FillBy3(ModelDataSet.impressions, "E", user)
 
                         impression()

@@ -32,7 +32,7 @@ Partial Public Class F_diplomes
     End Sub
 
     Private Sub bnt_jury_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnt_jury.Click
-        Me.ResultatTableAdapter.FillBy3(Me.ModelDataSet.resultat, numCentre, Me.ComboBox_jury.SelectedText)
+        Me.ResultatTableAdapter.FillBy3(Me.ModelDataSet.resultat, numCentre, Me.ComboBox_jury.SelectedValue)
     End Sub
 
     Private Sub imprimer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imprimer.Click
