@@ -349,4 +349,91 @@ Public Class DeliberationTests
         End Using
     End Sub
 
+    ''' <summary>DIPLOMES EN INSTANCES on three requests for candidate 3: 41 waiting from SECRETAIRE, 42 validated for ADMIN, 43 printed; the view chosen shown.</summary>
+    Private Shared Function Instances(d As Donnees, vue As String) As F_diplome_instance
+        d.Sql("model/route.ana", "INSERT INTO utilisateur (id, utilisateur, userLevel, id_decideur) VALUES (2, 'SECRETAIRE', 3, 1)")
+        d.Sql("model/log.ana", "INSERT INTO impressions (n_dossier, objet, etat, decideur, id_decideur, utilisateur, annee, examen, n_centre, id_candidat, type_etat) VALUES " &
+              "(41, 'EDITION', 'E', 'ADMIN', 1, 'SECRETAIRE', " & Date.Now.Year & ", 'CFEE', 101, 3, 'DIPLOME')," &
+              "(42, 'EDITION', 'V', 'ADMIN', 1, 'ADMIN', " & Date.Now.Year & ", 'CFEE', 101, 3, 'DIPLOME')," &
+              "(43, 'DUPLICATA', 'I', 'ADMIN', 1, 'ADMIN', " & Date.Now.Year & ", 'CFEE', 101, 3, 'ATTESTATION')")
+        Dim f = Ouvrir(Of F_diplome_instance)(d, "m_instance_diplomes_Click")
+        Donnees.Controle(Of ToolStripComboBox)(f, "choix_combo").Text = vue
+        Cliquer(f, "charger_Click")
+        Return f
+    End Function
+
+    Private Shared Function Demandes(f As Form) As BindingSource
+        Return Donnees.Controle(Of BindingSource)(f, "ImpressionsBindingSource")
+    End Function
+
+    <Fact>
+    Public Sub I1_Les_demandes_se_listent_par_etat()
+        Using d As New Donnees()
+            Dim f = Instances(d, "INSTANCES")
+            Assert.Equal(41, CType(Demandes(f).Current, DataRowView)("n_dossier"))
+            Assert.Equal(1, Demandes(f).Count)
+            Donnees.Controle(Of ToolStripComboBox)(f, "choix_combo").Text = "HISTORIQUE"
+            Cliquer(f, "charger_Click")
+            Assert.Equal(43, CType(Demandes(f).Current, DataRowView)("n_dossier"))
+            Donnees.Controle(Of ToolStripComboBox)(f, "choix_combo").Text = "VALIDES"
+            Cliquer(f, "charger_Click")
+            Assert.Equal(42, CType(Demandes(f).Current, DataRowView)("n_dossier"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub I2_Valider_une_demande_previent_son_auteur()
+        Using d As New Donnees()
+            Dim f = Instances(d, "INSTANCES")
+            Cellule(f, "ImpressionsDataGridView", "ImpressionsDataGridView_CellContentClick", 10, 0)
+            Assert.Equal("V|1", d.Sql("model/log.ana", "SELECT etat, date_validation IS NOT NULL FROM impressions WHERE n_dossier = 41"))
+            Assert.Equal("2|1|Demande d'impression N°41 validée par ADMIN", d.Sql("model/log.ana", "SELECT id_destinataire, id_contact, message FROM messages"))
+            Assert.Equal(0, Demandes(f).Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub I3_Une_demande_validee_s_imprime_et_passe_a_l_historique()
+        Using d As New Donnees()
+            Dim f = Instances(d, "VALIDES")
+            Cellule(f, "ImpressionsDataGridView", "ImpressionsDataGridView_CellContentClick", 11, 0)
+            Application.OpenForms.OfType(Of F_imprimer)().Single()
+            Assert.IsType(Of diplome_cfee)(monEtat)
+            Assert.Equal("{resultat.N_ordre} like'3'", monEtat.RecordSelectionFormula)
+            Assert.EndsWith("\zalsatec silver\archives\CFEE" & Date.Now.Year & ".ana", monEtat.ServerName)
+            Assert.Equal("I", d.Sql("model/log.ana", "SELECT etat FROM impressions WHERE n_dossier = 42"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub I4_Le_decideur_imprime_directement_la_demande_en_cours()
+        Using d As New Donnees()
+            Dim f = Instances(d, "INSTANCES")
+            mon_level = 2
+            Cliquer(f, "charger_Click")
+            Assert.True(Donnees.Controle(Of ToolStripButton)(f, "bnt_imprimer").Enabled)
+            Donnees.Controle(Of ToolStripButton)(f, "bnt_imprimer").PerformClick()
+            Application.OpenForms.OfType(Of F_imprimer)().Single()
+            Assert.IsType(Of diplome_cfee)(monEtat)
+            Assert.Equal("{resultat.N_ordre} like'3'", monEtat.RecordSelectionFormula)
+            Assert.EndsWith("\zalsatec silver\archives\CFEE" & Date.Now.Year & ".ana", monEtat.ServerName)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub I5_I6_Le_candidat_de_la_demande_s_affiche_et_la_liste_se_copie()
+        Using d As New Donnees()
+            Dim f = Instances(d, "INSTANCES")
+            Cellule(f, "ImpressionsDataGridView", "ImpressionsDataGridView_CellContentClick", 12, 0)
+            Assert.True(Donnees.Controle(Of Panel)(f, "Panel_afficher").Visible)
+            Assert.Equal("CENTRE A", Donnees.Controle(Of TextBox)(f, "TextBox1").Text)
+            Dim g = Donnees.Controle(Of DataGridView)(f, "ImpressionsDataGridView")
+            g.ClearSelection()
+            g.Rows(0).Cells(0).Selected = True
+            Cliquer(f, "ImpressionsDataGridView_Click")
+            Cliquer(f, "CopierToolStripMenuItem_Click")
+            Assert.Equal("41", Clipboard.GetText().Trim())
+        End Using
+    End Sub
+
 End Class

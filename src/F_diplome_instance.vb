@@ -302,12 +302,10 @@ Select Case declaration._route.ToUpper
                 ' The report and its selection formula are taken from the current row before the
                 ' refill below moves the bound labels.
                 declaration.selection_repport = "{resultat.N_ordre} like'" & x_candidat.Text & "'"
-                ' The archive path joins route, "archives\", database name and year with no
-                ' separator added after the route.
-                declaration.server_report = declaration._route & "archives\" & declaration._db & declaration.an & ".ana"
+                declaration.server_report = declaration._route & "\zalsatec silver\archives\" & declaration._db & declaration.an & ".ana"
                 type_diplome()
                 impression()
-                ImpressionsTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + declaration._route + "zalsatec silver\model\log.ana;Persist Security Info=True;Jet OLEDB:Database Password=LOG_DB_PASSWORD"
+                ImpressionsTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + declaration._route + "\zalsatec silver\model\log.ana;Persist Security Info=True;Jet OLEDB:Database Password=LOG_DB_PASSWORD"
                 ImpressionsTableAdapter.enregistrer("I", Date.UtcNow, Convert.ToInt32(x_dossier.Text))
                 ImpressionsTableAdapter.FillBy3(modelDataSet.impressions, "V", declaration.user)
 
@@ -365,10 +363,8 @@ Select Case declaration._route.ToUpper
     End Sub
 
     Private Sub bnt_imprimer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnt_imprimer.Click
-        ' This filters on resultat.id, whereas printing from the grid filters on resultat.N_ordre.
-        ' Both compare against the same id_candidat value.
-        declaration.selection_repport = "{resultat.id} like'" & x_candidat.Text & "'"
-        declaration.server_report = declaration._route & "archives\" & declaration._db & declaration.an & ".ana"
+        declaration.selection_repport = "{resultat.N_ordre} like'" & x_candidat.Text & "'"
+        declaration.server_report = declaration._route & "\zalsatec silver\archives\" & declaration._db & declaration.an & ".ana"
         type_diplome()
         Select Case declaration._route.ToUpper
             Case "C:"

@@ -63,6 +63,10 @@ Partial Public Class F_interface
         afficher_formulaire(F_imprimer_speciaux)
     End Sub
 
+    Private Sub m_instance_diplomes_Click(sender As Object, e As EventArgs) Handles m_instance_diplomes.Click
+        afficher_formulaire(F_diplome_instance)
+    End Sub
+
     Private Sub m_izi_Click(sender As Object, e As EventArgs) Handles m_izi.Click
         Dim orthographe As ProcessStartInfo
         etat_barre.Text = "Ouverture en cours..."

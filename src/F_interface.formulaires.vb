@@ -16,10 +16,6 @@ Partial Public Class F_interface
         afficher_formulaire(F_numero_inscrit)
     End Sub
 
-    Private Sub m_instance_diplomes_Click(sender As Object, e As EventArgs) Handles m_instance_diplomes.Click
-        afficher_formulaire(F_diplome_instance)
-    End Sub
-
     ''' <summary>
     ''' num_correction is cleared before the entry form opens.
     ''' </summary>
