@@ -282,6 +282,21 @@ Public Class DeliberationTests
     End Sub
 
     <Fact>
+    Public Sub D4_Chaque_niveau_donne_sa_formule_et_chaque_document_son_etat()
+        Using d As New Donnees()
+            Dim f = Diplomes(d)
+            For Each cas In {({"ETABLISSEMENT", "REGISTRE", "{resultat.N_etablissement} =5001"}), ({"IEF", "ATTESTATION", "{resultat.localite} like 'DAKAR PLATEAU'"}), ({"INDIVIDUEL", "ATT. PROVISOIRE", "{resultat.N_ordre} like '3'"})}
+                Choisir(f, "x_niveau", cas(0))
+                Choisir(f, "x_imprimer", cas(1))
+                Donnees.Appeler(f, "imprimer_etat")
+                Assert.Equal(cas(2), selection_repport)
+            Next
+            Assert.IsType(Of Etat_attestation_autre)(monEtat)
+            Assert.Equal("ATTESTATION PROVISOIRE", d.Sql(Archive, "SELECT type_diplome FROM diplome"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub D4_Un_mauvais_code_n_imprime_rien()
         Using d As New Donnees()
             Dim f = Diplomes(d)
