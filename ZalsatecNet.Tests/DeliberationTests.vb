@@ -69,6 +69,16 @@ Public Class DeliberationTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub A3_Un_concours_retient_les_meilleurs_dans_la_limite_des_places()
+        Using d As New Donnees()
+            Dim f = Deliberer(d)
+            Regle(f, "Concours", "Nom", "Comme", "%", "Total", "2", "IA", "Sélection")
+            Cliquer(f, "RésultatToolStripMenuItem_Click")
+            Assert.Equal("1|Sélection" & vbLf & "2|Sélection", d.Sql(Archive, "SELECT N_ordre, resultat FROM selection ORDER BY N_ordre"))
+        End Using
+    End Sub
+
     Private Shared Function Etat(f As Form) As String
         Return Donnees.Controle(Of ToolStripLabel)(f, "ToolStripLabel4").Text
     End Function
