@@ -197,7 +197,7 @@ Namespace Global.System.Data.OleDb
                                   RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             End If
             ' 2n1, 2n2 ... (names that start with a digit)  ->  [2n1], [2n2] ...
-            s = Regex.Replace(s, "(?<![\w.])(\d+[A-Za-z_]\w*)", "[$1]")
+            s = Regex.Replace(s, "(?<![\w.[])(\d+[A-Za-z_]\w*)", "[$1]")
             ' SELECT TOP n ...  ->  SELECT ... LIMIT n
             Dim top = Regex.Match(s, "\bSELECT\s+TOP\s+(\d+)\s+", RegexOptions.IgnoreCase)
             If top.Success Then s = s.Remove(top.Index + 7, top.Length - 7).TrimEnd().TrimEnd(";"c) & " LIMIT " & top.Groups(1).Value
