@@ -51,12 +51,20 @@ Partial Public Class F_interface
         Application.Restart()
     End Sub
 
+    Private Sub m_diplomes_Click(sender As Object, e As EventArgs) Handles m_diplomes.Click
+        afficher_formulaire(F_diplomes)
+    End Sub
+
     Private Sub m_explorateur_centre_Click(sender As Object, e As EventArgs) Handles m_explorateur_centre.Click
         afficher_formulaire(F_Explorer)
     End Sub
 
     Private Sub m_imprime_spéciaux_Click(sender As Object, e As EventArgs) Handles m_imprime_spéciaux.Click
         afficher_formulaire(F_imprimer_speciaux)
+    End Sub
+
+    Private Sub m_instance_diplomes_Click(sender As Object, e As EventArgs) Handles m_instance_diplomes.Click
+        afficher_formulaire(F_diplome_instance)
     End Sub
 
     Private Sub m_izi_Click(sender As Object, e As EventArgs) Handles m_izi.Click
@@ -141,6 +149,10 @@ Partial Public Class F_interface
         ' Pending user edits are saved before the settings screen opens.
         eng_log()
         afficher_formulaire(F_parametres)
+    End Sub
+
+    Private Sub m_publier_Click(sender As Object, e As EventArgs) Handles m_publier.Click
+        afficher_formulaire(F_admis)
     End Sub
 
     ''' <summary>

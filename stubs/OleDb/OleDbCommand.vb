@@ -202,18 +202,15 @@ Namespace Global.System.Data.OleDb
             s = Regex.Replace(s, "\bDELETE\s+\*\s*FROM\b", "DELETE FROM", RegexOptions.IgnoreCase)
             ' 2n1 (a name that starts with a digit)  ->  [2n1]
             s = Regex.Replace(s, "\b\d+[A-Za-z_]\w*", "[$0]")
-            ' UPDATE t SET t.a = 1, t.b = 2 WHERE ...  ->  UPDATE t SET a = 1, b = 2 WHERE ...
+            ' UPDATE t SET t.a = 1, t.[2n1] = 2 WHERE ...  ->  UPDATE t SET a = 1, [2n1] = 2 WHERE ...
             If Regex.IsMatch(s, "^\s*UPDATE\b", RegexOptions.IgnoreCase) Then
                 s = Regex.Replace(s, "(\bSET\b)(.*?)(\bWHERE\b|$)",
-                                  Function(m) m.Groups(1).Value & Regex.Replace(m.Groups(2).Value, "(^|,)(\s*)\w+\.(\w+)(\s*=)", "$1$2$3$4") & m.Groups(3).Value,
+                                  Function(m) m.Groups(1).Value & Regex.Replace(m.Groups(2).Value, "(^|,)(\s*)\w+\.(\w+|" & ChrW(1) & "\d+" & ChrW(2) & "|\[\w+\])(\s*=)", "$1$2$3$4") & m.Groups(3).Value,
                                   RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             End If
-            ' UPDATE t SET t.[2n1] = 0 WHERE ...  ->  UPDATE t SET [2n1] = 0 WHERE ...
-            If Regex.IsMatch(s, "^\s*UPDATE\b", RegexOptions.IgnoreCase) Then
-                s = Regex.Replace(s, "(\bSET\b)(.*?)(\bWHERE\b|$)",
-                                  Function(m) m.Groups(1).Value & Regex.Replace(m.Groups(2).Value, "(^|,)(\s*)\w+\.(" & ChrW(1) & "\d+" & ChrW(2) & ")(\s*=)", "$1$2$3$4") & m.Groups(3).Value,
-                                  RegexOptions.IgnoreCase Or RegexOptions.Singleline)
-            End If
+            ' SELECT TOP n ...  ->  SELECT ... LIMIT n
+            Dim top = Regex.Match(s, "\bSELECT\s+TOP\s+(\d+)\s+", RegexOptions.IgnoreCase)
+            If top.Success Then s = s.Remove(top.Index + 7, top.Length - 7).TrimEnd().TrimEnd(";"c) & " LIMIT " & top.Groups(1).Value
             Return Regex.Replace(s, ChrW(1) & "(\d+)" & ChrW(2), Function(m) kept(Integer.Parse(m.Groups(1).Value)))
         End Function
     End Class
