@@ -9,11 +9,13 @@ runner="$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 results=$(mktemp -d)
 cd "$here/ZalsatecNet.Tests/bin/Debug"
 status=0
-for essai in 1 2; do
+for essai in 1 2 3; do
   status=0
+  rm -f "$results/resultats.xml"
   MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" ZalsatecNet.Tests.dll -noshadow -xml "$results/resultats.xml" || status=$?
-  # A virtual display that could not be opened fails every test: try once more.
-  grep -q "Could not open display" "$results/resultats.xml" 2>/dev/null || break
+  # A virtual display that could not be opened fails every test, and Mono's drawing library now and
+  # then aborts the run when it frees a font (no results at all): try again.
+  [ -f "$results/resultats.xml" ] && ! grep -q "Could not open display" "$results/resultats.xml" && break
   sleep 2
 done
 count() { grep -o "<assembly [^>]* $1=\"[0-9]*\"" "$results/resultats.xml" | grep -o "$1=\"[0-9]*\"" | grep -o '[0-9]*' || echo 0; }
