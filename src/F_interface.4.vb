@@ -144,6 +144,10 @@ Partial Public Class F_interface
         etat_barre.Text = "Prêt"
     End Sub
 
+    Private Sub m_statistiques_Click(sender As Object, e As EventArgs) Handles m_statistiques.Click
+        afficher_formulaire(F_statistiques)
+    End Sub
+
     Private Sub m_imprimer_Click(sender As Object, e As EventArgs) Handles m_imprimer.Click
         afficher_formulaire(F_imprimer_etat)
     End Sub

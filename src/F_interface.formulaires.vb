@@ -61,10 +61,6 @@ Partial Public Class F_interface
         afficher_formulaire(F_recherches)
     End Sub
 
-    Private Sub m_statistiques_Click(sender As Object, e As EventArgs) Handles m_statistiques.Click
-        afficher_formulaire(F_statistiques)
-    End Sub
-
     Private Sub m_transfert_Click(sender As Object, e As EventArgs) Handles m_transfert.Click
         afficher_formulaire(F_transfert)
     End Sub

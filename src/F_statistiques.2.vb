@@ -67,7 +67,7 @@ Partial Public Class F_statistiques
 
     Private Sub F_statistiques_FormClosed(sender As Object, e As FormClosedEventArgs)
     End Sub
-    Private Sub statistiques_Load(sender As Object, e As EventArgs)
+    Private Sub statistiques_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ToolStripLabel1.Text = "Chargement en cours..."
         ToolStripLabel1.Owner.Refresh()

@@ -81,9 +81,12 @@ Partial Public Class F_statistiques
             ToolStripLabel1.Text = "Calcul en cours..."
             Refresh()
             Panel_total.Visible = True
-            ti = StatTableAdapter.total_inscrit
-            tp = StatTableAdapter.total_present
-            ta = StatTableAdapter.total_admis
+            ' The totals are those of the level shown, as charger_donnees loads it.
+            Dim ia As String = If(ComboBox_niveau_0.SelectedIndex = 1, ComboBox_niveau_1.Text, "%")
+            Dim iden As String = If(ComboBox_niveau_0.SelectedIndex = 2, ComboBox_niveau_1.Text, "%")
+            ti = StatTableAdapter.total_inscrit(ia, iden)
+            tp = StatTableAdapter.total_present(ia, iden)
+            ta = StatTableAdapter.total_admis(ia, iden)
 
             Panel_stat.Visible = True
             tti.Text = ti

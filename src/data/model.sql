@@ -154,3 +154,88 @@ CREATE TABLE autre_par_ep (
   examen TEXT COLLATE NOCASE, annee INT, examen_date TEXT COLLATE NOCASE, examen_heure TEXT COLLATE NOCASE,
   lieu TEXT COLLATE NOCASE, coordonnateur TEXT COLLATE NOCASE, Adjoint TEXT COLLATE NOCASE
 );
+
+-- STATISTIQUES: the candidates and results being counted (temp_candidat, temp_resultat), one row of
+-- counts and rates per establishment (stat), the saved query stat_all that makes them, run by name,
+-- and the averages and sample standard deviations of the marks by establishment (moy_etab, ecart_etab).
+CREATE TABLE temp_candidat (
+  N_ordre NUMERIC NOT NULL PRIMARY KEY,
+  N_inscrit INT, N_correction INT, centre INT NOT NULL, jury TEXT COLLATE NOCASE,
+  nom TEXT COLLATE NOCASE, prenom TEXT COLLATE NOCASE, ne TEXT COLLATE NOCASE, lieu TEXT COLLATE NOCASE,
+  N_etablissement NUMERIC, etablissement TEXT COLLATE NOCASE, autre TEXT COLLATE NOCASE, localite TEXT COLLATE NOCASE,
+  eps TEXT COLLATE NOCASE, lv1 TEXT COLLATE NOCASE, lv2 TEXT COLLATE NOCASE,
+  Eo TEXT COLLATE NOCASE, Ep TEXT COLLATE NOCASE, Ef TEXT COLLATE NOCASE,
+  resultat TEXT COLLATE NOCASE, sexe TEXT COLLATE NOCASE,
+  n1 DOUBLE, n2 DOUBLE, n3 DOUBLE, n4 DOUBLE, n5 DOUBLE, n6 DOUBLE, n7 DOUBLE, n8 DOUBLE,
+  n9 DOUBLE, n10 DOUBLE, n11 DOUBLE, n12 DOUBLE, n13 DOUBLE, n14 DOUBLE, n15 DOUBLE, total1 DOUBLE,
+  "2n1" DOUBLE, "2n2" DOUBLE, "2n3" DOUBLE, "2n4" DOUBLE, "2n5" DOUBLE, "2n6" DOUBLE, "2n7" DOUBLE, "2n8" DOUBLE,
+  "2n9" DOUBLE, "2n10" DOUBLE, "2n11" DOUBLE, "2n12" DOUBLE, "2n13" DOUBLE, "2n14" DOUBLE, "2n15" DOUBLE, total2 DOUBLE,
+  oral DOUBLE, etat TEXT COLLATE NOCASE, Candidature TEXT COLLATE NOCASE, login TEXT COLLATE NOCASE,
+  date_heure DATETIME, diplome TEXT COLLATE NOCASE, matricule TEXT COLLATE NOCASE, code_entete INT,
+  etape1 DOUBLE, etape2 DOUBLE, etape3 DOUBLE, moy DOUBLE, moy_etape DOUBLE, total_6eme DOUBLE,
+  date_modification DATETIME, etat_inistial TEXT COLLATE NOCASE, etat_modifie TEXT COLLATE NOCASE
+);
+CREATE TABLE temp_resultat (
+  N_ordre NUMERIC NOT NULL PRIMARY KEY,
+  N_inscrit INT, N_correction INT, centre INT NOT NULL, jury TEXT COLLATE NOCASE,
+  nom TEXT COLLATE NOCASE, prenom TEXT COLLATE NOCASE, ne TEXT COLLATE NOCASE, lieu TEXT COLLATE NOCASE,
+  N_etablissement NUMERIC, etablissement TEXT COLLATE NOCASE, autre TEXT COLLATE NOCASE, localite TEXT COLLATE NOCASE,
+  eps TEXT COLLATE NOCASE, lv1 TEXT COLLATE NOCASE, lv2 TEXT COLLATE NOCASE,
+  Eo TEXT COLLATE NOCASE, Ep TEXT COLLATE NOCASE, Ef TEXT COLLATE NOCASE,
+  resultat TEXT COLLATE NOCASE, sexe TEXT COLLATE NOCASE,
+  n1 DOUBLE, n2 DOUBLE, n3 DOUBLE, n4 DOUBLE, n5 DOUBLE, n6 DOUBLE, n7 DOUBLE, n8 DOUBLE,
+  n9 DOUBLE, n10 DOUBLE, n11 DOUBLE, n12 DOUBLE, n13 DOUBLE, n14 DOUBLE, n15 DOUBLE, total1 DOUBLE,
+  "2n1" DOUBLE, "2n2" DOUBLE, "2n3" DOUBLE, "2n4" DOUBLE, "2n5" DOUBLE, "2n6" DOUBLE, "2n7" DOUBLE, "2n8" DOUBLE,
+  "2n9" DOUBLE, "2n10" DOUBLE, "2n11" DOUBLE, "2n12" DOUBLE, "2n13" DOUBLE, "2n14" DOUBLE, "2n15" DOUBLE, total2 DOUBLE,
+  oral DOUBLE, etat TEXT COLLATE NOCASE, Candidature TEXT COLLATE NOCASE, login TEXT COLLATE NOCASE,
+  date_heure DATETIME, diplome TEXT COLLATE NOCASE, matricule TEXT COLLATE NOCASE, code_entete INT,
+  etape1 DOUBLE, etape2 DOUBLE, etape3 DOUBLE, moy DOUBLE, moy_etape DOUBLE, total_6eme DOUBLE,
+  date_modification DATETIME, etat_inistial TEXT COLLATE NOCASE, etat_modifie TEXT COLLATE NOCASE
+);
+CREATE TABLE stat (
+  Ia TEXT COLLATE NOCASE, Iden TEXT COLLATE NOCASE, Etablissement TEXT COLLATE NOCASE, N_etablissement NUMERIC,
+  autre TEXT COLLATE NOCASE, "Inscrit Fille" INT, "Inscrit Garcon" INT, "Total Inscrit" INT, "Present Fille" INT,
+  "Present Garcon" INT, "Total Present" INT, "Admis Fille" INT, "Admis Garcon" INT, "Total Admis" INT,
+  "Taux Present Fille" DOUBLE, "Taux Present Garcon" DOUBLE, "Taux Present" DOUBLE, "Taux Admis Fille" DOUBLE,
+  "Taux Admis Garcon" DOUBLE, "Taux Admis" DOUBLE, nom_stat TEXT COLLATE NOCASE, resultat TEXT COLLATE NOCASE
+);
+CREATE TABLE saved_queries (name TEXT COLLATE NOCASE PRIMARY KEY, sql TEXT);
+INSERT INTO saved_queries (name, sql) VALUES ('stat_all', 'INSERT INTO stat (Ia, Iden, Etablissement, N_etablissement, autre,
+  [Inscrit Fille], [Inscrit Garcon], [Present Fille], [Present Garcon], [Admis Fille], [Admis Garcon],
+  [Taux Present Fille], [Taux Present Garcon], [Taux Present], [Taux Admis Fille], [Taux Admis Garcon], [Taux Admis])
+SELECT Ia, Iden, Etablissement, N_etablissement, autre, i_f, i_g, p_f, p_g, a_f, a_g,
+  IIf(i_f > 0, Round(100.0 * p_f / i_f, 2), 0), IIf(i_g > 0, Round(100.0 * p_g / i_g, 2), 0),
+  IIf(i_f + i_g > 0, Round(100.0 * (p_f + p_g) / (i_f + i_g), 2), 0),
+  IIf(p_f > 0, Round(100.0 * a_f / p_f, 2), 0), IIf(p_g > 0, Round(100.0 * a_g / p_g, 2), 0),
+  IIf(p_f + p_g > 0, Round(100.0 * (a_f + a_g) / (p_f + p_g), 2), 0)
+FROM (SELECT centre.c1 AS Ia, centre.c2 AS Iden, t.etablissement AS Etablissement, t.N_etablissement, t.autre,
+  Sum(IIf(t.sexe = ''F'', 1, 0)) AS i_f, Sum(IIf(t.sexe = ''M'', 1, 0)) AS i_g,
+  Sum(IIf(t.sexe = ''F'' AND t.etat <> ''ABSENT(E)'', 1, 0)) AS p_f, Sum(IIf(t.sexe = ''M'' AND t.etat <> ''ABSENT(E)'', 1, 0)) AS p_g,
+  (SELECT Count(*) FROM temp_resultat r WHERE r.N_etablissement = t.N_etablissement AND r.sexe = ''F'') AS a_f,
+  (SELECT Count(*) FROM temp_resultat r WHERE r.N_etablissement = t.N_etablissement AND r.sexe = ''M'') AS a_g
+  FROM temp_candidat t INNER JOIN centre ON t.centre = centre.N_centre
+  GROUP BY centre.c1, centre.c2, t.N_etablissement, t.etablissement, t.autre) AS s');
+CREATE VIEW moy_etab AS
+  SELECT centre.c1 AS Ia, centre.c2 AS Iden, candidat.N_etablissement, candidat.etablissement AS Etablissement, candidat.autre AS Statut,
+  Avg(candidat.n1) AS MoyenneDen1, Avg(candidat.n2) AS MoyenneDen2, Avg(candidat.n3) AS MoyenneDen3, Avg(candidat.n4) AS MoyenneDen4, Avg(candidat.n5) AS MoyenneDen5,
+  Avg(candidat.n6) AS MoyenneDen6, Avg(candidat.n7) AS MoyenneDen7, Avg(candidat.n8) AS MoyenneDen8, Avg(candidat.n9) AS MoyenneDen9, Avg(candidat.n10) AS MoyenneDen10,
+  Avg(candidat.n11) AS MoyenneDen11, Avg(candidat.n12) AS MoyenneDen12, Avg(candidat.n13) AS MoyenneDen13, Avg(candidat.n14) AS MoyenneDen14, Avg(candidat.n15) AS MoyenneDen15,
+  Avg(candidat."2n1") AS MoyenneDe2n1, Avg(candidat."2n2") AS MoyenneDe2n2, Avg(candidat."2n3") AS MoyenneDe2n3, Avg(candidat."2n4") AS MoyenneDe2n4, Avg(candidat."2n5") AS MoyenneDe2n5,
+  Avg(candidat."2n6") AS MoyenneDe2n6, Avg(candidat."2n7") AS MoyenneDe2n7, Avg(candidat."2n8") AS MoyenneDe2n8, Avg(candidat."2n9") AS MoyenneDe2n9, Avg(candidat."2n10") AS MoyenneDe2n10,
+  Avg(candidat."2n11") AS MoyenneDe2n11, Avg(candidat."2n12") AS MoyenneDe2n12, Avg(candidat."2n13") AS MoyenneDe2n13, Avg(candidat."2n14") AS MoyenneDe2n14, Avg(candidat."2n15") AS MoyenneDe2n15
+  FROM candidat INNER JOIN centre ON candidat.centre = centre.N_centre
+  GROUP BY centre.c1, centre.c2, candidat.N_etablissement, candidat.etablissement, candidat.autre;
+CREATE VIEW ecart_etab AS
+  SELECT centre.c1 AS Ia, centre.c2 AS Iden, candidat.N_etablissement, candidat.etablissement AS Etablissement, candidat.autre AS Statut,
+  StDev(candidat.n1) AS ÉcartTypeDen1, StDev(candidat.n2) AS ÉcartTypeDen2, StDev(candidat.n3) AS ÉcartTypeDen3, StDev(candidat.n4) AS ÉcartTypeDen4, StDev(candidat.n5) AS ÉcartTypeDen5,
+  StDev(candidat.n6) AS ÉcartTypeDen6, StDev(candidat.n7) AS ÉcartTypeDen7, StDev(candidat.n8) AS ÉcartTypeDen8, StDev(candidat.n9) AS ÉcartTypeDen9, StDev(candidat.n10) AS ÉcartTypeDen10,
+  Count(candidat.n11) AS CompteDen11, StDev(candidat.n12) AS ÉcartTypeDen12, StDev(candidat.n13) AS ÉcartTypeDen13, StDev(candidat.n14) AS ÉcartTypeDen14, StDev(candidat.n15) AS ÉcartTypeDen15,
+  StDev(candidat."2n1") AS ÉcartTypeDe2n1, StDev(candidat."2n2") AS ÉcartTypeDe2n2, StDev(candidat."2n3") AS ÉcartTypeDe2n3, StDev(candidat."2n4") AS ÉcartTypeDe2n4, StDev(candidat."2n5") AS ÉcartTypeDe2n5,
+  StDev(candidat."2n6") AS ÉcartTypeDe2n6, StDev(candidat."2n7") AS ÉcartTypeDe2n7, StDev(candidat."2n8") AS ÉcartTypeDe2n8, StDev(candidat."2n9") AS ÉcartTypeDe2n9, StDev(candidat."2n10") AS ÉcartTypeDe2n10,
+  StDev(candidat."2n11") AS ÉcartTypeDe2n11, StDev(candidat."2n12") AS ÉcartTypeDe2n12, StDev(candidat."2n13") AS ÉcartTypeDe2n13, StDev(candidat."2n14") AS ÉcartTypeDe2n14, StDev(candidat."2n15") AS ÉcartTypeDe2n15
+  FROM candidat INNER JOIN centre ON candidat.centre = centre.N_centre
+  GROUP BY centre.c1, centre.c2, candidat.N_etablissement, candidat.etablissement, candidat.autre;
+CREATE VIEW repartition_diplome AS
+  SELECT centre.N_centre, centre.c1, centre.c2, centre.c4, candidat.diplome, Count(*) AS nombre
+  FROM candidat INNER JOIN centre ON candidat.centre = centre.N_centre
+  GROUP BY centre.N_centre, centre.c1, centre.c2, centre.c4, candidat.diplome;

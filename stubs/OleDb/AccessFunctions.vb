@@ -13,6 +13,7 @@ Namespace Global.System.Data.OleDb
         Friend Shared Sub Register()
             If registered Then Return
             SqliteFunction.RegisterFunction(GetType(DateValueFunction))
+            SqliteFunction.RegisterFunction(GetType(StDevFunction))
             registered = True
         End Sub
 
@@ -24,6 +25,24 @@ Namespace Global.System.Data.OleDb
             Public Overrides Function Invoke(args() As Object) As Object
                 If TypeOf args(0) Is DBNull Then Return DBNull.Value
                 Return Convert.ToString(args(0), Globalization.CultureInfo.InvariantCulture).Substring(0, 10) & " 00:00:00"
+            End Function
+        End Class
+
+        ' StDev(x): the sample standard deviation of the values that are not Null; Null for fewer than two.
+        <SqliteFunction(Name:="StDev", Arguments:=1, FuncType:=FunctionType.Aggregate)>
+        Private Class StDevFunction
+            Inherits SqliteFunction
+
+            Public Overrides Sub [Step](args() As Object, stepNumber As Integer, ByRef contextData As Object)
+                If contextData Is Nothing Then contextData = New List(Of Double)
+                If Not TypeOf args(0) Is DBNull Then DirectCast(contextData, List(Of Double)).Add(Convert.ToDouble(args(0), Globalization.CultureInfo.InvariantCulture))
+            End Sub
+
+            Public Overrides Function Final(contextData As Object) As Object
+                Dim values = TryCast(contextData, List(Of Double))
+                If values Is Nothing OrElse values.Count < 2 Then Return DBNull.Value
+                Dim mean = values.Average()
+                Return Math.Sqrt(values.Sum(Function(v) (v - mean) * (v - mean)) / (values.Count - 1))
             End Function
         End Class
     End Class

@@ -190,12 +190,29 @@ Namespace Global.System.Data.OleDb
             count = n
             ' DELETE * FROM t  ->  DELETE FROM t
             s = Regex.Replace(s, "\bDELETE\s+\*\s*FROM\b", "DELETE FROM", RegexOptions.IgnoreCase)
+            ' DELETE t.a, t.b FROM t WHERE ...  ->  DELETE FROM t WHERE ...
+            s = Regex.Replace(s, "^(\s*)DELETE\s+(?!FROM\b).*?\bFROM\b", "$1DELETE FROM", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+            ' UPDATE a INNER JOIN b ON c SET b.x = a.y WHERE w  ->  UPDATE b SET b.x = a.y FROM a WHERE (c) AND (w)
+            s = Regex.Replace(s, "^\s*UPDATE\s+(\w+)\s+INNER\s+JOIN\s+(\w+)\s+ON\s+(.*?)\s+SET\s+((\w+)\..*?)(?:\s*\bWHERE\b(.*))?$",
+                              Function(m)
+                                  Dim other = If(m.Groups(5).Value.Equals(m.Groups(1).Value, StringComparison.OrdinalIgnoreCase), m.Groups(2).Value, m.Groups(1).Value)
+                                  Return "UPDATE " & m.Groups(5).Value & " SET " & m.Groups(4).Value & " FROM " & other & " WHERE (" & m.Groups(3).Value & ")" &
+                                      If(m.Groups(6).Success, " AND (" & m.Groups(6).Value & ")", "")
+                              End Function, RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             ' UPDATE t SET t.a = 1, t.b = 2 WHERE ...  ->  UPDATE t SET a = 1, b = 2 WHERE ...
             If Regex.IsMatch(s, "^\s*UPDATE\b", RegexOptions.IgnoreCase) Then
                 s = Regex.Replace(s, "(\bSET\b)(.*?)(\bWHERE\b|$)",
                                   Function(m) m.Groups(1).Value & Regex.Replace(m.Groups(2).Value, "(^|,)(\s*)\w+\.(\w+)(\s*=)", "$1$2$3$4") & m.Groups(3).Value,
                                   RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             End If
+            ' UPDATE t SET t.[a b] = 1 ...  ->  UPDATE t SET [a b] = 1 ...
+            If Regex.IsMatch(s, "^\s*UPDATE\b", RegexOptions.IgnoreCase) Then
+                s = Regex.Replace(s, "(\bSET\b)(.*?)(\bWHERE\b|$)",
+                                  Function(m) m.Groups(1).Value & Regex.Replace(m.Groups(2).Value, "(^|,)(\s*)\w+\.(" & ChrW(1) & "\d+" & ChrW(2) & ")(\s*=)", "$1$2$3$4") & m.Groups(3).Value,
+                                  RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+            End If
+            ' Names that start with a digit, unbracketed (2n1, 2n2 ...)  ->  [2n1], [2n2] ...
+            s = Regex.Replace(s, "(?<![\w.])\d+(?![eE]\d)[A-Za-z_]\w*", "[$0]")
             Return Regex.Replace(s, ChrW(1) & "(\d+)" & ChrW(2), Function(m) kept(Integer.Parse(m.Groups(1).Value)))
         End Function
     End Class

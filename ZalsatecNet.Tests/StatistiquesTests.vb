@@ -1,0 +1,64 @@
+Imports CrystalDecisions.CrystalReports.Engine
+
+''' <summary>STATISTIQUES: the statistics table by establishment, its totals, reports, exports and the national list.</summary>
+Public Class StatistiquesTests
+
+    Private Shared ReadOnly Archive As String = "archives/CFEE" & Date.Now.Year & ".ana"
+
+    Private Shared Sub Cliquer(f As Form, gestionnaire As String)
+        Donnees.Appeler(f, gestionnaire, f, EventArgs.Empty)
+    End Sub
+
+    Private Shared Function Texte(f As Form, nom As String) As String
+        Return Donnees.Controle(Of Control)(f, nom).Text
+    End Function
+
+    ''' <summary>
+    ''' Three schools in three centres of two IA; ECOLE X: 3 girls (one absent) and 2 boys (one with no sex
+    ''' given), one girl and one boy admitted; ECOLE Z: 1 boy (CFEE); ECOLE C (CL): 1 girl, admitted.
+    ''' The main window logged in, STATISTIQUES opened from it.
+    ''' </summary>
+    Private Shared Function Statistiques(d As Donnees) As F_statistiques
+        d.Sql(Archive, "INSERT INTO centre (N_centre, c1, c2, c4) VALUES (101, 'DAKAR', 'DAKAR PLATEAU', 'CENTRE A'), (102, 'DAKAR', 'PIKINE', 'CENTRE B'), (201, 'THIES', 'MBOUR', 'CENTRE C');" &
+              "INSERT INTO etablissement (N_etablissement, nom, N_centre, autre) VALUES (5001, 'ECOLE X', 101, 'PU'), (5002, 'ECOLE Z', 102, 'PR'), (6001, 'ECOLE C', 201, 'CL');" &
+              "INSERT INTO candidat (N_ordre, centre, N_etablissement, sexe, etat, Candidature, Eo, jury, n1) VALUES " &
+              "(1, 101, 5001, 'F', 'PRESENT(E)', 'SIMPLE', 'FRANCAIS', 'J1', 12), (2, 101, 5001, 'F', 'PRESENT(E)', 'SIMPLE', 'FRANCAIS', 'J1', 14), " &
+              "(3, 101, 5001, 'F', 'ABSENT(E)', 'SIMPLE', 'FRANCO-ARABE', 'J1', NULL), (4, 101, 5001, 'M', 'PRESENT(E)', 'SIMPLE', 'FRANCAIS', 'J1', 10), " &
+              "(5, 101, 5001, '', 'PRESENT(E)', 'SIMPLE', 'Français', 'J1', 16), (6, 102, 5002, 'M', 'PRESENT(E)', 'CFEE', 'FRANCAIS', 'J1', 9), " &
+              "(7, 201, 6001, 'F', 'PRESENT(E)', 'SIMPLE', 'FRANCAIS', 'J1', 11);" &
+              "INSERT INTO resultat SELECT *, NULL, 0 FROM candidat WHERE N_ordre IN (1, 4, 7)")
+        Dim p = Donnees.Principale()
+        Cliquer(p, "m_statistiques_Click")
+        Return Application.OpenForms.OfType(Of F_statistiques)().Single()
+    End Function
+
+    ''' <summary>Créer statistique with the kind, option and CL choice given, then CREER.</summary>
+    Private Shared Sub Creer(f As F_statistiques, genre As String, Optional option_ As String = Nothing, Optional choix As String = Nothing)
+        Cliquer(f, "ToolStripButton2_Click")
+        Donnees.Controle(Of CheckBox)(f, genre).Checked = True
+        If option_ IsNot Nothing Then Donnees.Controle(Of CheckBox)(f, option_).Checked = True
+        If choix IsNot Nothing Then
+            Donnees.Controle(Of CheckBox)(f, "cl_CheckBox").Checked = True
+            Donnees.Controle(Of ComboBox)(f, "choix_ComboBox").Text = choix
+        End If
+        Cliquer(f, "bnt_creer_Click")
+    End Sub
+
+    Private Const Colonnes As String = "SELECT Ia, Iden, Etablissement, autre, [Inscrit Fille], [Inscrit Garcon], [Total Inscrit], [Present Fille], [Present Garcon], [Total Present], [Admis Fille], [Admis Garcon], [Total Admis] FROM stat WHERE N_etablissement = "
+
+    <Fact>
+    Public Sub J5_Creer_les_statistiques_generales()
+        Using d As New Donnees()
+            Dim f = Statistiques(d)
+            Creer(f, "general_CheckBox")
+            Assert.Equal("DAKAR|DAKAR PLATEAU|ECOLE X|PU|3|2|5|2|2|4|1|1|2", d.Sql(Archive, Colonnes & "5001"))
+            Assert.Equal("66.67|100.0|80.0|50.0|50.0|50.0|STATISTIQUES GENERALES CFEE - " & an, d.Sql(Archive, "SELECT [Taux Present Fille], [Taux Present Garcon], [Taux Present], [Taux Admis Fille], [Taux Admis Garcon], [Taux Admis], nom_stat FROM stat WHERE N_etablissement = 5001"))
+            Assert.Equal("3|0|0", d.Sql(Archive, "SELECT (SELECT COUNT(*) FROM stat), (SELECT COUNT(*) FROM temp_candidat), (SELECT COUNT(*) FROM temp_resultat)"))
+            ' The candidates are tidied on the way: school name and status, no jury, no blank sex, FRANCAIS.
+            Assert.Equal("ECOLE X|PU|-|M|FRANCAIS", d.Sql(Archive, "SELECT etablissement, autre, jury, sexe, Eo FROM candidat WHERE N_ordre = 5"))
+            Assert.Equal(3, Donnees.Controle(Of BindingSource)(f, "StatBindingSource").Count)
+            Assert.Equal("7|6|3", Texte(f, "tti") & "|" & Texte(f, "ttp") & "|" & Texte(f, "tta"))
+            Assert.Equal("50", Texte(f, "Label_ta"))
+        End Using
+    End Sub
+End Class
