@@ -61,4 +61,126 @@ Public Class StatistiquesTests
             Assert.Equal("50", Texte(f, "Label_ta"))
         End Using
     End Sub
+
+    ''' <summary>PAR: the level, then the IA or IEF of its list.</summary>
+    Private Shared Sub Niveau(f As F_statistiques, niveau As Integer, Optional nom As String = Nothing)
+        Donnees.Controle(Of ComboBox)(f, "ComboBox_niveau_0").SelectedIndex = niveau
+        Donnees.Appeler(f, "ComboBox_niveau_0_DropDownClosed", f, EventArgs.Empty)
+        If nom Is Nothing Then Return
+        Dim liste = Donnees.Controle(Of ComboBox)(f, "ComboBox_niveau_1")
+        liste.SelectedIndex = liste.FindStringExact(nom)
+    End Sub
+
+    Private Shared Function Totaux(f As F_statistiques) As String
+        Cliquer(f, "bnt_calculer_Click")
+        Return Texte(f, "tti") & "|" & Texte(f, "ttp") & "|" & Texte(f, "tta") & "|" & Texte(f, "Label_ta")
+    End Function
+
+    <Fact>
+    Public Sub J6_Voir_et_totaliser_par_IA_et_IEF_et_chercher_un_etablissement()
+        Using d As New Donnees()
+            Dim f = Statistiques(d)
+            Creer(f, "general_CheckBox")
+            Dim stat = Donnees.Controle(Of BindingSource)(f, "StatBindingSource")
+            Niveau(f, 1, "THIES")
+            Assert.Equal(1, stat.Count)
+            Assert.Equal("1|1|1|100", Totaux(f))
+            Niveau(f, 1, "DAKAR")
+            Niveau(f, 2, "PIKINE")
+            Assert.Equal("ECOLE Z", CType(stat.Current, DataRowView)("Etablissement"))
+            Assert.Equal("1|1|0|0", Totaux(f))
+            Niveau(f, 0)
+            Donnees.Controle(Of TextBox)(f, "r_etab_TextBox").Text = "ecole x"
+            Assert.Equal(1, stat.Count)
+            Assert.Equal("50", Texte(f, "tx"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J6_Sans_IA_chargee_la_liste_IEF_est_celle_de_l_IA_du_centre_courant()
+        Using d As New Donnees()
+            Dim f = Statistiques(d)
+            Niveau(f, 2)
+            Dim liste = Donnees.Controle(Of ComboBox)(f, "ComboBox_niveau_1")
+            Assert.Equal(nomIa(numCentre), CType(liste.Items(0), DataRowView)("c1"))
+            Assert.Equal(If(nomIa(numCentre) = "DAKAR", 2, 1), liste.Items.Count)
+        End Using
+    End Sub
+
+    ''' <summary>The report that reached the viewer, checked and closed.</summary>
+    Private Shared Function Visionneuse(titre As String) As ReportDocument
+        Dim v = Application.OpenForms.OfType(Of F_imprimer)().Single()
+        Assert.Equal(titre, v.Text)
+        Assert.Equal(titre, titre_etat)
+        Assert.EndsWith("\zalsatec silver\archives\CFEE" & Date.Now.Year & ".ana", server_report)
+        v.Close()
+        Application.DoEvents()
+        Return monEtat
+    End Function
+
+    <Fact>
+    Public Sub J7_Chaque_etat_arrive_au_visualiseur_avec_sa_formule()
+        Using d As New Donnees()
+            Dim f = Statistiques(d)
+            Creer(f, "general_CheckBox")
+            Cliquer(f, "NationalEtParÉtablissementToolStripMenuItem_Click")
+            Assert.IsType(Of Etat_stat_centre)(Visionneuse("Statistiques"))
+            Assert.Equal("{stat.Iden} like'*'", selection_repport)
+            Cliquer(f, "StatistiqueParNiveauDétudeToolStripMenuItem_Click")
+            Assert.IsType(Of Etat_repartition_diplome)(Visionneuse("Statistiques par niveau d'étude"))
+            Assert.Equal("{repartition_diplome.N_centre} >0", selection_repport)
+            Niveau(f, 0)
+            Cliquer(f, "StatistiquesToolStripMenuItem1_Click")
+            Assert.IsType(Of Etat_stat_national)(Visionneuse("Statistiques"))
+            Assert.Equal("{stat.Ia} <> ''", selection_repport)
+            Cliquer(f, "ClassementToolStripMenuItem_Click")
+            Assert.IsType(Of Etat_topEtab)(Visionneuse("Classement des établissements"))
+            Assert.Equal("{stat.Ia} <> '*' and {stat.total Inscrit}>= 25 and {stat.autre} <> 'CL'", selection_repport)
+            Niveau(f, 1, "THIES")
+            Cliquer(f, "StatistiquesToolStripMenuItem1_Click")
+            Assert.IsType(Of Etat_stat_ia)(Visionneuse("Statistiques"))
+            Assert.Equal("{stat.Ia} like'THIES'", selection_repport)
+            Cliquer(f, "ClassementToolStripMenuItem_Click")
+            Assert.Equal("{stat.Ia} like'THIES' and {stat.total Inscrit}>= 25 and {stat.autre} <> 'CL'", Visionneuse("Classement des établissements").RecordSelectionFormula)
+            Niveau(f, 2, "MBOUR")
+            Cliquer(f, "StatistiquesToolStripMenuItem1_Click")
+            Assert.IsType(Of Etat_stat_iden)(Visionneuse("Statistiques"))
+            Assert.Equal("{stat.Iden} like'MBOUR'", selection_repport)
+            Donnees.Controle(Of ComboBox)(f, "choix").Text = "CENTRE"
+            Cliquer(f, "StatistiquesToolStripMenuItem1_Click")
+            Assert.IsType(Of Etat_stat_centre)(Visionneuse("Statistiques"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J7_Sans_niveau_ni_statistiques_ni_classement()
+        Using d As New Donnees()
+            Dim f = Statistiques(d)
+            Donnees.Controle(Of ComboBox)(f, "ComboBox_niveau_0").SelectedIndex = -1
+            Cliquer(f, "StatistiquesToolStripMenuItem1_Click")
+            Cliquer(f, "ClassementToolStripMenuItem_Click")
+            Assert.Equal("Il faut choisir un niveau...", Donnees.Controle(Of ToolStripLabel)(f, "ToolStripLabel1").Text)
+            Assert.Empty(Application.OpenForms.OfType(Of F_imprimer)())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J9_La_liste_nationale_ouvre_un_etablissement_comme_centre_courant()
+        Using d As New Donnees()
+            Dim f = Statistiques(d)
+            Cliquer(f, "ListeToolStripMenuItem_Click")
+            Assert.True(Donnees.Controle(Of Panel)(f, "Panel_erreur").Visible)
+            Dim etabs = Donnees.Controle(Of BindingSource)(f, "Etab_centreBindingSource")
+            Assert.Equal(3, etabs.Count)
+            Donnees.Controle(Of TextBox)(f, "rechercher_TextBox").Text = "ecole z"
+            Assert.Equal(1, etabs.Count)
+            Dim g = Donnees.Controle(Of DataGridView)(f, "Etab_centreDataGridView")
+            g.CurrentCell = g.Rows(0).Cells(5)
+            Donnees.Appeler(f, "Etab_centreDataGridView_CellContentClick", g, New DataGridViewCellEventArgs(5, 0))
+            Assert.Equal(102, numCentre)
+            Dim p = Application.OpenForms.OfType(Of F_interface)().Single()
+            Assert.Equal("102|CENTRE B", Texte(p, "x_centre") & "|" & Texte(p, "centre"))
+            Assert.Single(Application.OpenForms.OfType(Of F_Etablissements)())
+        End Using
+    End Sub
 End Class

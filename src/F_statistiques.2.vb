@@ -97,6 +97,7 @@ Partial Public Class F_statistiques
             R_idenTableAdapter.Connection.ConnectionString = cnn
             ' Only the IDENs under the IA of the current centre are offered.
             Me.R_idenTableAdapter.FillBy(Me.ModelDataSet.r_iden, nomIa(numCentre))
+            nom_ia = nomIa(numCentre)
             ' Starts the screen at the national level.
             ComboBox_niveau_0.SelectedIndex = 0
             ToolStripLabel1.Text = "Prêt"
@@ -253,7 +254,7 @@ Partial Public Class F_statistiques
 
     Private Sub affiche_centre()
         F_interface.CentreBindingSource.MoveFirst()
-        F_interface.CentreBindingSource.Find("N_centre", declaration.numCentre)
+        F_interface.CentreBindingSource.Position = F_interface.CentreBindingSource.Find("N_centre", declaration.numCentre)
 
     End Sub
 
@@ -338,6 +339,7 @@ Partial Public Class F_statistiques
         declaration.monEtat = New Etat_repartition_diplome
         ' Keeps every row with a positive centre number.
         declaration.selection_repport = "{repartition_diplome.N_centre} >0"
+        declaration.titre_etat = "Statistiques par niveau d'étude"
         afficher_formulaire(F_imprimer)
     End Sub
 
