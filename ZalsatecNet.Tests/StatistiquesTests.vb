@@ -26,7 +26,7 @@ Public Class StatistiquesTests
               "(3, 101, 5001, 'F', 'ABSENT(E)', 'SIMPLE', 'FRANCO-ARABE', 'J1', NULL), (4, 101, 5001, 'M', 'PRESENT(E)', 'SIMPLE', 'FRANCAIS', 'J1', 10), " &
               "(5, 101, 5001, '', 'PRESENT(E)', 'SIMPLE', 'Français', 'J1', 16), (6, 102, 5002, 'M', 'PRESENT(E)', 'CFEE', 'FRANCAIS', 'J1', 9), " &
               "(7, 201, 6001, 'F', 'PRESENT(E)', 'SIMPLE', 'FRANCAIS', 'J1', 11);" &
-              "INSERT INTO resultat SELECT *, NULL, 0 FROM candidat WHERE N_ordre IN (1, 4, 7)")
+              "INSERT INTO resultat (N_ordre, centre, N_etablissement, sexe, etat, Candidature, Eo) SELECT N_ordre, centre, N_etablissement, sexe, etat, Candidature, Eo FROM candidat WHERE N_ordre IN (1, 4, 7)")
         Dim p = Donnees.Principale()
         Cliquer(p, "m_statistiques_Click")
         Return Application.OpenForms.OfType(Of F_statistiques)().Single()
@@ -181,6 +181,33 @@ Public Class StatistiquesTests
             Dim p = Application.OpenForms.OfType(Of F_interface)().Single()
             Assert.Equal("102|CENTRE B", Texte(p, "x_centre") & "|" & Texte(p, "centre"))
             Assert.Single(Application.OpenForms.OfType(Of F_Etablissements)())
+        End Using
+    End Sub
+
+    ''' <summary>The rows of a workbook under stats\, their cells joined by "|", from its first row of data.</summary>
+    Private Shared Function Classeur(d As Donnees, nom As String, ParamArray colonnes() As Integer) As String
+        Using fichier = File.OpenRead(d.Fichier("stats/" & nom))
+            Dim feuille = New NPOI.HSSF.UserModel.HSSFWorkbook(fichier).GetSheetAt(0)
+            Return String.Join(vbLf, Enumerable.Range(1, feuille.LastRowNum).Select(
+                Function(r) String.Join("|", colonnes.Select(Function(c) If(feuille.GetRow(r).GetCell(c)?.ToString(), "")))))
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub J8_Exporter_statistiques_moyennes_et_ecarts_types()
+        Using d As New Donnees()
+            Dim f = Statistiques(d)
+            Creer(f, "general_CheckBox")
+            Dim etat = Donnees.Controle(Of ToolStripLabel)(f, "ToolStripLabel1")
+            Cliquer(f, "bnt_sortie_stats_Click")
+            Assert.Equal("3 lignes transférées", etat.Text)
+            Assert.Equal("ECOLE X|5|2|50" & vbLf & "ECOLE Z|1|0|0" & vbLf & "ECOLE C|1|1|100", Classeur(d, "stats.xls", 2, 7, 13, 19))
+            Cliquer(f, "bnt_sortie_moyenne_Click")
+            Assert.Equal("3 lignes transférées", etat.Text)
+            Assert.Equal("ECOLE X|13" & vbLf & "ECOLE Z|9" & vbLf & "ECOLE C|11", Classeur(d, "moyenne.xls", 3, 5))
+            Cliquer(f, "bnt_sortie_ecart_Click")
+            ' The sample standard deviation of ECOLE X's 12, 14, 10 and 16; none for a single mark. Slot 11 counts.
+            Assert.Equal("ECOLE X|2.581988897|0" & vbLf & "ECOLE Z||0" & vbLf & "ECOLE C||0", Classeur(d, "ecart_type.xls", 3, 5, 15))
         End Using
     End Sub
 End Class

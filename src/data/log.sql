@@ -25,10 +25,20 @@ CREATE TABLE liste_examen (
 CREATE TABLE autre (autre TEXT COLLATE NOCASE PRIMARY KEY);
 CREATE TABLE candidature (N_ordre INTEGER PRIMARY KEY AUTOINCREMENT, candidature TEXT COLLATE NOCASE);
 CREATE TABLE langues (N_ordre INTEGER PRIMARY KEY AUTOINCREMENT, epreuve TEXT COLLATE NOCASE, coef DOUBLE);
-CREATE TABLE txt_sql (N_ordre INTEGER PRIMARY KEY AUTOINCREMENT, nom TEXT COLLATE NOCASE, code TEXT COLLATE NOCASE);
+CREATE TABLE txt_sql (N_ordre INTEGER PRIMARY KEY AUTOINCREMENT, nom TEXT COLLATE NOCASE, code TEXT COLLATE NOCASE, examen TEXT COLLATE NOCASE);
 CREATE TABLE section (section TEXT COLLATE NOCASE, "N°" INT PRIMARY KEY);
 
 INSERT INTO liste_examen (Examen, type) VALUES
   ('CFEE', 'SIMPLE'), ('BFEM', 'SIMPLE'), ('BAC', 'A JURY'),
   ('CAP', 'PROFESSIONNEL'), ('CEAP', 'PROFESSIONNEL'), ('BSC', 'PROFESSIONNEL');
 INSERT INTO autre (autre) VALUES ('PU'), ('PR'), ('CA'), ('CL');
+
+-- The stamp printed on the diplomas, and the print requests (dossiers) of diplomas and attestations:
+-- E requested, V validated by the decider, I printed.
+CREATE TABLE cachet (cachet BLOB, id INTEGER PRIMARY KEY AUTOINCREMENT);
+CREATE TABLE impressions (
+  n_dossier INT PRIMARY KEY,
+  date_impression DATETIME, objet TEXT COLLATE NOCASE, etat TEXT COLLATE NOCASE, decideur TEXT COLLATE NOCASE,
+  id_decideur INT, utilisateur TEXT COLLATE NOCASE, annee INT, examen TEXT COLLATE NOCASE, n_centre INT,
+  id_candidat NUMERIC, type_etat TEXT COLLATE NOCASE, date_validation DATETIME
+);

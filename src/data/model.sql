@@ -50,7 +50,14 @@ CREATE TABLE etablissement (
   autre TEXT COLLATE NOCASE
 );
 CREATE TABLE jury (N_ordre INTEGER PRIMARY KEY AUTOINCREMENT, N_centre INT, nom_jury TEXT COLLATE NOCASE);
-CREATE TABLE diplome (id INTEGER PRIMARY KEY AUTOINCREMENT, N_centre INT, examen TEXT COLLATE NOCASE, annee INT);
+CREATE TABLE diplome (
+  id INTEGER PRIMARY KEY AUTOINCREMENT, N_centre INT, examen TEXT COLLATE NOCASE, annee INT,
+  m_option TEXT COLLATE NOCASE, N_arrete TEXT COLLATE NOCASE, Date_arrete DATETIME, Date_pv DATETIME,
+  dte_session DATETIME, etat TEXT COLLATE NOCASE, date_ed DATETIME, nom_centre TEXT COLLATE NOCASE,
+  aut_valider TEXT COLLATE NOCASE, fait_a TEXT COLLATE NOCASE, ia TEXT COLLATE NOCASE, iden TEXT COLLATE NOCASE,
+  type_diplome TEXT COLLATE NOCASE, N_etablissement NUMERIC, valide TEXT COLLATE NOCASE,
+  etablissement TEXT COLLATE NOCASE, jury TEXT COLLATE NOCASE
+);
 CREATE TABLE entete (
   N_ordre INTEGER PRIMARY KEY AUTOINCREMENT,
   Titre TEXT COLLATE NOCASE, matiere TEXT COLLATE NOCASE, N_centre INT, c4 TEXT COLLATE NOCASE,
@@ -62,7 +69,8 @@ CREATE TABLE entete (
 
 -- The candidates (candidat), the published results (resultat) and the deliberation's selection
 -- (selection): one record of 70 columns each. N_ordre is the candidate's number; n1..n15 and
--- 2n1..2n15 the marks of the first and second group. resultat also keeps id and cem.
+-- 2n1..2n15 the marks of the first and second group. resultat also keeps id, and cem:
+-- the orientation (code_entete) under the name some of its queries read.
 CREATE TABLE candidat (
   N_ordre NUMERIC NOT NULL PRIMARY KEY,
   N_inscrit INT, N_correction INT, centre INT NOT NULL, jury TEXT COLLATE NOCASE,
@@ -96,7 +104,7 @@ CREATE TABLE resultat (
   date_heure DATETIME, diplome TEXT COLLATE NOCASE, matricule TEXT COLLATE NOCASE, code_entete INT,
   etape1 DOUBLE, etape2 DOUBLE, etape3 DOUBLE, moy DOUBLE, moy_etape DOUBLE, total_6eme DOUBLE,
   date_modification DATETIME, etat_inistial TEXT COLLATE NOCASE, etat_modifie TEXT COLLATE NOCASE,
-  id TEXT COLLATE NOCASE, cem NUMERIC DEFAULT 0
+  id TEXT COLLATE NOCASE, cem NUMERIC AS (code_entete)
 );
 CREATE TABLE selection (
   N_ordre NUMERIC NOT NULL PRIMARY KEY,
@@ -153,6 +161,27 @@ CREATE TABLE autre_par_ep (
   N_ordre INTEGER PRIMARY KEY AUTOINCREMENT,
   examen TEXT COLLATE NOCASE, annee INT, examen_date TEXT COLLATE NOCASE, examen_heure TEXT COLLATE NOCASE,
   lieu TEXT COLLATE NOCASE, coordonnateur TEXT COLLATE NOCASE, Adjoint TEXT COLLATE NOCASE
+);
+
+-- The linked tables, as Jet keeps them: the linked table's name, the linked file and the table or
+-- sheet there (see stubs/OleDb/LinkedTables.vb).
+CREATE TABLE linked_tables (name TEXT COLLATE NOCASE PRIMARY KEY, file TEXT COLLATE NOCASE, source TEXT COLLATE NOCASE);
+INSERT INTO linked_tables VALUES
+  ('lcentre', 'c:\zalsatec silver\transfert\data.ana', 'lcentre'),
+  ('ljury', 'c:\zalsatec silver\transfert\data.ana', 'ljury'),
+  ('letablissement', 'c:\zalsatec silver\transfert\data.ana', 'letablissement'),
+  ('lcandidat', 'c:\zalsatec silver\transfert\data.ana', 'lcandidat'),
+  ('lresultat', 'c:\zalsatec silver\transfert\data.ana', 'lresultat'),
+  ('etab_candidats', 'c:\zalsatec silver\transfert\etab_candidats.xls', 'etab_candidats'),
+  ('jury_candidats', 'c:\zalsatec silver\transfert\jury_candidats.xls', 'jury_candidats');
+
+-- The module sheet of an establishment, staged before its rows go into candidat.
+CREATE TABLE _etab_candidats (
+  N_ordre INTEGER PRIMARY KEY AUTOINCREMENT,
+  nom TEXT COLLATE NOCASE, prenom TEXT COLLATE NOCASE, ne TEXT COLLATE NOCASE, lieu TEXT COLLATE NOCASE,
+  eps TEXT COLLATE NOCASE, lv1 TEXT COLLATE NOCASE, lv2 TEXT COLLATE NOCASE, Eo TEXT COLLATE NOCASE,
+  Ep TEXT COLLATE NOCASE, Ef TEXT COLLATE NOCASE, resultat TEXT COLLATE NOCASE, sexe TEXT COLLATE NOCASE,
+  etat TEXT COLLATE NOCASE, Candidature TEXT COLLATE NOCASE
 );
 
 -- STATISTIQUES: the candidates and results being counted (temp_candidat, temp_resultat), one row of
@@ -239,3 +268,8 @@ CREATE VIEW repartition_diplome AS
   SELECT centre.N_centre, centre.c1, centre.c2, centre.c4, candidat.diplome, Count(*) AS nombre
   FROM candidat INNER JOIN centre ON candidat.centre = centre.N_centre
   GROUP BY centre.N_centre, centre.c1, centre.c2, centre.c4, candidat.diplome;
+-- The statistics exports: the sheets of the workbooks copied into stats\ from model\.
+INSERT INTO linked_tables VALUES
+  ('sortie_stats', 'c:\zalsatec silver\stats\stats.xls', 'stats'),
+  ('sortie_moyenne', 'c:\zalsatec silver\stats\moyenne.xls', 'moyenne'),
+  ('sortie_ecart_type', 'c:\zalsatec silver\stats\ecart_type.xls', 'ecart_type');

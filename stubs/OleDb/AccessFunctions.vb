@@ -13,6 +13,7 @@ Namespace Global.System.Data.OleDb
         Friend Shared Sub Register()
             If registered Then Return
             SqliteFunction.RegisterFunction(GetType(DateValueFunction))
+            SqliteFunction.RegisterFunction(GetType(CDblFunction))
             SqliteFunction.RegisterFunction(GetType(StDevFunction))
             registered = True
         End Sub
@@ -25,6 +26,17 @@ Namespace Global.System.Data.OleDb
             Public Overrides Function Invoke(args() As Object) As Object
                 If TypeOf args(0) Is DBNull Then Return DBNull.Value
                 Return Convert.ToString(args(0), Globalization.CultureInfo.InvariantCulture).Substring(0, 10) & " 00:00:00"
+            End Function
+        End Class
+
+        ' CDbl(value): the value as a number.
+        <SqliteFunction(Name:="CDbl", Arguments:=1, FuncType:=FunctionType.Scalar)>
+        Private Class CDblFunction
+            Inherits SqliteFunction
+
+            Public Overrides Function Invoke(args() As Object) As Object
+                If TypeOf args(0) Is DBNull Then Return DBNull.Value
+                Return Convert.ToDouble(args(0), Globalization.CultureInfo.InvariantCulture)
             End Function
         End Class
 

@@ -76,22 +76,33 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Overrides Function ExecuteNonQuery() As Integer
-            Using c = Build("ExecuteNonQuery")
-                Return c.ExecuteNonQuery()
-            End Using
+            Return Linked("ExecuteNonQuery", Function(c) c.ExecuteNonQuery())
         End Function
 
         Public Overrides Function ExecuteScalar() As Object
-            Using c = Build("ExecuteScalar")
-                Return c.ExecuteScalar()
-            End Using
+            Return Linked("ExecuteScalar", Function(c) c.ExecuteScalar())
         End Function
 
         Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As DbDataReader
-            Dim r As SqliteDataReader
-            Using c = Build("ExecuteReader")
-                r = c.ExecuteReader()
+            Dim result = Linked("ExecuteReader", Function(c) Read(c.ExecuteReader()))
+            If (behavior And CommandBehavior.CloseConnection) <> 0 AndAlso TypeOf result Is DataTableReader Then _connection.Close()
+            Return result
+        End Function
+
+        ' Runs the statement with the linked tables it names reached (LinkedTables.vb).
+        Private Function Linked(Of T)(method As String, run As Func(Of SqliteCommand, T)) As T
+            Using c = Build(method)
+                Dim sheets = LinkedTables.Reach(_connection, CommandText)
+                Try
+                    Linked = run(c)
+                    LinkedTables.Save(_connection, CommandText, sheets)
+                Finally
+                    LinkedTables.Release(_connection, sheets)
+                End Try
             End Using
+        End Function
+
+        Private Function Read(r As SqliteDataReader) As DbDataReader
             If r.FieldCount = 0 Then
                 ' An action query, already run: its reader only tells RecordsAffected (which DbDataAdapter.Update reads).
                 ' The connection closes it on Close, if the caller does not.
@@ -105,7 +116,6 @@ Namespace Global.System.Data.OleDb
                     tables.Add(ReadTable(r))
                 Loop While r.NextResult()
             End Using
-            If (behavior And CommandBehavior.CloseConnection) <> 0 Then _connection.Close()
             Return New DataTableReader(tables.ToArray())
         End Function
 
@@ -190,6 +200,8 @@ Namespace Global.System.Data.OleDb
             count = n
             ' DELETE * FROM t  ->  DELETE FROM t
             s = Regex.Replace(s, "\bDELETE\s+\*\s*FROM\b", "DELETE FROM", RegexOptions.IgnoreCase)
+            ' 2n1 (a name that starts with a digit)  ->  [2n1]
+            s = Regex.Replace(s, "\b\d+[A-Za-z_]\w*", "[$0]")
             ' DELETE t.a, t.b FROM t WHERE ...  ->  DELETE FROM t WHERE ...
             s = Regex.Replace(s, "^(\s*)DELETE\s+(?!FROM\b).*?\bFROM\b", "$1DELETE FROM", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             ' UPDATE a INNER JOIN b ON c SET b.x = a.y WHERE w  ->  UPDATE b SET b.x = a.y FROM a WHERE (c) AND (w)
@@ -205,14 +217,12 @@ Namespace Global.System.Data.OleDb
                                   Function(m) m.Groups(1).Value & Regex.Replace(m.Groups(2).Value, "(^|,)(\s*)\w+\.(\w+)(\s*=)", "$1$2$3$4") & m.Groups(3).Value,
                                   RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             End If
-            ' UPDATE t SET t.[a b] = 1 ...  ->  UPDATE t SET [a b] = 1 ...
+            ' UPDATE t SET t.[2n1] = 0 WHERE ...  ->  UPDATE t SET [2n1] = 0 WHERE ...
             If Regex.IsMatch(s, "^\s*UPDATE\b", RegexOptions.IgnoreCase) Then
                 s = Regex.Replace(s, "(\bSET\b)(.*?)(\bWHERE\b|$)",
                                   Function(m) m.Groups(1).Value & Regex.Replace(m.Groups(2).Value, "(^|,)(\s*)\w+\.(" & ChrW(1) & "\d+" & ChrW(2) & ")(\s*=)", "$1$2$3$4") & m.Groups(3).Value,
                                   RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             End If
-            ' Names that start with a digit, unbracketed (2n1, 2n2 ...)  ->  [2n1], [2n2] ...
-            s = Regex.Replace(s, "(?<![\w.])\d+(?![eE]\d)[A-Za-z_]\w*", "[$0]")
             Return Regex.Replace(s, ChrW(1) & "(\d+)" & ChrW(2), Function(m) kept(Integer.Parse(m.Groups(1).Value)))
         End Function
     End Class

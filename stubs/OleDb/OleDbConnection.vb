@@ -15,6 +15,9 @@ Namespace Global.System.Data.OleDb
         Private _connectionString As String = ""
         Friend Inner As SqliteConnection
         Friend ReadOnly OpenReaders As New List(Of IDisposable)
+        ' The linked tables of the file and the linked database files attached (LinkedTables.vb).
+        Friend Links As Dictionary(Of String, String())
+        Friend ReadOnly Attached As New List(Of String)
 
         Public Sub New()
         End Sub
@@ -91,6 +94,8 @@ Namespace Global.System.Data.OleDb
                 r.Dispose()
             Next
             OpenReaders.Clear()
+            Links = Nothing
+            Attached.Clear()
             Inner.Dispose()
             Inner = Nothing
             OnStateChange(New StateChangeEventArgs(ConnectionState.Open, ConnectionState.Closed))
