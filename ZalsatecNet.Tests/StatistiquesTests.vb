@@ -62,6 +62,40 @@ Public Class StatistiquesTests
         End Using
     End Sub
 
+    Private Shared Function Ecoles(d As Donnees) As String
+        Return d.Sql(Archive, "SELECT group_concat(N_etablissement) FROM (SELECT N_etablissement FROM stat ORDER BY 1)")
+    End Function
+
+    <Fact>
+    Public Sub J5_Sixieme_CFEE_et_options_choisissent_les_candidats()
+        Using d As New Donnees()
+            Dim f = Statistiques(d)
+            Creer(f, "sixieme_CheckBox")
+            Assert.Equal("5001,6001", Ecoles(d))
+            Assert.Equal("STATISTIQUES ENTREE EN SIXIEME - " & an, d.Sql(Archive, "SELECT DISTINCT nom_stat FROM stat"))
+            Creer(f, "cfee_CheckBox")
+            Assert.Equal("5002", Ecoles(d))
+            Creer(f, "general_CheckBox", "francais_CheckBox")
+            Assert.Equal("2|2|4|STATISTIQUES GENERALES CFEE OPTION FRANCAIS - " & an, d.Sql(Archive, "SELECT [Inscrit Fille], [Inscrit Garcon], [Total Inscrit], nom_stat FROM stat WHERE N_etablissement = 5001"))
+            Creer(f, "general_CheckBox", "arabe_CheckBox")
+            Assert.Equal("5001|1|0|1|0|0.0", d.Sql(Archive, "SELECT N_etablissement, [Inscrit Fille], [Inscrit Garcon], [Total Inscrit], [Total Present], [Taux Present] FROM stat"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J5_Chaque_choix_CL_supprime_les_autres_statuts()
+        Using d As New Donnees()
+            Dim f = Statistiques(d)
+            d.Sql(Archive, "INSERT INTO etablissement VALUES (5003, 'ECOLE F', 101, 'FAPU'); INSERT INTO candidat (N_ordre, centre, N_etablissement, sexe, Candidature) VALUES (8, 101, 5003, 'M', 'SIMPLE')")
+            For Each choix In {"SANS CL:5001,5002,5003", "PRIVE:5002", "PUBLIC:5001,5003", "FA:5003", "CL:6001", "G1:5001,5002,5003,6001"}
+                Creer(f, "general_CheckBox", Nothing, choix.Split(":"c)(0))
+                Assert.Equal(choix.Split(":"c)(1), Ecoles(d))
+            Next
+            ' The rows carry no group: G1 and G2 delete none. The choice ends the title.
+            Assert.Equal("STATISTIQUES GENERALES CFEE - " & an & " G1", d.Sql(Archive, "SELECT DISTINCT nom_stat FROM stat"))
+        End Using
+    End Sub
+
     ''' <summary>PAR: the level, then the IA or IEF of its list.</summary>
     Private Shared Sub Niveau(f As F_statistiques, niveau As Integer, Optional nom As String = Nothing)
         Donnees.Controle(Of ComboBox)(f, "ComboBox_niveau_0").SelectedIndex = niveau
