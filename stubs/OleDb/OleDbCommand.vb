@@ -198,12 +198,12 @@ Namespace Global.System.Data.OleDb
                                           Return "@p" & (n - 1).ToString()
                                       End Function)
             count = n
+            ' DELETE t.a, t.b FROM t WHERE ...  ->  DELETE FROM t WHERE ...
+            s = Regex.Replace(s, "^(\s*)DELETE\s+(?![*]|FROM\b).*?\bFROM\b", "$1DELETE FROM", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             ' DELETE * FROM t  ->  DELETE FROM t
             s = Regex.Replace(s, "\bDELETE\s+\*\s*FROM\b", "DELETE FROM", RegexOptions.IgnoreCase)
             ' 2n1 (a name that starts with a digit)  ->  [2n1]
             s = Regex.Replace(s, "\b\d+[A-Za-z_]\w*", "[$0]")
-            ' DELETE t.a, t.b FROM t WHERE ...  ->  DELETE FROM t WHERE ...
-            s = Regex.Replace(s, "^(\s*)DELETE\s+(?!FROM\b).*?\bFROM\b", "$1DELETE FROM", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             ' UPDATE a INNER JOIN b ON c SET b.x = a.y WHERE w  ->  UPDATE b SET b.x = a.y FROM a WHERE (c) AND (w)
             s = Regex.Replace(s, "^\s*UPDATE\s+(\w+)\s+INNER\s+JOIN\s+(\w+)\s+ON\s+(.*?)\s+SET\s+((\w+)\..*?)(?:\s*\bWHERE\b(.*))?$",
                               Function(m)
