@@ -136,8 +136,8 @@ Public Class StatistiquesTests
             Dim f = Statistiques(d)
             Niveau(f, 2)
             Dim liste = Donnees.Controle(Of ComboBox)(f, "ComboBox_niveau_1")
-            Assert.Equal(nomIa(numCentre), CType(liste.Items(0), DataRowView)("c1"))
-            Assert.Equal(If(nomIa(numCentre) = "DAKAR", 2, 1), liste.Items.Count)
+            Assert.Equal("DAKAR", nomIa(numCentre))
+            Assert.Equal({"DAKAR PLATEAU", "PIKINE"}, liste.Items.Cast(Of DataRowView)().Select(Function(r) CStr(r("c2"))))
         End Using
     End Sub
 

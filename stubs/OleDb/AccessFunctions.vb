@@ -14,6 +14,7 @@ Namespace Global.System.Data.OleDb
             If registered Then Return
             SqliteFunction.RegisterFunction(GetType(DateValueFunction))
             SqliteFunction.RegisterFunction(GetType(CDblFunction))
+            SqliteFunction.RegisterFunction(GetType(LeftFunction))
             SqliteFunction.RegisterFunction(GetType(StDevFunction))
             registered = True
         End Sub
@@ -37,6 +38,18 @@ Namespace Global.System.Data.OleDb
             Public Overrides Function Invoke(args() As Object) As Object
                 If TypeOf args(0) Is DBNull Then Return DBNull.Value
                 Return Convert.ToDouble(args(0), Globalization.CultureInfo.InvariantCulture)
+            End Function
+        End Class
+
+        ' Left$(text, n): the first n characters of the text.
+        <SqliteFunction(Name:="Left$", Arguments:=2, FuncType:=FunctionType.Scalar)>
+        Private Class LeftFunction
+            Inherits SqliteFunction
+
+            Public Overrides Function Invoke(args() As Object) As Object
+                If TypeOf args(0) Is DBNull Then Return DBNull.Value
+                Dim texte = Convert.ToString(args(0), Globalization.CultureInfo.InvariantCulture)
+                Return texte.Substring(0, Math.Min(texte.Length, Convert.ToInt32(args(1))))
             End Function
         End Class
 

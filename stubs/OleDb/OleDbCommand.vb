@@ -211,18 +211,15 @@ Namespace Global.System.Data.OleDb
                                   Return "UPDATE " & m.Groups(5).Value & " SET " & m.Groups(4).Value & " FROM " & other & " WHERE (" & m.Groups(3).Value & ")" &
                                       If(m.Groups(6).Success, " AND (" & m.Groups(6).Value & ")", "")
                               End Function, RegexOptions.IgnoreCase Or RegexOptions.Singleline)
-            ' UPDATE t SET t.a = 1, t.b = 2 WHERE ...  ->  UPDATE t SET a = 1, b = 2 WHERE ...
+            ' UPDATE t SET t.a = 1, t.[2n1] = 2 WHERE ...  ->  UPDATE t SET a = 1, [2n1] = 2 WHERE ...
             If Regex.IsMatch(s, "^\s*UPDATE\b", RegexOptions.IgnoreCase) Then
                 s = Regex.Replace(s, "(\bSET\b)(.*?)(\bWHERE\b|$)",
-                                  Function(m) m.Groups(1).Value & Regex.Replace(m.Groups(2).Value, "(^|,)(\s*)\w+\.(\w+)(\s*=)", "$1$2$3$4") & m.Groups(3).Value,
+                                  Function(m) m.Groups(1).Value & Regex.Replace(m.Groups(2).Value, "(^|,)(\s*)\w+\.(\w+|" & ChrW(1) & "\d+" & ChrW(2) & "|\[\w+\])(\s*=)", "$1$2$3$4") & m.Groups(3).Value,
                                   RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             End If
-            ' UPDATE t SET t.[2n1] = 0 WHERE ...  ->  UPDATE t SET [2n1] = 0 WHERE ...
-            If Regex.IsMatch(s, "^\s*UPDATE\b", RegexOptions.IgnoreCase) Then
-                s = Regex.Replace(s, "(\bSET\b)(.*?)(\bWHERE\b|$)",
-                                  Function(m) m.Groups(1).Value & Regex.Replace(m.Groups(2).Value, "(^|,)(\s*)\w+\.(" & ChrW(1) & "\d+" & ChrW(2) & ")(\s*=)", "$1$2$3$4") & m.Groups(3).Value,
-                                  RegexOptions.IgnoreCase Or RegexOptions.Singleline)
-            End If
+            ' SELECT TOP n ...  ->  SELECT ... LIMIT n
+            Dim top = Regex.Match(s, "\bSELECT\s+TOP\s+(\d+)\s+", RegexOptions.IgnoreCase)
+            If top.Success Then s = s.Remove(top.Index + 7, top.Length - 7).TrimEnd().TrimEnd(";"c) & " LIMIT " & top.Groups(1).Value
             Return Regex.Replace(s, ChrW(1) & "(\d+)" & ChrW(2), Function(m) kept(Integer.Parse(m.Groups(1).Value)))
         End Function
     End Class
