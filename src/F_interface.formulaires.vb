@@ -20,10 +20,6 @@ Partial Public Class F_interface
         afficher_formulaire(F_recherches)
     End Sub
 
-    Private Sub m_statistiques_Click(sender As Object, e As EventArgs) Handles m_statistiques.Click
-        afficher_formulaire(F_statistiques)
-    End Sub
-
     Private Sub m_trouver_doublon_Click(sender As Object, e As EventArgs) Handles m_trouver_doublon.Click
         afficher_formulaire(F_homonimies)
     End Sub

@@ -30,6 +30,10 @@ for f in "textes juridiques/Arrêté BFEM JUIN 2022" "textes juridiques/Arrêté
          "textes juridiques/Décret n°2018-1102 BFEM" "aides/Manuel module jury 2022"; do
   [ -e "$root/$f.pdf" ] || cp "$here/blank.pdf" "$root/$f.pdf"
 done
+# The statistics workbooks (model/stats.xls, moyenne.xls, ecart_type.xls) that the exports copy into stats/.
+for x in stats moyenne ecart_type; do
+  [ -e "$root/model/$x.xls" ] || cp "$here/$x.xls" "$root/model/$x.xls"
+done
 
 year=$(date +%Y)
 sqlite3 "$root/model/route.ana" "SELECT DISTINCT examen FROM examen;" | while read -r exam; do

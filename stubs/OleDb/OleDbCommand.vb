@@ -198,10 +198,19 @@ Namespace Global.System.Data.OleDb
                                           Return "@p" & (n - 1).ToString()
                                       End Function)
             count = n
+            ' DELETE t.a, t.b FROM t WHERE ...  ->  DELETE FROM t WHERE ...
+            s = Regex.Replace(s, "^(\s*)DELETE\s+(?![*]|FROM\b).*?\bFROM\b", "$1DELETE FROM", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             ' DELETE * FROM t  ->  DELETE FROM t
             s = Regex.Replace(s, "\bDELETE\s+\*\s*FROM\b", "DELETE FROM", RegexOptions.IgnoreCase)
             ' 2n1 (a name that starts with a digit)  ->  [2n1]
             s = Regex.Replace(s, "\b\d+[A-Za-z_]\w*", "[$0]")
+            ' UPDATE a INNER JOIN b ON c SET b.x = a.y WHERE w  ->  UPDATE b SET b.x = a.y FROM a WHERE (c) AND (w)
+            s = Regex.Replace(s, "^\s*UPDATE\s+(\w+)\s+INNER\s+JOIN\s+(\w+)\s+ON\s+(.*?)\s+SET\s+((\w+)\..*?)(?:\s*\bWHERE\b(.*))?$",
+                              Function(m)
+                                  Dim other = If(m.Groups(5).Value.Equals(m.Groups(1).Value, StringComparison.OrdinalIgnoreCase), m.Groups(2).Value, m.Groups(1).Value)
+                                  Return "UPDATE " & m.Groups(5).Value & " SET " & m.Groups(4).Value & " FROM " & other & " WHERE (" & m.Groups(3).Value & ")" &
+                                      If(m.Groups(6).Success, " AND (" & m.Groups(6).Value & ")", "")
+                              End Function, RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             ' UPDATE t SET t.a = 1, t.[2n1] = 2 WHERE ...  ->  UPDATE t SET a = 1, [2n1] = 2 WHERE ...
             If Regex.IsMatch(s, "^\s*UPDATE\b", RegexOptions.IgnoreCase) Then
                 s = Regex.Replace(s, "(\bSET\b)(.*?)(\bWHERE\b|$)",
