@@ -113,7 +113,7 @@ Partial Public Class F_commissions
                         ListeenseignantsBindingSource.Filter = "matricule like '" & prenom & "%'"
                     Case "Par fonction"
                         ListeenseignantsBindingSource.Filter = "fonction like '" & prenom & "%'"
-                    Case "Par Lieu de servive"
+                    Case "Par lieu de servive"
                         ListeenseignantsBindingSource.Filter = "service like '" & prenom & "%'"
                     Case "Par corps"
                         ListeenseignantsBindingSource.Filter = "corps like '" & prenom & "%'"
@@ -243,7 +243,7 @@ Partial Public Class F_commissions
 
     End Sub
 
-    Private Sub F_commissions_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub F_commissions_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         suivi("FERMER")
 
     End Sub
@@ -251,18 +251,25 @@ Partial Public Class F_commissions
     ''' <summary>
     ''' Saving is enabled only at exam step 0 or 1. This method never disables it.
     ''' </summary>
-    Private Sub F_commissions_Load(sender As Object, e As EventArgs)
+    Private Sub F_commissions_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         type_recherche = "base"
         OleDbConnection_commission.ConnectionString = declaration.cnn
         BindingNavigator_commission.BindingSource = ListeenseignantsBindingSource
         If declaration.etape_exam = 1 Or declaration.etape_exam = 0 Then bnt_enr.Enabled = True
+        suivre(ListeenseignantsBindingSource, EnseignantsBindingSource, "liste_enseignants_enseignants")
+        suivre_grille(Base_enseignantsDataGridView)
+        suivre_grille(ajout_enseignants_DataGridView)
+        ' Under Mono a grid that may add rows adds one to its list when the list moves, and the posts'
+        ' list beside the committee shares that list: rows are added to the posts only while they are shown.
+        PosteDataGridView.AllowUserToAddRows = False
+        AddHandler Panel_poste.VisibleChanged, Sub() PosteDataGridView.AllowUserToAddRows = Panel_poste.Visible
 
         Me.Refresh()
 
     End Sub
 
-    Private Sub F_commissions_Resize(sender As Object, e As EventArgs)
+    Private Sub F_commissions_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         F_interface.WindowState = FormWindowState.Maximized
 
     End Sub
@@ -270,7 +277,7 @@ Partial Public Class F_commissions
     ''' <summary>
     ''' Every content click saves, even when it falls outside column 0 and nothing was removed.
     ''' </summary>
-    Private Sub ajout_enseignants_DataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub ajout_enseignants_DataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles ajout_enseignants_DataGridView.CellContentClick
 
         If e.ColumnIndex = 0 Then EnseignantsBindingSource.RemoveCurrent()
         bnt_enr.PerformClick()
@@ -282,6 +289,8 @@ Partial Public Class F_commissions
     ''' them, the last typed value would not be written.
     ''' </summary>
     Private Sub bnt_enr_Click(sender As Object, e As EventArgs) Handles bnt_enr.Click
+        ' Under Mono PerformClick runs a disabled button too.
+        If Not bnt_enr.Enabled Then Exit Sub
         Try
             ' Refresh repaints the status text before the blocking update runs.
             ToolStripLabel1.Text = "Enregistrement cours..."

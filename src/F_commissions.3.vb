@@ -12,6 +12,8 @@ Partial Public Class F_commissions
             Validate()
             PosteBindingSource.EndEdit()
             PosteTableAdapter.Update(ModelDataSet.poste)
+            ' The posts are read again with the numbers the file gave the new ones.
+            PosteTableAdapter.Fill(ModelDataSet.poste)
             ' The panel hides only after a successful save. An exception jumps past this line, so
             ' the panel stays open.
             Panel_poste.Visible = False
@@ -73,7 +75,7 @@ Partial Public Class F_commissions
                 ' Same rule as the commission list: with type 2, a blank jury means nothing is
                 ' printed.
                 If jury_ComboBox.Text = Nothing Then
-                    ToolStripLabel1.Text = "If faut un jury..."
+                    ToolStripLabel1.Text = "Il faut un jury..."
                     Refresh()
                     Exit Sub
                 End If
@@ -90,9 +92,9 @@ Partial Public Class F_commissions
 
     End Sub
     Private Sub DataGridView_afficher_commission_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_afficher_commission.CellContentClick
-        ' Column 0 removes the current row from the bound list. This handler calls no table
-        ' adapter update.
-        If e.ColumnIndex = 0 Then
+        ' Column 11, the Enlever image, removes the current row from the bound list. This handler
+        ' calls no table adapter update.
+        If e.ColumnIndex = 11 Then
             afficher_commission_BindingSource.RemoveCurrent()
         End If
     End Sub

@@ -1078,6 +1078,7 @@ Partial Class F_commissions
         '
         'matricule
         '
+        Me.matricule.DataPropertyName = "matricule"
         Me.matricule.HeaderText = "Matricule"
         Me.matricule.Name = "matricule"
         Me.matricule.ReadOnly = True

@@ -51,6 +51,10 @@ Partial Public Class F_interface
         Application.Restart()
     End Sub
 
+    Private Sub m_commissions_Click(sender As Object, e As EventArgs) Handles m_commissions.Click
+        afficher_formulaire(F_commissions)
+    End Sub
+
     Private Sub m_explorateur_centre_Click(sender As Object, e As EventArgs) Handles m_explorateur_centre.Click
         afficher_formulaire(F_Explorer)
     End Sub

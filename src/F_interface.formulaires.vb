@@ -4,10 +4,6 @@ Partial Public Class F_interface
         afficher_formulaire(F_candidats)
     End Sub
 
-    Private Sub m_commissions_Click(sender As Object, e As EventArgs) Handles m_commissions.Click
-        afficher_formulaire(F_commissions)
-    End Sub
-
     Private Sub m_creer_correction_Click(sender As Object, e As EventArgs) Handles m_creer_correction.Click
         afficher_formulaire(F_numero_correction)
     End Sub

@@ -154,3 +154,14 @@ CREATE TABLE autre_par_ep (
   examen TEXT COLLATE NOCASE, annee INT, examen_date TEXT COLLATE NOCASE, examen_heure TEXT COLLATE NOCASE,
   lieu TEXT COLLATE NOCASE, coordonnateur TEXT COLLATE NOCASE, Adjoint TEXT COLLATE NOCASE
 );
+
+-- The committees: each member is a teacher of liste_enseignants (mon_id = its N_ordre) with a centre,
+-- a jury, a post and a subject; and the committee posts.
+CREATE TABLE enseignants (
+  mon_id INT PRIMARY KEY,
+  prenom TEXT COLLATE NOCASE, nom TEXT COLLATE NOCASE, matricule TEXT COLLATE NOCASE,
+  service TEXT COLLATE NOCASE, corps TEXT COLLATE NOCASE, grade TEXT COLLATE NOCASE,
+  fonction TEXT COLLATE NOCASE, centre INT, jury TEXT COLLATE NOCASE, poste TEXT COLLATE NOCASE,
+  place INT, matiere TEXT COLLATE NOCASE, date_convocation TEXT COLLATE NOCASE
+);
+CREATE TABLE poste ([N°] INTEGER PRIMARY KEY AUTOINCREMENT, poste TEXT COLLATE NOCASE);
