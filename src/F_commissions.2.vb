@@ -258,7 +258,6 @@ Partial Public Class F_commissions
         BindingNavigator_commission.BindingSource = ListeenseignantsBindingSource
         If declaration.etape_exam = 1 Or declaration.etape_exam = 0 Then bnt_enr.Enabled = True
         suivre(ListeenseignantsBindingSource, EnseignantsBindingSource, "liste_enseignants_enseignants")
-        suivre_grille(Base_enseignantsDataGridView)
         suivre_grille(ajout_enseignants_DataGridView)
         ' Under Mono a grid that may add rows adds one to its list when the list moves, and the posts'
         ' list beside the committee shares that list: rows are added to the posts only while they are shown.
