@@ -273,3 +273,13 @@ INSERT INTO linked_tables VALUES
   ('sortie_stats', 'c:\zalsatec silver\stats\stats.xls', 'stats'),
   ('sortie_moyenne', 'c:\zalsatec silver\stats\moyenne.xls', 'moyenne'),
   ('sortie_ecart_type', 'c:\zalsatec silver\stats\ecart_type.xls', 'ecart_type');
+-- The committees: each member is a teacher of liste_enseignants (mon_id = its N_ordre) with a centre,
+-- a jury, a post and a subject; and the committee posts.
+CREATE TABLE enseignants (
+  mon_id INT PRIMARY KEY,
+  prenom TEXT COLLATE NOCASE, nom TEXT COLLATE NOCASE, matricule TEXT COLLATE NOCASE,
+  service TEXT COLLATE NOCASE, corps TEXT COLLATE NOCASE, grade TEXT COLLATE NOCASE,
+  fonction TEXT COLLATE NOCASE, centre INT, jury TEXT COLLATE NOCASE, poste TEXT COLLATE NOCASE,
+  place INT, matiere TEXT COLLATE NOCASE, date_convocation TEXT COLLATE NOCASE
+);
+CREATE TABLE poste ([N°] INTEGER PRIMARY KEY AUTOINCREMENT, poste TEXT COLLATE NOCASE);
