@@ -51,6 +51,14 @@ Partial Public Class F_interface
         Application.Restart()
     End Sub
 
+    Private Sub m_creer_correction_Click(sender As Object, e As EventArgs) Handles m_creer_correction.Click
+        afficher_formulaire(F_numero_correction)
+    End Sub
+
+    Private Sub m_creer_inscrit_Click(sender As Object, e As EventArgs) Handles m_creer_inscrit.Click
+        afficher_formulaire(F_numero_inscrit)
+    End Sub
+
     Private Sub m_explorateur_centre_Click(sender As Object, e As EventArgs) Handles m_explorateur_centre.Click
         afficher_formulaire(F_Explorer)
     End Sub
@@ -130,6 +138,10 @@ Partial Public Class F_interface
         Application.Exit()
     End Sub
 
+    Private Sub m_rechercher_candidat_Click(sender As Object, e As EventArgs) Handles m_rechercher_candidat.Click
+        afficher_formulaire(F_recherches)
+    End Sub
+
     Private Sub m_rechercher_centre_Click(sender As Object, e As EventArgs) Handles m_rechercher_centre.Click
         afficher_formulaire(F_rechercher_centre)
     End Sub
@@ -142,6 +154,10 @@ Partial Public Class F_interface
         etat_barre.Text = "Ouverture en cours.."
         sauvegarder()
         etat_barre.Text = "Prêt"
+    End Sub
+
+    Private Sub m_trouver_doublon_Click(sender As Object, e As EventArgs) Handles m_trouver_doublon.Click
+        afficher_formulaire(F_homonimies)
     End Sub
 
     Private Sub m_imprimer_Click(sender As Object, e As EventArgs) Handles m_imprimer.Click

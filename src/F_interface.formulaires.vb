@@ -8,14 +8,6 @@ Partial Public Class F_interface
         afficher_formulaire(F_commissions)
     End Sub
 
-    Private Sub m_creer_correction_Click(sender As Object, e As EventArgs) Handles m_creer_correction.Click
-        afficher_formulaire(F_numero_correction)
-    End Sub
-
-    Private Sub m_creer_inscrit_Click(sender As Object, e As EventArgs) Handles m_creer_inscrit.Click
-        afficher_formulaire(F_numero_inscrit)
-    End Sub
-
     Private Sub m_diplomes_Click(sender As Object, e As EventArgs) Handles m_diplomes.Click
         afficher_formulaire(F_diplomes)
     End Sub
@@ -57,20 +49,12 @@ Partial Public Class F_interface
         afficher_formulaire(F_admis)
     End Sub
 
-    Private Sub m_rechercher_candidat_Click(sender As Object, e As EventArgs) Handles m_rechercher_candidat.Click
-        afficher_formulaire(F_recherches)
-    End Sub
-
     Private Sub m_statistiques_Click(sender As Object, e As EventArgs) Handles m_statistiques.Click
         afficher_formulaire(F_statistiques)
     End Sub
 
     Private Sub m_transfert_Click(sender As Object, e As EventArgs) Handles m_transfert.Click
         afficher_formulaire(F_transfert)
-    End Sub
-
-    Private Sub m_trouver_doublon_Click(sender As Object, e As EventArgs) Handles m_trouver_doublon.Click
-        afficher_formulaire(F_homonimies)
     End Sub
 
     Private Sub x_aller_SelectedIndexChanged(sender As Object, e As EventArgs) Handles x_aller.SelectedIndexChanged

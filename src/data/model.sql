@@ -154,3 +154,10 @@ CREATE TABLE autre_par_ep (
   examen TEXT COLLATE NOCASE, annee INT, examen_date TEXT COLLATE NOCASE, examen_heure TEXT COLLATE NOCASE,
   lieu TEXT COLLATE NOCASE, coordonnateur TEXT COLLATE NOCASE, Adjoint TEXT COLLATE NOCASE
 );
+
+-- HOMONYMIES: the candidates registered more than once under the same nom, prénom, date and place of birth.
+CREATE VIEW homonymie AS
+  SELECT N_ordre, prenom, nom, ne, lieu, sexe, N_etablissement, jury, Eo, centre FROM candidat
+  WHERE EXISTS (SELECT 1 FROM candidat c WHERE c.N_ordre <> candidat.N_ordre AND c.nom = candidat.nom
+    AND c.prenom = candidat.prenom AND c.ne = candidat.ne AND c.lieu = candidat.lieu)
+  ORDER BY nom, prenom, ne, lieu;
