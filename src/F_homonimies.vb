@@ -110,7 +110,7 @@ Public Class F_homonimies
                 Me.Refresh()
 
             End If
-            HomonymieDataGridView_CellContentClick(sender, e)
+            HomonymieBindingSource_CurrentChanged(sender, e)
             Me.Refresh()
         Catch ex As Exception
             ToolStripLabel1.Text = "Prêt"

@@ -44,7 +44,6 @@ Public Class F_numero_correction
             End If
         Else
             ToolStripLabel1.Text = "Non autorisée..."
-            mon_code.Text = Nothing
             Panel_code.Visible = False
         End If
     End Sub

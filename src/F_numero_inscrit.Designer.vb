@@ -226,6 +226,7 @@ Partial Class F_numero_inscrit
         '
         'bnt_creer
         '
+        Me.bnt_creer.Enabled = False
         Me.bnt_creer.Image = My.Resources.Resources.go
         Me.bnt_creer.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.bnt_creer.Name = "bnt_creer"
@@ -494,7 +495,7 @@ Partial Class F_numero_inscrit
         Me.choix_option.Cursor = System.Windows.Forms.Cursors.Hand
         Me.choix_option.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.choix_option.FormattingEnabled = True
-        Me.choix_option.Items.AddRange(New Object() {"FRANCAIS", "FRANCO-ARABE", "ARABE"})
+        Me.choix_option.Items.AddRange(New Object() {"-", "FRANCAIS", "FRANCO-ARABE", "ARABE"})
         Me.choix_option.Location = New System.Drawing.Point(408, 539)
         Me.choix_option.Name = "choix_option"
         Me.choix_option.Size = New System.Drawing.Size(126, 21)

@@ -182,7 +182,7 @@ Public Class F_recherches
                 Case 3
                     Select Case mtype
                         Case "releve"
-                            declaration.monEtat = New Etat_r_note
+                            declaration.monEtat = New Etat_r_note_ep
                             If candidat_RadioButton.Checked Then
                                 declaration.selection_repport = "{candidat.centre}=" & cdt_centre.SelectedValue & " and {candidat.N_inscrit}=" & cdt_n_inscrit.Text
 
@@ -193,9 +193,9 @@ Public Class F_recherches
 
         afficher_formulaire(F_imprimer)
         choix = 0
-        ' The cell indexes follow the designer's column order: 4 is jury, 7 is nom and 8 is ne.
+        ' The cell indexes follow the designer's column order: 5 is N_inscrit, 7 is nom and 8 is ne.
         ' Reordering the grid columns changes what this log line records.
-        suivi("IMPRIMER LE RELEVE DE NOTES DU CANDIDAT N°TABLE " & candidats_dataview.CurrentRow.Cells(4).Value & " " & candidats_dataview.CurrentRow.Cells(7).Value & " " & candidats_dataview.CurrentRow.Cells(8).Value)
+        suivi("IMPRIMER LE RELEVE DE NOTES DU CANDIDAT N°TABLE " & candidats_dataview.CurrentRow.Cells(5).Value & " " & candidats_dataview.CurrentRow.Cells(7).Value & " " & candidats_dataview.CurrentRow.Cells(8).Value)
 
     End Sub
 
@@ -411,7 +411,7 @@ Public Class F_recherches
 
     ''' <summary>
     ''' The status text changes on every key, but the lookup only runs on Enter. A non-numeric id
-    ''' throws in Convert.ToInt32, and the catch just restores the status.
+    ''' throws in Convert.ToDecimal, and the catch just restores the status.
     ''' </summary>
     Private Sub idTextBox_KeyDown(sender As Object, e As KeyEventArgs) Handles idTextBox.KeyDown
         Try
@@ -423,7 +423,7 @@ Public Class F_recherches
 
                 Me.CandidatTableAdapter.Connection.ConnectionString = declaration.cnn
                 ' The id lookup reads the current database, not an archive file.
-                Me.CandidatTableAdapter.FillBy12(Me.ModelDataSet.candidat, Convert.ToInt32(Me.idTextBox.Text))
+                Me.CandidatTableAdapter.FillBy12(Me.ModelDataSet.candidat, Convert.ToDecimal(Me.idTextBox.Text))
             End If
             Me.ToolStripLabel1.Text = "Prêt"
             Me.ToolStripLabel1.Owner.Refresh()
@@ -519,9 +519,8 @@ Public Class F_recherches
         Catch EX As Exception
             Me.ToolStripLabel1.Text = "Prêt"
             Me.ToolStripLabel1.Owner.Refresh()
+            init_champs()
         End Try
-        ' This runs after both success and failure.
-        init_champs()
     End Sub
 
     Private Sub bnt_sans_etablissement_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnt_sans_etablissement.Click
@@ -542,8 +541,8 @@ Public Class F_recherches
         Catch EX As Exception
             Me.ToolStripLabel1.Text = "Prêt"
             Me.ToolStripLabel1.Owner.Refresh()
+            init_champs()
         End Try
-        init_champs()
     End Sub
 
     ''' <summary>
