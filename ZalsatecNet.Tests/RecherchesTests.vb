@@ -1,7 +1,7 @@
 ''' <summary>Candidates: CREER N° TABLE, CREER N° CORRECTION, TROUVER HOMONYMIES and RECHERCHER, opened from the main window.</summary>
 Public Class RecherchesTests
 
-    Private Shared ReadOnly Archive As String = "archives/CFEE" & Date.Now.Year & ".ana"
+    Private Shared Archive As String
 
     Private Shared Sub Cliquer(f As Form, gestionnaire As String)
         Donnees.Appeler(f, gestionnaire, f, EventArgs.Empty)
@@ -16,14 +16,15 @@ Public Class RecherchesTests
     End Function
 
     ''' <summary>Two centres of one IEF and a third elsewhere, with their candidates (one registered twice); a screen opened from the main window.</summary>
-    Private Shared Function Ouvrir(Of T As Form)(d As Donnees, gestionnaire As String) As T
+    Private Shared Function Ouvrir(Of T As Form)(d As Donnees, gestionnaire As String, Optional examen As String = "CFEE") As T
+        Archive = "archives/" & examen & Date.Now.Year & ".ana"
         d.Sql(Archive, "INSERT INTO centre (N_centre, c1, c2, c4, examen) VALUES (101, 'DAKAR', 'PLATEAU', 'CENTRE A', 'CFEE'), (102, 'DAKAR', 'PLATEAU', 'CENTRE B', 'CFEE'), (201, 'THIES', 'MBOUR', 'CENTRE C', 'CFEE');" &
               "INSERT INTO etablissement (N_etablissement, nom, N_centre) VALUES (1010, 'ECOLE X', 101);" &
               "INSERT INTO candidat (N_ordre, centre, nom, prenom, ne, lieu, Eo, localite, N_etablissement, N_inscrit) VALUES " &
               "('1012601021530', 101, 'SARR', 'AWA', '01/02/2014', 'DAKAR', 'FRANCAIS', 'PLATEAU', 1010, NULL), ('1012601021531', 101, 'DIOP', 'ALI', '03/04/2014', 'DAKAR', 'FRANCO-ARABE', 'PLATEAU', 1010, NULL), " &
               "('1012601021532', 101, 'BA', 'ISA', '05/06/2014', 'RUFISQUE', 'FRANCAIS', 'PLATEAU', NULL, NULL), ('1022601021530', 102, 'FALL', 'MOR', '07/08/2014', 'PIKINE', NULL, 'PLATEAU', NULL, 1), " &
               "('1022601021531', 102, 'DIOP', 'ALI', '03/04/2014', 'DAKAR', 'FRANCAIS', 'PLATEAU', NULL, 2), ('2012601021530', 201, 'NDIAYE', 'FATOU', '09/10/2014', 'MBOUR', 'FRANCAIS', 'MBOUR', NULL, 1)")
-        Cliquer(Donnees.Principale(), gestionnaire)
+        Cliquer(Donnees.Principale(examen), gestionnaire)
         Return Application.OpenForms.OfType(Of T)().Single()
     End Function
 
@@ -174,10 +175,8 @@ Public Class RecherchesTests
     End Sub
 
     ''' <summary>RECHERCHER with the identity typed in and Rechercher clicked.</summary>
-    Private Shared Function Rechercher(d As Donnees, nom As String, Optional admis As Boolean = False) As F_recherches
-        Dim f = Ouvrir(Of F_recherches)(d, "m_rechercher_candidat_Click")
-        Donnees.Controle(Of RadioButton)(f, "admis_RadioButton").Checked = admis
-        Donnees.Controle(Of RadioButton)(f, "candidat_RadioButton").Checked = Not admis
+    Private Shared Function Rechercher(d As Donnees, nom As String, Optional examen As String = "CFEE") As F_recherches
+        Dim f = Ouvrir(Of F_recherches)(d, "m_rechercher_candidat_Click", examen)
         Donnees.Controle(Of Control)(f, "mon_nom").Text = nom
         Cliquer(f, "bnt_rech_Click")
         Return f
@@ -219,6 +218,94 @@ Public Class RecherchesTests
             Assert.Equal("c:\zalsatec silver\archives\CFEE" & Date.Now.Year & ".ana", server_report)
             Assert.Single(Application.OpenForms.OfType(Of F_imprimer)())
             Assert.Equal("IMPRIMER LE RELEVE DE NOTES DU CANDIDAT N°TABLE 1 FALL 07/08/2014", d.Sql("model/log.ana", "SELECT action FROM log_utilisateur WHERE action LIKE 'IMPRIMER%'"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub R2_Un_examen_professionnel_imprime_son_propre_releve()
+        Using d As New Donnees()
+            Dim f = Rechercher(d, "FALL", "CAP")
+            Donnees.Appeler(f, "candidats_CellContentClick", f, New DataGridViewCellEventArgs(0, 0))
+            Assert.IsType(Of Etat_r_note_ep)(monEtat)
+        End Using
+    End Sub
+
+    ''' <summary>RECHERCHER with the archives panel open and an exam, a year, a centre and a N° de table typed in.</summary>
+    Private Shared Function Archives(d As Donnees, annee As Integer, centre As String, inscrit As String) As F_recherches
+        Dim f = Ouvrir(Of F_recherches)(d, "m_rechercher_candidat_Click")
+        Cliquer(f, "bnt_archives_Click")
+        Dim examens = Donnees.Controle(Of ComboBox)(f, "examenComboBox")
+        examens.SelectedIndex = examens.FindStringExact("CFEE")
+        Donnees.Controle(Of TextBox)(f, "anneeTextBox").Text = CStr(annee)
+        Donnees.Controle(Of TextBox)(f, "ncentreTextBox").Text = centre
+        Donnees.Controle(Of TextBox)(f, "ninscritTextBox").Text = inscrit
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub R3_Trouver_et_imprimer_dans_une_archive_passee()
+        Using d As New Donnees()
+            Dim passee = "archives/CFEE" & (Date.Now.Year - 1) & ".ana"
+            File.Copy(d.Fichier("model/model.ana"), d.Fichier(passee))
+            d.Sql(passee, "INSERT INTO centre (N_centre, c4) VALUES (101, 'CENTRE ANCIEN'); INSERT INTO candidat (N_ordre, centre, nom, N_inscrit) VALUES ('1012501021530', 101, 'GUEYE', 7)")
+            Dim f = Archives(d, Date.Now.Year - 1, "101", "7")
+            Donnees.Appeler(f, "ninscritTextBox_KeyDown", f, New KeyEventArgs(Keys.Enter))
+            Assert.Equal("GUEYE", CType(Source(f, "CandidatBindingSource").Current, DataRowView)("nom"))
+            Dim grille = Donnees.Controle(Of DataGridView)(f, "candidats_dataview")
+            grille.CurrentCell = grille.Rows(0).Cells(0)
+            Donnees.Appeler(f, "candidats_CellContentClick", grille, New DataGridViewCellEventArgs(0, 0))
+            Assert.IsType(Of Etat_r_note)(monEtat)
+            Assert.Equal("{candidat.centre}=101 and {candidat.N_inscrit}=7", selection_repport)
+            Assert.Equal("c:\zalsatec silver\archives\CFEE" & (Date.Now.Year - 1) & ".ana", server_report)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub R4_Trouver_par_l_identifiant()
+        Using d As New Donnees()
+            Dim f = Archives(d, Date.Now.Year, "", "")
+            Cliquer(f, "bnt_code_Click")
+            Dim id = Donnees.Controle(Of TextBox)(f, "idTextBox")
+            id.Text = "1022601021530"
+            Donnees.Appeler(f, "idTextBox_KeyDown", id, New KeyEventArgs(Keys.Enter))
+            Assert.Equal("FALL", CType(Source(f, "CandidatBindingSource").Current, DataRowView)("nom"))
+            id.Text = "ABC"
+            Donnees.Appeler(f, "idTextBox_KeyDown", id, New KeyEventArgs(Keys.Enter))
+            Assert.Equal("Prêt", Etat(f))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub R5_Trouver_par_centre_et_numero_de_table()
+        Using d As New Donnees()
+            Dim f = Archives(d, Date.Now.Year, "102", "2")
+            Cliquer(f, "bnt_rechercher_Click")
+            Assert.Equal("1022601021531", CType(Source(f, "CandidatBindingSource").Current, DataRowView)("N_ordre"))
+            Assert.Equal(1, Source(f, "CandidatBindingSource").Count)
+            Assert.Equal("1", d.Sql("model/log.ana", "SELECT COUNT(*) FROM log_utilisateur WHERE action = 'RECHERCHER CANDIDAT CFEE" & Date.Now.Year & " 2 102'"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub R6_Les_candidats_sans_etablissement()
+        Using d As New Donnees()
+            Dim f = Archives(d, Date.Now.Year, "102", "")
+            Cliquer(f, "bnt_sans_etablissement_Click")
+            Assert.Equal("FALL", CType(Source(f, "CandidatBindingSource").Current, DataRowView)("nom"))
+            Assert.Equal(1, Source(f, "CandidatBindingSource").Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub R7_Copier_la_selection()
+        Using d As New Donnees()
+            Dim f = Rechercher(d, "NDIAYE")
+            Dim grille = Donnees.Controle(Of DataGridView)(f, "candidats_dataview")
+            grille.ClearSelection()
+            grille.Rows(0).Selected = True
+            Cliquer(f, "candidats_dataview_Click")
+            Cliquer(f, "CopierToolStripMenuItem_Click")
+            Assert.Contains("FATOU", Clipboard.GetText())
         End Using
     End Sub
 End Class
