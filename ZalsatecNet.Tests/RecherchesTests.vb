@@ -198,6 +198,23 @@ Public Class RecherchesTests
     End Sub
 
     <Fact>
+    Public Sub R1_Rechercher_avec_la_date_de_naissance_ecrite_a_la_francaise()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
+        Try
+            Using d As New Donnees()
+                Dim f = Ouvrir(Of F_recherches)(d, "m_rechercher_candidat_Click")
+                Donnees.Controle(Of Control)(f, "ma_date").Text = "03/04/2014"
+                Cliquer(f, "bnt_rech_Click")
+                Assert.Equal(2, Source(f, "CandidatBindingSource").Count)
+                Assert.Equal("DIOP", CType(Source(f, "CandidatBindingSource").Current, DataRowView)("nom"))
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub R1_Une_recherche_sans_resultat_le_dit()
         Using d As New Donnees()
             Dim f = Rechercher(d, "INCONNU")
