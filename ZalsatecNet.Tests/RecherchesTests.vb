@@ -60,6 +60,19 @@ Public Class RecherchesTests
     End Sub
 
     <Fact>
+    Public Sub N1_A_un_examen_a_jury_charger_les_candidats_d_un_jury()
+        Using d As New Donnees()
+            d.Sql("archives/BAC" & Date.Now.Year & ".ana", "INSERT INTO jury (N_centre, nom_jury) VALUES (101, '1'), (101, '2')")
+            Dim f = Ouvrir(Of F_numero_inscrit)(d, "m_creer_inscrit_Click", "BAC")
+            d.Sql(Archive, "UPDATE candidat SET jury = '2' WHERE N_ordre = '1012601021531'")
+            Donnees.Controle(Of ComboBox)(f, "CentreComboBox").SelectedIndex = 0
+            Donnees.Controle(Of ComboBox)(f, "JuryComboBox").SelectedIndex = 1
+            Assert.Equal("DIOP", CType(Source(f, "CandidatBindingSource").Current, DataRowView)("nom"))
+            Assert.Equal(1, Source(f, "CandidatBindingSource").Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub N2_Creer_les_numeros_de_table_du_centre()
         Using d As New Donnees()
             Dim f = Numeros(d)
