@@ -59,6 +59,14 @@ Partial Public Class F_interface
         afficher_formulaire(F_diplomes)
     End Sub
 
+    Private Sub m_creer_correction_Click(sender As Object, e As EventArgs) Handles m_creer_correction.Click
+        afficher_formulaire(F_numero_correction)
+    End Sub
+
+    Private Sub m_creer_inscrit_Click(sender As Object, e As EventArgs) Handles m_creer_inscrit.Click
+        afficher_formulaire(F_numero_inscrit)
+    End Sub
+
     Private Sub m_explorateur_centre_Click(sender As Object, e As EventArgs) Handles m_explorateur_centre.Click
         afficher_formulaire(F_Explorer)
     End Sub
@@ -169,6 +177,10 @@ Partial Public Class F_interface
         Application.Exit()
     End Sub
 
+    Private Sub m_rechercher_candidat_Click(sender As Object, e As EventArgs) Handles m_rechercher_candidat.Click
+        afficher_formulaire(F_recherches)
+    End Sub
+
     Private Sub m_rechercher_centre_Click(sender As Object, e As EventArgs) Handles m_rechercher_centre.Click
         afficher_formulaire(F_rechercher_centre)
     End Sub
@@ -189,6 +201,10 @@ Partial Public Class F_interface
 
     Private Sub m_transfert_Click(sender As Object, e As EventArgs) Handles m_transfert.Click
         afficher_formulaire(F_transfert)
+    End Sub
+
+    Private Sub m_trouver_doublon_Click(sender As Object, e As EventArgs) Handles m_trouver_doublon.Click
+        afficher_formulaire(F_homonimies)
     End Sub
 
     Private Sub m_imprimer_Click(sender As Object, e As EventArgs) Handles m_imprimer.Click

@@ -4,22 +4,6 @@ Partial Public Class F_interface
         afficher_formulaire(F_candidats)
     End Sub
 
-    Private Sub m_creer_correction_Click(sender As Object, e As EventArgs) Handles m_creer_correction.Click
-        afficher_formulaire(F_numero_correction)
-    End Sub
-
-    Private Sub m_creer_inscrit_Click(sender As Object, e As EventArgs) Handles m_creer_inscrit.Click
-        afficher_formulaire(F_numero_inscrit)
-    End Sub
-
-    Private Sub m_rechercher_candidat_Click(sender As Object, e As EventArgs) Handles m_rechercher_candidat.Click
-        afficher_formulaire(F_recherches)
-    End Sub
-
-    Private Sub m_trouver_doublon_Click(sender As Object, e As EventArgs) Handles m_trouver_doublon.Click
-        afficher_formulaire(F_homonimies)
-    End Sub
-
     Private Sub x_aller_SelectedIndexChanged(sender As Object, e As EventArgs) Handles x_aller.SelectedIndexChanged
         ' Index 0 triggers nothing; only indexes 1 to 9 open a screen.
         Select Case x_aller.SelectedIndex

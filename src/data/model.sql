@@ -283,3 +283,9 @@ CREATE TABLE enseignants (
   place INT, matiere TEXT COLLATE NOCASE, date_convocation TEXT COLLATE NOCASE
 );
 CREATE TABLE poste ([N°] INTEGER PRIMARY KEY AUTOINCREMENT, poste TEXT COLLATE NOCASE);
+-- HOMONYMIES: the candidates registered more than once under the same nom, prénom, date and place of birth.
+CREATE VIEW homonymie AS
+  SELECT N_ordre, prenom, nom, ne, lieu, sexe, N_etablissement, jury, Eo, centre FROM candidat
+  WHERE EXISTS (SELECT 1 FROM candidat c WHERE c.N_ordre <> candidat.N_ordre AND c.nom = candidat.nom
+    AND c.prenom = candidat.prenom AND c.ne = candidat.ne AND c.lieu = candidat.lieu)
+  ORDER BY nom, prenom, ne, lieu;
