@@ -248,6 +248,8 @@ Public Class DeliberationTests
             Cliquer(f, "ARABEToolStripMenuItem_Click")
             Assert.Equal(0, Resultats(f).Count)
             Assert.Equal("1", d.Sql(Archive, "SELECT COUNT(*) FROM diplome"))
+            Cliquer(f, "OptionFrancaiseToolStripMenuItem_Click")
+            Assert.Equal(2, Resultats(f).Count)
         End Using
     End Sub
 

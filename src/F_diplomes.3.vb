@@ -328,7 +328,7 @@ Partial Class F_diplomes
             charger_donnees()
 
             Me.ResultatTableAdapter.Connection.ConnectionString = cnn
-            Me.ResultatTableAdapter.FillBy14(Me.ModelDataSet.resultat, numCentre, "%ARABE")
+            Me.ResultatTableAdapter.FillBy14(Me.ModelDataSet.resultat, numCentre, "FRANCO-ARABE")
             Me.ComboBox_option.Text = "FRANCAIS"
             Me.x_niveau.Text = "INDIVIDUEL"
             etat.Text = "Prêt"
