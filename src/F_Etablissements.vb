@@ -137,10 +137,8 @@ Public Class F_Etablissements
         Me.Refresh()
         ' Label_etablissement is bound to N_etablissement, so this is the code of the current row.
         declaration.numEtab = Label_etablissement.Text
-        ' The candidates' screen is reached by its name through My.Forms.
-        Dim candidats As Form = CallByName(My.Forms, "F_candidats", CallType.Get)
-        candidats.Location = F_interface.grille_menu.Location
-        candidats.Show()
+        F_candidats.Location = F_interface.grille_menu.Location
+        F_candidats.Show()
     End Sub
 
     ''' <summary>

@@ -134,8 +134,8 @@ Partial Public Class F_candidats
 
     Private Sub CandidatDataGridView_CellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CandidatDataGridView.CellContentClick
         CandidatDataGridView.CurrentRow.Selected = True
-        ' The clipboard content of the selected row is kept in cliparray for the copy menu items.
-        cliparray = CandidatDataGridView.GetClipboardContent()
+        ' The clipboard content of the selected row is kept in d for the copy menu items.
+        d = CandidatDataGridView.GetClipboardContent()
 
         verrou_age()
     End Sub
@@ -343,7 +343,7 @@ Partial Public Class F_candidats
     End Sub
 
     Private Sub juryDataGridView_Click(sender As Object, e As System.EventArgs) Handles juryDataGridView.Click
-        cliparray = juryDataGridView.GetClipboardContent()
+        d = juryDataGridView.GetClipboardContent()
     End Sub
 
     Private Sub bnt_jury_Click(sender As Object, e As System.EventArgs) Handles bnt_jury.Click

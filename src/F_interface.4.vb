@@ -27,6 +27,10 @@ Partial Public Class F_interface
         etat_barre.Text = "Prêt"
     End Sub
 
+    Private Sub m_candidats_Click(sender As Object, e As EventArgs) Handles m_candidats.Click
+        afficher_formulaire(F_candidats)
+    End Sub
+
     ''' <summary>
     ''' Validate and EndEdit commit edits still pending in the bound controls before Update writes
     ''' the user table to cnn. Errors are ignored so the caller carries on either way.

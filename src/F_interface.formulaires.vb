@@ -1,9 +1,5 @@
 Partial Public Class F_interface
 
-    Private Sub m_candidats_Click(sender As Object, e As EventArgs) Handles m_candidats.Click
-        afficher_formulaire(F_candidats)
-    End Sub
-
     Private Sub m_commissions_Click(sender As Object, e As EventArgs) Handles m_commissions.Click
         afficher_formulaire(F_commissions)
     End Sub

@@ -67,10 +67,8 @@ Public Class F_rechercher_centre
 
         ' Column 0 is the bnt_afficher image column, and only it opens the candidate list.
         If e.ColumnIndex = 0 Then
-            ' The candidates' screen is reached by its name through My.Forms.
-            Dim candidats As Form = CallByName(My.Forms, "F_candidats", CallType.Get)
-            candidats.Location = F_interface.grille_menu.Location
-            candidats.Show()
+            F_candidats.Location = F_interface.grille_menu.Location
+            F_candidats.Show()
         End If
 
     End Sub

@@ -154,3 +154,10 @@ CREATE TABLE autre_par_ep (
   examen TEXT COLLATE NOCASE, annee INT, examen_date TEXT COLLATE NOCASE, examen_heure TEXT COLLATE NOCASE,
   lieu TEXT COLLATE NOCASE, coordonnateur TEXT COLLATE NOCASE, Adjoint TEXT COLLATE NOCASE
 );
+
+-- F_candidats' entry errors: the candidates whose establishment is not one of their centre's.
+CREATE VIEW candidats_etablissement AS
+  SELECT candidat.centre, candidat.N_ordre, candidat.prenom, candidat.nom, candidat.ne, candidat.lieu, candidat.N_etablissement
+  FROM candidat LEFT JOIN etablissement
+    ON candidat.N_etablissement = etablissement.N_etablissement AND etablissement.N_centre = candidat.centre
+  WHERE etablissement.N_etablissement IS NULL;
