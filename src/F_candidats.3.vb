@@ -119,9 +119,8 @@ Partial Public Class F_candidats
             End If
             EtablissementBindingSource.RemoveFilter()
             EtablissementBindingSource.Filter = "N_centre=" & numCentre
-            ' The establishment picker shares EtablissementBindingSource, so it lists the same
-            ' filtered rows as the grid.
-            changer_etab.ComboBox.DataSource = EtablissementBindingSource
+            ' The establishment picker lists the same filtered rows through a list of its own.
+            changer_etab.ComboBox.DataSource = EtablissementBindingSource1
             changer_etab.ComboBox.DisplayMember = "nom"
             changer_etab.ComboBox.ValueMember = "N_etablissement"
 
@@ -136,7 +135,13 @@ Partial Public Class F_candidats
     End Sub
     Private Sub candidats_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         CentreTableAdapter.Connection.ConnectionString = cnn
+        CandidatTableAdapter.Connection.ConnectionString = cnn
+        candidat_OleDbConnection.ConnectionString = cnn
         CentreTableAdapter.FillBy1(ModelDataSet.centre, nomIa(numCentre))
+        suivre_grille(CandidatDataGridView)
+        suivre_grille(EtablissementDataGridView)
+        suivre(CentreBindingSource, CentreetablissementBindingSource, "centreetablissement")
+        ecrire_saisie(Me)
         ' Type 1 uses the simple order-number field, type 2 the jury field, and type 3 the
         ' professional field. Type 3 also relabels the establishment as a service.
         Select Case type_examen
@@ -242,7 +247,7 @@ Partial Public Class F_candidats
             Case 1
                 ' Order number: numCentre, then the last two digits of the UTC year, then month,
                 ' day, hour, minute and second, none zero-padded. Centre 7 at month 3, day 5,
-                ' 9:04:02 gives "7" & yy & "352942", so the length of the number varies. The same
+                ' 9:04:02 gives "7" & yy & "35942", so the length of the number varies. The same
                 ' pattern is used for all three exam types.
                 N_ordreTextBox_simple.Text = numCentre & Date.UtcNow.Year.ToString.Substring(2, 2) & Date.UtcNow.Month.ToString & Date.UtcNow.Day.ToString & Date.UtcNow.Hour.ToString & Date.UtcNow.Minute.ToString & Date.UtcNow.Second.ToString
                 jury_ComboBox.Text = "-"
@@ -282,7 +287,7 @@ Partial Public Class F_candidats
                 restaurer()
                 choix_type_examen()
             End If
-            suivi("FERMER BASE DES ETABLISSEMENTS")
+            suivi("AJOUTER UN CANDIDAT")
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -371,7 +371,7 @@ Partial Public Class F_candidats
             Case 2
 
             Case 3
-                If opDiplomeComboBox.SelectedValue <> Nothing Then Sautre = opDiplomeComboBox.SelectedValue
+                If opDiplomeComboBox.Text <> Nothing Then Sautre = opDiplomeComboBox.Text
         End Select
 
     End Sub
@@ -384,8 +384,8 @@ Partial Public Class F_candidats
     Private Sub restaurer()
         Try
             ' The centre saved from recup_Ncentre's text is applied as CentreComboBox's
-            ' SelectedValue.
-            If (Scentre <> Nothing) Then CentreComboBox.SelectedValue = Scentre
+            ' SelectedValue, as the number the list holds.
+            If (Scentre <> Nothing) Then CentreComboBox.SelectedValue = CInt(Scentre)
             If (Snom <> Nothing) Then NomTextBox.Text = Snom
             If (Slien <> Nothing) Then LieuTextBox.Text = Slien
             If (Ssexe <> Nothing) Then SexeComboBox.SelectedItem = Ssexe
@@ -404,7 +404,7 @@ Partial Public Class F_candidats
                     LocaliteTextBox_jury.Text = Zalsatec.Net.declaration.nomIden(Zalsatec.Net.declaration.numCentre)
 
                 Case 3
-                    If (Sautre <> Nothing) Then opDiplomeComboBox.SelectedValue = Sautre
+                    If (Sautre <> Nothing) Then opDiplomeComboBox.Text = Sautre
                     opEpsComboBox.SelectedItem = "APTE"
                     opEtat_ComboBox.SelectedItem = "PRESENT(E)"
                     LocaliteTextBox_prof.Text = Zalsatec.Net.declaration.nomIden(Zalsatec.Net.declaration.numCentre)
@@ -505,9 +505,9 @@ Partial Public Class F_candidats
         End Try
     End Sub
     Private Sub PrenomTextBox_GotFocus(sender As Object, e As EventArgs) Handles PrenomTextBox.GotFocus
-        ' Defaults are only filled in when the bound list holds zero or one row, so moving between
-        ' existing candidates does not overwrite them. Count reflects the active filter.
-        If CandidatBindingSource.Count > 1 Then Exit Sub
+        ' Defaults are only filled in for the first candidate added to an empty list, so an existing
+        ' candidate shown alone (after a search) keeps its values.
+        If CandidatBindingSource.Count > 1 Or etat_utilisateur <> "ajout" Then Exit Sub
         ' These steps match valider_ajout without the Validate call and the focus change.
         CentreComboBox.SelectedValue = Zalsatec.Net.declaration.numCentre
         Select Case Zalsatec.Net.declaration.type_examen

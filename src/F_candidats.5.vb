@@ -4,9 +4,9 @@ Partial Public Class F_candidats
     Inherits System.Windows.Forms.Form
 
     Private Sub PrenomTextBox_LostFocus(sender As Object, e As System.EventArgs) Handles PrenomTextBox.LostFocus
-        ' Precedence makes this (Count > 1) = False, so the defaults are filled when the list
-        ' holds zero or one candidate, never when it holds two or more.
-        If CandidatBindingSource.Count > 1 = False Then
+        ' Precedence makes this (Count > 1) = False, so the defaults are filled when a candidate is
+        ' added to a list of zero or one candidate, never when it holds two or more.
+        If CandidatBindingSource.Count > 1 = False And etat_utilisateur = "ajout" Then
             CentreComboBox.SelectedValue = numCentre
             Select Case type_examen
                 Case 1
@@ -74,7 +74,7 @@ Partial Public Class F_candidats
 
     Private Sub SupprimerToolStripMenuItem2_Click(sender As Object, e As System.EventArgs) Handles SupprimerToolStripMenuItem2.Click
         Me.Refresh()
-        Dim x As Object = MsgBox("Supprimer les candidats de l'établissement " & N_etablissementComboBox.Text, MsgBoxStyle.YesNo, My.Application.Info.Title)
+        Dim x As Object = MsgBox("Supprimer les candidats de l'établissement " & EtablissementDataGridView.CurrentRow.Cells(0).Value, MsgBoxStyle.YesNo, My.Application.Info.Title)
         If x = MsgBoxResult.Yes Then 'On verifi si on peut supprimer l'établissement
             Try
                 ' Candidates are deleted before their establishment. If the second call fails, the
@@ -82,7 +82,7 @@ Partial Public Class F_candidats
                 ' Convert.ToDecimal before anything is deleted.
                 CandidatTableAdapter.sup_candidat(numCentre, Convert.ToDecimal(N_etablissementTextBox.Text)) ' supprimer tout les candidats de cet établissement
                 EtablissementTableAdapter.sup_etablissement(numCentre, Convert.ToDecimal(N_etablissementTextBox.Text))
-                suivi("ÄFFICHER LES CANDIDATS DE L'ETABLISSEMENT")
+                suivi("SUPPRIMER L'ETABLISSEMENT " & N_etablissementTextBox.Text)
                 bnt_charger.PerformClick() 'recharger la liste
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -207,14 +207,14 @@ Partial Public Class F_candidats
                 N_inscritTextBox.Enabled = True
                 N_inscritTextBox.Select()
                 Me.Refresh()
-                suivi("DESACTIVER LA SAISIE DU N°INSCRIT")
+                suivi("ACTIVER LA SAISIE DU N°INSCRIT")
             ' x is True, so this is the Case True branch of the Boolean Select.
             Case x
                 bnt_saisie.Image = My.Resources.notes
                 N_inscritTextBox.Enabled = False
                 PrenomTextBox.Select()
                 Me.Refresh()
-                suivi("ACTIVER LA SAISIE DU N°INSCRIT")
+                suivi("DESACTIVER LA SAISIE DU N°INSCRIT")
         End Select
     End Sub
 
@@ -222,10 +222,9 @@ Partial Public Class F_candidats
     ByVal e As System.Windows.Forms.KeyEventArgs) Handles N_correctionTextBox.KeyDown
 
         If e.KeyCode = Keys.Enter Then
+            option_arabe = False
             Select Case type_examen
                 Case 1
-                    ' This handler only ever sets option_arabe to True. It is not cleared here, so
-                    ' a previous True carries over.
                     If option_simpleComboBox.Text = "FRANCO-ARABE" Then
                         option_arabe = True
                     End If
@@ -321,13 +320,13 @@ Partial Public Class F_candidats
 
         choix_option = option_simpleComboBox.Text
         filtre_option()
-        suivi("FILTRER PAR OPTION " & EoComboBox.Text & " DU CENTRE " & F_interface.centre_ComboBox.Text)
+        suivi("FILTRER PAR OPTION " & option_simpleComboBox.Text & " DU CENTRE " & F_interface.centre_ComboBox.Text)
     End Sub
 
     Private Sub bnt_filtre_option_pro_Click(sender As Object, e As System.EventArgs) Handles bnt_filtre_option_pro.Click
         choix_option = option_proComboBox.Text
         filtre_option()
-        suivi("FILTRER PAR OPTION " & EoComboBox.Text & " DU CENTRE " & EoComboBox.Text & " DU CENTRE " & F_interface.centre_ComboBox.Text)
+        suivi("FILTRER PAR OPTION " & option_proComboBox.Text & " DU CENTRE " & F_interface.centre_ComboBox.Text)
     End Sub
 
     Private Sub option_simpleComboBox_LostFocus(sender As Object, e As System.EventArgs) Handles option_simpleComboBox.LostFocus
@@ -356,7 +355,7 @@ Partial Public Class F_candidats
             If CandidatBindingSource.Count < 1 Then
                 ToolStripLabel1.Text = "Pas d'enregistrement..."
             End If
-            suivi("FILTRER PAR OPTION " & EoComboBox.Text & " DU CENTRE " & F_interface.centre_ComboBox.Text)
+            suivi("FILTRER PAR JURY " & jury_ComboBox.Text & " DU CENTRE " & F_interface.centre_ComboBox.Text)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -386,7 +386,7 @@ Partial Class F_candidats
             ' _centre.Text must be a numeric centre number, or the filter expression and the
             ' Convert calls below fail. It limits changer_etab to the schools of that centre.
             EtablissementBindingSource.Filter = "N_centre=" & _centre.Text
-            changer_etab.ComboBox.DataSource = EtablissementBindingSource
+            changer_etab.ComboBox.DataSource = EtablissementBindingSource1
             changer_etab.ComboBox.DisplayMember = "nom"
             changer_etab.ComboBox.ValueMember = "N_etablissement"
 
@@ -437,7 +437,7 @@ Partial Class F_candidats
     End Sub
 
     Private Sub bnt_charger_Click(sender As Object, e As EventArgs) Handles bnt_charger.Click
-
+        chg_centre.PerformClick()
     End Sub
 
     Private Sub suivi(x As String)
@@ -446,11 +446,9 @@ Partial Class F_candidats
 
             Select Case _route.ToUpper
                 Case "C:"
-                    ' _route is followed directly by "zalsatec silver" with no separator added
-                    ' here.
-                    Log_utilisateurTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _route & "zalsatec silver\model\log.ana;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
+                    Log_utilisateurTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _route & "\zalsatec silver\model\log.ana;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
                 Case Else
-                    Log_utilisateurTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=\\" & _route & "zalsatec silver\model\log.ana;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
+                    Log_utilisateurTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=\\" & _route & "\zalsatec silver\model\log.ana;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
 
             End Select
 
@@ -474,7 +472,9 @@ Partial Class F_candidats
         candidat_OleDbConnection.Open()
         If Not _db = "BFEM" Then
             candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Eo='FRANCO-ARABE' where candidat.Eo like 'ARABE' and candidat.centre=" & numCentre
-            Dim n As Object = candidat_OleDbCommand.ExecuteNonQuery
+            ' ARABE is an option of its own for type 3.
+            Dim n As Object = Nothing
+            If type_examen <> 3 Then n = candidat_OleDbCommand.ExecuteNonQuery
             candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef IS NULL and candidat.centre=" & numCentre
             n = candidat_OleDbCommand.ExecuteNonQuery
 
@@ -483,7 +483,7 @@ Partial Class F_candidats
 
             candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef = '' and candidat.centre=" & numCentre
             n = candidat_OleDbCommand.ExecuteNonQuery
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.jury='-' where candidat.centre=" & numCentre
+            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.jury='-' where candidat.jury IS NULL and candidat.centre=" & numCentre
             n = candidat_OleDbCommand.ExecuteNonQuery
         End If
 
@@ -504,7 +504,8 @@ Partial Class F_candidats
             candidat_OleDbCommand.Parameters.Clear()
             candidat_OleDbCommand.Parameters.AddWithValue("@localite", If(nomIden(declaration.numCentre), ""))
             candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Eo='FRANCO-ARABE' where candidat.Eo like 'ARABE' and candidat.localite like ?"
-            Dim n As Object = candidat_OleDbCommand.ExecuteNonQuery
+            Dim n As Object = Nothing
+            If type_examen <> 3 Then n = candidat_OleDbCommand.ExecuteNonQuery
             ' NULL is matched neither by = '' nor by like '', so empty Ef values need this
             ' separate IS NULL pass as well as the two passes below.
             candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef IS NULL and candidat.localite like ?"
@@ -515,10 +516,7 @@ Partial Class F_candidats
 
             candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef = '' and candidat.localite like ?"
             n = candidat_OleDbCommand.ExecuteNonQuery
-            ' This resets the jury of every candidate in the localite, not only the rows changed
-            ' above, so each run of traiter_ief drops jury assignments made earlier with bnt_jury1
-            ' to bnt_jury3.
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.jury='-' where candidat.localite like ?"
+            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.jury='-' where candidat.jury IS NULL and candidat.localite like ?"
             n = candidat_OleDbCommand.ExecuteNonQuery
         End If
 

@@ -87,11 +87,12 @@ Module liaisons
 
     ''' <summary>
     ''' Under Mono, Validate does not write the value being typed into its row: each bound value of
-    ''' the form is written as soon as it changes.
+    ''' the form is written as soon as it changes; a list showing no row gives a null.
     ''' </summary>
     Public Sub ecrire_saisie(c As Control)
         For Each b As Binding In c.DataBindings
             b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+            AddHandler b.Parse, Sub(o, a) If a.Value Is Nothing Then a.Value = DBNull.Value
         Next
         For Each enfant As Control In c.Controls
             ecrire_saisie(enfant)
