@@ -145,5 +145,214 @@ Public Class CandidatsTests
             Assert.Equal("0|0", d.Sql(Archive, "SELECT COUNT(*), (SELECT COUNT(*) FROM candidat WHERE N_etablissement = 1011) FROM etablissement WHERE N_etablissement = 1011"))
         End Using
     End Sub
-End Class
+    <Fact>
+    Public Sub C9_Supprimer_tous_les_candidats_d_un_etablissement()
+        Using d As New Donnees()
+            Dim f = Ouvrir(d)
+            Aller(f, 1002)
+            Dim texte = Donnees.Repondre(DialogResult.Yes)
+            Cliquer(f, "suppr_all_Click")
+            Assert.Contains("ECOLE Y", texte())
+            Assert.Equal("1001,1003", d.Sql(Archive, "SELECT group_concat(N_ordre) FROM candidat"))
+            Assert.Equal(1, Source(f, "CandidatBindingSource").Count)
+        End Using
+    End Sub
 
+    <Fact>
+    Public Sub C10_Changer_d_etablissement_les_candidats_affiches()
+        Using d As New Donnees()
+            Dim f = Ouvrir(d)
+            Cliquer(f, "ChangerToolStripMenuItem_Click")
+            Dim choix = Donnees.Controle(Of ToolStripComboBox)(f, "changer_etab")
+            choix.ComboBox.SelectedValue = 1011D
+            Cliquer(f, "changer_etab_DropDownClosed")
+            Cliquer(f, "CandidatBindingNavigatorSaveItem_Click")
+            Assert.Equal("1011,1011", d.Sql(Archive, "SELECT group_concat(N_etablissement) FROM candidat WHERE centre = 101"))
+            Assert.False(choix.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub C11_Un_jury_pour_un_etablissement_reste_au_chargement()
+        Using d As New Donnees()
+            Dim f = Ouvrir(d)
+            Cliquer(f, "bnt_jury3_Click")
+            Assert.Equal("3|1", d.Sql(Archive, "SELECT group_concat(jury), (SELECT jury FROM candidat WHERE N_ordre = 1002) FROM candidat WHERE N_etablissement = 1010"))
+            Aller(f, 1001)
+            Assert.Equal("3", Courant(f, "CandidatBindingSource")("jury"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub C12_Admis_A1_puis_echec_dans_resultat()
+        Using d As New Donnees()
+            Dim f = Ouvrir(d)
+            Aller(f, 1001)
+            Cliquer(f, "admisa1_Click")
+            Assert.Equal("1001|AWA|ECOLE X|A1", d.Sql(Archive, "SELECT N_ordre, prenom, etablissement, resultat FROM resultat"))
+            Assert.Equal("A1", d.Sql(Archive, "SELECT resultat FROM candidat WHERE N_ordre = 1001"))
+            Cliquer(f, "echec_Click")
+            Assert.Equal("0|E", d.Sql(Archive, "SELECT COUNT(*), (SELECT resultat FROM candidat WHERE N_ordre = 1001) FROM resultat"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub C13_Le_commentaire_du_dossier_est_enregistre()
+        Using d As New Donnees()
+            Dim f = Ouvrir(d)
+            Aller(f, 1002)
+            Cliquer(f, "com_2_Click")
+            Assert.Equal("ABSENT(E)", d.Sql(Archive, "SELECT etat FROM candidat WHERE N_ordre = 1002"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub C14_Lever_l_anonymat_avec_le_code_de_la_minute()
+        Using d As New Donnees()
+            Dim f = Ouvrir(d)
+            Cliquer(f, "AfficherNcorrectionToolStripMenuItem_Click")
+            Dim n = Donnees.Controle(Of TextBox)(f, "N_correctionTextBox")
+            Donnees.Controle(Of TextBox)(f, "txt_code").Text = "ADMIN" & (Date.UtcNow.Minute + 1) Mod 60
+            Assert.False(n.Visible)
+            Donnees.Controle(Of TextBox)(f, "txt_code").Text = "ADMIN" & Date.UtcNow.Minute
+            Assert.True(n.Visible And Not n.ReadOnly)
+            Assert.Contains("LEVER L'ANONYMAT", d.Sql("model/log.ana", "SELECT group_concat(action) FROM log_utilisateur"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub C15_Saisir_le_numero_de_table_a_la_main()
+        Using d As New Donnees()
+            Dim f = Ouvrir(d)
+            Dim n = Donnees.Controle(Of TextBox)(f, "N_inscritTextBox")
+            Cliquer(f, "bnt_saisie_Click")
+            Assert.True(n.Enabled)
+            n.Text = "7"
+            Cliquer(f, "CandidatBindingNavigatorSaveItem_Click")
+            Assert.Equal("7", d.Sql(Archive, "SELECT N_inscrit FROM candidat WHERE N_ordre = " & Courant(f, "CandidatBindingSource")("N_ordre")))
+            Cliquer(f, "bnt_saisie_Click")
+            Assert.False(n.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub C16_Saisir_les_notes_dans_la_grille()
+        Using d As New Donnees()
+            d.Sql(Archive, "INSERT INTO ecrit (matiere, coef, saisie) VALUES ('DICTEE', 1, 'O'), ('CALCUL', 2, 'N')")
+            Dim f = Ouvrir(d)
+            Cliquer(f, "mode_saisie_Click")
+            Dim g = Donnees.Controle(Of DataGridView)(f, "oral_DataGridView")
+            Assert.Equal("DICTEE", g.Columns(0).HeaderText)
+            Assert.True(g.Columns(0).Visible And Not g.Columns(1).Visible)
+            g.Rows(0).Cells(0).Value = 14.5
+            Cliquer(f, "CandidatBindingNavigatorSaveItem_Click")
+            Assert.Equal("14.5", d.Sql(Archive, "SELECT n1 FROM candidat WHERE N_ordre = 1002"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub C17_Corriger_un_candidat_sans_etablissement_de_son_centre()
+        Using d As New Donnees()
+            d.Sql(Archive, "INSERT INTO candidat (N_ordre, centre, prenom, nom, ne, lieu, N_etablissement) VALUES (1004, 102, 'ALY', 'NDIAYE', '01/01/2014', 'RUFISQUE', 1010)")
+            Dim f = Ouvrir(d)
+            Cliquer(f, "ErreursDeSaisieToolStripMenuItem_Click")
+            Assert.Equal(1, Source(f, "CandidatsetablissementBindingSource").Count)
+            Cellule(f, "saisie_DataGridView", "saisie_DataGridView_CellContentClick", 0, 0)
+            Assert.Equal(1, Source(f, "CandidatBindingSource").Count)
+            Assert.Equal("ALY", Courant(f, "CandidatBindingSource")("prenom"))
+            Donnees.Controle(Of ComboBox)(f, "N_etablissementComboBox").SelectedValue = 1020D
+            Cliquer(f, "CandidatBindingNavigatorSaveItem_Click")
+            Assert.Equal("1020|102", d.Sql(Archive, "SELECT N_etablissement, centre FROM candidat WHERE N_ordre = 1004"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub C18_Copier_la_selection()
+        Using d As New Donnees()
+            Dim f = Ouvrir(d)
+            Dim g = Donnees.Controle(Of DataGridView)(f, "CandidatDataGridView")
+            g.ClearSelection()
+            g.Rows(0).Cells(2).Selected = True
+            Cliquer(f, "CandidatDataGridView_Click")
+            Cliquer(f, "CopierToolStripMenuItem_Click")
+            Assert.Contains("MODOU", Clipboard.GetText())
+        End Using
+    End Sub
+    <Fact>
+    Public Sub Regle_d_age_du_CFEE()
+        Using d As New Donnees()
+            Dim f = Ouvrir(d, False)
+            d.Sql(Archive, "INSERT INTO candidat (N_ordre, centre, prenom, nom, ne, Eo) VALUES (1005, 101, 'BINTA', 'KA', '01/01/" & (an - 15) & "', 'FRANCAIS'), (1006, 101, 'ABDOU', 'BA', '01/01/" & (an - 9) & "', 'FRANCAIS')")
+            Cliquer(f, "chg_centre_Click")
+            Dim candidature = Donnees.Controle(Of ComboBox)(f, "CandidatureComboBox")
+            Dim age = Donnees.Controle(Of Label)(f, "Label_age")
+            Aller(f, 1005)
+            Cliquer(f, "nele_MaskedTextBox_LostFocus")
+            Assert.Equal("CFEE|False|Trop agé(e)", candidature.Text & "|" & candidature.Enabled & "|" & age.Text.Substring(0, 11))
+            Aller(f, 1006)
+            Cliquer(f, "nele_MaskedTextBox_LostFocus")
+            Assert.Equal("CFEE|False|Trop jeune", candidature.Text & "|" & candidature.Enabled & "|" & age.Text.Substring(0, 10))
+            Aller(f, 1002)
+            Cliquer(f, "nele_MaskedTextBox_LostFocus")
+            Assert.Equal("True|", candidature.Enabled & "|" & age.Text)
+            Donnees.Controle(Of MaskedTextBox)(f, "nele_MaskedTextBox").Text = "31/02/2013"
+            Cliquer(f, "nele_MaskedTextBox_LostFocus")
+            Assert.Equal("La date de naissance n'est pas une date correcte.", age.Text)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData(0, 0, "True False False True")>
+    <InlineData(1, 0, "True True True True")>
+    <InlineData(2, 0, "False True True False")>
+    <InlineData(1, 4, "False False False True")>
+    Public Sub Enregistrer_ajouter_et_supprimer_selon_l_etape_et_le_niveau(etape As Integer, niveau As Integer, attendu As String)
+        Using d As New Donnees()
+            Dim f = Ouvrir(d, False, etape)
+            mon_level = niveau
+            Cliquer(f, "candidats_Activated")
+            Dim b = Function(nom As String) Donnees.Controle(Of ToolStripItem)(f, nom).Enabled.ToString()
+            Assert.Equal(attendu, b("CandidatBindingNavigatorSaveItem") & " " & b("bnt_ajouter") & " " & b("BindingNavigatorDeleteItem") & " " & b("bnt_commentaires"))
+            mon_level = 0
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Supprimer_en_repondant_non_garde_le_candidat()
+        Using d As New Donnees()
+            Dim f = Ouvrir(d)
+            Dim texte = Donnees.Repondre(DialogResult.No)
+            Cliquer(f, "BindingNavigatorDeleteItem_Click")
+            Assert.NotNull(texte())
+            Assert.Equal("3", d.Sql(Archive, "SELECT COUNT(*) FROM candidat"))
+            Assert.Equal(2, Source(f, "CandidatBindingSource").Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Une_recherche_sans_resultat_laisse_le_panneau_ouvert()
+        Using d As New Donnees()
+            Dim f = Ouvrir(d)
+            Cliquer(f, "ToolStripButton1_Click")
+            Donnees.Controle(Of TextBox)(f, "mon_nom").Text = "INCONNU"
+            Entree(f, "mon_nom", "mon_nom_KeyDown")
+            Assert.Equal(0, Source(f, "CandidatBindingSource").Count)
+            Assert.True(Donnees.Controle(Of Panel)(f, "Panel_rechercher").Visible)
+            Assert.Equal("Pas d'enregistrement...", Donnees.Controle(Of ToolStripItem)(f, "ToolStripLabel1").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Un_candidat_trouve_seul_garde_ses_valeurs_en_entrant_dans_le_prenom()
+        Using d As New Donnees()
+            Dim f = Ouvrir(d, False)
+            d.Sql(Archive, "UPDATE candidat SET etat = 'ABSENT(E)' WHERE N_ordre = 1002")
+            Donnees.Controle(Of TextBox)(f, "mon_nom").Text = "FALL"
+            Entree(f, "mon_nom", "mon_nom_KeyDown")
+            Cliquer(f, "PrenomTextBox_GotFocus")
+            Cliquer(f, "PrenomTextBox_LostFocus")
+            Cliquer(f, "CandidatBindingNavigatorSaveItem_Click")
+            Assert.Equal("ABSENT(E)", d.Sql(Archive, "SELECT etat FROM candidat WHERE N_ordre = 1002"))
+        End Using
+    End Sub
+End Class
