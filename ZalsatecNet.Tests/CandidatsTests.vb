@@ -16,7 +16,8 @@ Public Class CandidatsTests
     End Function
 
     ''' <summary>Two centres of one IEF with a school each and three candidates; the main window on the first centre, AFFICHER opened from it.</summary>
-    Private Shared Function Ouvrir(d As Donnees, Optional charger As Boolean = True, Optional etape As Integer = 1) As F_candidats
+    Private Shared Function Ouvrir(d As Donnees, Optional charger As Boolean = True, Optional etape As Integer = 1, Optional examen As String = "CFEE") As F_candidats
+        Dim Archive = "archives/" & examen & Date.Now.Year & ".ana"
         d.Sql(Archive, "INSERT INTO centre (N_centre, c1, c2, c4, examen) VALUES (101, 'DAKAR', 'DAKAR PLATEAU', 'CENTRE A', 'CFEE'), (102, 'DAKAR', 'DAKAR PLATEAU', 'CENTRE B', 'CFEE');" &
               "INSERT INTO etablissement (N_etablissement, nom, N_centre, autre) VALUES (1010, 'ECOLE X', 101, 'PU'), (1011, 'ECOLE Y', 101, 'PR'), (1020, 'ECOLE Z', 102, 'PU');" &
               "INSERT INTO jury (N_centre, nom_jury) VALUES (101, '-'), (101, '1'), (101, '2');" &
@@ -25,7 +26,7 @@ Public Class CandidatsTests
               "(1002, 101, 'MODOU', 'FALL', '03/04/" & (Date.Now.Year - 11) & "', 'THIES', 'M', 1011, 'FRANCAIS', 'NON', '1', 'DAKAR PLATEAU', 'CFEE/6EME')," &
               "(1003, 102, 'FATOU', 'SALL', '05/06/" & (Date.Now.Year - 12) & "', 'PIKINE', 'F', 1020, 'FRANCAIS', 'NON', '-', 'DAKAR PLATEAU', 'CFEE/6EME')")
         d.Sql("model/log.ana", "INSERT INTO candidature (candidature) VALUES ('CFEE'), ('CFEE/6EME')")
-        Dim p = Donnees.Principale()
+        Dim p = Donnees.Principale(examen)
         etape_exam = etape
         Cliquer(p, "m_candidats_Click")
         Dim f = Application.OpenForms.OfType(Of F_candidats)().Single()
@@ -353,6 +354,17 @@ Public Class CandidatsTests
             Cliquer(f, "PrenomTextBox_LostFocus")
             Cliquer(f, "CandidatBindingNavigatorSaveItem_Click")
             Assert.Equal("ABSENT(E)", d.Sql(Archive, "SELECT etat FROM candidat WHERE N_ordre = 1002"))
+        End Using
+    End Sub
+    <Theory>
+    <InlineData("BAC", "op_jury", "FRANCO-ARABE")>
+    <InlineData("CAP", "op_pro", "ARABE")>
+    Public Sub Charger_un_examen_a_jury_ou_professionnel(examen As String, volet As String, option_lue As String)
+        Using d As New Donnees()
+            Dim f = Ouvrir(d, examen:=examen)
+            Assert.True(Donnees.Controle(Of Panel)(f, volet).Visible)
+            Assert.Equal(2, Source(f, "CandidatBindingSource").Count)
+            Assert.Equal(option_lue & "|2", d.Sql("archives/" & examen & Date.Now.Year & ".ana", "SELECT Eo, jury FROM candidat WHERE N_ordre = 1001"))
         End Using
     End Sub
 End Class

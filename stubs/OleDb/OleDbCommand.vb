@@ -188,12 +188,12 @@ Namespace Global.System.Data.OleDb
                                           Return "@p" & (n - 1).ToString()
                                       End Function)
             count = n
+            ' DELETE t.a, t.b FROM t WHERE ...  ->  DELETE FROM t WHERE ...
+            s = Regex.Replace(s, "^(\s*)DELETE\s+(?![*]|FROM\b).*?\bFROM\b", "$1DELETE FROM", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             ' DELETE * FROM t  ->  DELETE FROM t
             s = Regex.Replace(s, "\bDELETE\s+\*\s*FROM\b", "DELETE FROM", RegexOptions.IgnoreCase)
-            ' DELETE t.a, t.b FROM t WHERE ...  ->  DELETE FROM t WHERE ...
-            s = Regex.Replace(s, "^(\s*)DELETE\s+(?!FROM\b).*?\bFROM\b", "$1DELETE FROM", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
-            ' INSERT INTO t (a, 2n1) ...  ->  INSERT INTO t (a, [2n1]) ...: a name that starts with a digit
-            s = Regex.Replace(s, "(?<![\w@])(\d+[A-Za-z_]\w*)", "[$1]")
+            ' 2n1 (a name that starts with a digit)  ->  [2n1]
+            s = Regex.Replace(s, "\b\d+[A-Za-z_]\w*", "[$0]")
             ' UPDATE t SET t.a = 1, t.b = 2 WHERE ...  ->  UPDATE t SET a = 1, b = 2 WHERE ...
             If Regex.IsMatch(s, "^\s*UPDATE\b", RegexOptions.IgnoreCase) Then
                 s = Regex.Replace(s, "(\bSET\b)(.*?)(\bWHERE\b|$)",
