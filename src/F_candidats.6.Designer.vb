@@ -794,7 +794,6 @@ Partial Class F_candidats
         Me.SexeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CandidatBindingSource, "sexe", True))
         Me.SexeComboBox.FormattingEnabled = True
         Me.SexeComboBox.Items.AddRange(New Object() {"M", "F"})
-        Me.SexeComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.SexeComboBox.Location = New System.Drawing.Point(730, 20)
         Me.SexeComboBox.Name = "SexeComboBox"
         Me.SexeComboBox.Size = New System.Drawing.Size(40, 21)
