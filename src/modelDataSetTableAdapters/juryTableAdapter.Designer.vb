@@ -147,7 +147,7 @@ Namespace modelDataSetTableAdapters
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("N_centre", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "N_centre", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(2) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(2).Connection = Me.Connection
-            Me._commandCollection(2).CommandText = "SELECT N_ordre, N_centre, nom_jury FROM jury ORDER BY N_ordre"
+            Me._commandCollection(2).CommandText = "SELECT N_ordre, N_centre, nom_jury FROM jury ORDER BY N_centre, nom_jury"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
