@@ -40,7 +40,7 @@ Public Class CandidatsTests
             Dim f = Ouvrir(d)
             Assert.Equal(101, numCentre)
             Assert.Equal("2 2 2", Source(f, "CandidatBindingSource").Count & " " & Source(f, "CentreetablissementBindingSource").Count & " " & Source(f, "EtablissementBindingSource").Count)
-            Assert.Equal("FRANCO-ARABE|NON|2", d.Sql(Archive, "SELECT Eo, Ef, jury FROM candidat WHERE N_ordre = 1001"))
+            Assert.Equal("FRANCO-ARABE|NON|-", d.Sql(Archive, "SELECT Eo, Ef, jury FROM candidat WHERE N_ordre = 1001"))
         End Using
     End Sub
     ''' <summary>A click on a cell of a grid: the cell becomes current, then the grid's handler runs.</summary>
@@ -77,8 +77,8 @@ Public Class CandidatsTests
             Donnees.Controle(Of TextBox)(f, "PrenomTextBox").Text = "ALIOU"
             Donnees.Controle(Of MaskedTextBox)(f, "nele_MaskedTextBox").Text = "01/01/" & (an - 12)
             Cliquer(f, "CandidatBindingNavigatorSaveItem_Click")
-            Assert.Equal("101|ALIOU|DIOP|DAKAR|1010|PRESENT(E)|APTE|DAKAR PLATEAU|ALIOU/DIOP/01/01/" & (an - 12) & "/DAKAR|ADMIN",
-                         d.Sql(Archive, "SELECT centre, prenom, nom, lieu, N_etablissement, etat, eps, localite, etat_inistial, login FROM candidat WHERE prenom = 'ALIOU'"))
+            Assert.Equal("101|ALIOU|DIOP|DAKAR|F|1010|-|PRESENT(E)|APTE|DAKAR PLATEAU|CFEE/6EME|ALIOU/DIOP/01/01/" & (an - 12) & "/DAKAR|ADMIN",
+                         d.Sql(Archive, "SELECT centre, prenom, nom, lieu, sexe, N_etablissement, jury, etat, eps, localite, Candidature, etat_inistial, login FROM candidat WHERE prenom = 'ALIOU'"))
             Assert.StartsWith("101" & (an Mod 100), d.Sql(Archive, "SELECT N_ordre FROM candidat WHERE prenom = 'ALIOU'"))
         End Using
     End Sub
@@ -176,9 +176,9 @@ Public Class CandidatsTests
     <Fact>
     Public Sub C11_Un_jury_pour_un_etablissement_reste_au_chargement()
         Using d As New Donnees()
-            Dim f = Ouvrir(d)
+            Dim f = Ouvrir(d, examen:="BAC")
             Cliquer(f, "bnt_jury3_Click")
-            Assert.Equal("3|1", d.Sql(Archive, "SELECT group_concat(jury), (SELECT jury FROM candidat WHERE N_ordre = 1002) FROM candidat WHERE N_etablissement = 1010"))
+            Assert.Equal("3|1", d.Sql("archives/BAC" & Date.Now.Year & ".ana", "SELECT group_concat(jury), (SELECT jury FROM candidat WHERE N_ordre = 1002) FROM candidat WHERE N_etablissement = 1010"))
             Aller(f, 1001)
             Assert.Equal("3", Courant(f, "CandidatBindingSource")("jury"))
         End Using
@@ -357,14 +357,14 @@ Public Class CandidatsTests
         End Using
     End Sub
     <Theory>
-    <InlineData("BAC", "op_jury", "FRANCO-ARABE")>
-    <InlineData("CAP", "op_pro", "ARABE")>
-    Public Sub Charger_un_examen_a_jury_ou_professionnel(examen As String, volet As String, option_lue As String)
+    <InlineData("BAC", "op_jury", "FRANCO-ARABE|2")>
+    <InlineData("CAP", "op_pro", "ARABE|-")>
+    Public Sub Charger_un_examen_a_jury_ou_professionnel(examen As String, volet As String, lue As String)
         Using d As New Donnees()
             Dim f = Ouvrir(d, examen:=examen)
             Assert.True(Donnees.Controle(Of Panel)(f, volet).Visible)
             Assert.Equal(2, Source(f, "CandidatBindingSource").Count)
-            Assert.Equal(option_lue & "|2", d.Sql("archives/" & examen & Date.Now.Year & ".ana", "SELECT Eo, jury FROM candidat WHERE N_ordre = 1001"))
+            Assert.Equal(lue, d.Sql("archives/" & examen & Date.Now.Year & ".ana", "SELECT Eo, jury FROM candidat WHERE N_ordre = 1001"))
         End Using
     End Sub
 End Class

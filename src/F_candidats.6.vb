@@ -483,8 +483,9 @@ Partial Class F_candidats
 
             candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef = '' and candidat.centre=" & numCentre
             n = candidat_OleDbCommand.ExecuteNonQuery
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.jury='-' where candidat.jury IS NULL and candidat.centre=" & numCentre
-            n = candidat_OleDbCommand.ExecuteNonQuery
+            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.jury='-' where candidat.centre=" & numCentre
+            ' An exam with juries keeps the juries given to its candidates.
+            If type_examen <> 2 Then n = candidat_OleDbCommand.ExecuteNonQuery
         End If
 
         candidat_OleDbConnection.Close()
@@ -516,8 +517,9 @@ Partial Class F_candidats
 
             candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef = '' and candidat.localite like ?"
             n = candidat_OleDbCommand.ExecuteNonQuery
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.jury='-' where candidat.jury IS NULL and candidat.localite like ?"
-            n = candidat_OleDbCommand.ExecuteNonQuery
+            ' An exam with juries keeps the juries given to its candidates.
+            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.jury='-' where candidat.localite like ?"
+            If type_examen <> 2 Then n = candidat_OleDbCommand.ExecuteNonQuery
         End If
 
         candidat_OleDbConnection.Close()

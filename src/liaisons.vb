@@ -87,12 +87,18 @@ Module liaisons
 
     ''' <summary>
     ''' Under Mono, Validate does not write the value being typed into its row: each bound value of
-    ''' the form is written as soon as it changes; a list showing no row gives a null.
+    ''' the form is written as soon as it changes; a list showing no row gives a null. A drop-down
+    ''' list shows no choice for a row without a value, and writes each choice made in it.
     ''' </summary>
     Public Sub ecrire_saisie(c As Control)
         For Each b As Binding In c.DataBindings
             b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
             AddHandler b.Parse, Sub(o, a) If a.Value Is Nothing Then a.Value = DBNull.Value
+            Dim liste = TryCast(c, ComboBox), lien = b
+            If liste IsNot Nothing Then
+                AddHandler b.Format, Sub(o, a) If a.Value Is DBNull.Value Then liste.SelectedIndex = -1
+                AddHandler liste.SelectedIndexChanged, Sub(o, a) If liste.SelectedIndex >= 0 Then lien.WriteValue()
+            End If
         Next
         For Each enfant As Control In c.Controls
             ecrire_saisie(enfant)
