@@ -367,4 +367,20 @@ Public Class CandidatsTests
             Assert.Equal(lue, d.Sql("archives/" & examen & Date.Now.Year & ".ana", "SELECT Eo, jury FROM candidat WHERE N_ordre = 1001"))
         End Using
     End Sub
+    <Fact>
+    Public Sub Ouvert_depuis_LISTER_ETABLISSEMENTS_il_charge_les_candidats_de_l_etablissement()
+        Using d As New Donnees()
+            Ouvrir(d, False).Close()
+            Cliquer(Application.OpenForms.OfType(Of F_interface)().Single(), "m_liste_etablissement_Click")
+            Dim e = Application.OpenForms.OfType(Of F_Etablissements)().Single()
+            Cliquer(e, "charger_Click")
+            Source(e, "EtablissementBindingSource").Position = Source(e, "EtablissementBindingSource").Find("N_etablissement", 1011)
+            Cliquer(e, "AfficherLesCandidatsToolStripMenuItem_Click")
+            Dim f = Application.OpenForms.OfType(Of F_candidats)().Single()
+            Cliquer(f, "chg_centre_Click")
+            Assert.Equal(1, Source(f, "CandidatBindingSource").Count)
+            Assert.Equal("MODOU", Courant(f, "CandidatBindingSource")("prenom"))
+            Assert.Equal(0, numEtab)
+        End Using
+    End Sub
 End Class
