@@ -141,6 +141,21 @@ Public Class FenetrePrincipaleTests
     End Sub
 
     <Fact>
+    Public Sub M8_Aller_a_ouvre_chaque_ecran_de_sa_liste()
+        Using d As New Donnees()
+            Dim f = Donnees.Principale()
+            Dim aller = Donnees.Controle(Of ToolStripComboBox)(f, "x_aller")
+            For Each ecran In {New KeyValuePair(Of Integer, Type)(1, GetType(F_Explorer)), New KeyValuePair(Of Integer, Type)(5, GetType(F_candidats)),
+                               New KeyValuePair(Of Integer, Type)(6, GetType(F_admis)), New KeyValuePair(Of Integer, Type)(7, GetType(F_diplomes)),
+                               New KeyValuePair(Of Integer, Type)(8, GetType(F_transfert))}
+                aller.SelectedIndex = ecran.Key
+                Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(o) o.GetType() Is ecran.Value)
+                Assert.Equal("ALLER A", aller.Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub M9_Les_details_des_notes_vont_au_presse_papiers_avec_leurs_entetes()
         Using d As New Donnees()
             d.Sql("archives/CFEE" & Annee & ".ana", "INSERT INTO detail_notes (id, n_etablissement, activite, r1, Total) VALUES (5, 1001, 'LECTURE', 12.5, 40)")

@@ -289,3 +289,9 @@ CREATE VIEW homonymie AS
   WHERE EXISTS (SELECT 1 FROM candidat c WHERE c.N_ordre <> candidat.N_ordre AND c.nom = candidat.nom
     AND c.prenom = candidat.prenom AND c.ne = candidat.ne AND c.lieu = candidat.lieu)
   ORDER BY nom, prenom, ne, lieu;
+-- F_candidats' entry errors: the candidates whose establishment is not one of their centre's.
+CREATE VIEW candidats_etablissement AS
+  SELECT candidat.centre, candidat.N_ordre, candidat.prenom, candidat.nom, candidat.ne, candidat.lieu, candidat.N_etablissement
+  FROM candidat LEFT JOIN etablissement
+    ON candidat.N_etablissement = etablissement.N_etablissement AND etablissement.N_centre = candidat.centre
+  WHERE etablissement.N_etablissement IS NULL;
