@@ -451,9 +451,11 @@ Public Class DeliberationTests
     Public Sub I5_I6_Le_candidat_de_la_demande_s_affiche_et_la_liste_se_copie()
         Using d As New Donnees()
             Dim f = Instances(d, "INSTANCES")
+            d.Sql(Archive, "INSERT INTO resultat (N_ordre, centre, nom, etablissement) VALUES (3, 101, 'SECK', 'ECOLE X')")
             Cellule(f, "ImpressionsDataGridView", "ImpressionsDataGridView_CellContentClick", 12, 0)
             Assert.True(Donnees.Controle(Of Panel)(f, "Panel_afficher").Visible)
             Assert.Equal("CENTRE A", Donnees.Controle(Of TextBox)(f, "TextBox1").Text)
+            Assert.Equal("ECOLE X", Donnees.Controle(Of TextBox)(f, "TextBox2").Text)
             Dim g = Donnees.Controle(Of DataGridView)(f, "ImpressionsDataGridView")
             g.ClearSelection()
             g.Rows(0).Cells(0).Selected = True

@@ -69,8 +69,9 @@ CREATE TABLE entete (
 
 -- The candidates (candidat), the published results (resultat) and the deliberation's selection
 -- (selection): one record of 70 columns each. N_ordre is the candidate's number; n1..n15 and
--- 2n1..2n15 the marks of the first and second group. resultat also keeps id, and cem:
--- the orientation (code_entete) under the name some of its queries read.
+-- 2n1..2n15 the marks of the first and second group. resultat also keeps id and cem:
+-- the candidate's number (N_ordre) and the orientation (code_entete) under the names some of its
+-- queries read.
 CREATE TABLE candidat (
   N_ordre NUMERIC NOT NULL PRIMARY KEY,
   N_inscrit INT, N_correction INT, centre INT NOT NULL, jury TEXT COLLATE NOCASE,
@@ -104,7 +105,7 @@ CREATE TABLE resultat (
   date_heure DATETIME, diplome TEXT COLLATE NOCASE, matricule TEXT COLLATE NOCASE, code_entete INT,
   etape1 DOUBLE, etape2 DOUBLE, etape3 DOUBLE, moy DOUBLE, moy_etape DOUBLE, total_6eme DOUBLE,
   date_modification DATETIME, etat_inistial TEXT COLLATE NOCASE, etat_modifie TEXT COLLATE NOCASE,
-  id TEXT COLLATE NOCASE, cem NUMERIC AS (code_entete)
+  id TEXT COLLATE NOCASE AS (N_ordre), cem NUMERIC AS (code_entete)
 );
 CREATE TABLE selection (
   N_ordre NUMERIC NOT NULL PRIMARY KEY,
