@@ -350,6 +350,21 @@ Public Class DeliberationTests
     End Sub
 
     <Fact>
+    Public Sub D7_Le_cachet_choisi_s_enregistre()
+        Using d As New Donnees()
+            Dim f = Diplomes(d)
+            Cliquer(f, "bnt_cachet_Click")
+            Dim image = d.Fichier("cachet.png")
+            Using b As New Drawing.Bitmap(4, 4)
+                b.Save(image, Drawing.Imaging.ImageFormat.Png)
+            End Using
+            Donnees.Controle(Of PictureBox)(f, "CachetPictureBox").ImageLocation = image
+            Cliquer(f, "bnt_cachet_Click")
+            Assert.Equal("1", d.Sql("model/log.ana", "SELECT COUNT(*) FROM cachet WHERE length(cachet) > 0"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub D8_Reinitialiser_supprime_les_resultats_du_centre()
         Using d As New Donnees()
             Dim f = Diplomes(d)

@@ -124,6 +124,10 @@ Public Class Donnees
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
+        ' The fonts of the forms are freed here, while nothing draws: Mono's drawing library can abort
+        ' when a font is freed by the finalizer while another is in use.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         Environment.CurrentDirectory = ancien
         Directory.Delete(Dossier, True)
         Assert.True(inattendus.Count = 0, "Message inattendu : " & String.Join(" / ", inattendus))

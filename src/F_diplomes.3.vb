@@ -276,6 +276,9 @@ Partial Class F_diplomes
         For Each p As DateTimePicker In {Date_arreteDateTimePicker, Date_pvDateTimePicker, Dte_sessionDateTimePicker, Date_edition}
             p.DataBindings("Value").NullValue = p.Value
         Next
+        ' So does a stamp with no image, where Windows shows none; and the picture chosen reaches its
+        ' row only when written (see bnt_cachet_Click).
+        CachetPictureBox.DataBindings("Image").NullValue = New Bitmap(1, 1)
         Me.Refresh()
 
     End Sub
@@ -450,6 +453,7 @@ Partial Class F_diplomes
                 ' Validate and EndEdit push the pending image change from the bound control into
                 ' the DataTable. Without them, Update would find nothing to write.
                 Validate()
+                CachetPictureBox.DataBindings("Image").WriteValue()
                 CachetBindingSource.EndEdit()
                 CachetTableAdapter.Update(Me.ModelDataSet.cachet)
                 Panel_signature.Visible = False

@@ -36,6 +36,7 @@ INSERT INTO autre (autre) VALUES ('PU'), ('PR'), ('CA'), ('CL');
 -- The stamp printed on the diplomas, and the print requests (dossiers) of diplomas and attestations:
 -- E requested, V validated by the decider, I printed.
 CREATE TABLE cachet (cachet BLOB, id INTEGER PRIMARY KEY AUTOINCREMENT);
+INSERT INTO cachet (id) VALUES (1);
 CREATE TABLE impressions (
   n_dossier INT PRIMARY KEY,
   date_impression DATETIME, objet TEXT COLLATE NOCASE, etat TEXT COLLATE NOCASE, decideur TEXT COLLATE NOCASE,
