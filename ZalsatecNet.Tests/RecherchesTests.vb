@@ -104,6 +104,10 @@ Public Class RecherchesTests
             Assert.False(Donnees.Controle(Of ToolStripItem)(f, "bnt_creer").Enabled)
             Code(f, code_admin & (Date.UtcNow.Minute + 1) Mod 60)
             Assert.Equal("-,-,-", Candidats(d, "ifnull(N_inscrit, '-')", "centre = 101"))
+            code_admin = ""
+            Code(f, "A")
+            Assert.False(Donnees.Controle(Of Panel)(f, "Panel_code").Visible)
+            Assert.Equal("-,-,-", Candidats(d, "ifnull(N_inscrit, '-')", "centre = 101"))
         End Using
     End Sub
 

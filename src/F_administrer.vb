@@ -406,7 +406,8 @@ Public Class F_administrer
         Else
             Me.ToolStripLabel1.Text = "Non autorisée..."
             Me.ToolStripLabel1.Owner.Refresh()
-            Me.mon_code.Text = Nothing
+            ' Under Mono, Nothing given to an empty box raises TextChanged again, without end: "" does not.
+            Me.mon_code.Text = ""
         End If
 
     End Sub

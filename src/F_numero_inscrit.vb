@@ -116,7 +116,8 @@ Public Class F_numero_inscrit
         Else
             ToolStripLabel1.Text = "Non autorisée..."
             ToolStripLabel1.Owner.Refresh()
-            mon_code.Text = Nothing
+            ' Under Mono, Nothing given to an empty box raises TextChanged again, without end: "" does not.
+            mon_code.Text = ""
             Panel_code.Visible = False
         End If
 
