@@ -12,7 +12,7 @@ status=0
 for essai in 1 2 3; do
   status=0
   rm -f "$results/resultats.xml"
-  MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" timeout -k 10 600 mono "$runner" ZalsatecNet.Tests.dll -noshadow -xml "$results/resultats.xml" || status=$?
+  MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" timeout -k 10 400 mono "$runner" ZalsatecNet.Tests.dll -noshadow -xml "$results/resultats.xml" || status=$?
   # A virtual display that could not be opened fails every test, and Mono's drawing library now and
   # then aborts the run when it frees a font (no results at all, or a run that hangs in Mono's crash
   # report until the time limit ends it): try again.

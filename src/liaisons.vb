@@ -95,6 +95,9 @@ Module liaisons
         For Each b As Binding In c.DataBindings
             b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
             AddHandler b.Parse, Sub(o, a) If a.Value Is Nothing OrElse ("".Equals(a.Value) AndAlso a.DesiredType IsNot GetType(String)) Then a.Value = DBNull.Value
+            ' A date shown without its seconds would be written back changed, which Mono refuses
+            ' while a new row is being added: it is shown whole.
+            AddHandler b.Format, Sub(o, a) If TypeOf a.Value Is Date AndAlso a.DesiredType Is GetType(String) Then a.Value = CDate(a.Value).ToString()
             Dim liste = TryCast(c, ComboBox), lien = b
             If liste IsNot Nothing Then
                 AddHandler b.Format, Sub(o, a) If a.Value Is DBNull.Value Then liste.SelectedIndex = -1
