@@ -3,10 +3,6 @@ Public Class AdministrationTests
 
     Private Shared ReadOnly Annee As Integer = Date.Now.Year
 
-    Private Shared Sub Cliquer(f As Form, gestionnaire As String)
-        Donnees.Appeler(f, gestionnaire, f, EventArgs.Empty)
-    End Sub
-
     ''' <summary>Types into a box or picks in a list, then leaves it with Tab, which validates it.</summary>
     Private Shared Sub Saisir(f As Form, nom As String, valeur As Object)
         Dim c = Donnees.Controle(Of Control)(f, nom)

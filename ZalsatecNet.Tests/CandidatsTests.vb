@@ -3,14 +3,6 @@ Public Class CandidatsTests
 
     Private Shared ReadOnly Archive As String = "archives/CFEE" & Date.Now.Year & ".ana"
 
-    Private Shared Sub Cliquer(f As Form, gestionnaire As String)
-        Donnees.Appeler(f, gestionnaire, f, EventArgs.Empty)
-    End Sub
-
-    Private Shared Function Source(f As Form, nom As String) As BindingSource
-        Return Donnees.Controle(Of BindingSource)(f, nom)
-    End Function
-
     Private Shared Function Courant(f As Form, nom As String) As DataRowView
         Return CType(Source(f, nom).Current, DataRowView)
     End Function

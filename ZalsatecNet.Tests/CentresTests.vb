@@ -3,10 +3,6 @@ Public Class CentresTests
 
     Private Shared ReadOnly Archive As String = "archives/CFEE" & Date.Now.Year & ".ana"
 
-    Private Shared Sub Cliquer(f As Form, gestionnaire As String)
-        Donnees.Appeler(f, gestionnaire, f, EventArgs.Empty)
-    End Sub
-
     ''' <summary>A click on a cell of a grid: the cell becomes current, then the grid's handler runs.</summary>
     Private Shared Sub Cellule(f As Form, grille As String, gestionnaire As String, colonne As Integer, ligne As Integer)
         Dim g = Donnees.Controle(Of DataGridView)(f, grille)
@@ -32,10 +28,6 @@ Public Class CentresTests
     ''' <summary>A control of the main window.</summary>
     Private Shared Function Principal(Of T)(nom As String) As T
         Return Donnees.Controle(Of T)(Application.OpenForms.OfType(Of F_interface)().Single(), nom)
-    End Function
-
-    Private Shared Function Source(f As Form, nom As String) As BindingSource
-        Return Donnees.Controle(Of BindingSource)(f, nom)
     End Function
 
     <Fact>

@@ -3,10 +3,6 @@ Public Class CommissionsTests
 
     Private Shared ReadOnly Archive As String = "archives/CFEE" & Date.Now.Year & ".ana"
 
-    Private Shared Sub Cliquer(f As Form, gestionnaire As String)
-        Donnees.Appeler(f, gestionnaire, f, EventArgs.Empty)
-    End Sub
-
     ''' <summary>A click on a cell of a grid: the cell becomes current, then the grid's handler runs.</summary>
     Private Shared Sub Cellule(f As Form, grille As String, gestionnaire As String, colonne As Integer, ligne As Integer)
         Dim g = Donnees.Controle(Of DataGridView)(f, grille)
@@ -20,10 +16,6 @@ Public Class CommissionsTests
         l.SelectedIndex = l.FindStringExact(texte)
         Cliquer(f, liste & "_ListBox_Click")
     End Sub
-
-    Private Shared Function Source(f As Form, nom As String) As BindingSource
-        Return Donnees.Controle(Of BindingSource)(f, nom)
-    End Function
 
     ''' <summary>A centre of the IA DAKAR with a jury, three teachers of that IA and one of another, two posts and two
     ''' subjects; the main window logged in on the exam given (at the stage given), GERER COMMISSIONS opened from it and loaded.</summary>

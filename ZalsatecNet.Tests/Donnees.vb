@@ -133,3 +133,14 @@ Public Class Donnees
         Assert.True(inattendus.Count = 0, "Message inattendu : " & String.Join(" / ", inattendus))
     End Sub
 End Class
+
+''' <summary>What the tests of every screen do to a form: click through a handler, reach a BindingSource.</summary>
+Module Formes
+    Sub Cliquer(f As Form, gestionnaire As String)
+        Donnees.Appeler(f, gestionnaire, f, EventArgs.Empty)
+    End Sub
+
+    Function Source(f As Form, nom As String) As BindingSource
+        Return Donnees.Controle(Of BindingSource)(f, nom)
+    End Function
+End Module

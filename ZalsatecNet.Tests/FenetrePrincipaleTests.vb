@@ -3,10 +3,6 @@ Public Class FenetrePrincipaleTests
 
     Private Shared ReadOnly Annee As Integer = Date.Now.Year
 
-    Private Shared Sub Cliquer(f As Form, gestionnaire As String)
-        Donnees.Appeler(f, gestionnaire, f, EventArgs.Empty)
-    End Sub
-
     Private Shared Function Panneaux(f As F_interface) As Boolean()
         Return {"Panel_centre", "Panel_candidats", "Panel_notes", "Panel_resultats", "Panel_parametres", "Panel_outils", "Panel_preparation"}.Select(Function(p) Donnees.Controle(Of Panel)(f, p).Enabled).ToArray()
     End Function

@@ -5,10 +5,6 @@ Public Class ImpressionTests
 
     Private Shared ReadOnly Archive As String = "archives/CFEE" & Date.Now.Year & ".ana"
 
-    Private Shared Sub Cliquer(f As Form, gestionnaire As String)
-        Donnees.Appeler(f, gestionnaire, f, EventArgs.Empty)
-    End Sub
-
     Private Shared Sub Choisir(f As Form, liste As String, texte As String)
         Dim c = Donnees.Controle(Of ComboBox)(f, liste)
         c.SelectedIndex = c.FindStringExact(texte)

@@ -3,10 +3,6 @@ Public Class NotesTests
 
     Private Shared ReadOnly Archive As String = "archives/CFEE" & Date.Now.Year & ".ana"
 
-    Private Shared Sub Cliquer(f As Form, gestionnaire As String)
-        Donnees.Appeler(f, gestionnaire, f, EventArgs.Empty)
-    End Sub
-
     Private Shared Function Boite(f As Form, nom As String) As TextBox
         Return Donnees.Controle(Of TextBox)(f, nom)
     End Function

@@ -5,20 +5,12 @@ Public Class OrientationsTests
 
     Private Shared ReadOnly Archive As String = "archives/CFEE" & Date.Now.Year & ".ana"
 
-    Private Shared Sub Cliquer(f As Form, gestionnaire As String)
-        Donnees.Appeler(f, gestionnaire, f, EventArgs.Empty)
-    End Sub
-
     ''' <summary>A click on a cell of a grid: its row becomes current, then the grid's handler runs.</summary>
     Private Shared Sub Cellule(f As Form, grille As String, colonne As Integer, ligne As Integer)
         Dim g = Donnees.Controle(Of DataGridView)(f, grille)
         g.CurrentCell = g.Rows(ligne).Cells(2)
         Donnees.Appeler(f, grille & "_CellContentClick", g, New DataGridViewCellEventArgs(colonne, ligne))
     End Sub
-
-    Private Shared Function Source(f As Form, nom As String) As BindingSource
-        Return Donnees.Controle(Of BindingSource)(f, nom)
-    End Function
 
     ''' <summary>The orientation of each candidate, in the archive.</summary>
     Private Shared Function Orientations(d As Donnees) As String

@@ -3,14 +3,6 @@ Public Class RecherchesTests
 
     Private Shared Archive As String
 
-    Private Shared Sub Cliquer(f As Form, gestionnaire As String)
-        Donnees.Appeler(f, gestionnaire, f, EventArgs.Empty)
-    End Sub
-
-    Private Shared Function Source(f As Form, nom As String) As BindingSource
-        Return Donnees.Controle(Of BindingSource)(f, nom)
-    End Function
-
     Private Shared Function Etat(f As Form) As String
         Return Donnees.Controle(Of ToolStripItem)(f, "ToolStripLabel1").Text
     End Function

@@ -5,10 +5,6 @@ Public Class StatistiquesTests
 
     Private Shared ReadOnly Archive As String = "archives/CFEE" & Date.Now.Year & ".ana"
 
-    Private Shared Sub Cliquer(f As Form, gestionnaire As String)
-        Donnees.Appeler(f, gestionnaire, f, EventArgs.Empty)
-    End Sub
-
     Private Shared Function Texte(f As Form, nom As String) As String
         Return Donnees.Controle(Of Control)(f, nom).Text
     End Function

@@ -4,10 +4,6 @@ Public Class TransfertTests
     Private Shared ReadOnly Cfee As String = "archives/CFEE" & Date.Now.Year & ".ana"
     Private Shared ReadOnly Bfem As String = "archives/BFEM" & Date.Now.Year & ".ana"
 
-    Private Shared Sub Cliquer(f As Form, gestionnaire As String)
-        Donnees.Appeler(f, gestionnaire, f, EventArgs.Empty)
-    End Sub
-
     ''' <summary>Centres of two IAs in an archive, with a school, a jury and candidates (one with a result) in centre 101.</summary>
     Private Shared Sub Remplir(d As Donnees, archive As String)
         d.Sql(archive, "INSERT INTO centre (N_centre, c1, c2, c4, examen, Tel, adresse, localite) VALUES (101, 'DAKAR', 'DAKAR PLATEAU', 'CENTRE A', 'CFEE', '33 800', 'RUE 1', 'PLATEAU'), (102, 'DAKAR', 'PIKINE', 'CENTRE B', 'CFEE', NULL, NULL, NULL), (201, 'THIES', 'MBOUR', 'CENTRE C', 'CFEE', NULL, NULL, NULL);" &
