@@ -453,7 +453,7 @@ Public Class DeliberationTests
             Donnees.Controle(Of ToolStripButton)(f, "bnt_imprimer").PerformClick()
             Application.OpenForms.OfType(Of F_imprimer)().Single()
             Assert.IsType(Of diplome_cfee)(monEtat)
-            Assert.Equal("{resultat.N_ordre} like'3'", monEtat.RecordSelectionFormula)
+            Assert.Equal("{resultat.id} like'3'", monEtat.RecordSelectionFormula)
             Assert.EndsWith("\zalsatec silver\archives\CFEE" & Date.Now.Year & ".ana", monEtat.ServerName)
         End Using
     End Sub

@@ -363,7 +363,9 @@ Select Case declaration._route.ToUpper
     End Sub
 
     Private Sub bnt_imprimer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnt_imprimer.Click
-        declaration.selection_repport = "{resultat.N_ordre} like'" & x_candidat.Text & "'"
+        ' This filters on resultat.id, whereas printing from the grid filters on resultat.N_ordre.
+        ' Both compare against the same id_candidat value.
+        declaration.selection_repport = "{resultat.id} like'" & x_candidat.Text & "'"
         declaration.server_report = declaration._route & "\zalsatec silver\archives\" & declaration._db & declaration.an & ".ana"
         type_diplome()
         Select Case declaration._route.ToUpper
