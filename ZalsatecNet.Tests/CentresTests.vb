@@ -44,6 +44,20 @@ Public Class CentresTests
     End Sub
 
     <Fact>
+    Public Sub C1_Changer_de_centre_depuis_le_dernier_etablissement_d_un_autre()
+        Using d As New Donnees()
+            Dim f = Ouvrir(Of F_centre)(d, "m_liste_centres_Click")
+            d.Sql(Archive, "INSERT INTO etablissement (N_etablissement, nom, N_centre) VALUES (5003, 'ECOLE Y', 101), (5004, 'ECOLE W', 101)")
+            Cliquer(f, "charger_Click")
+            Dim g = Donnees.Controle(Of DataGridView)(f, "EtablissementDataGridView")
+            g.CurrentCell = g.Rows(2).Cells(1)
+            Source(f, "CentreBindingSource").Position = 1
+            Assert.Equal(1, g.Rows.Count)
+            Assert.Equal("ECOLE Z", g.Rows(0).Cells(1).Value)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub C2_Rechercher_par_IEF_et_nom()
         Using d As New Donnees()
             Dim f = Centres(d)
@@ -249,6 +263,21 @@ Public Class CentresTests
             Cellule(f, "Liste_etablissementsDataGridView", "Liste_etablissementsDataGridView_CellContentClick", 0, 0)
             Cliquer(f, "EnregistrerToolStripButton_Click")
             Assert.Equal("ECOLE BASE|101|PU", d.Sql(Archive, "SELECT nom, N_centre, autre FROM etablissement WHERE N_etablissement = 7001"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J26_Statut_et_recherche_gardent_les_etablissements_de_l_IEF()
+        Using d As New Donnees()
+            Dim f = Base(d)
+            d.Sql(Archive, "INSERT INTO liste_etablissements (Iden, [Code Administratif], [Nom Etablissement], statut, SYSTEME_ENSEIGNEMENT) VALUES ('DAKAR PLATEAU', 7003, 'ECOLE PRIVEE', 'PR', 2)")
+            Cliquer(f, "ComboBox_ia_DropDownClosed")
+            Assert.Equal(2, Source(f, "Liste_etablissementsBindingSource").Count)
+            Donnees.Controle(Of ComboBox)(f, "ComboBox_statut").SelectedIndex = 2
+            Cliquer(f, "ComboBox_ia_DropDownClosed")
+            Assert.Equal("7003", String.Join(",", Source(f, "Liste_etablissementsBindingSource").Cast(Of DataRowView)().Select(Function(r) r("Code Administratif"))))
+            Donnees.Controle(Of TextBox)(f, "trouver_etab").Text = "ECOLE"
+            Assert.Equal(2, Source(f, "Liste_etablissementsBindingSource").Count)
         End Using
     End Sub
 

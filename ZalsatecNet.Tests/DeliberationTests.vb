@@ -102,6 +102,16 @@ Public Class DeliberationTests
     End Sub
 
     <Fact>
+    Public Sub A1_Avec_deux_IEF_la_liste_des_centres_suit_l_IEF_choisie()
+        Using d As New Donnees()
+            d.Sql(Archive, "INSERT INTO centre (N_centre, c1, c2, c4, examen) VALUES (102, 'DAKAR', 'DAKAR PLATEAU', 'CENTRE B', 'CFEE'), (104, 'DAKAR', 'PIKINE', 'CENTRE D', 'CFEE')")
+            Dim f = Deliberer(d)
+            Choisir(f, "ief_ComboBox", "PIKINE")
+            Assert.Equal(New String() {"CENTRE D"}, Donnees.Controle(Of ComboBox)(f, "CentreComboBox").Items.Cast(Of DataRowView)().Select(Function(r) CStr(r("c4"))).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub A4_Ajouter_aux_admis_marque_la_liste_et_annuler_vide_tout()
         Using d As New Donnees()
             Dim f = Admettre(d)

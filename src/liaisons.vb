@@ -8,41 +8,25 @@ Module liaisons
     ''' DataMember the relation) forgets the relation when its parent is empty at start-up, does not
     ''' follow its parent's current row and does not reach a third level. The child list is given
     ''' instead, whenever the parent moves and once now, the rows of the relation for the parent's
-    ''' current row. A row added to the child list takes the parent's key, as the relation gives it.
+    ''' current row, as Windows gives them: a view that keeps the relation apart from the filter the
+    ''' screen sets, and gives a row added to it the parent's key.
     ''' </summary>
     Public Sub suivre(parent As BindingSource, enfant As BindingSource, relation As String)
         Dim relier As EventHandler =
             Sub(o, e)
                 Dim courant = TryCast(parent.Current, DataRowView)
                 If courant Is Nothing Then Exit Sub
-                Dim r = courant.Row.Table.DataSet.Relations(relation)
-                Dim vue As New DataView(r.ChildTable)
-                Dim filtre = String.Join(" AND ", r.ChildColumns.Select(Function(c, k) "[" & c.ColumnName & "] = " & litteral(courant.Row(r.ParentColumns(k)))))
-                AddHandler vue.ListChanged,
-                    Sub(o2, a)
-                        If a.ListChangedType <> ComponentModel.ListChangedType.ItemAdded OrElse a.NewIndex < 0 OrElse a.NewIndex >= vue.Count OrElse Not vue(a.NewIndex).IsNew Then Exit Sub
-                        For k = 0 To r.ChildColumns.Length - 1
-                            vue(a.NewIndex)(r.ChildColumns(k).ColumnName) = courant.Row(r.ParentColumns(k))
-                        Next
-                    End Sub
                 enfant.RaiseListChangedEvents = False
+                ' Emptied first, the list never shows the parent's rows to the controls bound to it.
+                enfant.DataSource = Nothing
                 enfant.DataMember = ""
-                enfant.DataSource = vue
-                ' The filter is the BindingSource's own: giving it a list, or binding a control to it,
-                ' applies that filter to the list again.
-                enfant.Filter = filtre
+                enfant.DataSource = courant.CreateChildView(relation)
                 enfant.RaiseListChangedEvents = True
                 enfant.ResetBindings(True)
             End Sub
         AddHandler parent.CurrentChanged, relier
         relier(Nothing, Nothing)
     End Sub
-
-    Private Function litteral(valeur As Object) As String
-        If TypeOf valeur Is String Then Return "'" & CStr(valeur).Replace("'", "''") & "'"
-        If TypeOf valeur Is DBNull Then Return "NULL"
-        Return Convert.ToString(valeur, Globalization.CultureInfo.InvariantCulture)
-    End Function
 
     ''' <summary>
     ''' Under Mono a row added by AddNew does not become the current row of its BindingSource, and a
