@@ -103,6 +103,18 @@ Public Class CentresTests
     End Sub
 
     <Fact>
+    Public Sub C7_Le_menu_des_etablissements_ajoute_la_premiere_ecole_d_un_centre()
+        Using d As New Donnees()
+            d.Sql(Archive, "INSERT INTO centre (N_centre, c1, c2, c4, examen) VALUES (103, 'DAKAR', 'PIKINE', 'CENTRE C', 'CFEE')")
+            Dim f = Centres(d)
+            Source(f, "CentreBindingSource").Position = 2
+            Donnees.Controle(Of DataGridView)(f, "EtablissementDataGridView").ContextMenuStrip.Items(0).PerformClick()
+            Cliquer(f, "CentreBindingNavigatorSaveItem_Click")
+            Assert.StartsWith("103", d.Sql(Archive, "SELECT N_etablissement FROM etablissement WHERE N_centre = 103"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub R1_Trouver_un_centre_par_son_nom_le_rend_courant()
         Using d As New Donnees()
             Dim f = Ouvrir(Of F_rechercher_centre)(d, "m_rechercher_centre_Click")

@@ -177,6 +177,36 @@ Public Class DeliberationTests
     End Sub
 
     <Fact>
+    Public Sub A9_Apres_la_connexion_les_statistiques_lisent_l_archive_de_l_examen()
+        Using d As New Donnees()
+            ' As in a program just started, no archive is chosen for the reports yet.
+            server_report = Nothing
+            Dim f = Deliberer(d)
+            Cliquer(f, "ÉmeToolStripMenuItem_Click")
+            Assert.EndsWith("\zalsatec silver\archives\CFEE" & Date.Now.Year & ".ana", monEtat.ServerName)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A12_Les_admis_publies_s_orientent_sans_initialiser()
+        Using d As New Donnees()
+            d.Sql(Archive, "INSERT INTO base_cem (N_ordre, cem, nb_place) VALUES (11, 'CEM A', 1)")
+            Dim f = Deliberer(d)
+            Regle(f, "Examen", "Nom", "Comme", "%", "Total", "100", "IA", "Admis")
+            Cliquer(f, "RésultatToolStripMenuItem_Click")
+            Cliquer(Application.OpenForms.OfType(Of F_interface)().Single(), "m_orienter_Click")
+            Dim o = Application.OpenForms.OfType(Of F_orientations)().Single()
+            Cliquer(o, "charger_Click")
+            Donnees.Appeler(o, "x_centre_DropDownClosed", o, EventArgs.Empty)
+            Dim message = Donnees.Repondre(DialogResult.OK)
+            Cliquer(o, "bnt_orienter_Click")
+            Assert.Equal("Le nombre maximun de places est atteint.", message())
+            Cliquer(o, "LesNonOrientésToolStripMenuItem_Click")
+            Assert.Equal("2", String.Join(" ", Source(o, "ResultatBindingSource").Cast(Of DataRowView)().Select(Function(r) r("N_ordre"))))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub A10_Formater_la_date_garde_les_dix_premiers_caracteres()
         Using d As New Donnees()
             Dim f = Deliberer(d)
@@ -301,6 +331,22 @@ Public Class DeliberationTests
             Next
             Assert.IsType(Of Etat_attestation_autre)(monEtat)
             Assert.Equal("ATTESTATION PROVISOIRE", d.Sql(Archive, "SELECT type_diplome FROM diplome"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub D4_Une_seconde_impression_montre_son_etat_dans_le_visualiseur_ouvert()
+        Using d As New Donnees()
+            Dim f = Diplomes(d)
+            Choisir(f, "x_niveau", "CENTRE")
+            For Each document In {"DIPLOME", "ATTESTATION"}
+                Choisir(f, "x_imprimer", document)
+                Donnees.Appeler(f, "imprimer_etat")
+            Next
+            Dim v = Application.OpenForms.OfType(Of F_imprimer)().Single()
+            Assert.Same(monEtat, Donnees.Controle(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(v, "CrystalReportViewer1").ReportSource)
+            Assert.IsType(Of Etat_attestation_autre)(monEtat)
+            Assert.Equal("{resultat.centre} =101", monEtat.RecordSelectionFormula)
         End Using
     End Sub
 

@@ -300,6 +300,15 @@ Public Class FenetrePrincipaleTests
         End Using
     End Sub
     <Fact>
+    Public Sub Aides_ouvre_le_manuel_ou_ne_fait_que_biper()
+        Using d As New Donnees()
+            Dim f = Donnees.Principale()
+            Cliquer(f, "m_aides_Click")
+            Assert.Equal("Prêt", Donnees.Controle(Of ToolStripLabel)(f, "etat_barre").Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Gerer_contacts_montre_la_base_des_enseignants_de_l_IA_et_enregistre_les_contacts()
         Using d As New Donnees()
             Dim archive = "archives/CFEE" & Annee & ".ana"

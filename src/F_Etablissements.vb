@@ -231,6 +231,7 @@ Public Class F_Etablissements
         F_interface.Label_etat.Text = "Impression en cours.."
         Me.Refresh()
         frm.ShowInTaskbar = True
+        frm.Hide()
         frm.Show()
         frm.WindowState = FormWindowState.Normal
         F_interface.Label_etat.Text = "Prêt"

@@ -228,6 +228,7 @@ Partial Public Class F_admis
         F_interface.Label_etat.Text = "Impression en cours.."
         Me.Refresh()
         frm.ShowInTaskbar = True
+        frm.Hide()
         frm.Show()
         frm.WindowState = FormWindowState.Normal
         F_interface.Label_etat.Text = "Prêt"

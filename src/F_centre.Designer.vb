@@ -517,6 +517,7 @@ Partial Class F_centre
         DataGridViewCellStyle11.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.EtablissementDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle11
         Me.EtablissementDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.Column1})
+        Me.EtablissementDataGridView.ContextMenuStrip = Me.etablissement_ContextMenuStrip
         Me.EtablissementDataGridView.DataSource = Me.CentreetablissementBindingSource
         DataGridViewCellStyle12.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle12.BackColor = System.Drawing.SystemColors.Window

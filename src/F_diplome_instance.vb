@@ -160,6 +160,7 @@ Select Case declaration._route.ToUpper
         frm.ShowInTaskbar = True
         ' The report form is shown modelessly, so "Prêt" is set as soon as it opens, not when
         ' printing ends.
+        frm.Hide()
         frm.Show()
         frm.WindowState = FormWindowState.Normal
         F_interface.Label_etat.Text = "Prêt"

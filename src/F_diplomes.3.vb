@@ -226,6 +226,7 @@ Partial Class F_diplomes
         ' Show is not modal, so "Prêt" is set once the form is displayed, not after printing ends.
         ' Setting WindowState afterwards restores the form if it was left minimized.
         frm.ShowInTaskbar = True
+        frm.Hide()
         frm.Show()
         frm.WindowState = FormWindowState.Normal
         F_interface.Label_etat.Text = "Prêt"

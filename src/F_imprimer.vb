@@ -2,9 +2,10 @@ Public Class F_imprimer
 
     ''' <summary>
     ''' Shows the report the caller put in monEtat, restricted to selection_repport and read from the
-    ''' archive in server_report, under titre_etat. Callers set all of these before showing the form.
+    ''' archive in server_report, under titre_etat. Callers set all of these before showing the form,
+    ''' and hide it first when it is open already, so that it shows each print it is handed.
     ''' </summary>
-    Private Sub F_imprimer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub F_imprimer_Load(sender As Object, e As EventArgs) Handles MyBase.Load, MyBase.VisibleChanged
         Me.Text = declaration.titre_etat
         ' With no report chosen, the viewer stays empty.
         If declaration.monEtat Is Nothing Then Exit Sub

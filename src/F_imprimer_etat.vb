@@ -732,6 +732,7 @@ Public Class F_imprimer_etat
         F_interface.etat_barre.Text = "Impression en cours.."
         Me.Refresh()
         frm.ShowInTaskbar = True
+        frm.Hide()
         frm.Show()
         frm.WindowState = FormWindowState.Normal
         F_interface.etat_barre.Text = "Prêt"

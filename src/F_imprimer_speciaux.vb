@@ -46,6 +46,7 @@ Public Class F_imprimer_speciaux
         Me.Refresh()
         ' Show does not wait, so "Prêt" is set as soon as the form opens.
         frm.ShowInTaskbar = True
+        frm.Hide()
         frm.Show()
         frm.WindowState = FormWindowState.Normal
         F_interface.Label_etat.Text = "Prêt"

@@ -444,6 +444,20 @@ Partial Public Class F_interface
         etat_barre.Owner.Refresh()
     End Sub
 
+    Private Sub m_aides_Click(sender As Object, e As EventArgs) Handles m_aides.Click
+        Dim aides As ProcessStartInfo
+        etat_barre.Text = "Ouverture en cours.."
+        WindowState = FormWindowState.Minimized
+        Try
+            aides = New ProcessStartInfo("C:\zalsatec silver\aides\Manuel module jury 2022.pdf")
+            Diagnostics.Process.Start(aides)
+        Catch ex As Exception
+            My.Computer.Audio.PlaySystemSound(Media.SystemSounds.Beep)
+        End Try
+        etat_barre.Text = "Prêt"
+        etat_barre.Owner.Refresh()
+    End Sub
+
     ''' <summary>
     ''' Opening any screen resets nb, restarting the idle count.
     ''' </summary>

@@ -68,8 +68,10 @@ Public Class F_loginForm
             Select Case _chemin.Text.ToUpper
                 Case "C:"
                     cnn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _chemin.Text & "\zalsatec silver\archives\" & comboBox_examen.Text & anneeTextBox.Text & ".ana" & ";Persist Security Info=True;Jet OLEDB:Database Password=<archive-db-password>"
+                    server_report = _chemin.Text & "\zalsatec silver\archives\" & comboBox_examen.Text & anneeTextBox.Text & ".ana"
                 Case Else
                     cnn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=\\" & _chemin.Text & "\zalsatec silver\archives\" & comboBox_examen.Text & anneeTextBox.Text & ".ana" & ";Persist Security Info=True;Jet OLEDB:Database Password=<archive-db-password>"
+                    server_report = "\\" & _chemin.Text & "\zalsatec silver\archives\" & comboBox_examen.Text & anneeTextBox.Text & ".ana"
 
             End Select
 

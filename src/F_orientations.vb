@@ -404,6 +404,7 @@ Public Class F_orientations
         frm.ShowInTaskbar = True
         ' The report form opens modeless. The status text is set before Show and reset right after
         ' it, not when printing ends.
+        frm.Hide()
         frm.Show()
         frm.WindowState = FormWindowState.Normal
         F_interface.Label_etat.Text = "Prêt"

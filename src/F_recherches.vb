@@ -302,6 +302,7 @@ Public Class F_recherches
         Me.Refresh()
 
         frm.ShowInTaskbar = True
+        frm.Hide()
         frm.Show()
         frm.WindowState = FormWindowState.Normal
         F_interface.Label_etat.Text = "Prêt"

@@ -56,6 +56,7 @@ Partial Public Class F_statistiques
         frm.ShowInTaskbar = True
         ' Show does not wait, so "Prêt" is set as soon as the form appears, not when printing
         ' ends. WindowState is set after Show so a minimized instance comes back to normal size.
+        frm.Hide()
         frm.Show()
         frm.WindowState = FormWindowState.Normal
         F_interface.Label_etat.Text = "Prêt"

@@ -71,7 +71,7 @@ CREATE TABLE entete (
 -- (selection): one record of 70 columns each. N_ordre is the candidate's number; n1..n15 and
 -- 2n1..2n15 the marks of the first and second group. resultat also keeps id and cem:
 -- the candidate's number (N_ordre) and the orientation (code_entete) under the names some of its
--- queries read.
+-- queries read. The orientation starts at 0 (none), as a Jet number field does.
 CREATE TABLE candidat (
   N_ordre NUMERIC NOT NULL PRIMARY KEY,
   N_inscrit INT, N_correction INT, centre INT NOT NULL, jury TEXT COLLATE NOCASE,
@@ -85,7 +85,7 @@ CREATE TABLE candidat (
   "2n1" DOUBLE, "2n2" DOUBLE, "2n3" DOUBLE, "2n4" DOUBLE, "2n5" DOUBLE, "2n6" DOUBLE, "2n7" DOUBLE, "2n8" DOUBLE,
   "2n9" DOUBLE, "2n10" DOUBLE, "2n11" DOUBLE, "2n12" DOUBLE, "2n13" DOUBLE, "2n14" DOUBLE, "2n15" DOUBLE, total2 DOUBLE,
   oral DOUBLE, etat TEXT COLLATE NOCASE, Candidature TEXT COLLATE NOCASE, login TEXT COLLATE NOCASE,
-  date_heure DATETIME, diplome TEXT COLLATE NOCASE, matricule TEXT COLLATE NOCASE, code_entete INT,
+  date_heure DATETIME, diplome TEXT COLLATE NOCASE, matricule TEXT COLLATE NOCASE, code_entete INT DEFAULT 0,
   etape1 DOUBLE, etape2 DOUBLE, etape3 DOUBLE, moy DOUBLE, moy_etape DOUBLE, total_6eme DOUBLE,
   date_modification DATETIME, etat_inistial TEXT COLLATE NOCASE, etat_modifie TEXT COLLATE NOCASE
 );
@@ -102,7 +102,7 @@ CREATE TABLE resultat (
   "2n1" DOUBLE, "2n2" DOUBLE, "2n3" DOUBLE, "2n4" DOUBLE, "2n5" DOUBLE, "2n6" DOUBLE, "2n7" DOUBLE, "2n8" DOUBLE,
   "2n9" DOUBLE, "2n10" DOUBLE, "2n11" DOUBLE, "2n12" DOUBLE, "2n13" DOUBLE, "2n14" DOUBLE, "2n15" DOUBLE, total2 DOUBLE,
   oral DOUBLE, etat TEXT COLLATE NOCASE, Candidature TEXT COLLATE NOCASE, login TEXT COLLATE NOCASE,
-  date_heure DATETIME, diplome TEXT COLLATE NOCASE, matricule TEXT COLLATE NOCASE, code_entete INT,
+  date_heure DATETIME, diplome TEXT COLLATE NOCASE, matricule TEXT COLLATE NOCASE, code_entete INT DEFAULT 0,
   etape1 DOUBLE, etape2 DOUBLE, etape3 DOUBLE, moy DOUBLE, moy_etape DOUBLE, total_6eme DOUBLE,
   date_modification DATETIME, etat_inistial TEXT COLLATE NOCASE, etat_modifie TEXT COLLATE NOCASE,
   id TEXT COLLATE NOCASE AS (N_ordre), cem NUMERIC AS (code_entete)
