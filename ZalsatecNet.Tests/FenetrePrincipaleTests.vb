@@ -299,6 +299,7 @@ Public Class FenetrePrincipaleTests
             Assert.Equal("Prêt", Donnees.Controle(Of ToolStripLabel)(f, "etat_barre").Text)
         End Using
     End Sub
+
     <Fact>
     Public Sub Aides_ouvre_le_manuel_ou_ne_fait_que_biper()
         Using d As New Donnees()
