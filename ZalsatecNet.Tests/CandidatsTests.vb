@@ -69,7 +69,7 @@ Public Class CandidatsTests
             Donnees.Controle(Of TextBox)(f, "PrenomTextBox").Text = "ALIOU"
             Donnees.Controle(Of MaskedTextBox)(f, "nele_MaskedTextBox").Text = "01/01/" & (an - 12)
             Cliquer(f, "CandidatBindingNavigatorSaveItem_Click")
-            Assert.Equal("101|ALIOU|DIOP|DAKAR|F|1010|-|PRESENT(E)|APTE|DAKAR PLATEAU|CFEE/6EME|ALIOU/DIOP/01/01/" & (an - 12) & "/DAKAR|ADMIN",
+            Assert.Equal("101|ALIOU|DIOP|DAKAR|F|1011|-|PRESENT(E)|APTE|DAKAR PLATEAU|CFEE/6EME|ALIOU/DIOP/01/01/" & (an - 12) & "/DAKAR|ADMIN",
                          d.Sql(Archive, "SELECT centre, prenom, nom, lieu, sexe, N_etablissement, jury, etat, eps, localite, Candidature, etat_inistial, login FROM candidat WHERE prenom = 'ALIOU'"))
             Assert.StartsWith("101" & (an Mod 100), d.Sql(Archive, "SELECT N_ordre FROM candidat WHERE prenom = 'ALIOU'"))
         End Using
@@ -378,6 +378,55 @@ Public Class CandidatsTests
             Assert.Equal(1, Source(f, "CandidatBindingSource").Count)
             Assert.Equal("MODOU", Courant(f, "CandidatBindingSource")("prenom"))
             Assert.Equal(0, numEtab)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Ajouter_deux_candidats_chacun_present_dans_son_etablissement()
+        Using d As New Donnees()
+            Dim f = Ouvrir(d)
+            For Each ecole In {0, 1}
+                Source(f, "CentreetablissementBindingSource").Position = ecole
+                Cliquer(f, "ToolStripButton3_Click")
+                ' Two candidates added within a second would get the same number.
+                Donnees.Controle(Of Label)(f, "N_ordreTextBox_simple").Text = "900" & ecole
+                Donnees.Controle(Of TextBox)(f, "PrenomTextBox").Text = "ALIOU"
+                Cliquer(f, "CandidatBindingNavigatorSaveItem_Click")
+            Next
+            Assert.Equal("PRESENT(E)|1010,PRESENT(E)|1011", d.Sql(Archive, "SELECT group_concat(etat || '|' || N_etablissement) FROM candidat WHERE N_ordre >= 9000"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Recharger_le_centre_apres_un_ajout_enregistre()
+        Using d As New Donnees()
+            Dim f = Ouvrir(d)
+            Cliquer(f, "ToolStripButton3_Click")
+            Donnees.Controle(Of TextBox)(f, "PrenomTextBox").Text = "ALIOU"
+            Cliquer(f, "CandidatBindingNavigatorSaveItem_Click")
+            Cliquer(f, "chg_centre_Click")
+            Assert.Equal("3 2 3", Source(f, "CandidatBindingSource").Count & " " & Source(f, "CentreetablissementBindingSource").Count & " " & Source(f, "JuryBindingSource").Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Un_nouvel_etablissement_laisse_au_candidat_le_sien()
+        Using d As New Donnees()
+            Dim f = Ouvrir(d)
+            Aller(f, 1001)
+            Cellule(f, "EtablissementDataGridView", "EtablissementDataGridView_CellContentClick", 4, 0)
+            Cliquer(f, "CandidatBindingNavigatorSaveItem_Click")
+            Assert.Equal("1010|3", d.Sql(Archive, "SELECT N_etablissement, (SELECT COUNT(*) FROM etablissement WHERE N_centre = 101) FROM candidat WHERE N_ordre = 1001"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Charger_l_IEF_apres_une_recherche_montre_tous_ses_candidats()
+        Using d As New Donnees()
+            Dim f = Ouvrir(d, False)
+            Donnees.Controle(Of TextBox)(f, "mon_nom").Text = "SALL"
+            Cliquer(f, "chg_ief_Click")
+            Assert.Equal(3, Source(f, "CandidatBindingSource").Count)
         End Using
     End Sub
 End Class

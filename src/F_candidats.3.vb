@@ -37,6 +37,9 @@ Partial Public Class F_candidats
             ' candidates.
             Me.Validate()
             CentreetablissementBindingSource.EndEdit()
+            ' Under Mono a control given a value to show writes it back, which spoils the table's
+            ' index while the row is being added: the controls show the row before that.
+            lire(Me, CandidatBindingSource)
             CandidatBindingSource.EndEdit()
             EtablissementTableAdapter.Update(ModelDataSet.etablissement)
             CandidatTableAdapter.Update(ModelDataSet.candidat)
@@ -273,7 +276,8 @@ Partial Public Class F_candidats
         ToolStripLabel1.Text = "Ajout en cours..."
         Try
             ' With an empty list the new row only gets the centre. Otherwise the last row is read
-            ' before AddNew, and the new row is restored from it afterwards.
+            ' before AddNew, and the new row is restored from it, then given the chosen school. The
+            ' controls then show the row: under Mono they do not follow a value given to the grid.
             If CandidatBindingSource.Count < 1 Then
                 CandidatBindingSource.AddNew()
                 CentreComboBox.SelectedValue = numCentre
@@ -283,10 +287,11 @@ Partial Public Class F_candidats
                 CandidatBindingSource.MoveLast()
                 recuperer()
                 CandidatBindingSource.AddNew()
-                CandidatDataGridView.CurrentRow.Cells(9).Value = EtablissementDataGridView.CurrentRow.Cells(2).Value
                 restaurer()
+                CandidatDataGridView.CurrentRow.Cells(9).Value = EtablissementDataGridView.CurrentRow.Cells(2).Value
                 choix_type_examen()
             End If
+            lire(Me, CandidatBindingSource)
             suivi("AJOUTER UN CANDIDAT")
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -348,6 +353,9 @@ Partial Public Class F_candidats
                     End If
                 Next
 
+                ' The school list, added to and reloaded, moves from the current candidate's school,
+                ' which is given back to it.
+                Dim ecole = N_etablissementComboBox.SelectedValue
                 CentreetablissementBindingSource.AddNew()
                 ' Column 2 of the establishment grid holds the establishment number; the new
                 ' candidate rows copy it into their column 9.
@@ -356,6 +364,7 @@ Partial Public Class F_candidats
                 CentreetablissementBindingSource.EndEdit()
                 EtablissementTableAdapter.Update(ModelDataSet.etablissement)
                 EtablissementTableAdapter.FillBy_ajout(ModelDataSet.etablissement)
+                N_etablissementComboBox.SelectedValue = ecole
 
             Catch ex As Exception
 

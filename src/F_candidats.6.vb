@@ -301,11 +301,10 @@ Partial Class F_candidats
         ' the full school list is available again.
         EtablissementBindingSource.RemoveFilter()
         EtablissementTableAdapter.Fill(ModelDataSet.etablissement)
+        CandidatBindingSource.RemoveFilter()
         CandidatTableAdapter.FillBy30(ModelDataSet.candidat, nomIden(declaration.numCentre))
         changer_etab.Visible = False
         ToolStripLabel1.Text = "Prêt"
-        ' Count is taken through CandidatBindingSource, so a filter still set on it reduces the
-        ' number seen.
         If CandidatBindingSource.Count < 1 Then
             ToolStripLabel1.Text = "Pas d'enregistrement..."
         End If

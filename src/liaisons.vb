@@ -88,8 +88,8 @@ Module liaisons
     ''' <summary>
     ''' Under Mono, Validate does not write the value being typed into its row: each bound value of
     ''' the form is written as soon as it changes; a blank one holds no number or date, and a list
-    ''' showing no row gives a null. A drop-down list shows no choice for a row without a value, and
-    ''' writes each choice made in it.
+    ''' showing no row gives a null. A drop-down list shows no choice for a row without a value (or
+    ''' with a blank one), and writes each choice made in it.
     ''' </summary>
     Public Sub ecrire_saisie(c As Control)
         For Each b As Binding In c.DataBindings
@@ -100,7 +100,7 @@ Module liaisons
             AddHandler b.Format, Sub(o, a) If TypeOf a.Value Is Date AndAlso a.DesiredType Is GetType(String) Then a.Value = CDate(a.Value).ToString()
             Dim liste = TryCast(c, ComboBox), lien = b
             If liste IsNot Nothing Then
-                AddHandler b.Format, Sub(o, a) If a.Value Is DBNull.Value Then liste.SelectedIndex = -1
+                AddHandler b.Format, Sub(o, a) If a.Value Is DBNull.Value OrElse "".Equals(a.Value) Then liste.SelectedIndex = -1
                 AddHandler liste.SelectedIndexChanged, Sub(o, a) If liste.SelectedIndex >= 0 Then lien.WriteValue()
             End If
         Next
