@@ -184,6 +184,22 @@ Public Class AdministrationTests
     End Sub
 
     <Fact>
+    Public Sub A4_Deux_niveaux_saisis_a_la_suite_s_enregistrent()
+        Using d As New Donnees()
+            Dim a = Administrer()
+            Cliquer(a, "bnt_level_Click")
+            Dim niveaux = Donnees.Controle(Of DataGridView)(a, "level_DataGridView")
+            For Each niveau In {"2|SUPERVISEUR", "3|OPERATEUR"}
+                Cellule(a, "level_DataGridView", niveaux.Rows.Count - 1, 0)
+                niveaux.CurrentCell.Value = CInt(niveau.Split("|"c)(0))
+                niveaux.CurrentRow.Cells(1).Value = niveau.Split("|"c)(1)
+            Next
+            Cliquer(a, "bnt_level_Click")
+            Assert.Equal("2|SUPERVISEUR" & vbLf & "3|OPERATEUR", d.Sql("model/route.ana", "SELECT * FROM userlevel WHERE niveau > 1 ORDER BY niveau"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub A5_L_etape_choisie_est_celle_de_la_prochaine_connexion()
         Using d As New Donnees()
             Dim f = Donnees.Principale()
@@ -275,6 +291,39 @@ Public Class AdministrationTests
             Assert.Equal("CFEE|FRANCAIS|3|CALCUL|2||LECTURE|1", d.Sql(archive, "SELECT examen, e1, c1, e2, c2, e3, e16, c16 FROM entete_note"))
             Assert.Equal("CFEE|" & Annee, d.Sql(archive, "SELECT examen, annee FROM autre_par_ep"))
             Assert.Equal("CFEE|" & Annee, d.Sql(archive, "SELECT examen, annee FROM centre"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub P2_Les_listes_de_reference_ajoutees_a_la_suite_s_enregistrent()
+        Using d As New Donnees()
+            Dim p = Parametrer()
+            Dim ajouter = Sub(grille As String, gestionnaire As String, colonne As Integer, valeurs As String())
+                              Dim g = Donnees.Controle(Of DataGridView)(p, grille)
+                              For Each valeur In valeurs
+                                  Donnees.Appeler(p, gestionnaire, g, New DataGridViewCellEventArgs(colonne, -1))
+                                  Cellule(p, grille, g.CurrentRow.Index, 0)
+                                  g.CurrentCell.Value = valeur
+                              Next
+                          End Sub
+            ajouter("ef_DataGridView", "AutreDataGridView_CellContentClick", 1, {"DICTEE", "COUTURE", "DESSIN"})
+            ajouter("CandidatureDataGridView", "CandidatureDataGridView_CellContentClick", 2, {"LIBRE", "OFFICIEL"})
+            Cliquer(p, "EcritBindingNavigatorSaveItem_Click")
+            Assert.Equal("DICTEE COUTURE DESSIN|LIBRE OFFICIEL", d.Sql("model/log.ana", "SELECT group_concat(epreuve, ' '), (SELECT group_concat(candidature, ' ') FROM candidature) FROM langues"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub P2_Un_jury_ajoute_prend_le_centre_courant_et_laisse_celui_de_sa_ligne()
+        Using d As New Donnees()
+            Dim archive = "archives/CFEE" & Annee & ".ana"
+            d.Sql(archive, "INSERT INTO centre (N_centre, c1, c2, c4) VALUES (1, 'DAKAR', 'PIKINE', 'CENTRE A'); INSERT INTO jury (N_centre, nom_jury) VALUES (7, 'J21')")
+            Dim p = Parametrer()
+            Cellule(p, "jury_DataGridView", 0, 1, "jury_DataGridView_CellContentClick")
+            Dim jurys = Donnees.Controle(Of DataGridView)(p, "jury_DataGridView")
+            jurys.CurrentRow.Cells(0).Value = "J99"
+            Cliquer(p, "EcritBindingNavigatorSaveItem_Click")
+            Assert.Equal("J21|7" & vbLf & "J99|1", d.Sql(archive, "SELECT nom_jury, N_centre FROM jury ORDER BY nom_jury"))
         End Using
     End Sub
 

@@ -65,6 +65,19 @@ Public Class CentresTests
     End Sub
 
     <Fact>
+    Public Sub C3_Deux_centres_ajoutes_a_la_suite_laissent_le_premier_inchange()
+        Using d As New Donnees()
+            Dim f = Centres(d)
+            For Each nom In {"CENTRE Y", "CENTRE Z"}
+                Cellule(f, "CentreDataGridView", "CentreDataGridView_CellContentClick", 7, 0)
+                Donnees.Controle(Of TextBox)(f, "C4TextBox").Text = nom
+                Cliquer(f, "CentreBindingNavigatorSaveItem_Click")
+            Next
+            Assert.Equal("101 CENTRE A,103 CENTRE Y,104 CENTRE Z", d.Sql(Archive, "SELECT group_concat(N_centre || ' ' || c4) FROM (SELECT * FROM centre WHERE N_centre <> 102 ORDER BY N_centre)"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub C4_Modifier_enregistrer_et_desactiver()
         Using d As New Donnees()
             Dim f = Centres(d)

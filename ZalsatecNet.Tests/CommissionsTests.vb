@@ -212,6 +212,22 @@ Public Class CommissionsTests
     End Sub
 
     <Fact>
+    Public Sub C8_Les_postes_rouverts_et_enregistres_sans_changement_restent_les_memes()
+        Using d As New Donnees()
+            Dim f = Commissions(d)
+            Cliquer(f, "PostesToolStripMenuItem_Click")
+            Dim postes = Source(f, "PosteBindingSource")
+            postes.AddNew()("poste") = "SURVEILLANT"
+            postes.Position = 1
+            Donnees.Controle(Of ToolStripButton)(f, "bnt_sup_poste").PerformClick()
+            Cliquer(f, "bnt_enr_poste_Click")
+            Cliquer(f, "PostesToolStripMenuItem_Click")
+            Cliquer(f, "bnt_enr_poste_Click")
+            Assert.Equal("1|PRESIDENT" & vbLf & "3|SURVEILLANT", d.Sql(Archive, "SELECT [N°], poste FROM poste"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub C9_Convocations_individuelles()
         Using d As New Donnees()
             Dim f = Commissions(d)

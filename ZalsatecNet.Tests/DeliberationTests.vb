@@ -131,6 +131,24 @@ Public Class DeliberationTests
     End Sub
 
     <Fact>
+    Public Sub A5_Deux_codes_ajoutes_a_la_suite_s_enregistrent_et_se_reprennent()
+        Using d As New Donnees()
+            Dim f = Deliberer(d)
+            Cliquer(f, "ToolStripButton6_Click")
+            For Each nom In {"ADMIS 180", "ATTENTE SECK"}
+                Donnees.Controle(Of ToolStripButton)(f, "BindingNavigatorAddNewItem").PerformClick()
+                Donnees.Controle(Of TextBox)(f, "nom_code").Text = nom
+                Donnees.Controle(Of TextBox)(f, "biblio_code").Text = "SELECT '" & nom & "'"
+                Donnees.Controle(Of ToolStripButton)(f, "enr_code").PerformClick()
+            Next
+            Choisir(f, "code_ComboBox", "ADMIS 180")
+            Donnees.Controle(Of TextBox)(f, "biblio_code").Text = "SELECT 180"
+            Donnees.Controle(Of ToolStripButton)(f, "enr_code").PerformClick()
+            Assert.Equal("ADMIS 180|SELECT 180" & vbLf & "ATTENTE SECK|SELECT 'ATTENTE SECK'", d.Sql("model/log.ana", "SELECT nom, code FROM txt_sql ORDER BY N_ordre"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub A6_Un_code_incorrect_ne_traite_rien()
         Using d As New Donnees()
             Dim f = Deliberer(d)

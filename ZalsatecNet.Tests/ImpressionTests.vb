@@ -121,6 +121,22 @@ Public Class ImpressionTests
     End Sub
 
     <Fact>
+    Public Sub J3_Deux_modeles_ajoutes_a_la_suite_restent_modifiables()
+        Using d As New Donnees()
+            Dim s = Speciaux(d, 5)
+            For Each titre In {"FICHE DICTEE", "FICHE DESSIN"}
+                Cliquer(s, "AjouterToolStripMenuItem_Click")
+                Donnees.Controle(Of TextBox)(s, "TitreTextBox").Text = titre
+                Cliquer(s, "EnregistrerToolStripMenuItem_Click")
+            Next
+            Source(s, "EnteteBindingSource").Position = 0
+            Donnees.Controle(Of TextBox)(s, "E1TextBox").Text = "Orthographe"
+            Cliquer(s, "EnregistrerToolStripMenuItem_Click")
+            Assert.Equal("FICHE DICTEE|Orthographe" & vbLf & "FICHE DESSIN|", d.Sql(Archive, "SELECT Titre, e1 FROM entete ORDER BY N_ordre"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub J3_Hors_des_etapes_0_et_5_le_modele_n_est_pas_enregistre()
         Using d As New Donnees()
             Dim s = Speciaux(d, 6)

@@ -101,6 +101,10 @@ Public Class F_administrer
         ' fills, and the level list beside the user shares that list: rows are added to the levels
         ' only while their grid is shown.
         level_DataGridView.AllowUserToAddRows = False
+        ' Under Mono the grid's new line adds a row only once and stays on it: a level is added to
+        ' the list as soon as its number is given, and the next new line adds a row again.
+        AddHandler level_DataGridView.CellValueChanged, Sub(o, a) If a.ColumnIndex = 0 AndAlso TryCast(UserlevelBindingSource.Current, DataRowView)?.IsNew Then UserlevelBindingSource.EndEdit()
+        AddHandler level_DataGridView.CurrentCellChanged, Sub() If level_DataGridView.CurrentRow?.DataBoundItem Is Nothing Then level_DataGridView.CancelEdit()
         ' Under Mono Validate does nothing, so a box filled by code reaches its row as it changes.
         limitationTextBox.DataBindings("Text").DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
         Me.ToolStripLabel1.Text = "Prêt"

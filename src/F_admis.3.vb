@@ -36,6 +36,8 @@ Partial Public Class F_admis
         ' Under Mono the centres do not follow the IEF chosen, and a code typed reaches its row only as it changes.
         suivre(RidenBindingSource, RidenrcentreBindingSource, "r_iden_r_centre")
         ecrire_saisie(Me)
+        ' Under Mono a code added by the navigator does not become the current one: it is made current.
+        AddHandler TxtsqlBindingSource.ListChanged, Sub(o, a) If a.ListChangedType = ComponentModel.ListChangedType.ItemAdded AndAlso CType(TxtsqlBindingSource(a.NewIndex), DataRowView).IsNew Then TxtsqlBindingSource.Position = a.NewIndex
         ' The selection and result adapters and OleDbConnection1 are only pointed at cnn here, not
         ' filled. Later queries depend on this step having run.
         SelectionTableAdapter.Connection.ConnectionString = cnn

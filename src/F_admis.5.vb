@@ -322,6 +322,8 @@ Partial Public Class F_admis
             Me.Validate()
             Me.TxtsqlBindingSource.EndEdit()
             Me.Txt_sqlTableAdapter.Update(Me.ModelDataSet.txt_sql)
+            ' The codes are read again with the numbers the file gave the new ones.
+            Me.Txt_sqlTableAdapter.FillBy(Me.ModelDataSet.txt_sql, _db)
             ToolStripLabel4.Text = "Prêt"
             nom_code.Visible = False
             Panel_biblio.Visible = False

@@ -80,6 +80,7 @@ Public Class F_centre
 
         Me.AutreTableAdapter.Fill(Me.ModelDataSet.autre)
         ecrire_saisie(Me)
+        suivre_grille(CentreDataGridView)
         suivre_grille(EtablissementDataGridView)
         afficher()
         Me.Refresh()

@@ -12,11 +12,12 @@ Partial Public Class F_commissions
             Validate()
             PosteBindingSource.EndEdit()
             PosteTableAdapter.Update(ModelDataSet.poste)
-            ' The posts are read again with the numbers the file gave the new ones.
-            PosteTableAdapter.Fill(ModelDataSet.poste)
             ' The panel hides only after a successful save. An exception jumps past this line, so
             ' the panel stays open.
             Panel_poste.Visible = False
+            ' The posts are read again with the numbers the file gave the new ones, once their grid
+            ' is hidden: under Mono a grid that may add rows answers a refill with an empty row.
+            PosteTableAdapter.Fill(ModelDataSet.poste)
             ToolStripLabel1.Text = "Prêt"
             Refresh()
         Catch ex As Exception

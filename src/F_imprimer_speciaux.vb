@@ -106,6 +106,10 @@ Public Class F_imprimer_speciaux
             Me.Validate()
             Me.EnteteBindingSource.EndEdit()
             Me.EnteteTableAdapter.Update(Me.ModelDataSet.entete)
+            ' The templates are read again, on the same row, with the numbers the file gave the new ones.
+            Dim sauvPos = Me.EnteteBindingSource.Position
+            Me.EnteteTableAdapter.Fill(Me.ModelDataSet.entete)
+            Me.EnteteBindingSource.Position = sauvPos
             Me.ToolStripLabel1.Text = "Prêt"
             Me.ToolStripLabel1.Owner.Refresh()
 
@@ -171,6 +175,7 @@ Public Class F_imprimer_speciaux
         ' Saving is allowed only at exam stages 5 and 0.
         If etape_exam = 5 Or etape_exam = 0 Then Me.bnt_enr.Enabled = True
         ecrire_saisie(Me)
+        suivre_grille(EnteteDataGridView)
         Me.Refresh()
     End Sub
 

@@ -188,6 +188,9 @@ Partial Public Class F_parametres
             b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
         Next
         CouleurTextBox.DataBindings("Text").DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+        suivre_grille(ef_DataGridView)
+        suivre_grille(CandidatureDataGridView)
+        suivre_grille(jury_DataGridView)
         Me.Refresh()
 
     End Sub
