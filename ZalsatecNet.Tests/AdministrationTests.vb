@@ -18,6 +18,13 @@ Public Class AdministrationTests
         If gestionnaire IsNot Nothing Then Donnees.Appeler(f, gestionnaire, g, New DataGridViewCellEventArgs(colonne, ligne))
     End Sub
 
+    ''' <summary>Clicks a cell of a grid and types into its editing box, leaving it there.</summary>
+    Private Shared Sub Taper(g As DataGridView, ligne As Integer, colonne As Integer, texte As String)
+        g.CurrentCell = g.Rows(ligne).Cells(colonne)
+        g.BeginEdit(True)
+        g.EditingControl.Text = texte
+    End Sub
+
     ''' <summary>Answers the next message boxes in turn; the function returned gives their texts.</summary>
     Private Shared Function RepondreEnSuite(ParamArray reponses() As DialogResult) As Func(Of String())
         Dim textes As New List(Of String)
@@ -184,15 +191,15 @@ Public Class AdministrationTests
     End Sub
 
     <Fact>
-    Public Sub A4_Deux_niveaux_saisis_a_la_suite_s_enregistrent()
+    Public Sub A4_Deux_niveaux_tapes_a_la_suite_s_enregistrent()
         Using d As New Donnees()
             Dim a = Administrer()
             Cliquer(a, "bnt_level_Click")
             Dim niveaux = Donnees.Controle(Of DataGridView)(a, "level_DataGridView")
+            Cellule(a, "level_DataGridView", 1, 0)
             For Each niveau In {"2|SUPERVISEUR", "3|OPERATEUR"}
-                Cellule(a, "level_DataGridView", niveaux.Rows.Count - 1, 0)
-                niveaux.CurrentCell.Value = CInt(niveau.Split("|"c)(0))
-                niveaux.CurrentRow.Cells(1).Value = niveau.Split("|"c)(1)
+                Taper(niveaux, niveaux.Rows.Count - 1, 0, niveau.Split("|"c)(0))
+                Taper(niveaux, niveaux.CurrentRow.Index, 1, niveau.Split("|"c)(1))
             Next
             Cliquer(a, "bnt_level_Click")
             Assert.Equal("2|SUPERVISEUR" & vbLf & "3|OPERATEUR", d.Sql("model/route.ana", "SELECT * FROM userlevel WHERE niveau > 1 ORDER BY niveau"))
@@ -324,6 +331,22 @@ Public Class AdministrationTests
             jurys.CurrentRow.Cells(0).Value = "J99"
             Cliquer(p, "EcritBindingNavigatorSaveItem_Click")
             Assert.Equal("J21|7" & vbLf & "J99|1", d.Sql(archive, "SELECT nom_jury, N_centre FROM jury ORDER BY nom_jury"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub P2_Deux_jurys_tapes_a_la_suite_s_enregistrent()
+        Using d As New Donnees()
+            Dim archive = "archives/CFEE" & Annee & ".ana"
+            d.Sql(archive, "INSERT INTO jury (N_centre, nom_jury) VALUES (7, 'J21')")
+            Dim p = Parametrer()
+            Dim jurys = Donnees.Controle(Of DataGridView)(p, "jury_DataGridView")
+            For Each nom In {"J98", "J99"}
+                Cellule(p, "jury_DataGridView", jurys.CurrentRow.Index, 1, "jury_DataGridView_CellContentClick")
+                Taper(jurys, jurys.CurrentRow.Index, 0, nom)
+            Next
+            Cliquer(p, "EcritBindingNavigatorSaveItem_Click")
+            Assert.Equal("J21" & vbLf & "J98" & vbLf & "J99", d.Sql(archive, "SELECT nom_jury FROM jury ORDER BY nom_jury"))
         End Using
     End Sub
 

@@ -44,6 +44,7 @@ Public Class F_Etablissements
         End Select
         AutreTableAdapter.Fill(Me.ModelDataSet.autre)
         suivre_grille(EtablissementDataGridView)
+        ecrire_grilles(Me)
 
         Select Case declaration.type_examen
             Case Is = 1

@@ -102,9 +102,28 @@ Public Class F_administrer
         ' only while their grid is shown.
         level_DataGridView.AllowUserToAddRows = False
         ' Under Mono the grid's new line adds a row only once and stays on it: a level is added to
-        ' the list as soon as its number is given, and the next new line adds a row again.
-        AddHandler level_DataGridView.CellValueChanged, Sub(o, a) If a.ColumnIndex = 0 AndAlso TryCast(UserlevelBindingSource.Current, DataRowView)?.IsNew Then UserlevelBindingSource.EndEdit()
-        AddHandler level_DataGridView.CurrentCellChanged, Sub() If level_DataGridView.CurrentRow?.DataBoundItem Is Nothing Then level_DataGridView.CancelEdit()
+        ' the list as soon as its number is given, the line the grid leaves for it is dropped, and
+        ' the next new line adds a row again. A row added below the last level is given a new line
+        ' at once, so the grid does not add a second row over it.
+        AddHandler level_DataGridView.CellValueChanged,
+            Sub(o, a)
+                If a.ColumnIndex <> 0 OrElse Not TryCast(UserlevelBindingSource.Current, DataRowView)?.IsNew Then Exit Sub
+                UserlevelBindingSource.EndEdit()
+                For Each ligne In level_DataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(l) Not l.IsNewRow AndAlso l.DataBoundItem Is Nothing).ToList()
+                    level_DataGridView.Rows.Remove(ligne)
+                Next
+            End Sub
+        AddHandler level_DataGridView.CurrentCellChanged,
+            Sub()
+                Dim ligne = level_DataGridView.CurrentRow
+                If ligne?.DataBoundItem Is Nothing Then
+                    level_DataGridView.CancelEdit()
+                ElseIf ligne.Index = level_DataGridView.NewRowIndex Then
+                    level_DataGridView.AllowUserToAddRows = False
+                    level_DataGridView.AllowUserToAddRows = True
+                End If
+            End Sub
+        ecrire_grilles(Me)
         ' Under Mono Validate does nothing, so a box filled by code reaches its row as it changes.
         limitationTextBox.DataBindings("Text").DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
         Me.ToolStripLabel1.Text = "Prêt"

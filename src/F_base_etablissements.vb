@@ -230,6 +230,7 @@ Public Class F_base_etablissements
         suivre_grille(Me.EtablissementDataGridView)
         suivre_grille(Me.cemDataGridView)
         suivre_grille(Me.Liste_etablissementsDataGridView)
+        ecrire_grilles(Me)
 
         Me.BindingNavigator_etab_cem.BindingSource = Me.EtablissementBindingSource
         Me.ComboBox_systeme.Text = "PRIMAIRE"

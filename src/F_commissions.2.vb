@@ -259,6 +259,7 @@ Partial Public Class F_commissions
         If declaration.etape_exam = 1 Or declaration.etape_exam = 0 Then bnt_enr.Enabled = True
         suivre(ListeenseignantsBindingSource, EnseignantsBindingSource, "liste_enseignants_enseignants")
         suivre_grille(ajout_enseignants_DataGridView)
+        ecrire_grilles(Me)
         ' Under Mono a grid that may add rows adds one to its list when the list moves, and the posts'
         ' list beside the committee shares that list: rows are added to the posts only while they are shown.
         PosteDataGridView.AllowUserToAddRows = False

@@ -8,6 +8,7 @@ Public Class F_contacts
         Liste_enseignantsTableAdapter.Connection.ConnectionString = declaration.cnn
         Liste_enseignantsTableAdapter.FillBy(ModelDataSet.liste_enseignants, declaration.nomIa(declaration.numCentre))
         Text = "Contacts - " & declaration.nomIa(declaration.numCentre)
+        ecrire_grilles(Me)
     End Sub
 
     ''' <summary>

@@ -69,6 +69,7 @@ Public Class F_numero_inscrit
             col_lv1.Visible = False
         End If
         Me.Text = "NUMEROS DE TABLE"
+        ecrire_grilles(Me)
         Me.Refresh()
     End Sub
     Private Sub affiche_centre()

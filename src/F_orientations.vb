@@ -41,6 +41,7 @@ Public Class F_orientations
             EtablissementTableAdapter.Fill(ModelDataSet.etablissement)
             suivre(CentreBindingSource, EtablissementBindingSource, "centreetablissement")
             suivre_grille(CemDataGridView)
+            ecrire_grilles(Me)
             ecrire_saisie(code_cem)
             ecrire_saisie(orienter_cem_label)
             ToolStripLabel1.Text = declaration.nomIden(mon_centre.Text) & " / " & declaration.nomCentre((mon_centre.Text))

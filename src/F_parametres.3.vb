@@ -191,6 +191,7 @@ Partial Public Class F_parametres
         suivre_grille(ef_DataGridView)
         suivre_grille(CandidatureDataGridView)
         suivre_grille(jury_DataGridView)
+        ecrire_grilles(Me)
         Me.Refresh()
 
     End Sub

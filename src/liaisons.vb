@@ -76,6 +76,7 @@ Module liaisons
     ''' with a blank one), and writes each choice made in it.
     ''' </summary>
     Public Sub ecrire_saisie(c As Control)
+        If TypeOf c Is DataGridView Then ecrire_grilles(c)
         For Each b As Binding In c.DataBindings
             b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
             AddHandler b.Parse, Sub(o, a) If a.Value Is Nothing OrElse ("".Equals(a.Value) AndAlso a.DesiredType IsNot GetType(String)) Then a.Value = DBNull.Value
@@ -90,6 +91,25 @@ Module liaisons
         Next
         For Each enfant As Control In c.Controls
             ecrire_saisie(enfant)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono, Validate does not end the edit of a grid's cell either: what is typed into a cell of
+    ''' each grid of the form is written into its row as it is typed.
+    ''' </summary>
+    Public Sub ecrire_grilles(c As Control)
+        Dim grille = TryCast(c, DataGridView)
+        If grille IsNot Nothing Then
+            Dim ecrire As EventHandler = Sub(o, a) If grille.IsCurrentCellInEditMode Then grille.CommitEdit(DataGridViewDataErrorContexts.Commit)
+            AddHandler grille.EditingControlShowing,
+                Sub(o, a)
+                    RemoveHandler a.Control.TextChanged, ecrire
+                    AddHandler a.Control.TextChanged, ecrire
+                End Sub
+        End If
+        For Each enfant As Control In c.Controls
+            ecrire_grilles(enfant)
         Next
     End Sub
 
