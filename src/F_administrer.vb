@@ -107,7 +107,7 @@ Public Class F_administrer
         ' at once, so the grid does not add a second row over it.
         AddHandler level_DataGridView.CellValueChanged,
             Sub(o, a)
-                If a.ColumnIndex <> 0 OrElse Not TryCast(UserlevelBindingSource.Current, DataRowView)?.IsNew Then Exit Sub
+                If a.ColumnIndex <> 0 OrElse TryCast(UserlevelBindingSource.Current, DataRowView)?.IsNew <> True Then Exit Sub
                 UserlevelBindingSource.EndEdit()
                 For Each ligne In level_DataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(l) Not l.IsNewRow AndAlso l.DataBoundItem Is Nothing).ToList()
                     level_DataGridView.Rows.Remove(ligne)
