@@ -191,6 +191,24 @@ Public Class AdministrationTests
     End Sub
 
     <Fact>
+    Public Sub A3_Les_examens_ajoutes_au_catalogue_et_enregistres_ne_laissent_pas_de_ligne_vide()
+        Using d As New Donnees()
+            Dim a = Administrer()
+            Dim catalogue = Donnees.Controle(Of DataGridView)(a, "Liste_examenDataGridView")
+            Cliquer(a, "bnt_parametres_Click")
+            For Each examen In {"CEPE", "DEF"}
+                Cellule(a, "Liste_examenDataGridView", 0, 0, "Liste_examenDataGridView_CellContentClick")
+                Taper(catalogue, catalogue.Rows.Count - 1, 1, examen)
+            Next
+            For Each clic In {1, 2, 3}
+                Cliquer(a, "bnt_parametres_Click")
+            Next
+            Assert.Equal(8, catalogue.Rows.Count)
+            Assert.Equal("CEPE" & vbLf & "DEF", d.Sql("model/log.ana", "SELECT Examen FROM liste_examen WHERE Examen IN ('CEPE', 'DEF') ORDER BY Examen"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub A4_Deux_niveaux_tapes_a_la_suite_s_enregistrent()
         Using d As New Donnees()
             Dim a = Administrer()
@@ -335,18 +353,52 @@ Public Class AdministrationTests
     End Sub
 
     <Fact>
-    Public Sub P2_Deux_jurys_tapes_a_la_suite_s_enregistrent()
+    Public Sub P2_Chaque_jury_ajoute_au_plus_se_tape_sur_la_derniere_ligne_et_s_enregistre()
         Using d As New Donnees()
             Dim archive = "archives/CFEE" & Annee & ".ana"
             d.Sql(archive, "INSERT INTO jury (N_centre, nom_jury) VALUES (7, 'J21')")
             Dim p = Parametrer()
             Dim jurys = Donnees.Controle(Of DataGridView)(p, "jury_DataGridView")
-            For Each nom In {"J98", "J99"}
+            For Each nom In {"J97", "J98", "J99"}
                 Cellule(p, "jury_DataGridView", jurys.CurrentRow.Index, 1, "jury_DataGridView_CellContentClick")
-                Taper(jurys, jurys.CurrentRow.Index, 0, nom)
+                Taper(jurys, jurys.Rows.Count - 1, 0, nom)
             Next
+            Assert.Equal(4, jurys.Rows.Count)
             Cliquer(p, "EcritBindingNavigatorSaveItem_Click")
-            Assert.Equal("J21" & vbLf & "J98" & vbLf & "J99", d.Sql(archive, "SELECT nom_jury FROM jury ORDER BY nom_jury"))
+            Assert.Equal("J21" & vbLf & "J97" & vbLf & "J98" & vbLf & "J99", d.Sql(archive, "SELECT nom_jury FROM jury ORDER BY nom_jury"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub P2_Chaque_oral_ajoute_au_plus_se_tape_sur_la_derniere_ligne_et_s_enregistre()
+        Using d As New Donnees()
+            Dim p = Parametrer()
+            Dim oraux = Donnees.Controle(Of DataGridView)(p, "OralDataGridView")
+            For Each matiere In {"LECTURE", "RECITATION", "CHANT"}
+                Cellule(p, "OralDataGridView", -1, 2, "OralDataGridView_CellContentClick")
+                Taper(oraux, oraux.Rows.Count - 1, 0, matiere)
+            Next
+            Assert.Equal(3, oraux.Rows.Count)
+            Cliquer(p, "EcritBindingNavigatorSaveItem_Click")
+            Assert.Equal("LECTURE" & vbLf & "RECITATION" & vbLf & "CHANT", d.Sql("archives/CFEE" & Annee & ".ana", "SELECT matiere FROM oral ORDER BY N_ordre"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub P2_Apres_ENREGISTRER_jurys_et_langues_restent_dans_leurs_grilles_et_se_corrigent()
+        Using d As New Donnees()
+            Dim p = Parametrer()
+            Dim jurys = Donnees.Controle(Of DataGridView)(p, "jury_DataGridView")
+            Cellule(p, "jury_DataGridView", -1, 1, "jury_DataGridView_CellContentClick")
+            Taper(jurys, 0, 0, "A1")
+            Dim langues = Donnees.Controle(Of DataGridView)(p, "ef_DataGridView")
+            Cellule(p, "ef_DataGridView", -1, 1, "AutreDataGridView_CellContentClick")
+            Taper(langues, 0, 0, "DICTEE")
+            Cliquer(p, "EcritBindingNavigatorSaveItem_Click")
+            Assert.Equal({1, 1}, {jurys.Rows.Count, langues.Rows.Count})
+            Taper(jurys, 0, 0, "B1")
+            Cliquer(p, "EcritBindingNavigatorSaveItem_Click")
+            Assert.Equal("B1", d.Sql("archives/CFEE" & Annee & ".ana", "SELECT nom_jury FROM jury"))
         End Using
     End Sub
 

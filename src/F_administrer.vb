@@ -123,6 +123,8 @@ Public Class F_administrer
                     level_DataGridView.AllowUserToAddRows = True
                 End If
             End Sub
+        suivre_grille(Liste_examenDataGridView)
+        suivre_grille(examen_DataGridView)
         ecrire_grilles(Me)
         ' Under Mono Validate does nothing, so a box filled by code reaches its row as it changes.
         limitationTextBox.DataBindings("Text").DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged

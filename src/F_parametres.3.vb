@@ -191,6 +191,8 @@ Partial Public Class F_parametres
         suivre_grille(ef_DataGridView)
         suivre_grille(CandidatureDataGridView)
         suivre_grille(jury_DataGridView)
+        suivre_grille(OralDataGridView)
+        suivre_grille(EcritDataGridView)
         ecrire_grilles(Me)
         Me.Refresh()
 

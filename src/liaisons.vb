@@ -34,6 +34,10 @@ Module liaisons
     ''' row into that row, nor read its columns again when its BindingSource is given another list:
     ''' the new row is made current, the grid's current cell is moved with the position, each value
     ''' given to a bound cell is written into its row, and the grid is bound again to a new list.
+    ''' Nor does the grid know that a row it shows is the row it was adding: it shows it once more when
+    ''' the row is committed, and a line that holds no row of the list is dropped. A grid whose list is
+    ''' emptied while one of its cells is edited keeps that cell as its current one and shows no row
+    ''' again: the edit is ended first, as Validate ends it on Windows.
     ''' </summary>
     Public Sub suivre_grille(grille As DataGridView)
         Dim source = CType(grille.DataSource, BindingSource)
@@ -48,8 +52,13 @@ Module liaisons
                 If colonne Is Nothing OrElse source.Position < 0 OrElse source.Position >= grille.Rows.Count Then Exit Sub
                 If grille.CurrentCell Is Nothing OrElse grille.CurrentCell.RowIndex <> source.Position Then grille.CurrentCell = grille.Rows(source.Position).Cells(colonne.Index)
             End Sub
+        Dim vue = TryCast(source.List, DataView)
+        If vue IsNot Nothing Then AddHandler vue.Table.TableClearing, Sub(o, a) grille.EndEdit()
         AddHandler source.ListChanged,
             Sub(o, a)
+                For Each ligne In grille.Rows.Cast(Of DataGridViewRow)().Where(Function(l) Not l.IsNewRow AndAlso l.DataBoundItem Is Nothing).ToList()
+                    grille.Rows.Remove(ligne)
+                Next
                 If a.ListChangedType <> ComponentModel.ListChangedType.ItemAdded OrElse a.NewIndex < 0 OrElse a.NewIndex >= source.Count Then Exit Sub
                 Dim nouvelle = TryCast(source(a.NewIndex), DataRowView)
                 If nouvelle Is Nothing OrElse Not nouvelle.IsNew Then Exit Sub
