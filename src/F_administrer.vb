@@ -109,9 +109,7 @@ Public Class F_administrer
             Sub(o, a)
                 If a.ColumnIndex <> 0 OrElse TryCast(UserlevelBindingSource.Current, DataRowView)?.IsNew <> True Then Exit Sub
                 UserlevelBindingSource.EndEdit()
-                For Each ligne In level_DataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(l) Not l.IsNewRow AndAlso l.DataBoundItem Is Nothing).ToList()
-                    level_DataGridView.Rows.Remove(ligne)
-                Next
+                oter_lignes_vides(level_DataGridView)
             End Sub
         AddHandler level_DataGridView.CurrentCellChanged,
             Sub()

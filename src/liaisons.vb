@@ -56,9 +56,7 @@ Module liaisons
         If vue IsNot Nothing Then AddHandler vue.Table.TableClearing, Sub(o, a) grille.EndEdit()
         AddHandler source.ListChanged,
             Sub(o, a)
-                For Each ligne In grille.Rows.Cast(Of DataGridViewRow)().Where(Function(l) Not l.IsNewRow AndAlso l.DataBoundItem Is Nothing).ToList()
-                    grille.Rows.Remove(ligne)
-                Next
+                oter_lignes_vides(grille)
                 If a.ListChangedType <> ComponentModel.ListChangedType.ItemAdded OrElse a.NewIndex < 0 OrElse a.NewIndex >= source.Count Then Exit Sub
                 Dim nouvelle = TryCast(source(a.NewIndex), DataRowView)
                 If nouvelle Is Nothing OrElse Not nouvelle.IsNew Then Exit Sub
@@ -76,6 +74,16 @@ Module liaisons
                 Dim valeur = If(grille.Rows(a.RowIndex).Cells(a.ColumnIndex).Value, DBNull.Value)
                 If Not Equals(ligne(nom), valeur) Then ligne(nom) = valeur
             End Sub
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono a grid shows a row it was adding once more when the row is committed: the lines
+    ''' that hold no row of the list are dropped.
+    ''' </summary>
+    Public Sub oter_lignes_vides(grille As DataGridView)
+        For Each ligne In grille.Rows.Cast(Of DataGridViewRow)().Where(Function(l) Not l.IsNewRow AndAlso l.DataBoundItem Is Nothing).ToList()
+            grille.Rows.Remove(ligne)
+        Next
     End Sub
 
     ''' <summary>
