@@ -370,6 +370,19 @@ Public Class AdministrationTests
     End Sub
 
     <Fact>
+    Public Sub P2_Un_clic_sur_l_entete_plus_de_la_grille_vide_des_jurys_ajoute_un_jury()
+        Using d As New Donnees()
+            Dim p = Parametrer()
+            Dim jurys = Donnees.Controle(Of DataGridView)(p, "jury_DataGridView")
+            Entete(jurys, 1)
+            Assert.Equal(1, jurys.Rows.Count)
+            Taper(jurys, 0, 0, "J1")
+            Cliquer(p, "EcritBindingNavigatorSaveItem_Click")
+            Assert.Equal("J1", d.Sql("archives/CFEE" & Annee & ".ana", "SELECT nom_jury FROM jury"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub P2_Chaque_oral_ajoute_au_plus_se_tape_sur_la_derniere_ligne_et_s_enregistre()
         Using d As New Donnees()
             Dim p = Parametrer()

@@ -92,6 +92,17 @@ Public Class CentresTests
     End Sub
 
     <Fact>
+    Public Sub C3_Un_clic_sur_l_entete_plus_de_la_grille_vide_ajoute_le_centre_1()
+        Using d As New Donnees()
+            Cliquer(Donnees.Principale(), "m_liste_centres_Click")
+            Dim f = Application.OpenForms.OfType(Of F_centre)().Single()
+            Cliquer(f, "charger_Click")
+            Entete(Donnees.Controle(Of DataGridView)(f, "CentreDataGridView"), 7)
+            Assert.Equal("1", d.Sql(Archive, "SELECT group_concat(N_centre) FROM centre"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub C4_Modifier_enregistrer_et_desactiver()
         Using d As New Donnees()
             Dim f = Centres(d)

@@ -143,4 +143,11 @@ Module Formes
     Function Source(f As Form, nom As String) As BindingSource
         Return Donnees.Controle(Of BindingSource)(f, nom)
     End Function
+
+    ''' <summary>A click of the mouse on a column's header of a grid, as the grid takes it; then what it leaves to do is done.</summary>
+    Sub Entete(g As DataGridView, colonne As Integer)
+        Dim r = g.GetCellDisplayRectangle(colonne, -1, False)
+        GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)})
+        Application.DoEvents()
+    End Sub
 End Module

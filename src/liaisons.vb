@@ -74,6 +74,22 @@ Module liaisons
                 Dim valeur = If(grille.Rows(a.RowIndex).Cells(a.ColumnIndex).Value, DBNull.Value)
                 If Not Equals(ligne(nom), valeur) Then ligne(nom) = valeur
             End Sub
+        ' Windows raises CellContentClick with the header's column and row -1 for a click on a
+        ' column's header, and a "+" header adds the first row of an empty grid; Mono raises only
+        ' ColumnHeaderMouseClick, and its OnCellContentClick takes no header's cell. Once the click is
+        ' over, the grid's CellContentClick handlers are called, unless the host raised the event.
+        Dim hote = False
+        AddHandler grille.CellContentClick, Sub(o, a) hote = hote OrElse a.RowIndex < 0
+        AddHandler grille.ColumnHeaderMouseClick,
+            Sub(o, a)
+                grille.BeginInvoke(
+                    Sub()
+                        Dim cle = GetType(DataGridView).GetField("CellContentClickEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+                        Dim evenements = CType(GetType(ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(grille), ComponentModel.EventHandlerList)
+                        If Not hote AndAlso cle IsNot Nothing Then CType(evenements(cle.GetValue(Nothing)), DataGridViewCellEventHandler)(grille, New DataGridViewCellEventArgs(a.ColumnIndex, -1))
+                        hote = False
+                    End Sub)
+            End Sub
     End Sub
 
     ''' <summary>
