@@ -317,7 +317,7 @@ Public Class F_Etablissements
                     MessageBox.Show(i & " candidats traités")
                     etablissement_Command.Parameters.Clear()
                     ' The holding row is removed again. If any step throws, the catch below
-                    ' swallows it and later steps are skipped, so a code-0 row and parked
+                    ' reports it and later steps are skipped, so a code-0 row and parked
                     ' candidates can remain until the next run clears them.
                     etablissement_Command.CommandText = "DELETE FROM etablissement WHERE N_etablissement = 0"
                     i = etablissement_Command.ExecuteNonQuery()
@@ -325,7 +325,7 @@ Public Class F_Etablissements
             End Select
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         ' Runs after the Try block whether or not a step failed, so the connection opened above is
@@ -414,6 +414,9 @@ Public Class F_Etablissements
             EtablissementTableAdapter.Update(Me.ModelDataSet.etablissement)
             EtablissementTableAdapter.FillBy(ModelDataSet.etablissement, declaration.numCentre)
         Catch ex As Exception
+            ToolStripLabel1.Text = "Prêt"
+            ToolStripLabel1.Owner.Refresh()
+            MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 #End Region
