@@ -1251,6 +1251,7 @@ Partial Class F_administrer
         Me.DataGridViewTextBoxColumn5.HeaderText = "Mot de passe"
         Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
         Me.DataGridViewTextBoxColumn5.ReadOnly = True
+        Me.DataGridViewTextBoxColumn5.Visible = False
         '
         'passe
         '
@@ -1263,6 +1264,7 @@ Partial Class F_administrer
         Me.passe.HeaderText = "Code admin"
         Me.passe.Name = "passe"
         Me.passe.ReadOnly = True
+        Me.passe.Visible = False
         Me.passe.Width = 70
         '
         'col_limitation
