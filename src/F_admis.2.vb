@@ -45,22 +45,25 @@ Partial Public Class F_admis
     Private Sub mjour()
         OleDbConnection1.ConnectionString = cnn
         OleDbConnection1.Open()
-        OleDbCommand1.CommandType = CommandType.Text
-        Dim i As Object
-        For i = 1 To 15
-            ' For i = 3 this runs "UPDATE candidat SET n3=0 where n3 is NULL". The column name is
-            ' built only from the loop counter.
-            OleDbCommand1.CommandText = "UPDATE candidat SET n" & i.ToString & "=0 where n" & i.ToString & " is NULL"
-            x = OleDbCommand1.ExecuteNonQuery
-        Next
-        For i = 1 To 15
-            ' The brackets are required because these column names begin with a digit, e.g. [2n3].
-            OleDbCommand1.CommandText = "UPDATE candidat SET [2n" & i.ToString & "]=0 where [2n" & i.ToString & "] is NULL"
-            x = OleDbCommand1.ExecuteNonQuery
-        Next
-        ToolStripLabel4.Text = CStr(x) & " candidats traités"
+        Try
+            OleDbCommand1.CommandType = CommandType.Text
+            Dim i As Object
+            For i = 1 To 15
+                ' For i = 3 this runs "UPDATE candidat SET n3=0 where n3 is NULL". The column name is
+                ' built only from the loop counter.
+                OleDbCommand1.CommandText = "UPDATE candidat SET n" & i.ToString & "=0 where n" & i.ToString & " is NULL"
+                x = OleDbCommand1.ExecuteNonQuery
+            Next
+            For i = 1 To 15
+                ' The brackets are required because these column names begin with a digit, e.g. [2n3].
+                OleDbCommand1.CommandText = "UPDATE candidat SET [2n" & i.ToString & "]=0 where [2n" & i.ToString & "] is NULL"
+                x = OleDbCommand1.ExecuteNonQuery
+            Next
+            ToolStripLabel4.Text = CStr(x) & " candidats traités"
 
-        OleDbConnection1.Close()
+        Finally
+            OleDbConnection1.Close()
+        End Try
 
     End Sub
 End Class
