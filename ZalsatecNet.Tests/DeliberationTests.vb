@@ -72,6 +72,11 @@ Public Class DeliberationTests
             Regle(f, "Concours", "Nom", "Comme", "%", "Total", "2", "IA", "Sélection")
             Cliquer(f, "RésultatToolStripMenuItem_Click")
             Assert.Equal("1|Sélection" & vbLf & "2|Sélection", d.Sql(Archive, "SELECT N_ordre, resultat FROM selection ORDER BY N_ordre"))
+            ' A contest on the 6eme total reads its column, total_6eme.
+            d.Sql(Archive, "DELETE FROM selection; UPDATE candidat SET total_6eme = N_ordre * 10")
+            Regle(f, "Concours", "6eme", "Supérieur", "10", "6eme", "2", "IA", "Sélection")
+            Cliquer(f, "RésultatToolStripMenuItem_Click")
+            Assert.Equal("2|Sélection" & vbLf & "3|Sélection", d.Sql(Archive, "SELECT N_ordre, resultat FROM selection ORDER BY N_ordre"))
         End Using
     End Sub
 

@@ -208,7 +208,7 @@ Partial Public Class F_admis
             Case "Code service" : condition_concours("N_etablissement")
             Case "Code établissement" : condition_concours("N_etablissement")
             Case "Resultat" : condition_concours("resultat")
-            Case "6eme" : condition_concours("6eme")
+            Case "6eme" : condition_concours("total_6eme")
         End Select
     End Sub
 
