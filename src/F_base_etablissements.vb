@@ -21,7 +21,7 @@ Public Class F_base_etablissements
     Private Sub copy()
         Me.Refresh()
         ' Copies whatever grid content was captured by the last grid click.
-        Clipboard.SetDataObject(declaration.d)
+        If declaration.d IsNot Nothing Then Clipboard.SetDataObject(declaration.d)
     End Sub
     Private Sub bnt_charger_Click(sender As Object, e As EventArgs) Handles bnt_charger.Click
         Me.etat.Text = "Chargement en cours..."
@@ -176,6 +176,7 @@ Public Class F_base_etablissements
     End Sub
 
     Private Sub RadioButton_cem_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton_cem.CheckedChanged
+        If Not Me.RadioButton_cem.Checked Then Return
         Me.ComboBox_systeme.SelectedValue = 3
         Me.Liste_etablissementsTableAdapter.FillBy1(Me.ModelDataSet.liste_etablissements, 3)
         Me.EtablissementDataGridView.Visible = False
