@@ -111,9 +111,10 @@ Partial Public Class F_candidats
     Private Sub AfficherLesCandidatsToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles AfficherLesCandidatsToolStripMenuItem.Click
         Me.Refresh()
         Try
-            ' Any failure here is swallowed without a message.
+            ' Any failure here is reported in a message box.
             CandidatTableAdapter.FillBy15(ModelDataSet.candidat, N_etablissementTextBox.Text, numCentre)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -126,9 +127,10 @@ Partial Public Class F_candidats
         Me.Refresh()
         Try
             ' Empty or non-numeric establishment text throws in Convert.ToDecimal, and that
-            ' exception is swallowed too.
+            ' exception is reported in a message box too.
             CandidatTableAdapter.FillBy3(ModelDataSet.candidat, Convert.ToDecimal(N_etablissementTextBox.Text))
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -241,9 +243,15 @@ Partial Public Class F_candidats
             F_interface.Label_etat.Text = "Ouverture en cours..."
             F_interface.Label_etat.Refresh()
             ToolStripLabel1.Owner.Refresh()
-            ' N_correctionTextBox must hold an integer, since Convert.ToInt32 throws on empty or
-            ' non-numeric text.
-            num_correction = Convert.ToInt32(N_correctionTextBox.Text) : N_correctionTextBox.Visible = False : label_n_correction.Visible = False
+            ' N_correctionTextBox must hold an integer; empty or non-numeric text leaves the
+            ' form as it is.
+            Dim xcorrection As Integer
+            If Not Integer.TryParse(N_correctionTextBox.Text, xcorrection) Then
+                F_interface.Label_etat.Text = "Prêt"
+                F_interface.Label_etat.Refresh()
+                Exit Sub
+            End If
+            num_correction = xcorrection : N_correctionTextBox.Visible = False : label_n_correction.Visible = False
             F_ecrits.Show()
             F_interface.Label_etat.Text = "Prêt"
             F_interface.Label_etat.Refresh()
