@@ -107,8 +107,14 @@ Partial Public Class F_commissions
     Private Sub jury_ListBox_Click(sender As Object, e As EventArgs) Handles jury_ListBox.Click
         ' Cells 15 to 20 are addressed by index, so reordering the grid columns changes which
         ' fields these handlers write.
-        ajout_enseignants_DataGridView.CurrentRow.Cells(16).Value = jury_ListBox.SelectedValue
-        valider_centre()
+        Try
+            ajout_enseignants_DataGridView.CurrentRow.Cells(16).Value = jury_ListBox.SelectedValue
+            valider_centre()
+        Catch ex As Exception
+            ToolStripLabel1.Text = "Impossible enregistrée..."
+            Refresh()
+            My.Computer.Audio.PlaySystemSound(Media.SystemSounds.Beep)
+        End Try
     End Sub
 
     Private Sub poste_ListBox_Click(sender As Object, e As EventArgs) Handles poste_ListBox.Click
@@ -117,7 +123,9 @@ Partial Public Class F_commissions
             ajout_enseignants_DataGridView.CurrentRow.Cells(18).Value = poste_ListBox.SelectedValue
             valider_centre()
         Catch ex As Exception
-
+            ToolStripLabel1.Text = "Impossible enregistrée..."
+            Refresh()
+            My.Computer.Audio.PlaySystemSound(Media.SystemSounds.Beep)
         End Try
 
     End Sub
@@ -128,7 +136,9 @@ Partial Public Class F_commissions
             valider_centre()
 
         Catch ex As Exception
-
+            ToolStripLabel1.Text = "Impossible enregistrée..."
+            Refresh()
+            My.Computer.Audio.PlaySystemSound(Media.SystemSounds.Beep)
         End Try
 
     End Sub
@@ -149,8 +159,8 @@ Partial Public Class F_commissions
     End Sub
     ''' <summary>
     ''' Each pick in a list box ends here. The centre and date are written and the row is saved
-    ''' through bnt_enr at once. Any exception is swallowed, which leaves the row unsaved with no
-    ''' message.
+    ''' through bnt_enr at once. Any exception leaves the row unsaved and is reported in the
+    ''' status label.
     ''' </summary>
     Private Sub valider_centre()
         Try
@@ -161,6 +171,9 @@ Partial Public Class F_commissions
             ajout_enseignants_DataGridView.CurrentRow.Cells(20).Value = ma_date
             bnt_enr.PerformClick()
         Catch ex As Exception
+            ToolStripLabel1.Text = "Impossible enregistrée..."
+            Refresh()
+            My.Computer.Audio.PlaySystemSound(Media.SystemSounds.Beep)
         End Try
 
     End Sub
