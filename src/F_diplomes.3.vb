@@ -388,18 +388,22 @@ Partial Class F_diplomes
         affiche_centre()
         ' Types 1 and 3 filter by centre and establishment, and type 2 by centre and jury. Any
         ' other value leaves the loaded results unchanged. choix_N_etablissement.Text must hold a
-        ' number, or Convert.ToDecimal throws, and this handler has no Try.
-        Select Case type_examen
-            Case 1
-                Me.ResultatTableAdapter.FillBy10(Me.ModelDataSet.resultat, Convert.ToDecimal(ComboBox_centre.SelectedValue), Convert.ToDecimal(choix_N_etablissement.Text))
-                Exit Select
-            Case 2
-                Me.ResultatTableAdapter.FillBy3(Me.ModelDataSet.resultat, numCentre, ComboBox_jury.SelectedValue)
-                Exit Select
-            Case 3
-                Me.ResultatTableAdapter.FillBy10(Me.ModelDataSet.resultat, Convert.ToDecimal(ComboBox_centre.SelectedValue), Convert.ToDecimal(choix_N_etablissement.Text))
-                Exit Select
-        End Select
+        ' number, or Convert.ToDecimal throws and the error is shown in a message.
+        Try
+            Select Case type_examen
+                Case 1
+                    Me.ResultatTableAdapter.FillBy10(Me.ModelDataSet.resultat, Convert.ToDecimal(ComboBox_centre.SelectedValue), Convert.ToDecimal(choix_N_etablissement.Text))
+                    Exit Select
+                Case 2
+                    Me.ResultatTableAdapter.FillBy3(Me.ModelDataSet.resultat, numCentre, ComboBox_jury.SelectedValue)
+                    Exit Select
+                Case 3
+                    Me.ResultatTableAdapter.FillBy10(Me.ModelDataSet.resultat, Convert.ToDecimal(ComboBox_centre.SelectedValue), Convert.ToDecimal(choix_N_etablissement.Text))
+                    Exit Select
+            End Select
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString()), MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
 
         etat.Text = "Prêt"
         If Me.ResultatBindingSource.Count < 1 Then
@@ -429,8 +433,9 @@ Partial Class F_diplomes
 
     Private Sub CachetPictureBox_Click(sender As Object, e As EventArgs) Handles CachetPictureBox.Click
 
-        OpenFileDialog_cachet.ShowDialog()
-        CachetPictureBox.ImageLocation = OpenFileDialog_cachet.FileName
+        If OpenFileDialog_cachet.ShowDialog() = DialogResult.OK Then
+            CachetPictureBox.ImageLocation = OpenFileDialog_cachet.FileName
+        End If
     End Sub
 
     Private Sub bnt_cachet_Click(sender As Object, e As EventArgs) Handles bnt_cachet.Click
@@ -510,7 +515,7 @@ Partial Class F_diplomes
                         impression()
                         Panel_impression.Visible = False
                     Catch ex As Exception
-
+                        MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString()), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
                 End If
         End Select
