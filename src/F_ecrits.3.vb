@@ -24,6 +24,7 @@ Partial Public Class F_ecrits
 
     Private Sub frm_ecrits_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim x = _db
+        Dim lot_charge As Boolean = False
 
         ' Only a route of exactly "C:" (any case) is used as a local drive path. Any other value,
         ' including another drive letter, is taken as a network name and prefixed with "\\", e.g.
@@ -124,29 +125,28 @@ Partial Public Class F_ecrits
                 If CandidatBindingSource.Count > 0 Then
                     calcul()
                 End If
-                If CandidatBindingSource.Count < 0 Then
+                If CandidatBindingSource.Count = 0 Then
                     ToolStripLabel1.Text = ("Pas d'enregistrement...")
                 End If
                 Me.Refresh()
                 ' Resetting num_correction stops the next opening from loading the batch again.
                 ' The range boxes, identifier choice and load button are locked so the loaded
                 ' batch cannot be replaced.
-                num_correction = 0 : debut.Enabled = False : fin.Enabled = False : ComboBox_iden.Enabled = False : bnt_charger.Enabled = False
+                num_correction = 0 : debut.Enabled = False : fin.Enabled = False : ComboBox_iden.Enabled = False : bnt_charger.Enabled = False : lot_charge = True
             End If
 
         End If
         ' The menu item takes its caption from etat_Label.
         AbsentsToolStripMenuItem.Text = etat_Label.Text
         debut.Select()
-        ToolStripLabel1.Text = "Prêt"
+        If ToolStripLabel1.Text <> "Pas d'enregistrement..." Then ToolStripLabel1.Text = "Prêt"
         ' The form opens at the same position as the main menu grid.
         Me.Location = F_interface.grille_menu.Location
-        ' In stages 6, 8 and 0 saving and loading are enabled. Because this runs after the
-        ' correction branch, bnt_charger becomes enabled again in those stages. Other stages keep
-        ' the designer state.
+        ' In stages 6, 8 and 0 saving is enabled, and loading too unless a correction batch was
+        ' loaded above. Other stages keep the designer state.
         If etape_exam = 6 Or etape_exam = 8 Or etape_exam = 0 Then
             EnregistrerToolStripButton.Enabled = True
-            bnt_charger.Enabled = True
+            If Not lot_charge Then bnt_charger.Enabled = True
         End If
         ' "-" is the starting option choice.
         choix_option.Text = "-"
