@@ -127,7 +127,13 @@ Partial Public Class F_ecrits
         Refresh()
         CandidatBindingSource.MoveFirst()
         ' Find returns -1 when no row has this correction number.
-        CandidatBindingSource.Position = CandidatBindingSource.Find("N_correction", txt_rechercher.Text)
+        Dim pos As Integer = CandidatBindingSource.Find("N_correction", txt_rechercher.Text)
+        If pos >= 0 Then
+            CandidatBindingSource.Position = pos
+            ToolStripLabel1.Text = "Prêt"
+        Else
+            ToolStripLabel1.Text = "Candidat introuvable"
+        End If
         ' Clear the box so the next number can be typed straight away.
         txt_rechercher.Text = Nothing
     End Sub
