@@ -415,7 +415,7 @@ Partial Class F_homonimies
         'x_n_ordre
         '
         Me.x_n_ordre.AutoSize = True
-        Me.x_n_ordre.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.HomonymieBindingSource, "N_etablissement", True))
+        Me.x_n_ordre.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.HomonymieBindingSource, "N_ordre", True))
         Me.x_n_ordre.Location = New System.Drawing.Point(385, 325)
         Me.x_n_ordre.Name = "x_n_ordre"
         Me.x_n_ordre.Size = New System.Drawing.Size(39, 13)
