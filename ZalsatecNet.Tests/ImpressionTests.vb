@@ -49,6 +49,13 @@ Public Class ImpressionTests
             ' traiter() tidies the centre's candidates before the print.
             Assert.Equal("FRANCAIS|NON|-", d.Sql(Archive, "SELECT Eo, Ef, jury FROM candidat"))
 
+            ' The breakdown by subject keeps to the jury chosen.
+            Choisir(f, "ComboBox_imprimer", "REPARTITION PAR EPREUVE")
+            Choisir(f, "ComboBox_jury", "J1")
+            Cliquer(f, "ImprimerToolStripButton_Click")
+            etat = Visionneuse()
+            Assert.Equal("{centre.N_centre}=101 and {candidat.jury} like 'J1' and {centre.N_centre}=101", etat.RecordSelectionFormula)
+
             Choisir(f, "ComboBox_imprimer", "LISTE DES CENTRES")
             Choisir(f, "ComboBox_filtre", "IA")
             Choisir(f, "iaComboBox", "THIES")

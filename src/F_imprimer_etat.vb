@@ -223,7 +223,7 @@ Public Class F_imprimer_etat
             Case "BORNES NOTES ECRITES"
                 ' The bounds go into the formula unquoted, as numbers. b1 = 100 and b2 = 250 give
                 ' " and {candidat.n_correction}>=100 and {candidat.n_correction}<=250".
-                filtre_plus = " and {candidat.n_correction}>=" & b1 & " and {candidat.n_correction}<=" & b2
+                filtre_plus = " and {candidat.n_correction}>=" & Trim(Str(Val(b1))) & " and {candidat.n_correction}<=" & Trim(Str(Val(b2)))
                 filtre_sexe = " And {candidat.sexe} Like '*'"
                 filtre_option = " and {candidat.Eo} like '" & option_enre & "'"
                 monEtat = New Etat_releve_ecrit
@@ -339,9 +339,10 @@ Public Class F_imprimer_etat
                 mon_repport_admis()
             Case "HISTORIQUE DE SAISIE"
 
-                ' filtre_option is not reset in this case, so the value left by the previous
-                ' report is appended.
+                ' All three fragments are cleared, so no clause left by the previous report is
+                ' appended.
                 filtre_plus = ""
+                filtre_option = ""
                 filtre_sexe = ""
                 monEtat = New Etat_historique_saisie
                 mon_repport_admis()
@@ -417,7 +418,7 @@ Public Class F_imprimer_etat
                 filtre_plus = Nothing
                 filtre_option = Nothing
                 filtre_sexe = Nothing
-                selection_repport = "{candidat.jury} like '" & ComboBox_jury.Text & "' and {centre.N_centre}=" & ComboBox_centre.SelectedValue
+                filtre_plus = " and {candidat.jury} like '" & ComboBox_jury.Text & "' and {centre.N_centre}=" & ComboBox_centre.SelectedValue
                 monEtat = New Etat_analyse_jury
                 mon_repport()
             Case "REPARTITION PAR SEXE"
@@ -469,8 +470,8 @@ Public Class F_imprimer_etat
     End Sub
 
     ''' <summary>
-    ''' For JURY the jury is tested on {selection.jury}, but for ETABLISSEMENT the school number is
-    ''' read from {resultat.N_etablissement}.
+    ''' For JURY the jury is tested on {selection.jury}, and for ETABLISSEMENT the school number is
+    ''' read from {selection.N_etablissement}.
     ''' </summary>
     Private Sub mon_filtre_selection(ByVal etat_Type As Object)
         Select Case etat_Type
@@ -481,7 +482,7 @@ Public Class F_imprimer_etat
             Case "IEF" : selection_repport = "{centre.c2} like'" & nomIden(ComboBox_centre.SelectedValue) & "'" & filtre_plus & filtre_option & filtre_sexe
             Case "CENTRE" : selection_repport = "{centre.N_centre}=" & ComboBox_centre.SelectedValue & filtre_plus & filtre_option & filtre_sexe
             Case "JURY" : selection_repport = "{centre.N_centre}=" & ComboBox_centre.SelectedValue & " and {selection.jury} like'" & ComboBox_jury.SelectedValue & "'" & filtre_plus & filtre_option & filtre_sexe
-            Case "ETABLISSEMENT" : selection_repport = "{resultat.N_etablissement}=" & ComboBox_etablissement.SelectedValue & filtre_plus & filtre_option & filtre_sexe
+            Case "ETABLISSEMENT" : selection_repport = "{selection.N_etablissement}=" & ComboBox_etablissement.SelectedValue & filtre_plus & filtre_option & filtre_sexe
         End Select
     End Sub
 
@@ -775,45 +776,48 @@ Public Class F_imprimer_etat
     Private Sub traiter()
         candidat_OleDbConnection.ConnectionString = cnn
         candidat_OleDbConnection.Open()
+        Try
 
-        If _db <> "BFEM" Then
-            candidat_OleDbCommand.CommandType = CommandType.Text
-            candidat_OleDbCommand.Parameters.Clear()
-            candidat_OleDbCommand.Parameters.AddWithValue("@centre", ComboBox_centre.SelectedValue)
-            ' Each UPDATE here has exactly one ? placeholder. OLE DB binds parameters by position,
-            ' so the single @centre parameter serves every statement; a statement with a second ?
-            ' needs another parameter added in matching order.
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Eo='FRANCAIS' where candidat.Eo IS NULL and candidat.centre=?"
-            Dim record As Object = candidat_OleDbCommand.ExecuteNonQuery()
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Eo='FRANCO-ARABE' where candidat.Eo like 'ARABE' and candidat.centre=?"
-            record = candidat_OleDbCommand.ExecuteNonQuery()
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Eo='FRANCAIS' where candidat.Eo like 'FR' and candidat.centre=?"
-            record = candidat_OleDbCommand.ExecuteNonQuery()
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Eo='FRANCO-ARABE' where candidat.Eo like 'AR' and candidat.centre=?"
-            record = candidat_OleDbCommand.ExecuteNonQuery()
-            ' This step must stay last among the Eo updates. It turns every remaining value into
-            ' FRANCAIS, so an 'AR' or 'ARABE' row not converted above would end up FRANCAIS
-            ' instead of FRANCO-ARABE. Afterwards each candidate of the centre holds only FRANCAIS
-            ' or FRANCO-ARABE.
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Eo='FRANCAIS' where candidat.Eo <> 'FRANCO-ARABE' and candidat.centre=?"
-            record = candidat_OleDbCommand.ExecuteNonQuery()
+            If _db <> "BFEM" Then
+                candidat_OleDbCommand.CommandType = CommandType.Text
+                candidat_OleDbCommand.Parameters.Clear()
+                candidat_OleDbCommand.Parameters.AddWithValue("@centre", ComboBox_centre.SelectedValue)
+                ' Each UPDATE here has exactly one ? placeholder. OLE DB binds parameters by position,
+                ' so the single @centre parameter serves every statement; a statement with a second ?
+                ' needs another parameter added in matching order.
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Eo='FRANCAIS' where candidat.Eo IS NULL and candidat.centre=?"
+                Dim record As Object = candidat_OleDbCommand.ExecuteNonQuery()
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Eo='FRANCO-ARABE' where candidat.Eo like 'ARABE' and candidat.centre=?"
+                record = candidat_OleDbCommand.ExecuteNonQuery()
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Eo='FRANCAIS' where candidat.Eo like 'FR' and candidat.centre=?"
+                record = candidat_OleDbCommand.ExecuteNonQuery()
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Eo='FRANCO-ARABE' where candidat.Eo like 'AR' and candidat.centre=?"
+                record = candidat_OleDbCommand.ExecuteNonQuery()
+                ' This step must stay last among the Eo updates. It turns every remaining value into
+                ' FRANCAIS, so an 'AR' or 'ARABE' row not converted above would end up FRANCAIS
+                ' instead of FRANCO-ARABE. Afterwards each candidate of the centre holds only FRANCAIS
+                ' or FRANCO-ARABE.
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Eo='FRANCAIS' where candidat.Eo <> 'FRANCO-ARABE' and candidat.centre=?"
+                record = candidat_OleDbCommand.ExecuteNonQuery()
 
-            ' Ef is normalised to 'NON' for Null and for empty text, the latter matched both with
-            ' like and with =.
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef IS NULL and candidat.centre=?"
-            record = candidat_OleDbCommand.ExecuteNonQuery()
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef like '' and candidat.centre=?"
-            record = candidat_OleDbCommand.ExecuteNonQuery()
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef = '' and candidat.centre=?"
-            record = candidat_OleDbCommand.ExecuteNonQuery()
+                ' Ef is normalised to 'NON' for Null and for empty text, the latter matched both with
+                ' like and with =.
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef IS NULL and candidat.centre=?"
+                record = candidat_OleDbCommand.ExecuteNonQuery()
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef like '' and candidat.centre=?"
+                record = candidat_OleDbCommand.ExecuteNonQuery()
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef = '' and candidat.centre=?"
+                record = candidat_OleDbCommand.ExecuteNonQuery()
 
-            ' Every candidate of the centre gets jury '-', whatever was stored before.
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.jury='-' where candidat.centre=?"
-            record = candidat_OleDbCommand.ExecuteNonQuery()
+                ' Every candidate of the centre gets jury '-', whatever was stored before.
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.jury='-' where candidat.centre=?"
+                record = candidat_OleDbCommand.ExecuteNonQuery()
 
-        End If
+            End If
 
-        candidat_OleDbConnection.Close()
+        Finally
+            candidat_OleDbConnection.Close()
+        End Try
 
     End Sub
 
