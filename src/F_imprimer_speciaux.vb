@@ -3,7 +3,7 @@ Public Class F_imprimer_speciaux
 #Region "mémoire"
     Private Sub copy()
         Me.Refresh()
-        Clipboard.SetDataObject(d)
+        If d IsNot Nothing Then Clipboard.SetDataObject(d)
     End Sub
     ''' <summary>
     ''' Despite the handler name, this moves to the next row, as the item text "Suivant" says.
