@@ -76,27 +76,6 @@ Partial Public Class F_commissions
     End Sub
 
     ''' <summary>
-    ''' Escapes user text for a BindingSource LIKE filter. A quote is doubled so it stays inside the
-    ''' literal, and *, %, [ and ] are bracketed so they match literally. For example, "O'Ne*l"
-    ''' becomes "O''Ne[*]l". Nothing becomes "".
-    ''' </summary>
-    Private Function echapper_filtre(ByVal s As String) As String
-        Dim r As String = ""
-        If s Is Nothing Then Return r
-        For Each ch As Char In s
-            Select Case ch
-                Case "'"c
-                    r &= "''"
-                Case "*"c, "%"c, "["c, "]"c
-                    r &= "[" & ch & "]"
-                Case Else
-                    r &= ch
-            End Select
-        Next
-        Return r
-    End Function
-
-    ''' <summary>
     ''' Every criterion is a prefix match. The first-name box holds the search term for all
     ''' criteria, and the name box is used only for "Par prénom et nom". When the combo text matches
     ''' no case, the previous filter stays in place.

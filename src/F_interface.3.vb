@@ -209,10 +209,9 @@ Partial Public Class F_interface
     End Sub
 
     Private Sub afficher_connection()
-        ' This test is case-sensitive and matches anywhere in the route, unlike the exact,
-        ' upper-cased match used when building connection strings. The status bar and the paths
-        ' chosen can therefore disagree on local versus server.
-        If declaration._route.Contains("c:") Then
+        ' This test uses the same exact, upper-cased match used when building connection strings,
+        ' so the status bar and the paths chosen agree on local versus server.
+        If declaration._route.ToUpper = "C:" Then
             x_server = "LOCAL"
         Else
             x_server = "SERVEUR"
@@ -251,7 +250,7 @@ Partial Public Class F_interface
     End Sub
     ''' <summary>
     ''' Copies the current base, _db plus an, from the archives folder to the local backups folder.
-    ''' The status text is restored only when the copy succeeds.
+    ''' The status text is restored whether or not the copy succeeds, and a failure is shown.
     ''' </summary>
     Private Sub sauvegarder()
 
@@ -273,6 +272,8 @@ Partial Public Class F_interface
             etat_barre.Text = UCase(_db & " " & an)
 
         Catch ex As Exception
+            etat_barre.Text = UCase(_db & " " & an)
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -287,6 +288,7 @@ Partial Public Class F_interface
             CentreTableAdapter.Update(ModelDataSet.centre)
         Catch ex As Exception
             My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Beep)
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -441,17 +443,17 @@ Partial Public Class F_interface
     Private Sub txt_rechercher_ia_TextChanged(sender As Object, e As EventArgs)
         ' Single quotes are doubled so the typed text stays inside the filter's string literal.
         ' The trailing % makes this a prefix match.
-        Me.CentreBindingSource.Filter = "c1 like '" & txt_rechercher_ia.Text.Replace("'", "''") & "%'"
+        Me.CentreBindingSource.Filter = "c1 like '" & echapper_filtre(txt_rechercher_ia.Text) & "%' and c2 like '" & echapper_filtre(txt_rechercher_iden.Text) & "%' and c4 like '" & echapper_filtre(txt_rechercher_centre.Text) & "%'"
     End Sub
 
     Private Sub txt_rechercher_iden_TextChanged(sender As Object, e As EventArgs)
-        ' Each filter is rebuilt from all earlier search boxes, so narrowing is cumulative. An
+        ' Each filter is rebuilt from all three search boxes, so narrowing is cumulative. An
         ' empty box contributes a bare % pattern.
-        Me.CentreBindingSource.Filter = "c1 like '" & txt_rechercher_ia.Text.Replace("'", "''") & "%' and c2 like '" & txt_rechercher_iden.Text.Replace("'", "''") & "%'"
+        Me.CentreBindingSource.Filter = "c1 like '" & echapper_filtre(txt_rechercher_ia.Text) & "%' and c2 like '" & echapper_filtre(txt_rechercher_iden.Text) & "%' and c4 like '" & echapper_filtre(txt_rechercher_centre.Text) & "%'"
     End Sub
 
     Private Sub txt_rechercher_centre_TextChanged(sender As Object, e As EventArgs)
-        Me.CentreBindingSource.Filter = "c1 like '" & txt_rechercher_ia.Text.Replace("'", "''") & "%' and c2 like '" & txt_rechercher_iden.Text.Replace("'", "''") & "%' and c4 like '" & txt_rechercher_centre.Text.Replace("'", "''") & "%'"
+        Me.CentreBindingSource.Filter = "c1 like '" & echapper_filtre(txt_rechercher_ia.Text) & "%' and c2 like '" & echapper_filtre(txt_rechercher_iden.Text) & "%' and c4 like '" & echapper_filtre(txt_rechercher_centre.Text) & "%'"
     End Sub
 
     Private Sub m_a_propos_Click(sender As Object, e As EventArgs) Handles m_a_propos.Click

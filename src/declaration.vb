@@ -44,4 +44,24 @@ Module declaration
     ''' All three names are String; the As clause applies to the whole list.
     ''' </summary>
     Public x_chemin, clef, x_orrientation As String
+    ''' <summary>
+    ''' Escapes user text for a BindingSource LIKE filter. A quote is doubled so it stays inside the
+    ''' literal, and *, %, [ and ] are bracketed so they match literally. For example, "O'Ne*l"
+    ''' becomes "O''Ne[*]l". Nothing becomes "".
+    ''' </summary>
+    Public Function echapper_filtre(ByVal s As String) As String
+        Dim r As String = ""
+        If s Is Nothing Then Return r
+        For Each ch As Char In s
+            Select Case ch
+                Case "'"c
+                    r &= "''"
+                Case "*"c, "%"c, "["c, "]"c
+                    r &= "[" & ch & "]"
+                Case Else
+                    r &= ch
+            End Select
+        Next
+        Return r
+    End Function
 End Module
