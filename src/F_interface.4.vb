@@ -33,13 +33,18 @@ Partial Public Class F_interface
 
     ''' <summary>
     ''' Validate and EndEdit commit edits still pending in the bound controls before Update writes
-    ''' the user table to cnn. Errors are ignored so the caller carries on either way.
+    ''' the user table to route.ana. Errors are ignored so the caller carries on either way.
     ''' </summary>
     Private Sub eng_log()
         Try
             Me.Validate()
             Me.UtilisateurBindingSource.EndEdit()
-            Me.UtilisateurTableAdapter.Connection.ConnectionString = cnn
+            Select Case _route.ToUpper
+                Case "C:"
+                    Me.UtilisateurTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + _route + "\zalsatec silver\model\route.ana;Persist Security Info=True;Jet OLEDB:Database Password=<route_db_password>"
+                Case Else
+                    Me.UtilisateurTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=\\" + _route + "\zalsatec silver\model\route.ana;Persist Security Info=True;Jet OLEDB:Database Password=<route_db_password>"
+            End Select
             Me.UtilisateurTableAdapter.Update(Me.ModelDataSet.utilisateur)
         Catch ex As Exception
         End Try
@@ -227,7 +232,7 @@ Partial Public Class F_interface
     Private Sub iden_ComboBox_Click(sender As Object, e As EventArgs) Handles iden_ComboBox.Click
         ' choix_centre records that the identifier list was opened.
         R_idenBindingSource.RemoveFilter()
-        R_centreBindingSource.MoveFirst()
+        R_idenBindingSource.MoveFirst()
         choix_centre = True
     End Sub
     Private Sub centre_ComboBox_Click(sender As Object, e As EventArgs) Handles centre_ComboBox.Click
@@ -470,6 +475,8 @@ Partial Public Class F_interface
         frm.Show()
         If frm.Name = "F_imprimer_etat" Or frm.Name = "F_transfert" Then
             frm.StartPosition = FormStartPosition.CenterScreen
+            Dim zone As Rectangle = Screen.FromControl(frm).WorkingArea
+            frm.Location = New Point(zone.Left + (zone.Width - frm.Width) \ 2, zone.Top + (zone.Height - frm.Height) \ 2)
         Else
             ' Screens open 20 pixels below the top of the menu grid, aligned with its left edge.
             frm.Location = New Point(grille_menu.Location.X, grille_menu.Location.Y + 20)
