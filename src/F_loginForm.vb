@@ -126,7 +126,6 @@ Public Class F_loginForm
                     chemin_login = chemin_image_login.Text
                 End If
 
-                couleur_menu = ma_couleur.Text
                 F_interface.Show()
                 Me.Close()
 
@@ -160,13 +159,13 @@ Public Class F_loginForm
         End Try
     End Sub
     Private Sub Mot_passeTextBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Mot_passeTextBox.KeyDown
-        If e.KeyCode = Keys.Escape Or e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter Then
             connecter()
         End If
     End Sub
 
     Private Sub Mot_passeTextBox_LostFocus1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Mot_passeTextBox.LostFocus
-        If (comboBox_examen.Text = Nothing) Xor (comboBox_examen.SelectedValue = Nothing) Then
+        If (comboBox_examen.Text = Nothing) Or (comboBox_examen.SelectedValue = Nothing) Then
             bnt_connecter.Enabled = False
         Else
             bnt_connecter.Enabled = True
@@ -322,13 +321,16 @@ Public Class F_loginForm
 
         Dim x
         login_dbconnection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source= c:\zalsatec silver\licence.lic;Persist Security Info=True;Jet OLEDB:Database Password=<db-password>"
-        login_dbconnection.Open()
-        login_command.CommandType = CommandType.Text
-        login_command.CommandText = "UPDATE chemin SET serveur= ?"
-        login_command.Parameters.Clear()
-        login_command.Parameters.AddWithValue("@serveur", serveur_TextBox.Text)
-        x = login_command.ExecuteNonQuery
-        login_dbconnection.Close()
+        Try
+            login_dbconnection.Open()
+            login_command.CommandType = CommandType.Text
+            login_command.CommandText = "UPDATE chemin SET serveur= ?"
+            login_command.Parameters.Clear()
+            login_command.Parameters.AddWithValue("@serveur", serveur_TextBox.Text)
+            x = login_command.ExecuteNonQuery
+        Finally
+            login_dbconnection.Close()
+        End Try
         Microsoft.VisualBasic.Reset()
         System.Windows.Forms.Application.Exit()
         System.Windows.Forms.Application.Restart()
@@ -343,12 +345,15 @@ Public Class F_loginForm
 
         Dim x
         login_dbconnection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source= c:\zalsatec silver\licence.lic;Persist Security Info=True;Jet OLEDB:Database Password=<db-password>"
-        login_dbconnection.Open()
-        login_command.CommandType = CommandType.Text
-        login_command.CommandText = "UPDATE chemin SET serveur= 'c:'"
-        x = login_command.ExecuteNonQuery
+        Try
+            login_dbconnection.Open()
+            login_command.CommandType = CommandType.Text
+            login_command.CommandText = "UPDATE chemin SET serveur= 'c:'"
+            x = login_command.ExecuteNonQuery
 
-        login_dbconnection.Close()
+        Finally
+            login_dbconnection.Close()
+        End Try
 
         Microsoft.VisualBasic.Reset()
         System.Windows.Forms.Application.Exit()
