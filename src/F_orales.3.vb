@@ -5,13 +5,15 @@ Partial Public Class F_orales
         Try
             ToolStripLabel1.Text = "Recherche en cours..."
             ToolStripLabel1.Owner.Refresh()
-            ' CInt throws on a non-numeric search number, and that error is swallowed, leaving the
-            ' status text unchanged.
+            ' CInt throws on a non-numeric search number, and that error is reported in the status
+            ' text.
             Me.CandidatTableAdapter.FillBy10(Me.ModelDataSet.candidat, CInt(nom_numero.Text), declaration.numCentre)
             ToolStripLabel1.Text = "Prêt"
             If Me.CandidatBindingSource.Count < 1 Then ToolStripLabel1.Text = "Pas d'enregistrement..."
             ToolStripLabel1.Owner.Refresh()
         Catch ex As Exception
+            ToolStripLabel1.Text = ex.Message
+            ToolStripLabel1.Owner.Refresh()
         End Try
     End Sub
 
@@ -102,7 +104,7 @@ Partial Public Class F_orales
             suivi("AFFICHER")
         End If
 
-        ToolStripLabel1.Text = "Prêt"
+        If ToolStripLabel1.Text <> "Pas d'enregistrement..." Then ToolStripLabel1.Text = "Prêt"
 
         Me.Refresh()
     End Sub
@@ -220,6 +222,8 @@ Partial Public Class F_orales
             Me.CandidatBindingSource.EndEdit()
             Me.CandidatTableAdapter.Update(Me.ModelDataSet.candidat)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK,
+           MessageBoxIcon.Information)
             ' Fill resets the position, so it is captured first and restored after the range is
             ' reloaded.
             Dim pos = CandidatBindingSource.Position
