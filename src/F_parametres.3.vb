@@ -324,6 +324,7 @@ Partial Public Class F_parametres
             OleDbCommand1.CommandType = CommandType.Text
 
             OleDbCommand1.CommandText = "UPDATE candidat SET diplome=" & "'" & "NON" & "'" & " where diplome is Null"
+            OleDbCommand1.ExecuteNonQuery()
             OleDbCommand1.Parameters.Clear()
             OleDbCommand1.CommandText = "UPDATE entete_note Set examen=?"
             OleDbCommand1.Parameters.AddWithValue("@examen", If(_db, ""))
@@ -443,8 +444,7 @@ Partial Public Class F_parametres
 
     Private Sub image_login_Click(sender As Object, e As EventArgs) Handles image_login.Click
         Try
-            OpenFileDialog_choix.ShowDialog()
-            image_login.ImageLocation = OpenFileDialog_choix.FileName
+            If OpenFileDialog_choix.ShowDialog() = DialogResult.OK Then image_login.ImageLocation = OpenFileDialog_choix.FileName
 
         Catch ex As Exception
 
@@ -574,7 +574,7 @@ Partial Public Class F_parametres
             OleDbConnection1.Close()
 
         Catch ex As Exception
-
+            OleDbConnection1.Close()
         End Try
         ' The grid is refilled even if the rebuild failed, so it shows what the table actually
         ' holds.
