@@ -29,7 +29,7 @@ Public Class F_rechercher_centre
     Private Sub copy()
         Me.Refresh()
         ' This copies the selection captured at the last grid click, not the current selection.
-        Clipboard.SetDataObject(declaration.d)
+        If declaration.d IsNot Nothing Then Clipboard.SetDataObject(declaration.d)
     End Sub
     Private Sub CentreBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
@@ -39,7 +39,7 @@ Public Class F_rechercher_centre
     Private Sub TextBox_rechercher_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_rechercher.TextChanged
         ' Quotes are doubled so a name like d'Aix stays a valid filter literal. The filter reruns
         ' on every keystroke.
-        Me.CentreBindingSource.Filter = "c4 like '%" + Me.TextBox_rechercher.Text.Replace("'", "''") + "%'"
+        Me.CentreBindingSource.Filter = "c4 like '%" + echapper_filtre(Me.TextBox_rechercher.Text) + "%'"
         ' Moving to the first match changes the current row, which refreshes the main window.
         CentreBindingSource.MoveFirst()
     End Sub
