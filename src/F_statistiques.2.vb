@@ -295,7 +295,7 @@ Partial Public Class F_statistiques
                 Case 1 'etat stat ia
                     declaration.monEtat = New Etat_stat_ia
                     ' Without a wildcard, like matches only the exact IA name chosen.
-                    declaration.selection_repport = "{stat.Ia} like'" & ComboBox_niveau_1.Text & "'"
+                    declaration.selection_repport = "{stat.Ia} like'" & ComboBox_niveau_1.Text.Replace("'", "''") & "'"
 
                 Case 2 'etbs stat idn
                     ' Only the exact text "ETABLISSEMENT" selects the per-school report; any other
@@ -305,7 +305,7 @@ Partial Public Class F_statistiques
                     Else
                         declaration.monEtat = New Etat_stat_centre
                     End If
-                    declaration.selection_repport = "{stat.Iden} like'" & ComboBox_niveau_1.Text & "'"
+                    declaration.selection_repport = "{stat.Iden} like'" & ComboBox_niveau_1.Text.Replace("'", "''") & "'"
             End Select
 
             Select Case declaration._route.ToUpper
