@@ -120,9 +120,9 @@ Partial Public Class F_statistiques
                     selection_repport = "{stat.Ia} <> '*' and {stat.total Inscrit}>= 25 and {stat.autre} <> 'CL'"
                 Case 1 ' Wilaya
                     ' Without wildcards in the text, like matches the whole value only.
-                    selection_repport = "{stat.Ia} like'" & ComboBox_niveau_1.Text & "' and {stat.total Inscrit}>= 25 and {stat.autre} <> 'CL'"
+                    selection_repport = "{stat.Ia} like'" & ComboBox_niveau_1.Text.Replace("'", "''") & "' and {stat.total Inscrit}>= 25 and {stat.autre} <> 'CL'"
                 Case 2 ' Ident
-                    selection_repport = "{stat.Iden} like'" & ComboBox_niveau_1.Text & "' and {stat.total Inscrit}>= 25 and {stat.autre} <> 'CL'"
+                    selection_repport = "{stat.Iden} like'" & ComboBox_niveau_1.Text.Replace("'", "''") & "' and {stat.total Inscrit}>= 25 and {stat.autre} <> 'CL'"
             End Select
             ' 1. création de la chaîne de connexion
             Select Case _route.ToUpper
@@ -161,12 +161,12 @@ Partial Public Class F_statistiques
 
     Private Sub StatBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatBindingSource.CurrentChanged
         Try
-            ' Recomputed whenever the current stat record changes, with the same rounding and the
-            ' same swallowed errors.
+            ' Recomputed whenever the current stat record changes, with the same rounding. An
+            ' error clears the rate.
             tx.Text = Math.Round(Convert.ToInt32(eta.Text) / Convert.ToInt32(etp.Text) * 100, 2)
 
         Catch ex As Exception
-
+            tx.Text = ""
         End Try
     End Sub
 End Class
