@@ -107,7 +107,7 @@ Public Class F_Etablissements
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         ' This is a prefix match on the name, and quotes are doubled so the filter expression
         ' stays valid. For example, "L'A" gives nom like 'L''A%'.
-        EtablissementBindingSource.Filter = "nom like '" & TextBox1.Text.Replace("'", "''") & "%'"
+        EtablissementBindingSource.Filter = "nom like '" & echapper_filtre(TextBox1.Text) & "%'"
     End Sub
 
     Private Sub SuivantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuivantToolStripMenuItem.Click

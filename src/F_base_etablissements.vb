@@ -91,7 +91,7 @@ Public Class F_base_etablissements
     Private Sub trouver_etab_TextChanged(sender As Object, e As EventArgs) Handles trouver_etab.TextChanged
         ' Doubling the quotes keeps a name like "l'école" from breaking the filter expression. The
         ' brackets are needed because the column name contains a space.
-        Me.Liste_etablissementsBindingSource.Filter = "[Nom etablissement]" & " like '" & trouver_etab.Text.Replace("'", "''") & "%'"
+        Me.Liste_etablissementsBindingSource.Filter = "[Nom etablissement]" & " like '" & echapper_filtre(trouver_etab.Text) & "%'"
     End Sub
 
     Private Sub SuivantToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SuivantToolStripMenuItem.Click

@@ -48,13 +48,13 @@ Partial Public Class F_candidats
         ' Doubling single quotes keeps a name with an apostrophe from ending the filter string
         ' early. The trailing % makes both fields prefix matches, and an empty box matches every
         ' row.
-        CandidatBindingSource.Filter = "prenom like '" & Me.mon_prenom.Text.Replace("'", "''") & "%'" & " and " & "nom like '" & Me.mon_nom.Text.Replace("'", "''") & "%'"
+        CandidatBindingSource.Filter = "prenom like '" & echapper_filtre(Me.mon_prenom.Text) & "%'" & " and " & "nom like '" & echapper_filtre(Me.mon_nom.Text) & "%'"
         verrou_age()
     End Sub
     Private Sub mon_nom_TextChanged(sender As Object, e As EventArgs) Handles mon_nom.TextChanged
         ' This builds the same filter as the first-name handler, so typing in either box always
         ' narrows on both fields together.
-        CandidatBindingSource.Filter = "prenom like '" & Me.mon_prenom.Text.Replace("'", "''") & "%'" & " and " & "nom like '" & Me.mon_nom.Text.Replace("'", "''") & "%'"
+        CandidatBindingSource.Filter = "prenom like '" & echapper_filtre(Me.mon_prenom.Text) & "%'" & " and " & "nom like '" & echapper_filtre(Me.mon_nom.Text) & "%'"
         verrou_age()
     End Sub
 

@@ -190,11 +190,11 @@ Public Class F_centre
     Private Sub mon_centre_TextChanged(sender As Object, e As EventArgs) Handles mon_centre.TextChanged
         ' Quotes are doubled so an apostrophe in the text cannot break the filter expression. An
         ' empty box gives like '%', which still drops rows where c2 or c4 is null.
-        Me.CentreBindingSource.Filter = "c2 like '" & mon_iden.Text.Replace("'", "''") & "%' and c4 like '" & mon_centre.Text.Replace("'", "''") & "%'"
+        Me.CentreBindingSource.Filter = "c2 like '" & echapper_filtre(mon_iden.Text) & "%' and c4 like '" & echapper_filtre(mon_centre.Text) & "%'"
     End Sub
 
     Private Sub mon_iden_TextChanged(sender As Object, e As EventArgs) Handles mon_iden.TextChanged
-        Me.CentreBindingSource.Filter = "c2 like '" & mon_iden.Text.Replace("'", "''") & "%' and c4 like '" & mon_centre.Text.Replace("'", "''") & "%'"
+        Me.CentreBindingSource.Filter = "c2 like '" & echapper_filtre(mon_iden.Text) & "%' and c4 like '" & echapper_filtre(mon_centre.Text) & "%'"
     End Sub
 
     Private Sub CentreDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles CentreDataGridView.CellContentClick

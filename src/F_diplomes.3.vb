@@ -288,12 +288,12 @@ Partial Class F_diplomes
         ' Single quotes are doubled so a name such as O'Neil cannot end the filter literal. The
         ' trailing % makes each field a prefix match. Both handlers build the same filter, so both
         ' fields always apply together.
-        Me.ResultatBindingSource.Filter = "prenom like '" & mon_prenom.Text.Replace("'", "''") & "%' and nom like '" & mon_nom.Text.Replace("'", "''") & "%'"
+        Me.ResultatBindingSource.Filter = "prenom like '" & echapper_filtre(mon_prenom.Text) & "%' and nom like '" & echapper_filtre(mon_nom.Text) & "%'"
 
     End Sub
 
     Private Sub mon_nom_TextChanged(sender As Object, e As EventArgs) Handles mon_nom.TextChanged
-        Me.ResultatBindingSource.Filter = "prenom like '" & mon_prenom.Text.Replace("'", "''") & "%' and nom like '" & mon_nom.Text.Replace("'", "''") & "%'"
+        Me.ResultatBindingSource.Filter = "prenom like '" & echapper_filtre(mon_prenom.Text) & "%' and nom like '" & echapper_filtre(mon_nom.Text) & "%'"
 
     End Sub
 

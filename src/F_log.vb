@@ -19,7 +19,7 @@ Public Class F_log
         Log_utilisateurBindingSource.RemoveFilter()
         ' Single quotes are doubled so a login containing one stays valid filter syntax; the
         ' trailing % makes this a prefix match.
-        Log_utilisateurBindingSource.Filter = "utilisateur like '" & login_TextBox.Text.Replace("'", "''") & "%'"
+        Log_utilisateurBindingSource.Filter = "utilisateur like '" & echapper_filtre(login_TextBox.Text) & "%'"
     End Sub
 
     Private Sub bnt_periode_Click(sender As Object, e As EventArgs) Handles bnt_periode.Click

@@ -261,7 +261,7 @@ Partial Public Class F_statistiques
     Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs)
         ' Quotes are doubled so a name containing an apostrophe does not break the filter
         ' expression. The trailing % makes this a prefix match.
-        Etab_centreBindingSource.Filter = "nom like '" & rechercher_TextBox.Text.Replace("'", "''") & "%'"
+        Etab_centreBindingSource.Filter = "nom like '" & echapper_filtre(rechercher_TextBox.Text) & "%'"
 
     End Sub
 

@@ -107,10 +107,10 @@ Partial Public Class F_statistiques
     Private Sub rechercher_TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rechercher_TextBox.TextChanged
         ' Quotes are doubled so a name containing ' cannot end the filter literal. The trailing %
         ' makes this a prefix match. A % or * typed by the user still acts as a wildcard.
-        Etab_centreBindingSource.Filter = "nom like '" & rechercher_TextBox.Text.Replace("'", "''") & "%'"
+        Etab_centreBindingSource.Filter = "nom like '" & echapper_filtre(rechercher_TextBox.Text) & "%'"
     End Sub
     Private Sub r_etab_TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles r_etab_TextBox.TextChanged
-        StatBindingSource.Filter = "Etablissement like '" & r_etab_TextBox.Text.Replace("'", "''") & "%'"
+        StatBindingSource.Filter = "Etablissement like '" & echapper_filtre(r_etab_TextBox.Text) & "%'"
         Try
             ' Convert.ToInt32 throws on empty or non-numeric label text. The catch then leaves tx
             ' showing its previous rate. For example, eta 30 and etp 40 give 75.
