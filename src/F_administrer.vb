@@ -448,8 +448,7 @@ Public Class F_administrer
 
     Private Sub image_login_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles image_login.Click
         Try
-            OpenFileDialog_choix.ShowDialog()
-            image_login.ImageLocation = OpenFileDialog_choix.FileName
+            If OpenFileDialog_choix.ShowDialog() = DialogResult.OK Then image_login.ImageLocation = OpenFileDialog_choix.FileName
         Catch ex As Exception
 
         End Try
