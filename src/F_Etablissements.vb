@@ -21,7 +21,7 @@ Public Class F_Etablissements
     End Sub
 
     Private Sub copy()
-        Clipboard.SetDataObject(declaration.d)
+        If declaration.d IsNot Nothing Then Clipboard.SetDataObject(declaration.d)
     End Sub
 
 #End Region

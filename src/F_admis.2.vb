@@ -36,7 +36,7 @@ Partial Public Class F_admis
         Me.Refresh()
         ' With only one argument, the data is not kept on the clipboard after the application
         ' exits.
-        Clipboard.SetDataObject(d)
+        If d IsNot Nothing Then Clipboard.SetDataObject(d)
     End Sub
     ''' <summary>
     ''' Replaces every empty mark with 0 in both series, n1 to n15 and 2n1 to 2n15. Running it again

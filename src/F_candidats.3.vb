@@ -3,7 +3,7 @@ Partial Public Class F_candidats
 
     Private Sub copy()
         Me.Refresh()
-        Clipboard.SetDataObject(d)
+        If d IsNot Nothing Then Clipboard.SetDataObject(d)
     End Sub
     ''' <summary>
     ''' Stamps the current user and a UTC time. For a new record it sets the initial state, and for

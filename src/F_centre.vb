@@ -3,7 +3,7 @@ Public Class F_centre
     Private x_charger As Boolean = False
     Private Sub copy()
         Me.Refresh()
-        Clipboard.SetDataObject(declaration.d)
+        If declaration.d IsNot Nothing Then Clipboard.SetDataObject(declaration.d)
     End Sub
 
     Private Sub CentreBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles CentreBindingNavigatorSaveItem.Click

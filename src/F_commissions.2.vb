@@ -39,7 +39,7 @@ Partial Public Class F_commissions
     Private Sub copy()
 
         Me.Refresh()
-        Clipboard.SetDataObject(declaration.d)
+        If declaration.d IsNot Nothing Then Clipboard.SetDataObject(declaration.d)
 
     End Sub
     ''' <summary>

@@ -24,7 +24,7 @@ Select Case declaration._route.ToUpper
     ''' </summary>
     Private Sub copy()
         Me.Refresh()
-        Clipboard.SetDataObject(declaration.d)
+        If declaration.d IsNot Nothing Then Clipboard.SetDataObject(declaration.d)
     End Sub
     ''' <summary>
     ''' Marks the current row as decided by this user at the current UTC time. The hidden labels are

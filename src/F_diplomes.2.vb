@@ -28,7 +28,7 @@ Partial Public Class F_diplomes
 
     Private Sub copy()
         Refresh()
-        Clipboard.SetDataObject(d)
+        If d IsNot Nothing Then Clipboard.SetDataObject(d)
     End Sub
 
     Private Sub ResultatBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles ResultatBindingNavigatorSaveItem.Click

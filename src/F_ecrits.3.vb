@@ -16,7 +16,7 @@ Partial Public Class F_ecrits
     End Sub
     Private Sub copy()
         Me.Refresh()
-        Clipboard.SetDataObject(d) ''et on fais pour coller les donnés
+        If d IsNot Nothing Then Clipboard.SetDataObject(d) ''et on fais pour coller les donnés
     End Sub
     Private Sub F_ecrits_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         suivi("FERMER")

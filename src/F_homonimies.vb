@@ -21,7 +21,7 @@ Public Class F_homonimies
     Private Sub copy()
         Me.Refresh()
         ' This copies what the last grid click captured, not the selection at the time of copying.
-        Clipboard.SetDataObject(DECLARATION.d)
+        If DECLARATION.d IsNot Nothing Then Clipboard.SetDataObject(DECLARATION.d)
     End Sub
 
     Private Sub F_homonimies_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed

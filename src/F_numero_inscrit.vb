@@ -20,7 +20,7 @@ Public Class F_numero_inscrit
 
     Private Sub copy()
         Me.Refresh()
-        Clipboard.SetDataObject(d)
+        If d IsNot Nothing Then Clipboard.SetDataObject(d)
     End Sub
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         chg = True

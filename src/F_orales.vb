@@ -8,7 +8,7 @@ Partial Public Class F_orales
         Me.Refresh()
         ' With no copy flag, SetDataObject does not keep the data on the clipboard after the
         ' application exits.
-        Clipboard.SetDataObject(d)
+        If d IsNot Nothing Then Clipboard.SetDataObject(d)
     End Sub
 
 

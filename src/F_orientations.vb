@@ -24,7 +24,7 @@ Public Class F_orientations
     End Sub
     Private Sub copy()
         Me.Refresh()
-        Clipboard.SetDataObject(declaration.d)
+        If declaration.d IsNot Nothing Then Clipboard.SetDataObject(declaration.d)
     End Sub
     Private Sub F_orientations_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         suivi("FERMER")

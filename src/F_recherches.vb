@@ -40,7 +40,7 @@ Public Class F_recherches
     ''' </summary>
     Private Sub copy()
         Me.Refresh()
-        Clipboard.SetDataObject(declaration.d)
+        If declaration.d IsNot Nothing Then Clipboard.SetDataObject(declaration.d)
     End Sub
     Private Sub recherches_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Select Case declaration._route.ToUpper

@@ -31,7 +31,7 @@ Partial Public Class F_statistiques
     Private Sub copy()
         Me.Refresh()
         ' Refresh runs first so the screen is fully drawn before the clipboard is set.
-        Clipboard.SetDataObject(declaration.d)
+        If declaration.d IsNot Nothing Then Clipboard.SetDataObject(declaration.d)
 
     End Sub
 
