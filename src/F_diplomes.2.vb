@@ -242,7 +242,7 @@ Partial Public Class F_diplomes
             ' Text matching none of these cases leaves selection_repport unchanged.
             Select Case x_niveau.Text
                 Case "IEF"
-                selection_repport = "{resultat.localite} like '" & nomIden(numCentre) & "'"
+                selection_repport = "{resultat.localite} like '" & Replace(nomIden(numCentre), "'", "''") & "'"
                 Case "CENTRE"
 
                     ' N_centreTextBox.Text goes into the formula unquoted, so it must hold a

@@ -426,8 +426,8 @@ Public Class F_imprimer_etat
                 filtre_option = Nothing
                 filtre_sexe = Nothing
                 Select Case ComboBox_filtre.Text
-                    Case "IA" : selection_repport = "{centre.c1} like'" & iaComboBox.Text & "'"
-                    Case "IEF" : selection_repport = "{centre.c2} like'" & idenComboBox.Text & "'"
+                    Case "IA" : selection_repport = "{centre.c1} like'" & iaComboBox.Text.Replace("'", "''") & "'"
+                    Case "IEF" : selection_repport = "{centre.c2} like'" & idenComboBox.Text.Replace("'", "''") & "'"
                     Case "CENTRE" : selection_repport = "{centre.N_centre}=" & ComboBox_centre.SelectedValue
                     Case "ETABLISSEMENT" : selection_repport = "{candidat.N_etablissement}=" & ComboBox_etablissement.SelectedValue
                     Case "SERVICE" : selection_repport = "{candidat.N_etablissement}=" & ComboBox_etablissement.SelectedValue
@@ -443,8 +443,8 @@ Public Class F_imprimer_etat
                 Select Case ComboBox_filtre.Text
 
                     Case "CENTRE" : selection_repport = "{centre.N_centre}=" & ComboBox_centre.SelectedValue
-                    Case "IA" : selection_repport = "{centre.c1} like'" & iaComboBox.Text & "'"
-                    Case "IEF" : selection_repport = "{centre.c2} like'" & idenComboBox.Text & "'"
+                    Case "IA" : selection_repport = "{centre.c1} like'" & iaComboBox.Text.Replace("'", "''") & "'"
+                    Case "IEF" : selection_repport = "{centre.c2} like'" & idenComboBox.Text.Replace("'", "''") & "'"
                     Case "NATIONAL" : selection_repport = "{centre.N_centre} >0"
                 End Select
                 mon_repport()
@@ -454,9 +454,9 @@ Public Class F_imprimer_etat
                 filtre_sexe = Nothing
                 Select Case ComboBox_filtre.Text
                     Case "IA" : monEtat = New Etat_analyse_cand_ia
-                        selection_repport = "{centre.c1} like'" & iaComboBox.Text & "'"
+                        selection_repport = "{centre.c1} like'" & iaComboBox.Text.Replace("'", "''") & "'"
                     Case "IEF" : monEtat = New Etat_analyse_cand_iden
-                        selection_repport = "{centre.c2} like'" & idenComboBox.Text & "'"
+                        selection_repport = "{centre.c2} like'" & idenComboBox.Text.Replace("'", "''") & "'"
                     Case "CENTRE" : monEtat = New Etat_analyse_cand
                         selection_repport = "{centre.N_centre}=" & ComboBox_centre.SelectedValue
                     Case "ETABLISSEMENT" : monEtat = New Etat_analyse_cand
@@ -476,10 +476,10 @@ Public Class F_imprimer_etat
     Private Sub mon_filtre_selection(ByVal etat_Type As Object)
         Select Case etat_Type
             Case "NATIONAL" : selection_repport = "{centre.N_centre}>0" & filtre_plus & filtre_option & filtre_sexe
-            Case "IA" : selection_repport = "{centre.c1} like'" & iaComboBox.Text & "'" & filtre_plus & filtre_option & filtre_sexe
+            Case "IA" : selection_repport = "{centre.c1} like'" & iaComboBox.Text.Replace("'", "''") & "'" & filtre_plus & filtre_option & filtre_sexe
             ' The IEF name comes from nomIden applied to the selected centre, not from
             ' idenComboBox.
-            Case "IEF" : selection_repport = "{centre.c2} like'" & nomIden(ComboBox_centre.SelectedValue) & "'" & filtre_plus & filtre_option & filtre_sexe
+            Case "IEF" : selection_repport = "{centre.c2} like'" & Replace(nomIden(ComboBox_centre.SelectedValue), "'", "''") & "'" & filtre_plus & filtre_option & filtre_sexe
             Case "CENTRE" : selection_repport = "{centre.N_centre}=" & ComboBox_centre.SelectedValue & filtre_plus & filtre_option & filtre_sexe
             Case "JURY" : selection_repport = "{centre.N_centre}=" & ComboBox_centre.SelectedValue & " and {selection.jury} like'" & ComboBox_jury.SelectedValue & "'" & filtre_plus & filtre_option & filtre_sexe
             Case "ETABLISSEMENT" : selection_repport = "{selection.N_etablissement}=" & ComboBox_etablissement.SelectedValue & filtre_plus & filtre_option & filtre_sexe
@@ -489,8 +489,8 @@ Public Class F_imprimer_etat
     Private Sub mon_filtre_admis(ByVal etat_Type As Object)
         Select Case etat_Type
             Case "NATIONAL" : selection_repport = "{centre.N_centre}>0" & filtre_plus & filtre_option & filtre_sexe
-            Case "IA" : selection_repport = "{centre.c1} like'" & iaComboBox.Text & "'" & filtre_plus & filtre_option & filtre_sexe
-            Case "IEF" : selection_repport = "{centre.c2} like'" & nomIden(ComboBox_centre.SelectedValue) & "'" & filtre_plus & filtre_option & filtre_sexe
+            Case "IA" : selection_repport = "{centre.c1} like'" & iaComboBox.Text.Replace("'", "''") & "'" & filtre_plus & filtre_option & filtre_sexe
+            Case "IEF" : selection_repport = "{centre.c2} like'" & Replace(nomIden(ComboBox_centre.SelectedValue), "'", "''") & "'" & filtre_plus & filtre_option & filtre_sexe
             Case "CENTRE" : selection_repport = "{centre.N_centre}=" & ComboBox_centre.SelectedValue & filtre_plus & filtre_option & filtre_sexe
             Case "JURY" : selection_repport = "{centre.N_centre}=" & ComboBox_centre.SelectedValue & " and {resultat.jury} like'" & ComboBox_jury.SelectedValue & "'" & filtre_plus & filtre_option & filtre_sexe
             Case "ETABLISSEMENT" : selection_repport = "{resultat.N_etablissement}=" & ComboBox_etablissement.SelectedValue & filtre_plus & filtre_option & filtre_sexe
@@ -505,8 +505,8 @@ Public Class F_imprimer_etat
     Private Sub mon_filtre(ByVal etat_Type As Object)
         Select Case etat_Type
             Case "NATIONAL" : selection_repport = "{centre.N_centre}>0 " & filtre_plus & filtre_option & filtre_sexe
-            Case "IA" : selection_repport = "{centre.c1} like'" & iaComboBox.Text & "'" & filtre_plus & filtre_option & filtre_sexe
-            Case "IEF" : selection_repport = "{centre.c2} like'" & nomIden(ComboBox_centre.SelectedValue) & "'" & filtre_plus & filtre_option & filtre_sexe
+            Case "IA" : selection_repport = "{centre.c1} like'" & iaComboBox.Text.Replace("'", "''") & "'" & filtre_plus & filtre_option & filtre_sexe
+            Case "IEF" : selection_repport = "{centre.c2} like'" & Replace(nomIden(ComboBox_centre.SelectedValue), "'", "''") & "'" & filtre_plus & filtre_option & filtre_sexe
             Case "CENTRE" : selection_repport = "{centre.N_centre}=" & ComboBox_centre.SelectedValue & filtre_plus & filtre_option & filtre_sexe
             Case "JURY" : selection_repport = "{centre.N_centre}=" & ComboBox_centre.SelectedValue & " and {candidat.jury} like'" & ComboBox_jury.SelectedValue & "'" & filtre_plus & filtre_option & filtre_sexe
             Case "ETABLISSEMENT" : selection_repport = "{candidat.N_etablissement}=" & ComboBox_etablissement.SelectedValue & filtre_plus & filtre_option & filtre_sexe
