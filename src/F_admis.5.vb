@@ -138,8 +138,11 @@ Partial Public Class F_admis
         Me.Refresh()
         OleDbConnection1.ConnectionString = cnn
         OleDbConnection1.Open()
-        x = OleDbCommand1.ExecuteNonQuery()
-        OleDbConnection1.Close()
+        Try
+            x = OleDbCommand1.ExecuteNonQuery()
+        Finally
+            OleDbConnection1.Close()
+        End Try
         ToolStripLabel4.Text = CStr(x) & " candidats traités"
     End Sub
 
@@ -417,8 +420,11 @@ Partial Public Class F_admis
         OleDbCommand1.CommandType = CommandType.Text
         OleDbCommand1.CommandText = "UPDATE RESULTAT SET RESULTAT='Admis'"
         OleDbConnection1.Open()
-        x = OleDbCommand1.ExecuteNonQuery()
-        OleDbConnection1.Close()
+        Try
+            x = OleDbCommand1.ExecuteNonQuery()
+        Finally
+            OleDbConnection1.Close()
+        End Try
     End Sub
 
     Private Sub ListeDattenteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ListeDattenteToolStripMenuItem.Click
@@ -426,8 +432,11 @@ Partial Public Class F_admis
         OleDbCommand1.CommandType = CommandType.Text
         OleDbCommand1.CommandText = "UPDATE RESULTAT SET RESULTAT='Liste attente'"
         OleDbConnection1.Open()
-        x = OleDbCommand1.ExecuteNonQuery()
-        OleDbConnection1.Close()
+        Try
+            x = OleDbCommand1.ExecuteNonQuery()
+        Finally
+            OleDbConnection1.Close()
+        End Try
     End Sub
 
     Private Sub ÉmeGroupeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ÉmeGroupeToolStripMenuItem.Click
@@ -435,8 +444,11 @@ Partial Public Class F_admis
         OleDbCommand1.CommandType = CommandType.Text
         OleDbCommand1.CommandText = "UPDATE RESULTAT SET RESULTAT='2eme groupe'"
         OleDbConnection1.Open()
-        x = OleDbCommand1.ExecuteNonQuery()
-        OleDbConnection1.Close()
+        Try
+            x = OleDbCommand1.ExecuteNonQuery()
+        Finally
+            OleDbConnection1.Close()
+        End Try
     End Sub
 
     Private Sub AdmissiblesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AdmissiblesToolStripMenuItem.Click
@@ -444,8 +456,11 @@ Partial Public Class F_admis
         OleDbCommand1.CommandType = CommandType.Text
         OleDbCommand1.CommandText = "UPDATE RESULTAT SET RESULTAT='Admissible'"
         OleDbConnection1.Open()
-        x = OleDbCommand1.ExecuteNonQuery()
-        OleDbConnection1.Close()
+        Try
+            x = OleDbCommand1.ExecuteNonQuery()
+        Finally
+            OleDbConnection1.Close()
+        End Try
     End Sub
 
     Private Sub ExécuterToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ExécuterToolStripMenuItem1.Click

@@ -187,8 +187,11 @@ Partial Class F_candidats
         ' is opened, so nothing is updated.
         candidat_OleDbCommand.Parameters.AddWithValue("@n_etablissement", CLng(x_etablissement.Text))
         candidat_OleDbConnection.Open()
-        Dim n As Object = candidat_OleDbCommand.ExecuteNonQuery
-        candidat_OleDbConnection.Close()
+        Try
+            Dim n As Object = candidat_OleDbCommand.ExecuteNonQuery
+        Finally
+            candidat_OleDbConnection.Close()
+        End Try
         ' Raises bnt_charger's Click so the view follows the new jury numbers.
         bnt_charger.PerformClick()
     End Sub
@@ -199,8 +202,11 @@ Partial Class F_candidats
         candidat_OleDbCommand.Parameters.Clear()
         candidat_OleDbCommand.Parameters.AddWithValue("@n_etablissement", CLng(x_etablissement.Text))
         candidat_OleDbConnection.Open()
-        Dim n As Object = candidat_OleDbCommand.ExecuteNonQuery
-        candidat_OleDbConnection.Close()
+        Try
+            Dim n As Object = candidat_OleDbCommand.ExecuteNonQuery
+        Finally
+            candidat_OleDbConnection.Close()
+        End Try
         bnt_charger.PerformClick()
     End Sub
 
@@ -210,8 +216,11 @@ Partial Class F_candidats
         candidat_OleDbCommand.Parameters.Clear()
         candidat_OleDbCommand.Parameters.AddWithValue("@n_etablissement", CLng(x_etablissement.Text))
         candidat_OleDbConnection.Open()
-        Dim n As Object = candidat_OleDbCommand.ExecuteNonQuery
-        candidat_OleDbConnection.Close()
+        Try
+            Dim n As Object = candidat_OleDbCommand.ExecuteNonQuery
+        Finally
+            candidat_OleDbConnection.Close()
+        End Try
         bnt_charger.PerformClick()
     End Sub
 
@@ -469,59 +478,65 @@ Partial Class F_candidats
     Private Sub traiter()
         candidat_OleDbConnection.ConnectionString = cnn
         candidat_OleDbConnection.Open()
-        If Not _db = "BFEM" Then
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Eo='FRANCO-ARABE' where candidat.Eo like 'ARABE' and candidat.centre=" & numCentre
-            ' ARABE is an option of its own for type 3.
-            Dim n As Object = Nothing
-            If type_examen <> 3 Then n = candidat_OleDbCommand.ExecuteNonQuery
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef IS NULL and candidat.centre=" & numCentre
-            n = candidat_OleDbCommand.ExecuteNonQuery
+        Try
+            If Not _db = "BFEM" Then
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Eo='FRANCO-ARABE' where candidat.Eo like 'ARABE' and candidat.centre=" & numCentre
+                ' ARABE is an option of its own for type 3.
+                Dim n As Object = Nothing
+                If type_examen <> 3 Then n = candidat_OleDbCommand.ExecuteNonQuery
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef IS NULL and candidat.centre=" & numCentre
+                n = candidat_OleDbCommand.ExecuteNonQuery
 
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef like '' and candidat.centre=" & numCentre
-            n = candidat_OleDbCommand.ExecuteNonQuery
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef like '' and candidat.centre=" & numCentre
+                n = candidat_OleDbCommand.ExecuteNonQuery
 
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef = '' and candidat.centre=" & numCentre
-            n = candidat_OleDbCommand.ExecuteNonQuery
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.jury='-' where candidat.centre=" & numCentre
-            ' An exam with juries keeps the juries given to its candidates.
-            If type_examen <> 2 Then n = candidat_OleDbCommand.ExecuteNonQuery
-        End If
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef = '' and candidat.centre=" & numCentre
+                n = candidat_OleDbCommand.ExecuteNonQuery
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.jury='-' where candidat.centre=" & numCentre
+                ' An exam with juries keeps the juries given to its candidates.
+                If type_examen <> 2 Then n = candidat_OleDbCommand.ExecuteNonQuery
+            End If
 
-        candidat_OleDbConnection.Close()
+        Finally
+            candidat_OleDbConnection.Close()
+        End Try
     End Sub
 
 
     Private Sub traiter_ief()
         candidat_OleDbConnection.ConnectionString = cnn
         candidat_OleDbConnection.Open()
-        ' The test is an exact comparison, so "BFEM OCTOBRE" and every other database name still
-        ' get these updates; only "BFEM" skips them.
-        If Not _db = "BFEM" Then
-            ' One parameter serves all five UPDATEs below, because OleDb binds by position and
-            ' each statement has exactly one ? placeholder. A statement with a second ? would need
-            ' its own parameter. Nothing from nomIden is replaced so the parameter always carries
-            ' a value.
-            candidat_OleDbCommand.Parameters.Clear()
-            candidat_OleDbCommand.Parameters.AddWithValue("@localite", If(nomIden(declaration.numCentre), ""))
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Eo='FRANCO-ARABE' where candidat.Eo like 'ARABE' and candidat.localite like ?"
-            Dim n As Object = Nothing
-            If type_examen <> 3 Then n = candidat_OleDbCommand.ExecuteNonQuery
-            ' NULL is matched neither by = '' nor by like '', so empty Ef values need this
-            ' separate IS NULL pass as well as the two passes below.
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef IS NULL and candidat.localite like ?"
-            n = candidat_OleDbCommand.ExecuteNonQuery
+        Try
+            ' The test is an exact comparison, so "BFEM OCTOBRE" and every other database name still
+            ' get these updates; only "BFEM" skips them.
+            If Not _db = "BFEM" Then
+                ' One parameter serves all five UPDATEs below, because OleDb binds by position and
+                ' each statement has exactly one ? placeholder. A statement with a second ? would need
+                ' its own parameter. Nothing from nomIden is replaced so the parameter always carries
+                ' a value.
+                candidat_OleDbCommand.Parameters.Clear()
+                candidat_OleDbCommand.Parameters.AddWithValue("@localite", If(nomIden(declaration.numCentre), ""))
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Eo='FRANCO-ARABE' where candidat.Eo like 'ARABE' and candidat.localite like ?"
+                Dim n As Object = Nothing
+                If type_examen <> 3 Then n = candidat_OleDbCommand.ExecuteNonQuery
+                ' NULL is matched neither by = '' nor by like '', so empty Ef values need this
+                ' separate IS NULL pass as well as the two passes below.
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef IS NULL and candidat.localite like ?"
+                n = candidat_OleDbCommand.ExecuteNonQuery
 
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef like '' and candidat.localite like ?"
-            n = candidat_OleDbCommand.ExecuteNonQuery
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef like '' and candidat.localite like ?"
+                n = candidat_OleDbCommand.ExecuteNonQuery
 
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef = '' and candidat.localite like ?"
-            n = candidat_OleDbCommand.ExecuteNonQuery
-            ' An exam with juries keeps the juries given to its candidates.
-            candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.jury='-' where candidat.localite like ?"
-            If type_examen <> 2 Then n = candidat_OleDbCommand.ExecuteNonQuery
-        End If
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef = '' and candidat.localite like ?"
+                n = candidat_OleDbCommand.ExecuteNonQuery
+                ' An exam with juries keeps the juries given to its candidates.
+                candidat_OleDbCommand.CommandText = "UPDATE CANDIDAT SET candidat.jury='-' where candidat.localite like ?"
+                If type_examen <> 2 Then n = candidat_OleDbCommand.ExecuteNonQuery
+            End If
 
-        candidat_OleDbConnection.Close()
+        Finally
+            candidat_OleDbConnection.Close()
+        End Try
     End Sub
 
     

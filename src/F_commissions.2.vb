@@ -344,6 +344,7 @@ Partial Public Class F_commissions
             suivi("REINITIALISER LA COMMISSION")
 
         Catch ex As Exception
+            OleDbConnection_commission.Close()
             MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 

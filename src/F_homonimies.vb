@@ -170,15 +170,18 @@ Public Class F_homonimies
 
         candidat_OleDbConnection.ConnectionString = declaration.cnn
         candidat_OleDbConnection.Open()
+        Try
 
-        ' OleDb binds parameters by position, so the name is not used. The value is the N_ordre of
-        ' the current row, read from the hidden text box bound to it.
-        candidat_OleDbCommand.CommandText = "DELETE FROM CANDIDAT where candidat.N_ordre like ?"
-        candidat_OleDbCommand.Parameters.Clear()
-        candidat_OleDbCommand.Parameters.AddWithValue("@N_ordre", N_ordreTextBox.Text)
+            ' OleDb binds parameters by position, so the name is not used. The value is the N_ordre of
+            ' the current row, read from the hidden text box bound to it.
+            candidat_OleDbCommand.CommandText = "DELETE FROM CANDIDAT where candidat.N_ordre like ?"
+            candidat_OleDbCommand.Parameters.Clear()
+            candidat_OleDbCommand.Parameters.AddWithValue("@N_ordre", N_ordreTextBox.Text)
 
-        Dim supprimer = candidat_OleDbCommand.ExecuteNonQuery
-        candidat_OleDbConnection.Close()
+            Dim supprimer = candidat_OleDbCommand.ExecuteNonQuery
+        Finally
+            candidat_OleDbConnection.Close()
+        End Try
         ' Searching again refills the list so the deleted registration no longer shows.
         bnt_trouver.PerformClick()
     End Sub

@@ -203,21 +203,24 @@ Public Class F_numero_inscrit
     Private Sub traiter()
         OleDbConnection1.ConnectionString = cnn
         OleDbConnection1.Open()
-        ' Field normalisation runs only for the CFEE database. Both updates reuse the single
-        ' centre parameter.
-        If _db Like "CFEE" Then
-            OleDbCommand1.CommandType = CommandType.Text
-            OleDbCommand1.Parameters.Clear()
-            OleDbCommand1.Parameters.AddWithValue("@centre", Me.CentreComboBox.SelectedValue)
-            ' Every option other than FRANCO-ARABE, including ARABE, becomes FRANCAIS. Rows whose
-            ' Eo is NULL are left unchanged, because the comparison is not true for NULL.
-            OleDbCommand1.CommandText = "UPDATE CANDIDAT SET candidat.Eo='FRANCAIS' where candidat.Eo <> 'FRANCO-ARABE' and candidat.centre=?"
-            Dim nb_enrist = OleDbCommand1.ExecuteNonQuery
-            ' Only missing Ef values are filled. Existing ones are kept.
-            OleDbCommand1.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef IS NULL and candidat.centre=?"
-            nb_enrist = OleDbCommand1.ExecuteNonQuery
-        End If
-        OleDbConnection1.Close()
+        Try
+            ' Field normalisation runs only for the CFEE database. Both updates reuse the single
+            ' centre parameter.
+            If _db Like "CFEE" Then
+                OleDbCommand1.CommandType = CommandType.Text
+                OleDbCommand1.Parameters.Clear()
+                OleDbCommand1.Parameters.AddWithValue("@centre", Me.CentreComboBox.SelectedValue)
+                ' Every option other than FRANCO-ARABE, including ARABE, becomes FRANCAIS. Rows whose
+                ' Eo is NULL are left unchanged, because the comparison is not true for NULL.
+                OleDbCommand1.CommandText = "UPDATE CANDIDAT SET candidat.Eo='FRANCAIS' where candidat.Eo <> 'FRANCO-ARABE' and candidat.centre=?"
+                Dim nb_enrist = OleDbCommand1.ExecuteNonQuery
+                ' Only missing Ef values are filled. Existing ones are kept.
+                OleDbCommand1.CommandText = "UPDATE CANDIDAT SET candidat.Ef='NON' where candidat.Ef IS NULL and candidat.centre=?"
+                nb_enrist = OleDbCommand1.ExecuteNonQuery
+            End If
+        Finally
+            OleDbConnection1.Close()
+        End Try
     End Sub
 
     Private Sub JuryComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles JuryComboBox.SelectedIndexChanged

@@ -178,8 +178,11 @@ Partial Public Class F_statistiques
     Private Sub executer_sql()
         OleDbConnection_stat.ConnectionString = cnn
         OleDbConnection_stat.Open()
-        OleDbCommand_stat.ExecuteReader()
-        OleDbConnection_stat.Close()
+        Try
+            OleDbCommand_stat.ExecuteReader()
+        Finally
+            OleDbConnection_stat.Close()
+        End Try
 
     End Sub
 

@@ -17,9 +17,12 @@ Partial Public Class F_statistiques
         ' order and length.
         OleDbCommand_stat.CommandText = "INSERT INTO sortie_stats ( Ia, Iden, Etablissement, N_etablissement, autre, [Inscrit Fille], [Inscrit Garcon], [Total Inscrit], [Present Fille], [Present Garcon], [Total Present], [Admis Fille], [Admis Garcon], [Total Admis], [Taux Present Fille], [Taux Present Garcon], [Taux Present], [Taux Admis Fille], [Taux Admis Garcon], [Taux Admis], nom_stat ) SELECT stat.Ia, stat.Iden, stat.Etablissement, stat.N_etablissement, stat.autre, stat.[Inscrit Fille], stat.[Inscrit Garcon], stat.[Total Inscrit], stat.[Present Fille], stat.[Present Garcon], stat.[Total Present], stat.[Admis Fille], stat.[Admis Garcon], stat.[Total Admis], stat.[Taux Present Fille], stat.[Taux Present Garcon], stat.[Taux Present], stat.[Taux Admis Fille], stat.[Taux Admis Garcon], stat.[Taux Admis], stat.nom_stat FROM stat"
         OleDbConnection_stat.Open()
-        x = OleDbCommand_stat.ExecuteNonQuery
-        ToolStripLabel1.Text = x & " lignes transférées"
-        OleDbConnection_stat.Close()
+        Try
+            x = OleDbCommand_stat.ExecuteNonQuery
+            ToolStripLabel1.Text = x & " lignes transférées"
+        Finally
+            OleDbConnection_stat.Close()
+        End Try
     End Sub
 
     Private Sub bnt_sortie_ecart_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bnt_sortie_ecart.Click
@@ -33,9 +36,12 @@ Partial Public Class F_statistiques
         ' change to one list must be made at the same position in the other.
         OleDbCommand_stat.CommandText = "INSERT INTO sortie_ecart_type ( Ia, Iden, N_etablissement, Etablissement, Statut, ÉcartTypeDen1, ÉcartTypeDen2, ÉcartTypeDen3, ÉcartTypeDen4, ÉcartTypeDen5, ÉcartTypeDen6, ÉcartTypeDen7, ÉcartTypeDen8, ÉcartTypeDen9, ÉcartTypeDen10, CompteDen11, ÉcartTypeDen12, ÉcartTypeDen13, ÉcartTypeDen14, ÉcartTypeDen15, ÉcartTypeDe2n1, ÉcartTypeDe2n2, ÉcartTypeDe2n3, ÉcartTypeDe2n4, ÉcartTypeDe2n5, ÉcartTypeDe2n6, ÉcartTypeDe2n7, ÉcartTypeDe2n8, ÉcartTypeDe2n9, ÉcartTypeDe2n10, ÉcartTypeDe2n11, ÉcartTypeDe2n12, ÉcartTypeDe2n13, ÉcartTypeDe2n14, ÉcartTypeDe2n15 ) SELECT ecart_etab.Ia, ecart_etab.Iden, ecart_etab.N_etablissement, ecart_etab.Etablissement, ecart_etab.Statut, ecart_etab.ÉcartTypeDen1, ecart_etab.ÉcartTypeDen2, ecart_etab.ÉcartTypeDen3, ecart_etab.ÉcartTypeDen4, ecart_etab.ÉcartTypeDen5, ecart_etab.ÉcartTypeDen6, ecart_etab.ÉcartTypeDen7, ecart_etab.ÉcartTypeDen8, ecart_etab.ÉcartTypeDen9, ecart_etab.ÉcartTypeDen10, ecart_etab.CompteDen11, ecart_etab.ÉcartTypeDen12, ecart_etab.ÉcartTypeDen13, ecart_etab.ÉcartTypeDen14, ecart_etab.ÉcartTypeDen15, ecart_etab.ÉcartTypeDe2n1, ecart_etab.ÉcartTypeDe2n2, ecart_etab.ÉcartTypeDe2n3, ecart_etab.ÉcartTypeDe2n4, ecart_etab.ÉcartTypeDe2n5, ecart_etab.ÉcartTypeDe2n6, ecart_etab.ÉcartTypeDe2n7, ecart_etab.ÉcartTypeDe2n8, ecart_etab.ÉcartTypeDe2n9, ecart_etab.ÉcartTypeDe2n10, ecart_etab.ÉcartTypeDe2n11, ecart_etab.ÉcartTypeDe2n12, ecart_etab.ÉcartTypeDe2n13, ecart_etab.ÉcartTypeDe2n14, ecart_etab.ÉcartTypeDe2n15 FROM ecart_etab"
         OleDbConnection_stat.Open()
-        x = OleDbCommand_stat.ExecuteNonQuery
-        ToolStripLabel1.Text = x & " lignes transférées"
-        OleDbConnection_stat.Close()
+        Try
+            x = OleDbCommand_stat.ExecuteNonQuery
+            ToolStripLabel1.Text = x & " lignes transférées"
+        Finally
+            OleDbConnection_stat.Close()
+        End Try
     End Sub
 
     Private Sub bnt_sortie_moyenne_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bnt_sortie_moyenne.Click
@@ -46,9 +52,12 @@ Partial Public Class F_statistiques
         OleDbCommand_stat.CommandType = CommandType.Text
         OleDbCommand_stat.CommandText = "INSERT INTO sortie_moyenne ( Ia, Iden, N_etablissement, Etablissement, Statut, MoyenneDen1, MoyenneDen2, MoyenneDen3, MoyenneDen4, MoyenneDen5, MoyenneDen6, MoyenneDen7, MoyenneDen8, MoyenneDen9, MoyenneDen10, MoyenneDen11, MoyenneDen12, MoyenneDen13, MoyenneDen14, MoyenneDen15, MoyenneDe2n1, MoyenneDe2n2, MoyenneDe2n3, MoyenneDe2n4, MoyenneDe2n5, MoyenneDe2n6, MoyenneDe2n7, MoyenneDe2n8, MoyenneDe2n9, MoyenneDe2n10, MoyenneDe2n11, MoyenneDe2n12, MoyenneDe2n13, MoyenneDe2n14, MoyenneDe2n15 ) SELECT moy_etab.Ia, moy_etab.Iden, moy_etab.N_etablissement, moy_etab.Etablissement, moy_etab.Statut, moy_etab.MoyenneDen1, moy_etab.MoyenneDen2, moy_etab.MoyenneDen3, moy_etab.MoyenneDen4, moy_etab.MoyenneDen5, moy_etab.MoyenneDen6, moy_etab.MoyenneDen7, moy_etab.MoyenneDen8, moy_etab.MoyenneDen9, moy_etab.MoyenneDen10, moy_etab.MoyenneDen11, moy_etab.MoyenneDen12, moy_etab.MoyenneDen13, moy_etab.MoyenneDen14, moy_etab.MoyenneDen15, moy_etab.MoyenneDe2n1, moy_etab.MoyenneDe2n2, moy_etab.MoyenneDe2n3, moy_etab.MoyenneDe2n4, moy_etab.MoyenneDe2n5, moy_etab.MoyenneDe2n6, moy_etab.MoyenneDe2n7, moy_etab.MoyenneDe2n8, moy_etab.MoyenneDe2n9, moy_etab.MoyenneDe2n10, moy_etab.MoyenneDe2n11, moy_etab.MoyenneDe2n12, moy_etab.MoyenneDe2n13, moy_etab.MoyenneDe2n14, moy_etab.MoyenneDe2n15 FROM moy_etab"
         OleDbConnection_stat.Open()
-        x = OleDbCommand_stat.ExecuteNonQuery
-        ToolStripLabel1.Text = x & " lignes transférées"
-        OleDbConnection_stat.Close()
+        Try
+            x = OleDbCommand_stat.ExecuteNonQuery
+            ToolStripLabel1.Text = x & " lignes transférées"
+        Finally
+            OleDbConnection_stat.Close()
+        End Try
     End Sub
     Private Sub afficher_formulaire(ByVal frm As Form)
         F_interface.Label_etat.Text = "Impression en cours.."
@@ -226,10 +235,13 @@ Partial Public Class F_statistiques
 
         OleDbConnection_stat.ConnectionString = cnn
         OleDbConnection_stat.Open()
-        ' The reader is not read. The command is run only for its effect, and the connection
-        ' closes right after.
-        stat_all.ExecuteReader()
-        OleDbConnection_stat.Close()
+        Try
+            ' The reader is not read. The command is run only for its effect, and the connection
+            ' closes right after.
+            stat_all.ExecuteReader()
+        Finally
+            OleDbConnection_stat.Close()
+        End Try
 
         ' temp_candidat and temp_resultat are emptied only after stat_all has run. If these
         ' DELETEs were moved above it, stat_all would run against empty tables.
