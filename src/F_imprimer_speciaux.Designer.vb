@@ -69,7 +69,7 @@ Partial Class F_imprimer_speciaux
         Me.ComboBox_nom_centre = New System.Windows.Forms.ComboBox()
         Me.C4TextBox = New System.Windows.Forms.TextBox()
         Me.imprimer_ContextMenuStrip = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.PremierToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SuivantToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrécédentToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AjouterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SuprimerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -581,17 +581,17 @@ Partial Class F_imprimer_speciaux
         '
         'imprimer_ContextMenuStrip
         '
-        Me.imprimer_ContextMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PremierToolStripMenuItem, Me.PrécédentToolStripMenuItem, Me.AjouterToolStripMenuItem, Me.SuprimerToolStripMenuItem, Me.CopierToolStripMenuItem, Me.EnregistrerToolStripMenuItem, Me.ToolStripSeparator1, Me.ImprimerToolStripMenuItem, Me.ChargerToolStripMenuItem})
+        Me.imprimer_ContextMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SuivantToolStripMenuItem, Me.PrécédentToolStripMenuItem, Me.AjouterToolStripMenuItem, Me.SuprimerToolStripMenuItem, Me.CopierToolStripMenuItem, Me.EnregistrerToolStripMenuItem, Me.ToolStripSeparator1, Me.ImprimerToolStripMenuItem, Me.ChargerToolStripMenuItem})
         Me.imprimer_ContextMenuStrip.Name = "ContextMenuStrip1"
         Me.imprimer_ContextMenuStrip.Size = New System.Drawing.Size(185, 186)
         '
-        'PremierToolStripMenuItem
+        'SuivantToolStripMenuItem
         '
-        Me.PremierToolStripMenuItem.Image = My.Resources.Resources.suivant1
-        Me.PremierToolStripMenuItem.Name = "PremierToolStripMenuItem"
-        Me.PremierToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
-        Me.PremierToolStripMenuItem.Size = New System.Drawing.Size(184, 22)
-        Me.PremierToolStripMenuItem.Text = "Suivant"
+        Me.SuivantToolStripMenuItem.Image = My.Resources.Resources.suivant1
+        Me.SuivantToolStripMenuItem.Name = "SuivantToolStripMenuItem"
+        Me.SuivantToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
+        Me.SuivantToolStripMenuItem.Size = New System.Drawing.Size(184, 22)
+        Me.SuivantToolStripMenuItem.Text = "Suivant"
         '
         'PrécédentToolStripMenuItem
         '
@@ -850,7 +850,7 @@ Partial Class F_imprimer_speciaux
     Friend WithEvents bnt_imprimer As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
     Friend WithEvents imprimer_ContextMenuStrip As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents PremierToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SuivantToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrécédentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AjouterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SuprimerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

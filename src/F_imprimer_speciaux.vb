@@ -5,10 +5,7 @@ Public Class F_imprimer_speciaux
         Me.Refresh()
         If d IsNot Nothing Then Clipboard.SetDataObject(d)
     End Sub
-    ''' <summary>
-    ''' Despite the handler name, this moves to the next row, as the item text "Suivant" says.
-    ''' </summary>
-    Private Sub PremierToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PremierToolStripMenuItem.Click
+    Private Sub SuivantToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SuivantToolStripMenuItem.Click
         Me.BindingNavigatorMoveNextItem.PerformClick()
     End Sub
     Private Sub PrécédentToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrécédentToolStripMenuItem.Click
