@@ -33,18 +33,13 @@ Partial Public Class F_interface
 
     ''' <summary>
     ''' Validate and EndEdit commit edits still pending in the bound controls before Update writes
-    ''' the user table to route.ana. Errors are ignored so the caller carries on either way.
+    ''' the user table to route.ana, where the adapter points from the load on. Errors are ignored
+    ''' so the caller carries on either way.
     ''' </summary>
     Private Sub eng_log()
         Try
             Me.Validate()
             Me.UtilisateurBindingSource.EndEdit()
-            Select Case _route.ToUpper
-                Case "C:"
-                    Me.UtilisateurTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + _route + "\zalsatec silver\model\route.ana;Persist Security Info=True;Jet OLEDB:Database Password=<route_db_password>"
-                Case Else
-                    Me.UtilisateurTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=\\" + _route + "\zalsatec silver\model\route.ana;Persist Security Info=True;Jet OLEDB:Database Password=<route_db_password>"
-            End Select
             Me.UtilisateurTableAdapter.Update(Me.ModelDataSet.utilisateur)
         Catch ex As Exception
         End Try
