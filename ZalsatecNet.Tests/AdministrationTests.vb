@@ -25,28 +25,6 @@ Public Class AdministrationTests
         g.EditingControl.Text = texte
     End Sub
 
-    ''' <summary>Answers the next message boxes in turn; the function returned gives their texts.</summary>
-    Private Shared Function RepondreEnSuite(ParamArray reponses() As DialogResult) As Func(Of String())
-        Dim textes As New List(Of String)
-        Dim guetteur As New Threading.Thread(
-            Sub()
-                For Each reponse In reponses
-                    Dim texte = Donnees.Repondre(reponse)
-                    For i = 1 To 500
-                        If texte() IsNot Nothing Then Exit For
-                        Threading.Thread.Sleep(20)
-                    Next
-                    textes.Add(texte())
-                    Threading.Thread.Sleep(300)
-                Next
-            End Sub) With {.IsBackground = True}
-        guetteur.Start()
-        Return Function()
-                   guetteur.Join(15000)
-                   Return textes.ToArray()
-               End Function
-    End Function
-
     ''' <summary>DEMARRER and the password: the main window reads the session's stage.</summary>
     Private Shared Sub Demarrer(f As F_interface)
         Cliquer(f, "bnt_demarrer_Click")
@@ -257,7 +235,7 @@ Public Class AdministrationTests
             Assert.Equal("BAC est créé avec succés", Donnees.Controle(Of ToolStripLabel)(a, "ToolStripLabel1").Text)
 
             d.Sql("archives/BAC" & (Annee + 1) & ".ana", "INSERT INTO centre (N_centre, c4) VALUES (1, 'DEJA LA')")
-            Dim textes = RepondreEnSuite(DialogResult.Yes, DialogResult.OK)
+            Dim textes = Donnees.RepondreEnSuite(DialogResult.Yes, DialogResult.OK)
             Cliquer(a, "bnt_creer_Click")
             Assert.Equal("BAC" & (Annee + 1) & " existe...", textes().Last())
             Assert.Equal("DEJA LA", d.Sql("archives/BAC" & (Annee + 1) & ".ana", "SELECT c4 FROM centre"))

@@ -71,7 +71,8 @@ Public Class CandidatsTests
             Cliquer(f, "CandidatBindingNavigatorSaveItem_Click")
             Assert.Equal("101|ALIOU|DIOP|DAKAR|F|1011|-|PRESENT(E)|APTE|DAKAR PLATEAU|CFEE/6EME|ALIOU/DIOP/01/01/" & (an - 12) & "/DAKAR|ADMIN",
                          d.Sql(Archive, "SELECT centre, prenom, nom, lieu, sexe, N_etablissement, jury, etat, eps, localite, Candidature, etat_inistial, login FROM candidat WHERE prenom = 'ALIOU'"))
-            Assert.StartsWith("101" & (an Mod 100), d.Sql(Archive, "SELECT N_ordre FROM candidat WHERE prenom = 'ALIOU'"))
+            ' The order number is the centre and the time, each part on two digits, so two times never give the same digits.
+            Assert.Matches("^101" & (an Mod 100) & "\d{10}$", d.Sql(Archive, "SELECT N_ordre FROM candidat WHERE prenom = 'ALIOU'"))
         End Using
     End Sub
 
@@ -251,7 +252,7 @@ Public Class CandidatsTests
     <Fact>
     Public Sub C17_Corriger_un_candidat_sans_etablissement_de_son_centre()
         Using d As New Donnees()
-            d.Sql(Archive, "INSERT INTO candidat (N_ordre, centre, prenom, nom, ne, lieu, N_etablissement) VALUES (1004, 102, 'ALY', 'NDIAYE', '01/01/2014', 'RUFISQUE', 1010)")
+            d.Sql(Archive, "INSERT INTO candidat (N_ordre, centre, prenom, nom, ne, lieu, N_etablissement) VALUES (1004, 102, 'ALY', 'N''DIAYE', '01/01/2014', 'RUFISQUE', 1010)")
             Dim f = Ouvrir(d)
             Cliquer(f, "ErreursDeSaisieToolStripMenuItem_Click")
             Assert.Equal(1, Source(f, "CandidatsetablissementBindingSource").Count)
@@ -417,6 +418,12 @@ Public Class CandidatsTests
             Cellule(f, "EtablissementDataGridView", "EtablissementDataGridView_CellContentClick", 4, 0)
             Cliquer(f, "CandidatBindingNavigatorSaveItem_Click")
             Assert.Equal("1010|3", d.Sql(Archive, "SELECT N_etablissement, (SELECT COUNT(*) FROM etablissement WHERE N_centre = 101) FROM candidat WHERE N_ordre = 1001"))
+
+            ' One that the archive refuses is told.
+            d.Sql(Archive, "CREATE TRIGGER refus BEFORE INSERT ON etablissement BEGIN SELECT RAISE(ABORT, 'refus'); END")
+            Dim message = Donnees.Repondre(DialogResult.OK)
+            Cellule(f, "EtablissementDataGridView", "EtablissementDataGridView_CellContentClick", 4, 0)
+            Assert.Contains("refus", message())
         End Using
     End Sub
 

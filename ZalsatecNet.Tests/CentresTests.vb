@@ -148,7 +148,7 @@ Public Class CentresTests
             Source(f, "CentreBindingSource").Position = 2
             Donnees.Controle(Of DataGridView)(f, "EtablissementDataGridView").ContextMenuStrip.Items(0).PerformClick()
             Cliquer(f, "CentreBindingNavigatorSaveItem_Click")
-            Assert.StartsWith("103", d.Sql(Archive, "SELECT N_etablissement FROM etablissement WHERE N_centre = 103"))
+            Assert.Matches("^103\d{10}$", d.Sql(Archive, "SELECT N_etablissement FROM etablissement WHERE N_centre = 103"))
         End Using
     End Sub
 

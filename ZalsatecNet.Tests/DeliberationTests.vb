@@ -334,6 +334,15 @@ Public Class DeliberationTests
             Cliquer(f, "ResultatBindingNavigatorSaveItem_Click")
             Assert.Equal("A-2024-17|DAKAR", d.Sql(Archive, "SELECT N_arrete, fait_a FROM diplome"))
             Assert.Equal("FATOUMATA", d.Sql(Archive, "SELECT prenom FROM resultat WHERE N_ordre = 3"))
+
+            ' A save that the archive refuses keeps what was typed.
+            d.Sql(Archive, "CREATE TRIGGER refus BEFORE UPDATE ON resultat BEGIN SELECT RAISE(ABORT, 'refus'); END")
+            Donnees.Controle(Of TextBox)(f, "N_arreteTextBox").Text = "A-2024-18"
+            CType(Resultats(f).Current, DataRowView)("prenom") = "FATOU"
+            Dim message = Donnees.Repondre(DialogResult.OK)
+            Cliquer(f, "ResultatBindingNavigatorSaveItem_Click")
+            Assert.Contains("refus", message())
+            Assert.Equal("A-2024-18", Donnees.Controle(Of TextBox)(f, "N_arreteTextBox").Text)
         End Using
     End Sub
 

@@ -86,6 +86,28 @@ Public Class Donnees
         Return Function() texte
     End Function
 
+    ''' <summary>Answers the next message boxes in turn; the function returned gives their texts.</summary>
+    Public Shared Function RepondreEnSuite(ParamArray reponses() As DialogResult) As Func(Of String())
+        Dim textes As New List(Of String)
+        Dim guetteur As New Threading.Thread(
+            Sub()
+                For Each reponse In reponses
+                    Dim texte = Repondre(reponse)
+                    For i = 1 To 500
+                        If texte() IsNot Nothing Then Exit For
+                        Threading.Thread.Sleep(20)
+                    Next
+                    textes.Add(texte())
+                    Threading.Thread.Sleep(300)
+                Next
+            End Sub) With {.IsBackground = True}
+        guetteur.Start()
+        Return Function()
+                   guetteur.Join(15000)
+                   Return textes.ToArray()
+               End Function
+    End Function
+
     ''' <summary>The message box on screen, if any, read from the list itself: closing the program holds Application.OpenForms while it asks.</summary>
     Private Shared Function Boite_ouverte() As Form
         Try

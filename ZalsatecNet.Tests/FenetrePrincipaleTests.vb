@@ -73,6 +73,15 @@ Public Class FenetrePrincipaleTests
             Assert.Contains("\archives\CFEE" & (Annee - 1) & ".ana", cnn)
             Assert.Equal("ANCIEN CENTRE", Donnees.Controle(Of ComboBox)(f, "centre_ComboBox").Text)
             Assert.Equal("ADMIN / CFEE " & (Annee - 1) & " / LOCAL", Donnees.Controle(Of Label)(f, "etat_user").Text)
+
+            ' A year of the list with no archive is told, and the year loaded before comes back.
+            x_an.ComboBox.SelectedValue = Annee - 2
+            Dim message = Donnees.Repondre(DialogResult.OK)
+            Cliquer(f, "x_an_DropDownClosed")
+            Assert.Contains("CFEE" & (Annee - 2) & ".ana", message())
+            Assert.Equal(Annee - 1, an)
+            Assert.Contains("\archives\CFEE" & (Annee - 1) & ".ana", cnn)
+            Assert.Equal("ANCIEN CENTRE", Donnees.Controle(Of ComboBox)(f, "centre_ComboBox").Text)
         End Using
     End Sub
 

@@ -56,6 +56,12 @@ Public Class ImpressionTests
             etat = Visionneuse()
             Assert.Equal("{centre.N_centre}=101 and {candidat.jury} like 'J1' and {centre.N_centre}=101", etat.RecordSelectionFormula)
 
+            ' The breakdown by candidature has a report at every level.
+            Choisir(f, "ComboBox_imprimer", "REPARTITION PAR CANDIDATURE")
+            Choisir(f, "ComboBox_filtre", "NATIONAL")
+            Cliquer(f, "ImprimerToolStripButton_Click")
+            Assert.IsType(Of Etat_analyse_cand_ia)(Visionneuse())
+
             Choisir(f, "ComboBox_imprimer", "LISTE DES CENTRES")
             Choisir(f, "ComboBox_filtre", "IA")
             Choisir(f, "iaComboBox", "THIES")

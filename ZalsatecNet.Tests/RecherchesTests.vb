@@ -133,6 +133,14 @@ Public Class RecherchesTests
             etape_exam = 1
             Dim f = Ouvrir(Of F_homonimies)(d, "m_trouver_doublon_Click")
             Cliquer(f, "bnt_trouver_Click")
+            ' A deletion that the archive refuses is told, and not logged.
+            d.Sql(Archive, "CREATE TRIGGER refus BEFORE DELETE ON candidat BEGIN SELECT RAISE(ABORT, 'refus'); END")
+            Dim textes = Donnees.RepondreEnSuite(DialogResult.Yes, DialogResult.OK)
+            Donnees.Appeler(f, "HomonymieDataGridView_CellContentClick", f, New DataGridViewCellEventArgs(0, 0))
+            Assert.Contains("refus", textes().Last())
+            Assert.Equal("0", d.Sql("model/log.ana", "SELECT COUNT(*) FROM log_utilisateur WHERE action = 'SUPPRIMER'"))
+            d.Sql(Archive, "DROP TRIGGER refus")
+
             Dim texte = Donnees.Repondre(DialogResult.Yes)
             Donnees.Appeler(f, "HomonymieDataGridView_CellContentClick", f, New DataGridViewCellEventArgs(0, 0))
             Assert.Contains("supprimer définitivement", texte())

@@ -153,6 +153,9 @@ Public Class StatistiquesTests
         Using d As New Donnees()
             Dim f = Statistiques(d)
             Creer(f, "general_CheckBox")
+            ' Opening the print menu leaves the archive's path whole.
+            Cliquer(f, "ImprimerToolStripButton_Click")
+            Assert.EndsWith("\zalsatec silver\archives\CFEE" & Date.Now.Year & ".ana", server_report)
             Cliquer(f, "NationalEtParÉtablissementToolStripMenuItem_Click")
             Assert.IsType(Of Etat_stat_centre)(Visionneuse("Statistiques"))
             Assert.Equal("{stat.Iden} like'*'", selection_repport)

@@ -249,17 +249,17 @@ Partial Public Class F_candidats
         Select Case type_examen
             Case 1
                 ' Order number: numCentre, then the last two digits of the UTC year, then month,
-                ' day, hour, minute and second, none zero-padded. Centre 7 at month 3, day 5,
-                ' 9:04:02 gives "7" & yy & "35942", so the length of the number varies. The same
-                ' pattern is used for all three exam types.
-                N_ordreTextBox_simple.Text = numCentre & Date.UtcNow.Year.ToString.Substring(2, 2) & Date.UtcNow.Month.ToString & Date.UtcNow.Day.ToString & Date.UtcNow.Hour.ToString & Date.UtcNow.Minute.ToString & Date.UtcNow.Second.ToString
+                ' day, hour, minute and second, each on two digits. Centre 7 at month 3, day 5,
+                ' 9:04:02 gives "7" & yy & "0305090402". The same pattern is used for all three
+                ' exam types.
+                N_ordreTextBox_simple.Text = numCentre & Date.UtcNow.ToString("yyMMddHHmmss")
                 jury_ComboBox.Text = "-"
 
             Case 2
-                N_ordreTextBox_jury.Text = numCentre & Date.UtcNow.Year.ToString.Substring(2, 2) & Date.UtcNow.Month.ToString & Date.UtcNow.Day.ToString & Date.UtcNow.Hour.ToString & Date.UtcNow.Minute.ToString & Date.UtcNow.Second.ToString
+                N_ordreTextBox_jury.Text = numCentre & Date.UtcNow.ToString("yyMMddHHmmss")
                 jury_ComboBox.Text = "1"
             Case 3
-                N_ordreTextBox_prof.Text = numCentre & Date.UtcNow.Year.ToString.Substring(2, 2) & Date.UtcNow.Month.ToString & Date.UtcNow.Day.ToString & Date.UtcNow.Hour.ToString & Date.UtcNow.Minute.ToString & Date.UtcNow.Second.ToString
+                N_ordreTextBox_prof.Text = numCentre & Date.UtcNow.ToString("yyMMddHHmmss")
                 jury_ComboBox.Text = "-"
         End Select
 
@@ -367,7 +367,7 @@ Partial Public Class F_candidats
                 N_etablissementComboBox.SelectedValue = ecole
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
         End If

@@ -468,16 +468,16 @@ Partial Public Class F_candidats
                     EpsComboBox.Text = "APTE"
                     LocaliteTextBox_simple.Text = Zalsatec.Net.declaration.nomIden(Zalsatec.Net.declaration.numCentre)
                     ' Order number is the centre number followed by the UTC day, hour, minute,
-                    ' second, month and year, each without zero padding. For example centre 12 at
-                    ' day 5, 09:07:03, month 3 gives "1259733" followed by the four-digit year, so
-                    ' its length varies. It is only generated while the box is empty, so an
-                    ' existing number is kept.
-                    If N_ordreTextBox_simple.Text = "" Then N_ordreTextBox_simple.Text = Zalsatec.Net.declaration.numCentre & DateTime.UtcNow.Day & DateTime.UtcNow.Hour & DateTime.UtcNow.Minute & DateTime.UtcNow.Second & DateTime.UtcNow.Month & DateTime.UtcNow.Year
+                    ' second, month and year, each on two digits (four for the year). For example
+                    ' centre 12 at day 5, 09:07:03, month 3 gives "1205090703" & "03" followed by
+                    ' the year. It is only generated while the box is empty, so an existing number
+                    ' is kept.
+                    If N_ordreTextBox_simple.Text = "" Then N_ordreTextBox_simple.Text = Zalsatec.Net.declaration.numCentre & DateTime.UtcNow.ToString("ddHHmmssMMyyyy")
                 Case 2
                     ComboBox1.Text = "APTE"
                     etat_ComboBox.Text = "PRESENT(E)"
                     LocaliteTextBox_jury.Text = Zalsatec.Net.declaration.nomIden(Zalsatec.Net.declaration.numCentre)
-                    If N_ordreTextBox_jury.Text = "" Then N_ordreTextBox_jury.Text = Zalsatec.Net.declaration.numCentre & DateTime.UtcNow.Day & DateTime.UtcNow.Hour & DateTime.UtcNow.Minute & DateTime.UtcNow.Second & DateTime.UtcNow.Month & DateTime.UtcNow.Year
+                    If N_ordreTextBox_jury.Text = "" Then N_ordreTextBox_jury.Text = Zalsatec.Net.declaration.numCentre & DateTime.UtcNow.ToString("ddHHmmssMMyyyy")
                 Case 3
                     ' For type 3 an empty diploma falls back to the value last saved by recuperer.
                     If opDiplomeComboBox.Text = Nothing Then opDiplomeComboBox.Text = Sautre
@@ -485,7 +485,7 @@ Partial Public Class F_candidats
                     opEpsComboBox.Text = "APTE"
                     LocaliteTextBox_prof.Text = Zalsatec.Net.declaration.nomIden(Zalsatec.Net.declaration.numCentre)
                     ' numero d'otdre s'il n'existe pas
-                    If N_ordreTextBox_prof.Text = "" Then N_ordreTextBox_prof.Text = Zalsatec.Net.declaration.numCentre & DateTime.UtcNow.Day & DateTime.UtcNow.Hour & DateTime.UtcNow.Minute & DateTime.UtcNow.Second & DateTime.UtcNow.Month & DateTime.UtcNow.Year
+                    If N_ordreTextBox_prof.Text = "" Then N_ordreTextBox_prof.Text = Zalsatec.Net.declaration.numCentre & DateTime.UtcNow.ToString("ddHHmmssMMyyyy")
             End Select
 
 
@@ -515,19 +515,19 @@ Partial Public Class F_candidats
                 EtatComboBox.Text = "PRESENT(E)"
                 EpsComboBox.Text = "APTE"
                 LocaliteTextBox_simple.Text = Zalsatec.Net.declaration.nomIden(Zalsatec.Net.declaration.numCentre)
-                If N_ordreTextBox_simple.Text = "" Then N_ordreTextBox_simple.Text = Zalsatec.Net.declaration.numCentre & DateTime.UtcNow.Day & DateTime.UtcNow.Hour & DateTime.UtcNow.Minute & DateTime.UtcNow.Second & DateTime.UtcNow.Month & DateTime.UtcNow.Year
+                If N_ordreTextBox_simple.Text = "" Then N_ordreTextBox_simple.Text = Zalsatec.Net.declaration.numCentre & DateTime.UtcNow.ToString("ddHHmmssMMyyyy")
             Case 2
                 ComboBox1.Text = "APTE"
                 etat_ComboBox.Text = "PRESENT(E)"
                 LocaliteTextBox_jury.Text = Zalsatec.Net.declaration.nomIden(Zalsatec.Net.declaration.numCentre)
-                If N_ordreTextBox_jury.Text = "" Then N_ordreTextBox_jury.Text = Zalsatec.Net.declaration.numCentre & DateTime.UtcNow.Day & DateTime.UtcNow.Hour & DateTime.UtcNow.Minute & DateTime.UtcNow.Second & DateTime.UtcNow.Month & DateTime.UtcNow.Year
+                If N_ordreTextBox_jury.Text = "" Then N_ordreTextBox_jury.Text = Zalsatec.Net.declaration.numCentre & DateTime.UtcNow.ToString("ddHHmmssMMyyyy")
             Case 3
                 If opDiplomeComboBox.Text = Nothing Then opDiplomeComboBox.Text = Sautre
                 opEtat_ComboBox.Text = "PRESENT(E)"
                 opEpsComboBox.Text = "APTE"
                 LocaliteTextBox_prof.Text = Zalsatec.Net.declaration.nomIden(Zalsatec.Net.declaration.numCentre)
                 ' numero d'otdre s'il n'existe pas
-                If N_ordreTextBox_prof.Text = "" Then N_ordreTextBox_prof.Text = Zalsatec.Net.declaration.numCentre & DateTime.UtcNow.Day & DateTime.UtcNow.Hour & DateTime.UtcNow.Minute & DateTime.UtcNow.Second & DateTime.UtcNow.Month & DateTime.UtcNow.Year
+                If N_ordreTextBox_prof.Text = "" Then N_ordreTextBox_prof.Text = Zalsatec.Net.declaration.numCentre & DateTime.UtcNow.ToString("ddHHmmssMMyyyy")
         End Select
     End Sub
 

@@ -15,18 +15,18 @@ Partial Public Class F_candidats
                     LocaliteTextBox_simple.Text = nomIden(numCentre)
                     If N_ordreTextBox_simple.Text = "" Then
                         ' The order number is the centre number followed by the UTC day, hour,
-                        ' minute, second, month and year, none of them padded. With centre 12, day
-                        ' 5, hour 9, minute 7, second 3 and month 4 it starts "1259734", and its
-                        ' length varies with the time. It is only generated while the box is
-                        ' empty, so an existing number is kept.
-                        N_ordreTextBox_simple.Text = numCentre & Date.UtcNow.Day & Date.UtcNow.Hour & Date.UtcNow.Minute & Date.UtcNow.Second & Date.UtcNow.Month & Date.UtcNow.Year
+                        ' minute, second, month and year, each on two digits (four for the year).
+                        ' With centre 12, day 5, hour 9, minute 7, second 3 and month 4 it starts
+                        ' "120509070304". It is only generated while the box is empty, so an
+                        ' existing number is kept.
+                        N_ordreTextBox_simple.Text = numCentre & Date.UtcNow.ToString("ddHHmmssMMyyyy")
                     End If
                 Case 2
                     ComboBox1.Text = "APTE"
                     etat_ComboBox.Text = "PRESENT(E)"
                     LocaliteTextBox_jury.Text = nomIden(numCentre)
                     If N_ordreTextBox_jury.Text = "" Then
-                        N_ordreTextBox_jury.Text = numCentre & Date.UtcNow.Day & Date.UtcNow.Hour & Date.UtcNow.Minute & Date.UtcNow.Second & Date.UtcNow.Month & Date.UtcNow.Year
+                        N_ordreTextBox_jury.Text = numCentre & Date.UtcNow.ToString("ddHHmmssMMyyyy")
                     End If
                 Case 3
                     If opDiplomeComboBox.Text = Nothing Then opDiplomeComboBox.Text = Sautre
@@ -34,7 +34,7 @@ Partial Public Class F_candidats
                     opEpsComboBox.Text = "APTE"
                     LocaliteTextBox_prof.Text = nomIden(numCentre)
                     If N_ordreTextBox_prof.Text = "" Then
-                        N_ordreTextBox_prof.Text = numCentre & Date.UtcNow.Day & Date.UtcNow.Hour & Date.UtcNow.Minute & Date.UtcNow.Second & Date.UtcNow.Month & Date.UtcNow.Year
+                        N_ordreTextBox_prof.Text = numCentre & Date.UtcNow.ToString("ddHHmmssMMyyyy")
                     End If
             End Select
         End If

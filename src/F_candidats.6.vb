@@ -410,10 +410,9 @@ Partial Class F_candidats
 
 
             ' Finds the clicked candidate among the centre's rows by first name, last name, birth
-            ' value and place. The birth value is compared with =, and the other three with like.
-            ' A quote inside any of these texts ends the literal early and makes the filter
-            ' invalid.
-            CandidatBindingSource.Filter = "prenom like '" & _prenom.Text & "' and nom like '" & _nom.Text & "' and ne ='" & _nele.Text & "' and lieu like '" & _lieu.Text & "'"
+            ' value and place. The birth value is compared with =, and the other three with like;
+            ' a quote or a wildcard in these texts is escaped.
+            CandidatBindingSource.Filter = "prenom like '" & echapper_filtre(_prenom.Text) & "' and nom like '" & echapper_filtre(_nom.Text) & "' and ne ='" & _nele.Text.Replace("'", "''") & "' and lieu like '" & echapper_filtre(_lieu.Text) & "'"
             CentreComboBox.SelectedValue = c
             Me.Refresh()
         End If

@@ -126,10 +126,10 @@ Public Class F_centre
                 Me.Validate()
                 Me.CentreetablissementBindingSource.AddNew()
                 ' The code is numCentre followed by the UTC day, month, hour, minute and second,
-                ' with no zero padding. For centre 12 at 14:05:09 on 3 November this is
-                ' "12"+"3"+"11"+"14"+"5"+"9", which gives 123111459. Cells(0) is the
+                ' each on two digits. For centre 12 at 14:05:09 on 3 November this is
+                ' "12"+"03"+"11"+"14"+"05"+"09", which gives 120311140509. Cells(0) is the
                 ' N_etablissement column.
-                EtablissementDataGridView.CurrentRow.Cells(0).Value = CDec(declaration.numCentre & System.DateTime.UtcNow.Day.ToString & System.DateTime.UtcNow.Month.ToString & System.DateTime.UtcNow.Hour.ToString & System.DateTime.UtcNow.Minute.ToString & System.DateTime.UtcNow.Second)
+                EtablissementDataGridView.CurrentRow.Cells(0).Value = CDec(declaration.numCentre & System.DateTime.UtcNow.ToString("ddMMHHmmss"))
                 suivi("AJOUTER UN ETABLISSEMENT AU CENTRE " & C4TextBox.Text & "")
 
             End If
@@ -154,7 +154,7 @@ Public Class F_centre
 
             Me.Validate()
             Me.CentreetablissementBindingSource.AddNew()
-            EtablissementDataGridView.CurrentRow.Cells(0).Value = CDec(declaration.numCentre & System.DateTime.UtcNow.Day.ToString & System.DateTime.UtcNow.Month.ToString & System.DateTime.UtcNow.Hour.ToString & System.DateTime.UtcNow.Minute.ToString & System.DateTime.UtcNow.Second)
+            EtablissementDataGridView.CurrentRow.Cells(0).Value = CDec(declaration.numCentre & System.DateTime.UtcNow.ToString("ddMMHHmmss"))
             suivi("AJOUTER UN ETABLISSEMENT AU CENTRE " & C4TextBox.Text & "")
 
         Catch ex As Exception

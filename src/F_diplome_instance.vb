@@ -52,7 +52,7 @@ Select Case declaration._route.ToUpper
             ImpressionsTableAdapter.Update(modelDataSet.impressions)
             ' Reloads the pending list after saving, so the row just validated drops out if its
             ' state no longer matches.
-            ImpressionsTableAdapter.FillBy(modelDataSet.impressions, "E", declaration.user)
+            ImpressionsTableAdapter.FillBy(modelDataSet.impressions, "E", Convert.ToInt32(declaration.id_decideur))
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Synemex XP.NET" + String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

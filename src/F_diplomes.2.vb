@@ -45,12 +45,12 @@ Partial Public Class F_diplomes
             DiplomeBindingSource.EndEdit()
             Me.ResultatTableAdapter.Update(Me.ModelDataSet.resultat)
             Me.DiplomeTableAdapter.Update(Me.ModelDataSet.diplome)
+            ' The reload runs only after a save that succeeded, so a failed one keeps the edits.
+            DiplomeTableAdapter.FillBy(ModelDataSet.diplome, numCentre)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
-        ' This reload runs whether or not the save succeeded.
-        DiplomeTableAdapter.FillBy(ModelDataSet.diplome, numCentre)
         etat.Text = "Prêt"
         Refresh()
     End Sub

@@ -86,9 +86,13 @@ Public Class F_homonimies
         If e.ColumnIndex = 0 And declaration.etape_exam = 1 Then
             Dim reponse As String = MsgBox("Vous êtes sur la point de supprimer définitivement l'inscription d'un candidat." + Chr(13) + "Attention..! cette opération est irréversible." + Chr(13) + "Voulez vous réellement le faire ?", MsgBoxStyle.YesNo)
             If reponse = vbYes Then
-                sup_doublon()
-                ' The deletion is logged only if sup_doublon returns without an exception.
-                suivi("SUPPRIMER")
+                Try
+                    sup_doublon()
+                    ' The deletion is logged only if sup_doublon returns without an exception.
+                    suivi("SUPPRIMER")
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message, "Synemex XP.NET" & String.Format(" version {0}", My.Application.Info.Version.ToString), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End Try
             End If
 
         End If

@@ -453,6 +453,8 @@ Public Class F_imprimer_etat
                 filtre_option = Nothing
                 filtre_sexe = Nothing
                 Select Case ComboBox_filtre.Text
+                    Case "NATIONAL" : monEtat = New Etat_analyse_cand_ia
+                    Case "JURY" : monEtat = New Etat_analyse_cand
                     Case "IA" : monEtat = New Etat_analyse_cand_ia
                         selection_repport = "{centre.c1} like'" & iaComboBox.Text.Replace("'", "''") & "'"
                     Case "IEF" : monEtat = New Etat_analyse_cand_iden

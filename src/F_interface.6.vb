@@ -149,12 +149,15 @@ Partial Public Class F_interface
     End Sub
 
     Private Sub x_an_DropDownClosed(sender As Object, e As EventArgs) Handles x_an.DropDownClosed
+        Dim ancienne As Integer = an
         Try
-            ' Any failure while switching years is swallowed and leaves the form as it is.
             changer_annee(x_an.ComboBox.SelectedValue)
             ' Puts the list back on the year actually loaded.
             x_an.ComboBox.SelectedValue = an
         Catch ex As Exception
+            ' The load has shown why the archive can't be read: the year loaded before comes back.
+            changer_annee(ancienne)
+            x_an.ComboBox.SelectedValue = an
         End Try
     End Sub
 

@@ -141,7 +141,12 @@ Partial Public Class F_statistiques
     End Sub
 
     Private Sub ImprimerToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImprimerToolStripButton.Click
-        server_report = _route & "archives\" & _db & an & ".ana"
+        Select Case _route.ToUpper
+            Case "C:"
+                server_report = _route & "\zalsatec silver\archives\" & _db & an & ".ana"
+            Case Else
+                server_report = "\\" & _route & "\zalsatec silver\archives\" & _db & an & ".ana"
+        End Select
 
     End Sub
 
