@@ -166,10 +166,12 @@ Public Class DeliberationTests
     <Fact>
     Public Sub A6_Un_code_incorrect_ne_traite_rien()
         Using d As New Donnees()
-            Dim f = Deliberer(d)
+            Dim f = Admettre(d)
             Donnees.Controle(Of TextBox)(f, "biblio_code").Text = "SELECT FROM"
             Cliquer(f, "ExécuterToolStripMenuItem1_Click")
             Assert.Equal("Code sql incorrect..", Etat(f))
+            Cliquer(f, "ÉmeGroupeToolStripMenuItem_Click")
+            Assert.Equal("1|Admis" & vbLf & "2|Admis", d.Sql(Archive, "SELECT N_ordre, resultat FROM resultat ORDER BY N_ordre"))
         End Using
     End Sub
 

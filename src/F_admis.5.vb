@@ -340,7 +340,7 @@ Partial Public Class F_admis
         nom_code.Visible = False
     End Sub
 
-    Private Sub traiter()
+    Private Function traiter() As Boolean
         ToolStripLabel4.Text = "Traitement en cours..."
         Me.Refresh()
         Try
@@ -351,11 +351,13 @@ Partial Public Class F_admis
             x = OleDbCommand1.ExecuteNonQuery()
             OleDbConnection1.Close()
             ToolStripLabel4.Text = CStr(x) & " candidats traités"
+            Return True
         Catch ex As Exception
             ToolStripLabel4.Text = "Code sql incorrect.."
             OleDbConnection1.Close()
+            Return False
         End Try
-    End Sub
+    End Function
 
     Private Sub TotalPointToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TotalPointToolStripMenuItem.Click
         Try
@@ -416,7 +418,7 @@ Partial Public Class F_admis
     End Sub
 
     Private Sub AdmisToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AdmisToolStripMenuItem.Click
-        traiter()
+        If Not traiter() Then Exit Sub
         OleDbCommand1.CommandType = CommandType.Text
         OleDbCommand1.CommandText = "UPDATE RESULTAT SET RESULTAT='Admis'"
         OleDbConnection1.Open()
@@ -428,7 +430,7 @@ Partial Public Class F_admis
     End Sub
 
     Private Sub ListeDattenteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ListeDattenteToolStripMenuItem.Click
-        traiter()
+        If Not traiter() Then Exit Sub
         OleDbCommand1.CommandType = CommandType.Text
         OleDbCommand1.CommandText = "UPDATE RESULTAT SET RESULTAT='Liste attente'"
         OleDbConnection1.Open()
@@ -440,7 +442,7 @@ Partial Public Class F_admis
     End Sub
 
     Private Sub ÉmeGroupeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ÉmeGroupeToolStripMenuItem.Click
-        traiter()
+        If Not traiter() Then Exit Sub
         OleDbCommand1.CommandType = CommandType.Text
         OleDbCommand1.CommandText = "UPDATE RESULTAT SET RESULTAT='2eme groupe'"
         OleDbConnection1.Open()
@@ -452,7 +454,7 @@ Partial Public Class F_admis
     End Sub
 
     Private Sub AdmissiblesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AdmissiblesToolStripMenuItem.Click
-        traiter()
+        If Not traiter() Then Exit Sub
         OleDbCommand1.CommandType = CommandType.Text
         OleDbCommand1.CommandText = "UPDATE RESULTAT SET RESULTAT='Admissible'"
         OleDbConnection1.Open()
